@@ -1,0 +1,37 @@
+Partial Class AIS_Aid_To_Navigation
+    Inherits TD.SandDock.UserTabbedDocument
+
+    Friend WithEvents grpMessageData As System.Windows.Forms.GroupBox
+    Friend WithEvents grpMessage1 As System.Windows.Forms.GroupBox
+    Friend WithEvents DegreesInputBox2 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents DegreesInputBox1 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents grpMessage5 As System.Windows.Forms.GroupBox
+    Friend WithEvents grpShipData As System.Windows.Forms.GroupBox
+    Friend WithEvents chkRAIM As System.Windows.Forms.CheckBox
+    Friend WithEvents lblDimD As System.Windows.Forms.Label
+    Friend WithEvents lblDimC As System.Windows.Forms.Label
+    Friend WithEvents lblDimB As System.Windows.Forms.Label
+    Friend WithEvents lblDimA As System.Windows.Forms.Label
+    Friend WithEvents tbDimC As System.Windows.Forms.TextBox
+    Friend WithEvents tbDimA As System.Windows.Forms.TextBox
+    Friend WithEvents tbDimD As System.Windows.Forms.TextBox
+    Friend WithEvents tbDimB As System.Windows.Forms.TextBox
+    Friend WithEvents lblPositionAccuracy As System.Windows.Forms.Label
+    Friend WithEvents lblPositionDevice As System.Windows.Forms.Label
+    Friend WithEvents cmbPositionDevice As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbPositionAccuracy As System.Windows.Forms.ComboBox
+    Friend WithEvents lblTypeOfShip As System.Windows.Forms.Label
+    Friend WithEvents cmbTypeOfShip As System.Windows.Forms.ComboBox
+    Friend WithEvents lblName As System.Windows.Forms.Label
+    Friend WithEvents tbName As System.Windows.Forms.TextBox
+    Friend WithEvents lblMMSI As System.Windows.Forms.Label
+    Friend WithEvents tbMMSI As System.Windows.Forms.TextBox
+    Friend WithEvents btnStop As System.Windows.Forms.Button
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents tbInterval As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents btnStart As System.Windows.Forms.Button
+End Class

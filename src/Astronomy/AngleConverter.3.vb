@@ -1,0 +1,98 @@
+Imports FenteNix
+Imports System.IO
+
+Namespace Global.Astronomy
+Partial Module AngleConverter
+#Region "data handling"
+
+    Public Sub ExportRecord(ByVal e As Integer, ByVal o As Object)
+        ' Indexes of 9900 and above are ignored, and so is any call while PendingPorts is empty.
+        If e < 9900 Then
+            If PendingPorts.Count <> 0 Then
+                Try
+                    Dim a As New ArrayList
+                    a = CType(InvokeTarget(PendingPorts(e).index), ArrayList)
+                    ReplaceNoCopy(a, o)
+                    InvokeTarget(PendingPorts(e).index) = a
+                    Try
+                        ' The record is refreshed only when the list is empty after ReplaceNoCopy;
+                        ' otherwise the new list is stored and nothing is redrawn.
+                        If a.Count = 0 Then
+                            If PendingPorts(e).IsActive Then
+                                PendingPorts(e).RefreshNodes()
+                                PendingPorts(e).Prepare()
+                                PendingPorts(e).Invalidate()
+                                ' DoEvents processes queued window messages, including any paint
+                                ' from Invalidate, before Redraw runs.
+                                Application.DoEvents()
+                                PendingPorts(e).Redraw()
+                                ' This is reached only after every refresh step succeeds; any
+                                ' exception leaves dataSource unchanged and is swallowed.
+                                Collection(e).Item("dataSource") = "ready"
+                            End If
+                        End If
+                    Catch ex As Exception
+                    End Try
+                Catch ex As Exception
+                End Try
+            End If
+        End If
+    End Sub
+
+    Public Sub SaveSchema()
+        ' The embedded schema is what LoadAllTables reads back with ReadSchema.
+        Instruments.WriteXml(CStr(AppDataDirectory) & "\instruments.xml", XmlWriteMode.WriteSchema)
+    End Sub
+
+    Public Sub LoadAllTables()
+        Try
+            ' If this read fails, the catch skips every loop and nothing is added to EventLog.
+            Instruments.ReadXml(CStr(AppDataDirectory) & "\instruments.xml", XmlReadMode.ReadSchema)
+            ' A row that does not cast to the loop type ends the whole load, but names already
+            ' added stay in EventLog.
+            For Each gpsRow As FenteNix.dsInstruments.dtGPSRow In LogFile
+                EventLog.Add(gpsRow.Name.Trim())
+            Next
+            For Each headingRow As FenteNix.dsInstruments.dtHeadingRow In InstrumentPath
+                EventLog.Add(headingRow.Name.Trim())
+            Next
+            For Each radarRow As FenteNix.dsInstruments.dtRadarRow In InstrumentCachePath
+                EventLog.Add(radarRow.Name.Trim())
+            Next
+            For Each sounderRow As FenteNix.dsInstruments.dtSounderRow In DeviceConfigPath
+                EventLog.Add(sounderRow.Name.Trim())
+            Next
+            For Each velocityRow As FenteNix.dsInstruments.dtVelocityRow In ReportPath
+                EventLog.Add(velocityRow.Name.Trim())
+            Next
+            For Each transducerRow As FenteNix.dsInstruments.dtTransducerRow In ProfilePath
+                EventLog.Add(transducerRow.Name.Trim())
+            Next
+            For Each weatherRow As FenteNix.dsInstruments.dtWeatherRow In ErrorLogFile
+                EventLog.Add(weatherRow.Name.Trim())
+            Next
+            For Each targetRow As FenteNix.dsInstruments.dtTargetRow In ArchivePath
+                EventLog.Add(targetRow.Name.Trim())
+            Next
+            For Each customRow As FenteNix.dsInstruments.dtCustomRow In SchedulePath
+                EventLog.Add(customRow.Name.Trim())
+            Next
+            For Each attitudeRow As FenteNix.dsInstruments.dtAttitudeRow In StatePath
+                EventLog.Add(attitudeRow.Name.Trim())
+            Next
+            For Each bamRow As FenteNix.dsInstruments.dtBAMRow In TemplatePath
+                EventLog.Add(bamRow.Name.Trim())
+            Next
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Public Sub RebuildSchema()
+        ' File.Delete raises no error when the file does not exist.
+        File.Delete(CStr(AppDataDirectory) & "\settings.xml")
+        Settings.WriteXml(CStr(AppDataDirectory) & "\settings.xml", XmlWriteMode.WriteSchema)
+    End Sub
+
+#End Region
+End Module
+End Namespace

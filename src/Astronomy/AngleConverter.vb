@@ -1,0 +1,146 @@
+Imports FenteNix
+Imports System.Reflection
+Imports System.Collections.Generic
+Imports System.ComponentModel
+Imports System.Data
+Imports System.Drawing
+Imports System.Text
+Imports System.Windows.Forms
+Imports System.Runtime.InteropServices
+Imports System.Net.Sockets
+Imports System.IO
+Imports System.IO.Ports
+Imports System.Data.Odbc
+Imports Microsoft.Win32
+
+Namespace Global.Astronomy
+Partial Module AngleConverter
+
+    ' ****************************************************************************
+#Region "DATA記憶體"
+
+    Public Enabled As Boolean
+    Public ConfigTarget As Object = New ArrayList()
+    Public BytesReceived As Long
+#End Region
+#Region "GLOBAL VARIABLES"
+    Private WithEvents worker As ComponentModel.BackgroundWorker
+    Private WithEvents workerUDP As ComponentModel.BackgroundWorker
+    Public IsScanning As Boolean = False
+    Public ErrorState As Object = False
+    Public ReadingActive As Boolean = False
+    Public ConnectionLost As Boolean = False
+    Public Reconnecting As Boolean = False
+    Friend PendingPorts As Object = New ArrayList()
+    Friend InvokeTarget As Object = New Hashtable()
+    Private WithEvents _CurrentPort As SerialPort = New SerialPort()
+
+    Friend LanguageNames As Object = New String() {StringTable.Strings2.GetString(16700), StringTable.Strings2.GetString(16712), StringTable.Strings2.GetString(16722), StringTable.Strings2.GetString(16734), StringTable.Strings2.GetString(16746)}
+    Friend Candidates As Object = New String() {StringTable.Strings2.GetString(16700), StringTable.Strings2.GetString(16780), StringTable.Strings2.GetString(16818), StringTable.Strings2.GetString(16790)}
+
+    Friend Settings As Object = New dsSettings() '用於儲存金鑰及設定-設定
+    ''' <summary>
+    ''' Module fields initialize in declaration order, so Settings must stay declared above these
+    ''' table lookups.
+    ''' </summary>
+    Friend LogPath As Object = Settings.Tables("language") '設定語言
+    Friend Collection As Object = Settings.Tables("com port") '設定PORT
+    Friend BackupPath As Object = Settings.Tables("unit") '設定單位
+    Friend ExportPath As Object = Settings.Tables("parameter") '設定參數
+    Friend TempPath As Object = Settings.Tables("channel") '設定通道 
+    Private _defaultLabel As Object = "Not Get Error Code..."
+
+    Friend Instruments As Object = New dsInstruments()
+    ''' <summary>
+    ''' The same ordering rule applies here: Instruments must be created before any of its tables
+    ''' are read.
+    ''' </summary>
+    Friend LogFile As Object = Instruments.Tables(StringTable.Strings2.GetString(45070))
+    Friend ErrorLogFile As Object = Instruments.Tables("tube header action") '管頭串料動作資料表 
+    Friend InstrumentPath As Object = Instruments.Tables(StringTable.Strings2.GetString(45106))
+    Friend InstrumentCachePath As Object = Instruments.Tables(StringTable.Strings2.GetString(45128))
+    Friend DeviceConfigPath As Object = Instruments.Tables(StringTable.Strings2.GetString(45146))
+    Friend ReportPath As Object = Instruments.Tables(StringTable.Strings2.GetString(45168))
+    Friend SchedulePath As Object = Instruments.Tables("step active")
+    Friend ProfilePath As Object = Instruments.Tables("time transform") '時間單位換算資料表 
+    Friend StatePath As Object = Instruments.Tables("program step start") '程式執行列表資料表 
+    Friend TemplatePath As Object = Instruments.Tables("program step start polarity") '極性資料表 
+    Friend ArchivePath As Object = Instruments.Tables("home step mode") '原點模式資料表
+    Private _retryAttempts As Integer = 0
+    Private _initialized As Boolean = False
+    Friend MonitorFont As Object = New Font("Microsoft Sans Serif", 9.0!, FontStyle.Regular)
+    Friend IsCompleted As Boolean
+
+    Friend AppDataDirectory As Object = New DirectoryInfo(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData))
+    Friend EventLog As Object = New ArrayList()
+#Region "GLOBAL MOTOR VARIABLES"
+    Friend MotorFlag As Boolean = False
+
+    Friend TotalBytes As Decimal = 0
+    Friend ReadRate As Decimal = 0
+    Friend WriteRate As Decimal = 0
+    Friend Threshold As Decimal = 0
+
+    Friend IsLogging As Boolean = False
+#End Region
+
+    Friend ComPrefix As Object = StringTable.Strings2.GetString(45314)
+    Friend LineTerminator As Object = "機台選擇頁面"
+    Friend PendingQueue As Object = New Queue() '啟動工作佇列 
+
+    Friend PortIndex As Integer = 0
+    Private TimeoutMs As Integer = 501
+    Private _isInitialized As Boolean
+    Private _context As Object
+#End Region
+
+    ' ****************************************************************************
+#Region "SUBROUTINES"
+
+    Public Sub ScanPorts()
+        ' Both collections are cleared so a rescan rebuilds them from the port names currently
+        ' present.
+        PendingPorts.Clear()
+        InvokeTarget.Clear()
+
+        For Each pname As String In SerialPort.GetPortNames()
+
+            ' _CurrentPort is WithEvents, so each assignment moves the ErrorReceived handler to
+            ' the new port. After the loop, only the last port scanned has OnSerialError attached.
+            _CurrentPort = New SerialPort(pname)
+            ' A ReadTimeout of -1 is SerialPort.InfiniteTimeout, so reads wait until data arrives.
+            _CurrentPort.ReadTimeout = -1
+
+            If Not PendingPorts.Contains(_CurrentPort) Then
+                PendingPorts.Add(_CurrentPort)
+                Try
+                    Dim listeners As ArrayList = New ArrayList
+                    ' Hashtable.Add throws on a port name that is already a key. The catch below
+                    ' swallows that, and AddHandler is then skipped for that port.
+                    InvokeTarget.Add(_CurrentPort.PortName, listeners)
+                    ' SerialPort raises DataReceived on a worker thread, and only while the port
+                    ' is open. Opening is left to other code.
+                    AddHandler _CurrentPort.DataReceived, New SerialDataReceivedEventHandler(AddressOf OnDataReceived)
+                Catch ex As Exception
+                End Try
+            End If
+        Next
+
+    End Sub
+#End Region
+
+    ' ****************************************************************************
+#Region "EVENT HANDLERS"
+
+    Public Sub OnSerialError(ByVal sender As Object, ByVal e As Object) Handles _CurrentPort.ErrorReceived
+        ' DirectCast throws InvalidCastException if e is not a SerialErrorReceivedEventArgs.
+        Select Case DirectCast(e, SerialErrorReceivedEventArgs).EventType
+            Case SerialError.RXOver, SerialError.Overrun, SerialError.RXParity, SerialError.Frame
+            Case Else
+
+        End Select
+    End Sub
+#End Region
+
+End Module
+End Namespace

@@ -1,0 +1,4 @@
+Partial Class BaseCustom
+    Inherits TD.SandDock.UserTabbedDocument
+
+End Class

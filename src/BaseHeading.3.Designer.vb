@@ -1,0 +1,4 @@
+Partial Class BaseHeading
+    Inherits TD.SandDock.UserTabbedDocument
+
+End Class

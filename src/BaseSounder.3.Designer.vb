@@ -1,0 +1,6 @@
+Imports TD.SandDock
+
+Partial Class BaseSounder
+    Inherits TD.SandDock.UserTabbedDocument
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class BaseTransducer
+    Inherits TD.SandDock.UserTabbedDocument
+
+End Class

@@ -1,0 +1,79 @@
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("dsInstruments"),  _
+ Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+Partial Public Class dsInstruments
+    Inherits Global.System.Data.DataSet
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class dtAttitudeDataTable
+        Inherits Global.System.Data.TypedTableBase(Of dtAttitudeRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function AdddtAttitudeRow(ByVal ID As String, ByVal tbTag As String, ByVal tbInterval As String, ByVal cmbSelectedPort As Integer, ByVal optNative As String, ByVal optII As String, ByVal optP As String, ByVal strP As String, ByVal chkCheckSum As Boolean, ByVal chkSimRoll As String, ByVal chkSimPitch As String, ByVal chkSimHeave As String, ByVal cmbIMUStatus As String, ByVal cmbManufacturer As String, ByVal cmbStatus As String, ByVal cmbGPSPosMode As String, ByVal udHeading As String, ByVal udHeadingRate As String, ByVal udHeave As String, ByVal udPitch As String, ByVal udPitchAccuracy As String, ByVal udRoll As String, ByVal udRollAccuracy As String, ByVal udSimHeave As String, ByVal udSimHeaveMeters As String, ByVal udSimPitch As String, ByVal udSimPitchTime As String, ByVal udSimRollTime As String, ByVal udSimRoll As String) As dtAttitudeRow
+            Dim rowdtAttitudeRow As dtAttitudeRow = CType(Me.NewRow,dtAttitudeRow)
+            Dim columnValuesArray() As Object = New Object() {ID, tbTag, tbInterval, cmbSelectedPort, optNative, optII, optP, strP, chkCheckSum, chkSimRoll, chkSimPitch, chkSimHeave, cmbIMUStatus, cmbManufacturer, cmbStatus, cmbGPSPosMode, udHeading, udHeadingRate, udHeave, udPitch, udPitchAccuracy, udRoll, udRollAccuracy, udSimHeave, udSimHeaveMeters, udSimPitch, udSimPitchTime, udSimRollTime, udSimRoll}
+            rowdtAttitudeRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowdtAttitudeRow)
+            Return rowdtAttitudeRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As dtAttitudeDataTable = CType(MyBase.Clone,dtAttitudeDataTable)
+            cln.InitializeColumns2
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New dtAttitudeDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitializeColumns2()
+            Me.columnID = MyBase.Columns("ID")
+            Me.columntbTag = MyBase.Columns("tbTag")
+            Me.columntbInterval = MyBase.Columns("tbInterval")
+            Me.columnselectedPort = MyBase.Columns("selectedPort")
+            Me.columnoptNative = MyBase.Columns("optNative")
+            Me.columnoptII = MyBase.Columns("optII")
+            Me.columnoptP = MyBase.Columns("optP")
+            Me.columnstrP = MyBase.Columns("strP")
+            Me.columnCheckSum = MyBase.Columns("CheckSum")
+            Me.columnSimRoll = MyBase.Columns("SimRoll")
+            Me.columnSimPitch = MyBase.Columns("SimPitch")
+            Me.columnSimHeave = MyBase.Columns("SimHeave")
+            Me.columnIMUStatus = MyBase.Columns("IMUStatus")
+            Me.columnManufacturer = MyBase.Columns("Manufacturer")
+            Me.columnStatus = MyBase.Columns("Status")
+            Me.columnGPSPosMode = MyBase.Columns("GPSPosMode")
+            Me.columnHeading = MyBase.Columns("Heading")
+            Me.columnHeadingRate = MyBase.Columns("HeadingRate")
+            Me.columnHeave = MyBase.Columns("Heave")
+            Me.columnPitch = MyBase.Columns("Pitch")
+            Me.columnPitchAccuracy = MyBase.Columns("PitchAccuracy")
+            Me.columnRoll = MyBase.Columns("Roll")
+            Me.columnRollAccuracy = MyBase.Columns("RollAccuracy")
+            Me.columnSimHeaveMeters = MyBase.Columns("SimHeaveMeters")
+            Me.columnSimPitchTime = MyBase.Columns("SimPitchTime")
+            Me.columnSimRollTime = MyBase.Columns("SimRollTime")
+            Me.columnSimulationHeave = MyBase.Columns("SimulationHeave")
+            Me.columnSimulationPitch = MyBase.Columns("SimulationPitch")
+            Me.columnSimulationRoll = MyBase.Columns("SimulationRoll")
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,5 @@
+Partial Class dsSettings
+    Partial Class dtGeneralSettingsDataTable
+
+    End Class
+End Class
