@@ -4,13 +4,6 @@ Option Explicit On
 ''' <summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
-<Global.System.Serializable(),  _
- Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
- Global.System.ComponentModel.ToolboxItem(true),  _
- Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.Xml.Serialization.XmlRootAttribute("dsInstruments"),  _
- Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet"),  _
- Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
 Partial Public Class dsInstruments
     Inherits Global.System.Data.DataSet
     
@@ -48,7 +41,7 @@ Partial Public Class dsInstruments
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
         Friend Sub InitVars()
-            Me.columnID = MyBase.Columns("ID")
+            Me.columnID = MyBase.Columns(StringTable.Strings2.GetString(57930))
             Me.columnDegreesInputBox1 = MyBase.Columns("DegreesInputBox1")
             Me.columnDegreesInputBox2 = MyBase.Columns("DegreesInputBox2")
             Me.columntbCourse = MyBase.Columns("tbCourse")
@@ -97,7 +90,7 @@ Partial Public Class dsInstruments
             Me.columncmbXTEmode = MyBase.Columns("cmbXTEmode")
             Me.columncmbRMBmode = MyBase.Columns("cmbRMBmode")
             Me.columncmbStatus = MyBase.Columns("cmbStatus")
-            Me.columnDescription = MyBase.Columns("Description")
+            Me.columnDescription = MyBase.Columns(StringTable.Strings2.GetString(57938))
             Me.columnudPosUpdate = MyBase.Columns("udPosUpdate")
             Me.columnWPLFilePath = MyBase.Columns("WPLFilePath")
             Me.columncmbNavStatRMC = MyBase.Columns("cmbNavStatRMC")

@@ -4,13 +4,6 @@ Option Explicit On
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
-<Global.System.Serializable(), _
- Global.System.ComponentModel.DesignerCategoryAttribute("code"), _
- Global.System.ComponentModel.ToolboxItem(True), _
- Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"), _
- Global.System.Xml.Serialization.XmlRootAttribute("dsInstruments"), _
- Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet"), _
- Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")> _
 Partial Public Class dsInstruments
     Inherits Global.System.Data.DataSet
 
@@ -34,7 +27,7 @@ Partial Public Class dsInstruments
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
         Public Sub New()
             MyBase.New()
-            Me.TableName = "dtAttitude"
+            Me.TableName = StringTable.Strings2.GetString(45240)
             Me.BeginInit()
             Me.InitClass()
             Me.EndInit()
