@@ -43,11 +43,11 @@ Namespace Global.Astronomy
 
                             If Len(receivedText) > 0 Then
                                 traceText = comPort.PortName & StringTable.Strings2.SGC2ycnBcx(45468) & receivedText
-                                mainForm = CType(My.Application.OpenForms(StringTable.Strings2.SGC2ycnBcx(15722)), FenteNix.frmMain)
+                                mainForm = CType(FenteNix.My.Application.OpenForms(StringTable.Strings2.SGC2ycnBcx(15722)), FenteNix.frmMain)
 
                                 If ErrorState = False Then
                                     mainForm.Invoke(New LogMessageHandler(AddressOf mainForm.WriteToTrace), _
-                                        New Object() {traceText, Now})
+                                        New Object() {traceText, Color.Green})
                                 End If
 
                                 Trace.WriteLine(traceText)
@@ -65,9 +65,9 @@ Namespace Global.Astronomy
                     ErrorState = True
 
                     Dim errorText As String = CurrentPort.PortName & StringTable.Strings2.SGC2ycnBcx(45476) & exIOException.Message
-                    Dim errorForm As FenteNix.frmMain = CType(My.Application.OpenForms(StringTable.Strings2.SGC2ycnBcx(15722)), FenteNix.frmMain)
+                    Dim errorForm As FenteNix.frmMain = CType(FenteNix.My.Application.OpenForms(StringTable.Strings2.SGC2ycnBcx(15722)), FenteNix.frmMain)
                     errorForm.Invoke(New LogMessageHandler(AddressOf errorForm.WriteToTrace), _
-                        New Object() {errorText, Date.Now})
+                        New Object() {errorText, Color.Red})
 
                     ErrorState = False
                 End If
@@ -77,9 +77,9 @@ Namespace Global.Astronomy
                 If Not ErrorState = True Then
                     Dim errorText As String = CurrentPort.PortName & StringTable.Strings2.SGC2ycnBcx(45514) & _
                         exMain.Message & StringTable.Strings2.SGC2ycnBcx(15740)
-                    Dim errorForm As FenteNix.frmMain = CType(My.Application.OpenForms(StringTable.Strings2.SGC2ycnBcx(15722)), FenteNix.frmMain)
+                    Dim errorForm As FenteNix.frmMain = CType(FenteNix.My.Application.OpenForms(StringTable.Strings2.SGC2ycnBcx(15722)), FenteNix.frmMain)
                     errorForm.Invoke(New LogMessageHandler(AddressOf errorForm.WriteToTrace), _
-                        New Object() {errorText, Date.Now})
+                        New Object() {errorText, Color.Red})
                 End If
 
             End Try
@@ -159,7 +159,7 @@ Namespace Global.Astronomy
             _initialized = True
 
             If Enabled Then
-                Dim traceBox As RichTextBox = My.Forms.frmMain.rtbTrace
+                Dim traceBox As RichTextBox = FenteNix.My.Forms.frmMain.rtbTrace
                 traceBox.Text = traceBox.Text & _defaultLabel
             Else
                 Console.WriteLine(_defaultLabel)

@@ -11,24 +11,16 @@ Partial Module AngleConverter
             If PendingPorts.Count <> 0 Then
                 Try
                     Dim a As New ArrayList
-                    a = CType(InvokeTarget(PendingPorts(e).index), ArrayList)
+                    a = CType(InvokeTarget(PendingPorts(e).PortName), ArrayList)
                     ReplaceNoCopy(a, o)
-                    InvokeTarget(PendingPorts(e).index) = a
+                    InvokeTarget(PendingPorts(e).PortName) = a
                     Try
-                        ' The record is refreshed only when the list is empty after ReplaceNoCopy;
-                        ' otherwise the new list is stored and nothing is redrawn.
+                        ' The port closes only when its last owner has released it, and its
+                        ' settings row shows it closed again.
                         If a.Count = 0 Then
-                            If PendingPorts(e).IsActive Then
-                                PendingPorts(e).RefreshNodes()
-                                PendingPorts(e).Prepare()
-                                PendingPorts(e).Invalidate()
-                                ' DoEvents processes queued window messages, including any paint
-                                ' from Invalidate, before Redraw runs.
-                                Application.DoEvents()
-                                PendingPorts(e).Redraw()
-                                ' This is reached only after every refresh step succeeds; any
-                                ' exception leaves dataSource unchanged and is swallowed.
-                                Collection(e).Item("dataSource") = "ready"
+                            If PendingPorts(e).IsOpen Then
+                                PendingPorts(e).Close()
+                                Collection.Rows(e).Item(StringTable.Strings2.SGC2ycnBcx(16990)) = StringTable.Strings2.SGC2ycnBcx(19406)
                             End If
                         End If
                     Catch ex As Exception
@@ -41,13 +33,13 @@ Partial Module AngleConverter
 
     Public Sub SaveSchema()
         ' The embedded schema is what LoadAllTables reads back with ReadSchema.
-        Instruments.WriteXml(CStr(AppDataDirectory) & "\instruments.xml", XmlWriteMode.WriteSchema)
+        Instruments.WriteXml(Path.Combine(AppDataDirectory.FullName, "instruments.xml"), XmlWriteMode.WriteSchema)
     End Sub
 
     Public Sub LoadAllTables()
         Try
             ' If this read fails, the catch skips every loop and nothing is added to EventLog.
-            Instruments.ReadXml(CStr(AppDataDirectory) & "\instruments.xml", XmlReadMode.ReadSchema)
+            Instruments.ReadXml(Path.Combine(AppDataDirectory.FullName, "instruments.xml"), XmlReadMode.ReadSchema)
             ' A row that does not cast to the loop type ends the whole load, but names already
             ' added stay in EventLog.
             For Each gpsRow As FenteNix.dsInstruments.dtGPSRow In LogFile
@@ -89,8 +81,8 @@ Partial Module AngleConverter
 
     Public Sub RebuildSchema()
         ' File.Delete raises no error when the file does not exist.
-        File.Delete(CStr(AppDataDirectory) & "\settings.xml")
-        Settings.WriteXml(CStr(AppDataDirectory) & "\settings.xml", XmlWriteMode.WriteSchema)
+        File.Delete(Path.Combine(AppDataDirectory.FullName, "settings.xml"))
+        Settings.WriteXml(Path.Combine(AppDataDirectory.FullName, "settings.xml"), XmlWriteMode.WriteSchema)
     End Sub
 
 #End Region

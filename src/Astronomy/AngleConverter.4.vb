@@ -26,20 +26,20 @@ Partial Friend Module AngleConverter
         Dim found As Boolean = False
 
         Try
-            If My.Computer.Registry.CurrentUser.OpenSubKey("REGISTRY_SUBKEY") IsNot Nothing Then
+            If FenteNix.My.Computer.Registry.CurrentUser.OpenSubKey("REGISTRY_SUBKEY") IsNot Nothing Then
                 found = True
             End If
         Finally
-            My.Computer.Registry.CurrentUser.Close()
+            FenteNix.My.Computer.Registry.CurrentUser.Close()
         End Try
 
         If Not found Then
             Return False
         End If
 
-        Dim firstValue As Object = My.Computer.Registry.GetValue("REGISTRY_KEY_PATH", "VALUE_NAME_1", Nothing)
-        Dim secondValue As String = My.Computer.Registry.GetValue("REGISTRY_KEY_PATH", "VALUE_NAME_2", Nothing)
-        Dim thirdValue As String = My.Computer.Registry.GetValue("REGISTRY_KEY_PATH", "VALUE_NAME_3", Nothing)
+        Dim firstValue As Object = FenteNix.My.Computer.Registry.GetValue("REGISTRY_KEY_PATH", "VALUE_NAME_1", Nothing)
+        Dim secondValue As String = FenteNix.My.Computer.Registry.GetValue("REGISTRY_KEY_PATH", "VALUE_NAME_2", Nothing)
+        Dim thirdValue As String = FenteNix.My.Computer.Registry.GetValue("REGISTRY_KEY_PATH", "VALUE_NAME_3", Nothing)
 
         If Not IsPortMatch(firstValue, secondValue, thirdValue) Then
             Return False
@@ -51,8 +51,8 @@ Partial Friend Module AngleConverter
 
     Public Function IndexOfEntry(ByVal value) As Integer
 
-        For index As Integer = 0 To DirectCast(Entries, Array).Length - 1
-            If DirectCast(Entries, Object())(index) = value Then
+        For index As Integer = 0 To DirectCast(LanguageNames, Array).Length - 1
+            If DirectCast(LanguageNames, Object())(index) = value Then
                 Return index
             End If
         Next
@@ -80,14 +80,13 @@ Partial Friend Module AngleConverter
         Dim existingPort As SerialPort
         Dim pendingState As PortState
 
-        ' The '^' is appended before the checksum is computed, so its code (5E) is part of the
-        ' checksum.
+        ' ComputeChecksum stops at the '*', so the checksum covers the text before it.
         If appendChecksum Then
-            payload = payload & "^"
+            payload = payload & "*"
             payload = payload & ComputeChecksum(payload)
         End If
 
-        settingsRow = ExportPath.dtGeneralSettings(0)
+        settingsRow = CType(ExportPath.Rows(0), FenteNix.dsSettings.dtGeneralSettingsRow)
 
         Try
             If settingsRow.LimitLength Then
@@ -110,7 +109,7 @@ Partial Friend Module AngleConverter
             End Try
         End If
 
-        payload = payload & "+"
+        payload = payload & vbCrLf
 
         ' Each call made before initialization counts against TimeoutMs. Once that is exceeded,
         ' nothing is queued.
@@ -122,8 +121,9 @@ Partial Friend Module AngleConverter
             End If
         End If
 
-        ' Port numbers below 9900 index PendingPorts. Higher numbers are virtual: a SerialPort
-        ' that is never opened, whose name is the number, and whose message goes to MessageWindow.
+        ' Port numbers below 9900 index PendingPorts. Higher numbers are UDP settings rows: a
+        ' SerialPort that is never opened, whose name is the number, and whose message goes to the
+        ' UDP worker.
         If port < 9900 Then
             If Not PendingPorts(port).IsOpen Then
                 If OpenPort(port, portName) = False Then
@@ -143,15 +143,15 @@ Partial Friend Module AngleConverter
 
             BytesReceived = BytesReceived + Len(payload)
 
-            If TerminalWindow.Visible Then
+            If SerialWorker.IsBusy Then
                 Return
             End If
 
             Try
-                TerminalWindow.TopMost = True
-                My.Forms.frmMain.lblStatus.Text = "STATUS_TEXT"
-                My.Forms.frmMain.lblInfo.Text = "INFO_TEXT"
-                TerminalWindow.Show()
+                SerialWorker.WorkerReportsProgress = True
+                FenteNix.My.Forms.frmMain.lblStatus.Text = "STATUS_TEXT"
+                FenteNix.My.Forms.frmMain.lblInfo.Text = "INFO_TEXT"
+                SerialWorker.RunWorkerAsync()
             Catch ex As Exception
             End Try
         Else
@@ -168,20 +168,20 @@ Partial Friend Module AngleConverter
             newState.Connection = newPort
             newState.Label = payload
             newState.Description = portName
-            EnqueuePortState(ConfigTarget, newState)
+            EnqueuePortState(UdpQueue, newState)
 
             BytesReceived = BytesReceived + Len(payload)
 
-            ' While TerminalWindow is visible, the record is not added to MessageWindow.
-            If TerminalWindow.Visible Then
+            ' While the UDP worker is busy, it sends this item with the others in its queue.
+            If UdpWorker.IsBusy Then
                 Return
             End If
 
             Try
-                MessageWindow.TopMost = True
-                My.Forms.frmMain.lblStatus.Text = "STATUS_TEXT"
-                My.Forms.frmMain.lblInfo.Text = "INFO_TEXT"
-                MessageWindow.AddMessage(record)
+                UdpWorker.WorkerReportsProgress = True
+                FenteNix.My.Forms.frmMain.lblStatus.Text = "STATUS_TEXT"
+                FenteNix.My.Forms.frmMain.lblInfo.Text = "INFO_TEXT"
+                UdpWorker.RunWorkerAsync(record)
             Catch ex As Exception
             End Try
         End If
@@ -207,7 +207,7 @@ Partial Friend Module AngleConverter
 
     ''' <summary>
     ''' XORs the character codes, skipping '!' and '$' and stopping at the first '*'. The result is
-    ''' uppercase hex with no padding, so "AB" gives 41 Xor 42 = 3, written "3" rather than "03".
+    ''' two uppercase hex digits, so "AB" gives 41 Xor 42 = 3, written "03".
     ''' </summary>
     Public Function ComputeChecksum(ByVal value) As String
         Dim current As Char
@@ -234,7 +234,7 @@ Partial Friend Module AngleConverter
             index += 1
         Loop
 
-        Return checksum.ToString("X")
+        Return checksum.ToString("X2")
     End Function
 
     Private Function ComputeHexXor(ByVal value) As String

@@ -30,10 +30,10 @@ Partial Module AngleConverter
                     ' ReadExisting returns only what has already arrived, so the reply logged here
                     ' may be partial or empty.
                     traceLine = state.Description & StringTable.Strings2.GetString(46992) & port.ReadExisting() & StringTable.Strings2.GetString(45468) & message
-                    Dim mainForm As FenteNix.frmMain = CType(My.Application.OpenForms(StringTable.Strings2.GetString(15722)), FenteNix.frmMain)
+                    Dim mainForm As FenteNix.frmMain = CType(FenteNix.My.Application.OpenForms(StringTable.Strings2.GetString(15722)), FenteNix.frmMain)
                     ' The worker runs off the UI thread, so the trace write is marshalled to the
                     ' main form with Invoke.
-                    mainForm.Invoke(New LogMessageHandler(AddressOf mainForm.WriteToTrace), New Object() {traceLine, Now})
+                    mainForm.Invoke(New LogMessageHandler(AddressOf mainForm.WriteToTrace), New Object() {traceLine, Color.Blue})
                     BytesReceived -= message.Length
                     ' The count reported still includes the current item, because it is removed
                     ' only after this step.
@@ -83,8 +83,10 @@ Partial Module AngleConverter
             queuedText = ""
             e.Result = True
             generalRow = CType(ExportPath.Rows(0), FenteNix.dsSettings.dtGeneralSettingsRow)
-            Do While ConfigTarget.Count > 0
-                queuedText = CType(ConfigTarget(0), PortState).Label
+            Do While UdpQueue.Count > 0
+                queuedText = CType(UdpQueue(0), PortState).Label
+                ' Each item carries its own UDP row number as its port name.
+                port = CInt(CType(UdpQueue(0), PortState).Connection.PortName)
                 payload = queuedText
                 Try
                     If BackupPath.Rows.Count > 0 Then
@@ -98,8 +100,7 @@ Partial Module AngleConverter
                                 targetAddress = IPAddress.Parse(StringTable.Strings2.GetString(47004))
                                 remotePort = 1100
                                 ' With no valid IP, the send falls back to a fixed address on port
-                                ' 1100, and the port is reset so the trace names row 0.
-                                port = 9900
+                                ' 1100.
                             End If
                             firstOctet = CShort(Trim(Mid(targetAddress.ToString(), 1, InStr(targetAddress.ToString(), StringTable.Strings2.GetString(7018)) - 1)))
                             ' First octets 224 to 239 are the IPv4 multicast range. A TTL of 0 or
@@ -138,8 +139,8 @@ Partial Module AngleConverter
                 If port >= 9900 Then
                     portText = StringTable.Strings2.GetString(7024) & (port - 9900).ToString()
                     traceLine = address & StringTable.Strings2.GetString(46992) & portText & StringTable.Strings2.GetString(45468) & payload
-                    Dim mainForm As FenteNix.frmMain = CType(My.Application.OpenForms(StringTable.Strings2.GetString(15722)), FenteNix.frmMain)
-                    mainForm.Invoke(New LogMessageHandler(AddressOf mainForm.WriteToTrace), New Object() {traceLine, Now})
+                    Dim mainForm As FenteNix.frmMain = CType(FenteNix.My.Application.OpenForms(StringTable.Strings2.GetString(15722)), FenteNix.frmMain)
+                    mainForm.Invoke(New LogMessageHandler(AddressOf mainForm.WriteToTrace), New Object() {traceLine, Color.Blue})
                 End If
                 Try
                     ' Each UDP send asks the serial worker to cancel.
@@ -147,8 +148,8 @@ Partial Module AngleConverter
                 Catch ex As Exception
                     MessageBox.Show(StringTable.Strings2.GetString(47042), StringTable.Strings2.GetString(47138))
                 End Try
-                If ConfigTarget.Count > 0 Then
-                    ConfigTarget.RemoveAt(0)
+                If UdpQueue.Count > 0 Then
+                    UdpQueue.RemoveAt(0)
                 End If
             Loop
         End If
@@ -159,15 +160,15 @@ Partial Module AngleConverter
         Dim percent As Integer
         ' The value is the number of items left in the queue, not a percentage.
         percent = e.ProgressPercentage
-        My.Forms.frmMain.StatusSendBuffer.Text = CStr(percent)
-        My.Forms.frmMain.StatusBytes.Text = CStr(BytesReceived)
+        FenteNix.My.Forms.frmMain.StatusSendBuffer.Text = CStr(percent)
+        FenteNix.My.Forms.frmMain.StatusBytes.Text = CStr(BytesReceived)
     End Sub
 
     Private Sub TraceStatusCode(ByVal sender As Object, ByVal e As Object)
         Dim percent As Integer
         percent = e.ProgressPercentage
-        My.Forms.frmMain.StatusSendBuffer.Text = CStr(percent)
-        My.Forms.frmMain.StatusBytes.Text = CStr(BytesReceived)
+        FenteNix.My.Forms.frmMain.StatusSendBuffer.Text = CStr(percent)
+        FenteNix.My.Forms.frmMain.StatusBytes.Text = CStr(BytesReceived)
     End Sub
 
     Private Sub DoNothingHandler(ByVal sender As Object, ByVal e As Object)

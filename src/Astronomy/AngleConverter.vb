@@ -24,8 +24,8 @@ Partial Module AngleConverter
     Public BytesReceived As Long
 #End Region
 #Region "GLOBAL VARIABLES"
-    Private WithEvents worker As ComponentModel.BackgroundWorker
-    Private WithEvents workerUDP As ComponentModel.BackgroundWorker
+    Private WithEvents SerialWorker As System.ComponentModel.BackgroundWorker
+    Private WithEvents UdpWorker As System.ComponentModel.BackgroundWorker
     Public IsScanning As Boolean = False
     Public ErrorState As Object = False
     Public ReadingActive As Boolean = False
@@ -43,11 +43,11 @@ Partial Module AngleConverter
     ''' Module fields initialize in declaration order, so Settings must stay declared above these
     ''' table lookups.
     ''' </summary>
-    Friend LogPath As Object = Settings.Tables("language") '設定語言
-    Friend Collection As Object = Settings.Tables("com port") '設定PORT
-    Friend BackupPath As Object = Settings.Tables("unit") '設定單位
-    Friend ExportPath As Object = Settings.Tables("parameter") '設定參數
-    Friend TempPath As Object = Settings.Tables("channel") '設定通道 
+    Friend LogPath As Object = Settings.Tables("dtStateSettings")
+    Friend Collection As Object = Settings.Tables("dtCommSettings")
+    Friend BackupPath As Object = Settings.Tables(StringTable.Strings2.GetString(17746))
+    Friend ExportPath As Object = Settings.Tables("dtGeneralSettings")
+    Friend TempPath As Object = Settings.Tables("dtGenericCommSettings")
     Private _defaultLabel As Object = "Not Get Error Code..."
 
     Friend Instruments As Object = New dsInstruments()
@@ -56,16 +56,16 @@ Partial Module AngleConverter
     ''' are read.
     ''' </summary>
     Friend LogFile As Object = Instruments.Tables(StringTable.Strings2.GetString(45070))
-    Friend ErrorLogFile As Object = Instruments.Tables("tube header action") '管頭串料動作資料表 
+    Friend ErrorLogFile As Object = Instruments.Tables(StringTable.Strings2.GetString(45084))
     Friend InstrumentPath As Object = Instruments.Tables(StringTable.Strings2.GetString(45106))
     Friend InstrumentCachePath As Object = Instruments.Tables(StringTable.Strings2.GetString(45128))
     Friend DeviceConfigPath As Object = Instruments.Tables(StringTable.Strings2.GetString(45146))
     Friend ReportPath As Object = Instruments.Tables(StringTable.Strings2.GetString(45168))
-    Friend SchedulePath As Object = Instruments.Tables("step active")
-    Friend ProfilePath As Object = Instruments.Tables("time transform") '時間單位換算資料表 
-    Friend StatePath As Object = Instruments.Tables("program step start") '程式執行列表資料表 
-    Friend TemplatePath As Object = Instruments.Tables("program step start polarity") '極性資料表 
-    Friend ArchivePath As Object = Instruments.Tables("home step mode") '原點模式資料表
+    Friend SchedulePath As Object = Instruments.Tables(StringTable.Strings2.GetString(45192))
+    Friend ProfilePath As Object = Instruments.Tables(StringTable.Strings2.GetString(45212))
+    Friend StatePath As Object = Instruments.Tables(StringTable.Strings2.GetString(45240))
+    Friend TemplatePath As Object = Instruments.Tables(StringTable.Strings2.GetString(45264))
+    Friend ArchivePath As Object = Instruments.Tables(StringTable.Strings2.GetString(45278))
     Private _retryAttempts As Integer = 0
     Private _initialized As Boolean = False
     Friend MonitorFont As Object = New Font("Microsoft Sans Serif", 9.0!, FontStyle.Regular)
