@@ -10,5 +10,13 @@ Namespace StringTable
         Friend Shared Function SGC2ycnBcx(id As Integer) As String
             Return GetString(id)
         End Function
+
+        ''' <summary>
+        ''' The language library of another version (frmMain's g_LanguageLibrary) looks captions up
+        ''' by key; a key reads as its token too.
+        ''' </summary>
+        Friend Function GetString(key As String) As String
+            Return "~" & key & "~"
+        End Function
     End Class
 End Namespace

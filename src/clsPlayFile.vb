@@ -9,6 +9,7 @@ Partial Public Class clsPlayFile
     Private stopTimer As Boolean
     Private sbCtrlCommand As StringBuilder
     Private nItem As Integer
+    Private MeMP4Xksun As dsSettings.dtGeneralSettingsRow
 
     Public Sub New()
         sJsonnew = ""

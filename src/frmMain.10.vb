@@ -9,7 +9,7 @@ Imports System.Security.Cryptography
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub CloseAllDocuments_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseAllDocuments_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStopAll.Click, CloseAllToolStripMenuItem.Click
         Try
             ' The array is a snapshot, so closing documents inside the loop does not change what
             ' is being iterated.
@@ -46,7 +46,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub FreezeMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FreezeMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFreeze.Click
         ' The menu text itself holds the freeze state, and both menu entries are kept in step with
         ' it.
         If (Me.mnuFreeze.Text = StringTable.Strings2.SGC2ycnBcx(56582)) Then
@@ -60,13 +60,13 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub SaveLayoutMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveLayoutMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveLayoutToolStripMenuItem.Click
         If (MessageBox.Show(StringTable.Strings2.SGC2ycnBcx(57708), StringTable.Strings2.SGC2ycnBcx(57798), MessageBoxButtons.OKCancel) = DialogResult.OK) Then
             SaveDockLayoutOnClose(Nothing, Nothing)
         End If
     End Sub
 
-    Private Sub CheckForUpdatesMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckForUpdatesMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click
         CheckForNewVersion(True)
     End Sub
 

@@ -7,14 +7,14 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
     Private Sub HandleProcessClick(ByVal sender As System.Object, _
-                           ByVal e As System.Windows.Forms.MouseEventArgs)
+                           ByVal e As System.Windows.Forms.MouseEventArgs) Handles tvInstruments.MouseDoubleClick
 
         ProcessSelectedTarget()
 
     End Sub
 
     Private Sub ShowContextMenuOnRightClick(ByVal sender As System.Object, _
-                        ByVal e As System.Windows.Forms.MouseEventArgs)
+                        ByVal e As System.Windows.Forms.MouseEventArgs) Handles tvInstruments.MouseDown
 
         ' Selecting the node under the pointer makes a right click act on the clicked entry rather
         ' than the previous selection. Over empty space GetNodeAt returns Nothing, which clears

@@ -107,7 +107,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub ToggleLogging(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToggleLogging(ByVal sender As Object, ByVal e As System.EventArgs) Handles LogFileToolStripButton.Click
 
         ' An exception from the late-bound calls or from closing the writer is swallowed. Controls
         ' already changed keep their new state.
@@ -140,11 +140,11 @@ Partial Public Class frmMain
     ''' <summary>
     ''' This command and the next behave identically and only ask to close.
     ''' </summary>
-    Private Sub OnDataRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnDataRefresh(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPlayback.Click
         ConfirmClose()
     End Sub
 
-    Private Sub OnDataReset(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnDataReset(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuPlayback.Click
         ConfirmClose()
     End Sub
 

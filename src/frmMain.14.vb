@@ -30,11 +30,11 @@ Partial Public Class frmMain
         PlaybackToolStripButton.Enabled = False
     End Sub
 
-    Private Sub OnPreviewRequested(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnPreviewRequested(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintToolStripButton.Click
         PreparePreview(Nothing, Nothing)
     End Sub
 
-    Private Sub PreparePreview(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PreparePreview(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripMenuItem.Click
         If SandDockManager1.ActiveTabbedDocument Is Nothing Then
             Exit Sub
         End If
@@ -52,7 +52,7 @@ Partial Public Class frmMain
         _printPreview.ShowDialog()
     End Sub
 
-    Public Sub printDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Public Sub printDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles printDocument1.PrintPage
         Dim charactersOnPage As Integer = 0
         Dim linesPerPage As Integer = 0
 
@@ -169,7 +169,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub HandleArrowKeys(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleArrowKeys(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If ControlWindow.ContainsFocus Then
             Try
                 Dim k As Keys = e.KeyData
@@ -207,7 +207,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub ExportAttitudes(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExportAttitudes(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAttitude.Click
         Dim mS As ArrayList
         Dim NewFile As frmOpenInstrument
         Dim mFileToOpen As String

@@ -5,7 +5,7 @@ Partial Public Class frmMain
 
     'document management
 
-    Private Sub OpenInstrumentAndRun(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OpenInstrumentAndRun(ByVal e As System.Object, ByVal o As System.EventArgs) Handles btnAIS.Click
         Dim i As Int32
         Dim MyTextEditor As TabbedDocument
         Dim AllTextEditors As New ArrayList
@@ -91,7 +91,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub ImportCustomInstrument(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ImportCustomInstrument(ByVal e As System.Object, ByVal o As System.EventArgs) Handles btnCustom.Click
         Dim i As Int32
         Dim MyTextEditor As TabbedDocument
         Dim AllTextEditors As New ArrayList
@@ -124,7 +124,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub ImportBamInstrument(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ImportBamInstrument(ByVal e As System.Object, ByVal o As System.EventArgs) Handles btnBAM.Click
         Dim i As Int32
         Dim MyTextEditor As TabbedDocument
         Dim AllTextEditors As New ArrayList
@@ -154,7 +154,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub UpdateControlStates(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub UpdateControlStates(ByVal e As System.Object, ByVal o As System.EventArgs) Handles CommunicationsSettingsToolStripMenuItem.Click
         ' The menu item and button are disabled before the settings document opens, and no code
         ' here enables them again.
         SetMenuItemEnabled(GetCommunicationsSettingsMenuItem(Me), False)
@@ -163,7 +163,7 @@ Partial Public Class frmMain
         ApplyCommSettings()
     End Sub
 
-    Private Sub RefreshControlStates(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub RefreshControlStates(ByVal e As System.Object, ByVal o As System.EventArgs) Handles CommunicationsSettingsToolstripButton.Click
         SetMenuItemEnabled(GetCommunicationsSettingsMenuItem(Me), False)
         SetToolStripItemEnabled(GetCommunicationsSettingsButton(Me), False)
         ApplyCommSettings()
@@ -183,42 +183,42 @@ Partial Public Class frmMain
         SetToolStripItemText(GetStatusStrip(Me), "")
     End Sub
 
-    Private Sub ConfigureSettingsPanel(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ConfigureSettingsPanel(ByVal e As System.Object, ByVal o As System.EventArgs) Handles InstantiateInstrumentWindowToolStripMenuItem.Click
         ' Only the instruments window gets its manager assigned before opening. The other panels
         ' are opened as they are.
         SetDockControlManager(GetInstrumentsWindow(Me), InvokeFrmMainOperation(Me))
         OpenDockableWindow(GetInstrumentsWindow(Me))
     End Sub
 
-    Private Sub ShowStatusPanel(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ShowStatusPanel(ByVal e As System.Object, ByVal o As System.EventArgs) Handles RadarAISTargetsWindowToolStripMenuItem.Click
         OpenDockableWindow(GetTargetsWindow(Me))
     End Sub
 
-    Private Sub ShowNavigationPanel(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ShowNavigationPanel(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ControlPanelWindowToolStripMenuItem.Click
         OpenDockableWindow(GetControlWindow(Me))
     End Sub
 
-    Private Sub ShowTraceIOPanel(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ShowTraceIOPanel(ByVal e As System.Object, ByVal o As System.EventArgs) Handles TraceIOWindowToolStripMenuItem.Click
         OpenDockableWindow(GetTraceIOWindow(Me))
     End Sub
 
-    Private Sub ResetTextBoxesHandler(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ResetTextBoxesHandler(ByVal e As System.Object, ByVal o As System.EventArgs) Handles UndoToolStripMenuItem.Click
         ResetTextBoxes()
     End Sub
 
-    Private Sub OnActionOne(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnActionOne(ByVal e As System.Object, ByVal o As System.EventArgs) Handles CutToolStripMenuItem.Click
         PerformActionOne()
     End Sub
 
-    Private Sub OnActionTwo(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnActionTwo(ByVal e As System.Object, ByVal o As System.EventArgs) Handles CopyToolStripMenuItem.Click
         PerformActionTwo()
     End Sub
 
-    Private Sub OnActionThree(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnActionThree(ByVal e As System.Object, ByVal o As System.EventArgs) Handles PasteToolStripMenuItem.Click
         RefreshEditorControls()
     End Sub
 
-    Private Sub OnActionFour(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnActionFour(ByVal e As System.Object, ByVal o As System.EventArgs) Handles SelectAllToolStripMenuItem.Click
         CleanupEditorControls()
     End Sub
 

@@ -106,42 +106,42 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub HandleLoadClearText(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub HandleLoadClearText(ByVal e As System.Object, ByVal o As System.EventArgs) Handles mnuTraceCut.Click
         ' The clipboard is emptied first, so an empty trace selection leaves it empty rather than
         ' holding older content.
         Clipboard.Clear()
         txtTrace.Cut()
     End Sub
 
-    Private Sub HandleLoadCopyText(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub HandleLoadCopyText(ByVal e As System.Object, ByVal o As System.EventArgs) Handles mnuTraceCopy.Click
         ' Same as above: with nothing selected in the trace, the clipboard ends up empty.
         Clipboard.Clear()
         txtTrace.Copy()
     End Sub
 
-    Private Sub HandleSelectAllText(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub HandleSelectAllText(ByVal e As System.Object, ByVal o As System.EventArgs) Handles mnuTracePaste.Click
         txtTrace.Paste()
     End Sub
 
-    Private Sub HandleCutText(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub HandleCutText(ByVal e As System.Object, ByVal o As System.EventArgs) Handles mnuTraceSelectAll.Click
         txtTrace.SelectAll()
     End Sub
 
-    Private Sub ResetIdleTicks(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ResetIdleTicks(ByVal e As System.Object, ByVal o As System.EventArgs) Handles mnuTraceClear.Click
         ' Clears the trace and restarts the idle count together.
         txtTrace.Clear()
         _idleTicks = 0
     End Sub
 
-    Private Sub ShowDockControlContextMenu(ByVal e As System.Object, ByVal o As TD.SandDock.ShowControlContextMenuEventArgs)
+    Private Sub ShowDockControlContextMenu(ByVal e As System.Object, ByVal o As TD.SandDock.ShowControlContextMenuEventArgs) Handles SandDockManager3.ShowControlContextMenu
         cmsWindow.Show(o.DockControl, o.Position)
     End Sub
 
-    Private Sub ActivateDockControl(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ActivateDockControl(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmnuFloat.Click
         _activeDockControl.OpenFloating()
     End Sub
 
-    Private Sub OpenDocumentWindow(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OpenDocumentWindow(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmnuDock.Click
         Try
             ' Tabbed documents are reopened as documents. Other windows are docked. Any exception
             ' is swallowed and the window stays as it was.
@@ -156,7 +156,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub ToggleDocumentFloating(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ToggleDocumentFloating(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmnuAutoHide.Click
         Try
             ' Tabbed documents are reopened. Other windows flip between collapsed and expanded.
             If TypeOf _activeDockControl Is UserTabbedDocument Then
@@ -170,11 +170,11 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub ResetDockControl(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ResetDockControl(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmnuClose.Click
         _activeDockControl.Close()
     End Sub
 
-    Private Sub UpdateStatusText(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub UpdateStatusText(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ctxFreeze.CheckedChanged
         ' Both freeze menu entries get the same label, chosen by the context menu's check state.
         If cmnuFreeze.Checked Then
             cmnuFreeze.Text = StringTable.Strings2.SGC2ycnBcx(56562)
@@ -185,7 +185,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub SaveDockLayoutOnClose(ByVal e As System.Object, ByVal o As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub SaveDockLayoutOnClose(ByVal e As System.Object, ByVal o As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Astronomy.AngleConverter.ErrorState = True
         btnLogFile.Checked = False
         RunExternalInitializer()

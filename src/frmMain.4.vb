@@ -5,7 +5,7 @@ Partial Public Class frmMain
 
     Private _checkForUpdates As Boolean
 
-    Private Sub LoadSettings(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LoadSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim version As String
         Dim registryValue As String
         Dim settingsRow As dsSettings.dtGeneralSettingsRow
@@ -156,7 +156,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub OnDockControlActivated(ByVal sender As Object, ByVal e As DockControlEventArgs)
+    Private Sub OnDockControlActivated(ByVal sender As Object, ByVal e As DockControlEventArgs) Handles SandDockManager3.DockControlActivated
         ' Kept as the most recently activated panel, whichever panel it is.
         _activeDockControl = CType(GetEventDockControl(e), DockControl)
 
@@ -181,7 +181,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub OnDockControlClosing(ByVal sender As Object, ByVal e As DockControlClosingEventArgs)
+    Private Sub OnDockControlClosing(ByVal sender As Object, ByVal e As DockControlClosingEventArgs) Handles SandDockManager3.DockControlClosing
         If GetControlName(GetEventDockControl(e)) = StringTable.Strings2.GetString(18100) Then
             SetMenuItemEnabled(GetCommunicationsSettingsMenuItem(Me), True)
         End If

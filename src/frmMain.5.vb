@@ -19,7 +19,7 @@ Partial Public Class frmMain
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub RefreshDockedControls(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RefreshDockedControls(ByVal sender As Object, ByVal e As System.EventArgs) Handles SandDockManager3.DockControlActivated
         ' Sender and e are never read, so this can be attached to any handler with the EventArgs
         ' signature.
         Dim dctrActive As DockControl

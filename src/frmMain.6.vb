@@ -5,7 +5,7 @@ Partial Public Class frmMain
 
 #Region " ControlEvents "
 
-    Private Sub HandleValueChanged(sender As Object, e As EventArgs)
+    Private Sub HandleValueChanged(sender As Object, e As EventArgs) Handles nudCourse.ValueChanged
         Dim numericValue As Decimal
 
         ' Wraps one step past either end: 360 becomes 0 and -1 becomes 359. Larger jumps are not
@@ -186,14 +186,14 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Copies the sender's value into the course control, converted to Decimal.
     ''' </summary>
-    Private Sub ShowCourseValue(sender As Object, e As EventArgs)
+    Private Sub ShowCourseValue(sender As Object, e As EventArgs) Handles trbCourse.Scroll
         SetNumericValue(GetCourseControl(Me), ObjectToDecimal(LateGetProperty(sender, Nothing, StringTable.Strings2.GetString(13274), New Object() {}, Nothing, Nothing, Nothing)))
     End Sub
 
     ''' <summary>
     ''' Same as ShowCourseValue, but the target is the rudder control.
     ''' </summary>
-    Private Sub ShowAlternateValue(sender As Object, e As EventArgs)
+    Private Sub ShowAlternateValue(sender As Object, e As EventArgs) Handles trbRudder.Scroll
         SetNumericValue(GetRudderControl(Me), ObjectToDecimal(LateGetProperty(sender, Nothing, StringTable.Strings2.GetString(13274), New Object() {}, Nothing, Nothing, Nothing)))
     End Sub
 

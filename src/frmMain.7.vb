@@ -1,7 +1,7 @@
 Partial Public Class frmMain
     Inherits Form
 
-    Private Sub VelocityValueChanged(sender As Object, e As EventArgs)
+    Private Sub VelocityValueChanged(sender As Object, e As EventArgs) Handles nudVelocity.ValueChanged
         Dim valueBox As Control
 
         ' CallByName reads the property at run time, so any sender type with that property works.
@@ -104,12 +104,12 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub SendValueMessage(sender As Object, e As EventArgs)
+    Private Sub SendValueMessage(sender As Object, e As EventArgs) Handles trbVelocity.Scroll
         ' NumericUpDown.Value throws when the value is outside the control's Minimum to Maximum.
         GetVelocityControl(Me).Value = CDec(CallByName(sender, StringTable.Strings2.GetString(13274), CallType.Get))
     End Sub
 
-    Private Sub ResetValues(sender As Object, e As EventArgs)
+    Private Sub ResetValues(sender As Object, e As EventArgs) Handles chkRudderZero.CheckedChanged
         ' The reset runs only when the sender's flag is True. Both the track bar and the numeric
         ' control are zeroed so they stay matched.
         If CBool(CallByName(sender, StringTable.Strings2.GetString(57344), CallType.Get)) Then

@@ -3,7 +3,7 @@ Partial Public Class frmMain
 
     Dim _documentCounter As Integer
 #Region "Code Start Form"
-    Private Sub SyncNumericSettings(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub SyncNumericSettings(ByVal e As Object, ByVal o As System.EventArgs) Handles udRudder.ValueChanged
         Astronomy.AngleConverter.Threshold = LateGetProperty(e, Nothing, StringTable.Strings2.GetString(53258), New Object() {}, Nothing, Nothing, Nothing)
         ' The toggle is set only when the sender's property is exactly 0. Any other value,
         ' including negative ones, clears it.
@@ -154,7 +154,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Friend Sub OpenDocument2(ByVal e As Object, ByVal o As System.EventArgs)
+    Friend Sub OpenDocument2(ByVal e As Object, ByVal o As System.EventArgs) Handles SaveToolStripMenuItem.Click
         Dim myEditor As BaseTextEditor
         Dim myRichText As RichTextBox
         Dim myPath As String
@@ -182,7 +182,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Friend Sub SaveDocumentAs(ByVal e As Object, ByVal o As System.EventArgs)
+    Friend Sub SaveDocumentAs(ByVal e As Object, ByVal o As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
         Dim mySaveDlg As SaveFileDialog
         Dim myEditor As BaseTextEditor
         Dim myRichText As RichTextBox
@@ -214,15 +214,15 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub OnActionOneClick(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub OnActionOneClick(ByVal e As Object, ByVal o As System.EventArgs) Handles CutToolStripButton.Click
         OnActionOne(e, o)
     End Sub
 
-    Private Sub OnPrintClick(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub OnPrintClick(ByVal e As Object, ByVal o As System.EventArgs) Handles CopyToolStripButton.Click
         OnActionTwo(e, o)
     End Sub
 
-    Private Sub OnCloseClick(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub OnCloseClick(ByVal e As Object, ByVal o As System.EventArgs) Handles PasteToolStripButton.Click
         OnActionThree(e, o)
     End Sub
 

@@ -12,25 +12,25 @@ Partial Public Class frmMain
 
 #Region "Menu Actions"
 
-    Private Sub HandleRelayEvent(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleRelayEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
         CreateNewDocument(sender, e)
     End Sub
 
-    Private Sub HandleSenderEvent(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleSenderEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         EditGeneralSettings(sender, e)
     End Sub
 
-    Private Sub RefreshFormState(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RefreshFormState(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click, CloseToolStripButton.Click
         Me.Close()
     End Sub
 
-    Private Sub ReloadGeneralSettings(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ReloadGeneralSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsiGeneralSettings.Click
         ' The menu item stays disabled after the page opens; nothing here enables it again.
         tsiGeneralSettings.Enabled = False
         ApplyGeneralSettings()
     End Sub
 
-    Private Sub OnSettingsChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSettingsChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GeneralSettingsToolstripButton.Click
         tsiGeneralSettings.Enabled = False
         ApplyGeneralSettings()
     End Sub
@@ -48,7 +48,7 @@ Partial Public Class frmMain
         Return Nothing
     End Function
 
-    Private Sub ProcessSelectedFile(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ProcessSelectedFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
         If SandDockManager1.ActiveTabbedDocument IsNot Nothing Then
             ' Documents with any other tag start a device session instead; with no active document
             ' nothing happens.
@@ -60,7 +60,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub OnRefreshTreeClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnRefreshTreeClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles LoadToolStripButton.Click
         ProcessTreeNodes()
     End Sub
 
@@ -90,7 +90,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub OnPlayFileItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub OnPlayFileItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles PlayToolStripButton.DropDownItemClicked
         ' Read before the branch, so an active document must exist and hold a control under this
         ' key, even when the stop item is clicked.
         Dim fileName As String = SandDockManager1.ActiveTabbedDocument.Controls(StringTable.Strings2.GetString(57362)).Text
@@ -105,11 +105,11 @@ Partial Public Class frmMain
             SandDockManager1.ActiveTabbedDocument.Close()
         Else
             AngleConverter.ReadingActive = False
-            Call New clsPlayFile().Play(fileName, e.ClickedItem.Text)
+            Call New clsPlayFile().Run(fileName, e.ClickedItem.Text)
         End If
     End Sub
 
-    Private Sub OnHelpAboutClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnHelpAboutClick(ByVal sender As Object, ByVal e As EventArgs) Handles AboutToolStripMenuItem.Click
         Dim frmAbout As New frmAbout
 
         frmAbout.ShowDialog()
@@ -128,7 +128,7 @@ Partial Public Class frmMain
         System.Windows.Forms.Help.ShowHelp(Me, HelpProvider1.HelpNamespace, HelpNavigator.Find, "")
     End Sub
 
-    Private Sub ShowAboutBox(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ShowAboutBox(ByVal sender As Object, ByVal e As EventArgs) Handles HelpToolStripButton.Click
 
         Dim frmAbout As New frmAbout
 
@@ -136,7 +136,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub ValidateDockedControls(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ValidateDockedControls(ByVal sender As Object, ByVal e As EventArgs) Handles btnStartAll.Click
         Try
             Dim docs As DockControl() = SandDockManager1.GetDockControls()
             For Each dc As DockControl In docs
@@ -192,7 +192,7 @@ Partial Public Class frmMain
 
 #Region "Project Management"
 
-    Private Sub ConfirmAndDeleteFile(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ConfirmAndDeleteFile(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteToolstripButton.Click
 
         If SandDockManager1.ActiveTabbedDocument Is Nothing Then
             Return

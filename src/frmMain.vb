@@ -23,7 +23,7 @@ Partial Public Class frmMain
     ''' Menu handler that opens a BaseGPS under the GGA default name. Here e is the sender and o
     ''' the event args, and neither is read.
     ''' </summary>
-    Private Sub OpenGpsInstrument(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OpenGpsInstrument(ByVal e As System.Object, ByVal o As System.EventArgs) Handles btnGPS.Click
 
         ' Holds the tab names of all open documents, of every instrument type, so the dialog
         ' can refuse a name already in use. With no tabs open the list is empty and any name
@@ -85,7 +85,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Same flow as OpenGpsInstrument, opening a BaseWeather under the MTW default name.
     ''' </summary>
-    Private Sub OpenWeatherInstrument(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OpenWeatherInstrument(ByVal e As System.Object, ByVal o As System.EventArgs) Handles btnWeather.Click
 
         Dim mtwListView As ArrayList = New ArrayList()
 
@@ -131,7 +131,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Same flow as OpenGpsInstrument, opening a BaseHeading under the NMEAHDT default name.
     ''' </summary>
-    Private Sub OpenHeadingInstrument(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OpenHeadingInstrument(ByVal e As System.Object, ByVal o As System.EventArgs) Handles btnHeading.Click
 
         Dim listViews As ArrayList = New ArrayList()
 
@@ -177,7 +177,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Same flow as OpenGpsInstrument, opening a BaseRadar under the NMEAMWV default name.
     ''' </summary>
-    Private Sub OpenRadarInstrument(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OpenRadarInstrument(ByVal e As System.Object, ByVal o As System.EventArgs) Handles btnRadar.Click
 
         Dim listViews As ArrayList = New ArrayList()
 
@@ -223,7 +223,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Same flow as OpenGpsInstrument, opening a BaseSounder under the NMEADPT default name.
     ''' </summary>
-    Private Sub OpenSounderInstrument(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OpenSounderInstrument(ByVal e As System.Object, ByVal o As System.EventArgs) Handles btnSounder.Click
 
         Dim listViews As ArrayList = New ArrayList()
 
@@ -269,7 +269,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Same flow as OpenGpsInstrument, opening a BaseVelocity under the NMEAVHW default name.
     ''' </summary>
-    Private Sub OpenVelocityInstrument(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OpenVelocityInstrument(ByVal e As System.Object, ByVal o As System.EventArgs) Handles btnVelocity.Click
 
         Dim listViews As ArrayList = New ArrayList()
 
@@ -315,7 +315,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Same flow as OpenGpsInstrument, opening a BaseTransducer under the NMEADBT default name.
     ''' </summary>
-    Private Sub OpenTransducerInstrument(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OpenTransducerInstrument(ByVal e As System.Object, ByVal o As System.EventArgs) Handles btnTransducer.Click
 
         Dim listViews As ArrayList = New ArrayList()
 

@@ -1,0 +1,7 @@
+''' <summary>
+''' The new-version document tab (frmMain.14 CheckForNewVersion), opened only for a licensed user.
+''' The sources hold nothing of its content: only the tab.
+''' </summary>
+Public Class BaseNewVersionCheck
+    Inherits TD.SandDock.UserTabbedDocument
+End Class
