@@ -273,12 +273,13 @@ Partial Public Class frmMain
 
     <MethodImpl(MethodImplOptions.NoInlining)>
     Friend Shared Sub ReleaseDeviceLink()
-        Astronomy.AngleConverter.LoadSettings()
+        Astronomy.AngleConverter.ScanPorts()
     End Sub
 
+    ''' <summary>Reads settings.xml or makes the defaults, with a communications row per scanned port.</summary>
     <MethodImpl(MethodImplOptions.NoInlining)>
     Friend Shared Sub StartDeviceStream()
-        Astronomy.AngleConverter.ScanPorts()
+        Astronomy.AngleConverter.LoadSettings()
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
