@@ -27,9 +27,9 @@ Partial Module AngleConverter
                     ' of blocking this worker.
                     port.WriteTimeout = 1000
                     port.Write(message)
-                    ' ReadExisting returns only what has already arrived, so the reply logged here
-                    ' may be partial or empty.
-                    traceLine = state.Description & StringTable.Strings2.GetString(46992) & port.ReadExisting() & StringTable.Strings2.GetString(45468) & message
+                    ' Only what has already arrived is logged, so the reply here may be partial or
+                    ' empty. (Mono's ReadExisting waits for data when there is none, hence the check.)
+                    traceLine = state.Description & StringTable.Strings2.GetString(46992) & If(port.BytesToRead > 0, port.ReadExisting(), "") & StringTable.Strings2.GetString(45468) & message
                     Dim mainForm As FenteNix.frmMain = CType(FenteNix.My.Application.OpenForms(StringTable.Strings2.GetString(15722)), FenteNix.frmMain)
                     ' The worker runs off the UI thread, so the trace write is marshalled to the
                     ' main form with Invoke.
