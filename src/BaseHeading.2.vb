@@ -17,7 +17,7 @@ Partial Public Class BaseHeading
     ''' Both options are checked, so with save-always and save-ask both on, the save runs and the
     ''' prompt still appears.
     ''' </summary>
-    Private Sub ConfirmAndSaveOnClose(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs)
+    Private Sub ConfirmAndSaveOnClose(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
         Dim result As System.Windows.Forms.DialogResult
         Dim foundNodes As TreeNode()
         Dim newNode As TreeNode
@@ -27,6 +27,12 @@ Partial Public Class BaseHeading
             StopTimer(ReadHeadingState(Me))
             DispatchCommand(_cachedIndex, GetDockTabText(Me))
             LoadHeadings()
+        End If
+
+        If ParseBoolean(_generalSettings.SaveNever) Then
+            _isModified = True
+            StopTimer(ReadHeadingState(Me))
+            DispatchCommand(_cachedIndex, GetDockTabText(Me))
         End If
 
         If ParseBoolean(GetSaveAskOption(_generalSettings)) Then
@@ -70,7 +76,7 @@ Partial Public Class BaseHeading
     Private Sub OnPageShown(ByVal sender As Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub OnPortsRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnPortsRefresh(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Settings are replaced only when the table has a row; otherwise the earlier
         ' _generalSettings stays in use.
         If GetRowCount(GetTableRows(Astronomy.AngleConverter.ExportPath)) > 0 Then

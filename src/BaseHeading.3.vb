@@ -147,7 +147,7 @@ Partial Public Class BaseHeading
     End Sub
 
     Private Sub RemoveMatchingNodes(e As System.Windows.Forms.TreeNode)
-        For Each node As TreeNode In GetChildTreeNodes(e)
+        For Each node As TreeNode In New ArrayList(DirectCast(GetChildTreeNodes(e), ICollection))
             ' Only the text before the first space is compared with the tab text, so a node
             ' reading "A1 extra" matches a tab titled "A1".
             If SplitText(GetNodeText(node), New Char() {" "c})(0) = GetDockTabText(Me) Then
@@ -160,7 +160,7 @@ Partial Public Class BaseHeading
         Next
     End Sub
 
-    Private Sub OnValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCopyFromSU.CheckedChanged
         ' With copy enabled, variation and its east or west side come from _sourceUnit. Otherwise
         ' variation resets to zero, east.
         If IsCheckBoxChecked(GetChkCopyFromSU(Me)) Then
@@ -176,7 +176,7 @@ Partial Public Class BaseHeading
         End If
     End Sub
 
-    Private Sub BuildSettingsReport(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BuildSettingsReport(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbSelectedPort.SelectedIndexChanged
         Dim portIndex As Integer
         Dim row As dsSettings.dtUDPsettingsRow
         Dim portText As StringBuilder

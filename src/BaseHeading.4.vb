@@ -9,7 +9,7 @@ Partial Public Class BaseHeading
 	''' Runs once per interval. The GPS-driven headings are read first and the rate of turn is
 	''' applied next, so every sentence built below carries this tick's heading.
 	''' </summary>
-	Private Sub UpdateStatusText(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub UpdateStatusText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timerHeading.Tick
 		Dim sSentence As String
 		Dim isDynamic As Boolean
 		Dim isDynamicMagnetic As Boolean
@@ -74,13 +74,14 @@ Partial Public Class BaseHeading
 
 		'Rate of turn
 		If CompareDecimal(GetNumericValue(GetUdROT(Me)), 0D) <> 0 Then
-			' This advances the heading by ROT / (interval × 60), rounded to one decimal. For
-			' example, heading 90, ROT 30 and interval 1 give 90 + 30/60 = 90.5.
-			newHeading = RoundDecimal(AddDecimal(GetNumericValue(GetHeadingControl(Me)), DivideDecimal(GetNumericValue(GetUdROT(Me)), MultiplyDecimal(GetNumericValue(GetTbInterval(Me)), 60D))), 1)
-			' A result above 359.9 becomes 0 rather than the remainder, so 360.3 is stored as 0.
-			' Only the upper end is checked here.
-			If DecimalToDouble(newHeading) > 359.9 Then
-				SetNumericValue(GetHeadingControl(Me), 0D)
+			' This advances the heading by ROT × interval / 60 (degrees per minute over the
+			' seconds of one tick), rounded to one decimal. For example, heading 90, ROT 30 and
+			' interval 1 give 90 + 30/60 = 90.5.
+			newHeading = RoundDecimal(AddDecimal(GetNumericValue(GetHeadingControl(Me)), DivideDecimal(MultiplyDecimal(GetNumericValue(GetUdROT(Me)), GetNumericValue(GetTbInterval(Me))), 60D)), 1)
+			' A result past either end wraps into 0 up to 359.9 and keeps the remainder, so 360.3
+			' is stored as 0.3 and -0.5 as 359.5.
+			If DecimalToDouble(newHeading) > 359.9 OrElse newHeading < 0D Then
+				SetNumericValue(GetHeadingControl(Me), (newHeading Mod 360D + 360D) Mod 360D)
 			Else
 				SetNumericValue(GetHeadingControl(Me), newHeading)
 			End If

@@ -1,7 +1,7 @@
 Partial Class BaseHeading
     Inherits TD.SandDock.UserTabbedDocument
 
-    Private Sub HandleStartClick(sender As Object, e As EventArgs)
+    Private Sub HandleStartClick(sender As Object, e As EventArgs) Handles chkDynamic.CheckedChanged
         TryCloseDockControls()
         ' Dynamic heading needs at least one GPS source; with an empty list the option is
         ' unchecked again before the fields below are shown or hidden.
@@ -17,7 +17,7 @@ Partial Class BaseHeading
         cmbAvailableGPS.Visible = chkDynamic.Checked
     End Sub
 
-    Private Sub HandleStopClick(sender As Object, e As EventArgs)
+    Private Sub HandleStopClick(sender As Object, e As EventArgs) Handles chkDynamicMagnetic.CheckedChanged
         CheckDockControls()
         ' Same rule for the magnetic heading controls.
         If chkDynamicMagnetic.Checked Then
@@ -30,7 +30,7 @@ Partial Class BaseHeading
         cmbAvailableGPSMagnetic.Visible = chkDynamicMagnetic.Checked
     End Sub
 
-    Private Sub SyncDockState(sender As Object, e As EventArgs)
+    Private Sub SyncDockState(sender As Object, e As EventArgs) Handles optP.CheckedChanged
         If optP.Checked Then
             strP.Enabled = True
         Else
@@ -38,7 +38,7 @@ Partial Class BaseHeading
         End If
     End Sub
 
-    Private Sub UpdateRsaVisibility(sender As Object, e As EventArgs)
+    Private Sub UpdateRsaVisibility(sender As Object, e As EventArgs) Handles RsaCheckBox.CheckedChanged
         ' An indeterminate state counts as unchecked and hides the rudder fields.
         If RsaCheckBox.CheckState = CheckState.Checked Then
             lblRSArudder.Visible = True

@@ -62,6 +62,8 @@ Partial Public Class BaseHeading
         Me.udMagDev = New System.Windows.Forms.NumericUpDown()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.timerHeading = New System.Windows.Forms.Timer(Me.components)
+        Me.timerROT = New System.Windows.Forms.Timer(Me.components)
         Me.tsFloat = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsDock = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
