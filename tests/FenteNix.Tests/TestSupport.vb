@@ -12,16 +12,25 @@ Friend Module TestSupport
     Private _closer As Timer
 
     ''' <summary>
-    ''' Points the program's data folder (LocalApplicationData, under Mono $XDG_DATA_HOME) at a new
-    ''' temporary folder. Call it before anything touches the module AngleConverter.
+    ''' The program's data folder (LocalApplicationData, under Mono $XDG_DATA_HOME). .ci/run points
+    ''' XDG_DATA_HOME at a new temporary folder; when it is not set, a temporary folder is set here,
+    ''' which only works while the module AngleConverter has not started yet.
     ''' </summary>
     Friend Function DataFolder() As String
         If _dataFolder Is Nothing Then
-            _dataFolder = Path.Combine(Path.GetTempPath(), "fentenix-tests-" & Process.GetCurrentProcess().Id)
+            If Environment.GetEnvironmentVariable("XDG_DATA_HOME") Is Nothing Then
+                Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(Path.GetTempPath(), "fentenix-tests-" & Process.GetCurrentProcess().Id))
+            End If
+            _dataFolder = ProgramDataFolder()
             Directory.CreateDirectory(_dataFolder)
-            Environment.SetEnvironmentVariable("XDG_DATA_HOME", _dataFolder)
         End If
         Return _dataFolder
+    End Function
+
+    ''' <summary>Kept apart from DataFolder, so that the module starts only after the variable is set.</summary>
+    <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.NoInlining)>
+    Private Function ProgramDataFolder() As String
+        Return Astronomy.AngleConverter.AppDataDirectory.FullName
     End Function
 
     ''' <summary>The main window as the program starts it: FenteNix.My.MyProject.Forms.frmMain, shown, so its Load ran.</summary>
