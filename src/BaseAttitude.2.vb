@@ -7,15 +7,11 @@ Partial Public Class BaseAttitude
 
     Private _rollValue As Double
 
-    Private Sub HandleDockControlClosing(ByVal sender As Object, ByVal e As DockControlClosingEventArgs)
+    Private Sub HandleDockControlClosing(ByVal sender As Object, ByVal e As DockControlClosingEventArgs) Handles MyBase.Closing
 
         Dim l_objResult As DialogResult
         Dim l_lstNodes() As TreeNode
         Dim l_nodeNew As TreeNode
-
-        Me.timerUpdateRoll.Stop()
-        Me.timerUpdatePitch.Stop()
-        Me.timerUpdateHeave.Stop()
 
         If _generalSettings.AutoCloseAttitude Then
             Me._closeConfirmed = True
@@ -43,12 +39,20 @@ Partial Public Class BaseAttitude
             End If
         End If
 
+        Me.timerUpdateRoll.Stop()
+        Me.timerUpdatePitch.Stop()
+        Me.timerUpdateHeave.Stop()
+        If Not Me._closeConfirmed Then
+            Me.timerAttitude.Stop()
+            CloseListener(_listenPort, Me.Text)
+        End If
+
         ' Only the first row whose Alias matches this tab's text is filed, and Exit For keeps it
         ' from being added twice.
         For Each r As dsInstruments.dtAttitudeRow In Astronomy.AngleConverter.StatePath.Rows
             If r.Alias = Me.Text Then
-                l_lstNodes = My.Forms.frmMain.tvwInstruments.Nodes.Find("Attitude", True)
-                ' Nodes.Find searches every level; an "Attitude" node must exist, or indexing the
+                l_lstNodes = My.Forms.frmMain.tvwInstruments.Nodes.Find(StringTable.Strings2.GetString(12898), True)
+                ' Nodes.Find searches every level; the attitude folder must exist, or indexing the
                 ' empty result throws.
                 My.Forms.frmMain.tvwInstruments.SelectedNode = l_lstNodes(0)
                 l_nodeNew = New TreeNode()
@@ -63,7 +67,7 @@ Partial Public Class BaseAttitude
         Next
     End Sub
 
-    Private Sub HandleLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only the first settings row is used; with no rows, the earlier settings stay.
         If Astronomy.AngleConverter.ExportPath.Rows.Count > 0 Then
             _generalSettings = CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
@@ -73,10 +77,9 @@ Partial Public Class BaseAttitude
             Me.cboComPort.Items.Add(l_objPort.PortName)
         Next
 
-        'Connect to the serial port
-        ConnectSerialPort(Me.cboComPort.Text)
+        Astronomy.AngleConverter.ConvertValue(Me.cboComPort)
 
-        TryCloseDockedControls()
+        CloseDockedControls()
         Me.lblStatus.Text = "System ready"
         PopulateAttitudeFields()
         My.Forms.frmMain.udCourse.Value = Me.udHeading.Value

@@ -5,27 +5,27 @@ Inherits TD.SandDock.UserTabbedDocument
 
     ''' <summary>
     ''' Saves this page's controls into the shared attitude table. The row is keyed by the page's
-    ''' Name, and one is created if none matches.
+    ''' Text, and one is created if none matches.
     ''' </summary>
     Private Sub LoadAttitudeRows()
         Dim bIsExisting As Boolean = False
         Dim rAttitude As dsInstruments.dtAttitudeRow
         For Each rAttitude In Astronomy.AngleConverter.StatePath.Rows
-            If rAttitude.Id = Me.Name Then
+            If rAttitude.Id = Me.Text Then
                 bIsExisting = True
                 Exit For
             End If
         Next
         If bIsExisting = False Then
             rAttitude = Astronomy.AngleConverter.StatePath.NewRow
-            rAttitude.Id = Me.Name
+            rAttitude.Id = Me.Text
             Astronomy.AngleConverter.StatePath.Rows.Add(rAttitude)
         End If
-        ' A row with Id = Me.Name exists at this point, so this loop always finds one to fill.
+        ' A row with Id = Me.Text exists at this point, so this loop always finds one to fill.
         Try
             For Each rAttitude In Astronomy.AngleConverter.StatePath.Rows
-                If rAttitude.Id = Me.Name Then
-                    rAttitude.Id = Me.Name
+                If rAttitude.Id = Me.Text Then
+                    rAttitude.Id = Me.Text
                     rAttitude.Tag = Me.tbTag.Text
                     rAttitude.SelectedPort = Me.cbPort.SelectedIndex
                     ' Numbers and flags are stored as strings and read back with CDec/CBool. For
@@ -70,7 +70,7 @@ Inherits TD.SandDock.UserTabbedDocument
     Private Sub PopulateAttitudeFields()
         Try
             For Each e As dsInstruments.dtAttitudeRow In Astronomy.AngleConverter.StatePath.Rows
-                If e.Id = Me.Name Then
+                If e.Id = Me.Text Then
                     ' If any field fails, the fields after it are left unchanged and the earlier
                     ' ones keep their new values. The tree pass below still runs.
                     Try
@@ -125,7 +125,7 @@ Inherits TD.SandDock.UserTabbedDocument
         For Each n As TreeNode In e.Nodes
             ' Only the first space-separated word is compared. For example, "Attitude1 (COM3)"
             ' yields "Attitude1".
-            If n.Text.Split(" "c)(0) = Me.Name Then
+            If n.Text.Split(" "c)(0) = Me.Text Then
                 n.Remove()
             End If
             Call VisitTreeNodes(n)

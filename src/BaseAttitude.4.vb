@@ -3,7 +3,7 @@ Partial Public Class BaseAttitude
 
 #Region "Functionality"
 
-    Private Sub LoadUdpSettings(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub LoadUdpSettings(ByVal e As Object, ByVal o As System.EventArgs) Handles cmbSelectedPort.SelectedIndexChanged
         Dim PortIndex As Integer
         Dim UDPSetting As dsSettings.dtUDPsettingsRow
         Dim Str2B As System.Text.StringBuilder
@@ -18,7 +18,7 @@ Partial Public Class BaseAttitude
                 PortIndex = CInt(Mid(cboPort.Text, 4))
             End If
             ' The suffix is a row index and must exist in dtUDPsettings, or Rows throws.
-            UDPSetting = CType(Astronomy.AngleConverter.BackupPath.dtUDPsettings.Rows(PortIndex), dsSettings.dtUDPsettingsRow)
+            UDPSetting = CType(Astronomy.AngleConverter.BackupPath.Rows(PortIndex), dsSettings.dtUDPsettingsRow)
             '----------------------------------------------
             Str2B = New System.Text.StringBuilder
             With Str2B
@@ -47,7 +47,7 @@ Partial Public Class BaseAttitude
         End If
     End Sub
 
-    Public Sub btnStart_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub btnStart_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnStart.Click
         btnStop.Enabled = True
         btnStart.Enabled = False
 
@@ -106,7 +106,7 @@ Partial Public Class BaseAttitude
         End If
     End Sub
 
-    Public Sub btnStop_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub btnStop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnStop.Click
         ' Stop the timer first so no tick runs after the link is closed.
         tmrRefresh.Stop()
         cboPort.Enabled = True
@@ -116,7 +116,7 @@ Partial Public Class BaseAttitude
         CloseSharedHelper(_listenPort, UdpReceiver)
     End Sub
 
-    Private Sub OnRefreshTick(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub OnRefreshTick(ByVal e As Object, ByVal o As System.EventArgs) Handles timerAttitude.Tick
         ' Re-reading the interval on each tick applies slider changes without a restart; zero
         ' stops the timer.
         If tbInterval.Value > 0.0 Then
@@ -166,15 +166,15 @@ Partial Public Class BaseAttitude
         End If
     End Sub
 
-    Private Sub OnCloseRequested(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub OnCloseRequested(ByVal e As Object, ByVal o As System.EventArgs) Handles tsFloat.Click
         Me.OpenFloating()
     End Sub
 
-    Private Sub OnOpenRequested(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub OnOpenRequested(ByVal e As Object, ByVal o As System.EventArgs) Handles tsDock.Click
         Me.Open(TD.SandDock.WindowOpenMethod.OnScreenActivate)
     End Sub
 
-    Private Sub OnRefreshRequested(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub OnRefreshRequested(ByVal e As Object, ByVal o As System.EventArgs) Handles tsClose.Click
         Me.Close()
     End Sub
 

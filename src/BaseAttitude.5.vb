@@ -3,7 +3,7 @@ Partial Public Class BaseAttitude
 
     Private _heaveStep As Double
 
-    Private Sub OnIncrementTick(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub OnIncrementTick(ByVal e As Object, ByVal o As EventArgs) Handles timerUpdateRoll.Tick
         Dim upperLimit, lowerLimit As Double
         upperLimit = ud_sim_roll.Value
         ' The range is always symmetric about zero, from minus the limit to the limit.
@@ -26,7 +26,7 @@ Partial Public Class BaseAttitude
     End Sub
 
 
-    Private Sub OnRepeatTick(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub OnRepeatTick(ByVal e As Object, ByVal o As EventArgs) Handles timerUpdatePitch.Tick
         Dim upperLimit, lowerLimit As Double
         upperLimit = ud_sim_pitch.Value
         lowerLimit = ud_sim_pitch.Value * -1
@@ -46,7 +46,7 @@ Partial Public Class BaseAttitude
     End Sub
 
 
-    Private Sub OnWheelTick(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub OnWheelTick(ByVal e As Object, ByVal o As EventArgs) Handles timerUpdateHeave.Tick
         Dim upperLimit, lowerLimit As Double
         upperLimit = ud_sim_heave.Value
         lowerLimit = ud_sim_heave.Value * -1

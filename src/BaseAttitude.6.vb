@@ -9,7 +9,7 @@ Partial Public Class BaseAttitude
     ''' cboSentence and sends each one with SendSentence. When linking is on, the heading first
     ''' comes from the document window whose title matches cboSource.
     ''' </summary>
-    Private Sub BuildDockReport(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BuildDockReport(ByVal sender As Object, ByVal e As System.EventArgs) Handles timerAttitude.Tick
         Dim Found As Boolean
         Dim Heading As Double
         Dim strData As String
@@ -32,7 +32,6 @@ Partial Public Class BaseAttitude
                         Found = False
                         If dc.Text = cboSource.Text Then
                             With dc
-                                Heading = CDbl(CType(.Controls(StringTable.Strings2.GetString(8340)).Controls(StringTable.Strings2.GetString(13306)).Controls(StringTable.Strings2.GetString(13328)), NumericUpDown).Value)
                                 Heading = CDbl(CType(.Controls(StringTable.Strings2.GetString(8340)).Controls(StringTable.Strings2.GetString(13306)).Controls(StringTable.Strings2.GetString(10952)), NumericUpDown).Value)
                             End With
                             Found = True

@@ -11,7 +11,7 @@ Imports System.Resources
 Partial Public Class BaseAttitude
     Inherits UserTabbedDocument
 
-    Private Sub OptP_CheckedChanged(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub OptP_CheckedChanged(ByVal e As Object, ByVal o As EventArgs) Handles optP.CheckedChanged
         ' StrP is editable only while OptP is checked.
         If OptP.Checked Then
             StrP.Enabled = True
@@ -25,7 +25,7 @@ Partial Public Class BaseAttitude
     ''' CboFormat. Text matching none of the cases changes nothing, so the controls keep their
     ''' previous state.
     ''' </summary>
-    Private Sub ApplyDisplayState(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub ApplyDisplayState(ByVal e As Object, ByVal o As EventArgs) Handles cmbManufacturer.SelectedIndexChanged
         Dim s As String = CboFormat.Text
         Select Case s
             ' Select Case takes the first matching entry, so if two table entries are equal, only

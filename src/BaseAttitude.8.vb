@@ -35,7 +35,7 @@ Partial Public Class BaseAttitude
                 udSimRoll.Enabled = False
                 udSimRollTime.Enabled = False
                 lblRollUpdate.Text = StringTable.Strings2.GetString(13722) & _heaveValue.ToString(StringTable.Strings2.GetString(13758)) & StringTable.Strings2.GetString(13776)
-                grpUpdateRate.Visible = False
+                grpUpdateRate.Visible = True
             End If
 
             If chkPitch.Checked Then
@@ -49,21 +49,21 @@ Partial Public Class BaseAttitude
                 udSimPitch.Enabled = False
                 udSimPitchTime.Enabled = False
                 lblPitchUpdate.Text = StringTable.Strings2.GetString(13790) & _pitchValue.ToString(StringTable.Strings2.GetString(13758)) & StringTable.Strings2.GetString(13776)
-                grpUpdateRate.Visible = False
+                grpUpdateRate.Visible = True
             End If
 
             If chkHeave.Checked Then
                 If udSimHeaveMeters.Value = 0 Then
                     udSimHeaveMeters.Value = 1
                 End If
-                _heaveSimValue = CDbl(udSimHeave.Value * 2 / (udSimHeaveMeters.Value / 4) * dFactor)
+                _heaveStep = CDbl(udSimHeave.Value * 2 / (udSimHeaveMeters.Value / 4) * dFactor)
                 udHeave.Value = 0
                 chkHeave.Enabled = False
                 udHeave.Enabled = False
                 udSimHeave.Enabled = False
                 udSimHeaveMeters.Enabled = False
-                lblHeaveUpdate.Text = StringTable.Strings2.GetString(13828) & _heaveSimValue.ToString(StringTable.Strings2.GetString(13758)) & StringTable.Strings2.GetString(13866)
-                grpUpdateRate.Visible = False
+                lblHeaveUpdate.Text = StringTable.Strings2.GetString(13828) & _heaveStep.ToString(StringTable.Strings2.GetString(13758)) & StringTable.Strings2.GetString(13866)
+                grpUpdateRate.Visible = True
             End If
 
             ' All three timers start even when their feed is unchecked. Only the checked feeds
@@ -111,7 +111,7 @@ Partial Public Class BaseAttitude
 
     End Sub
 
-    Private Sub OnRateToggled(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnRateToggled(ByVal sender As Object, ByVal e As EventArgs) Handles chkSimRoll.CheckedChanged
 
         If chkRoll.Checked Then
             udSimRoll.Enabled = True
@@ -123,7 +123,7 @@ Partial Public Class BaseAttitude
 
     End Sub
 
-    Private Sub OnRateModeChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnRateModeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkSimPitch.CheckedChanged
 
         If chkPitch.Checked Then
             udSimPitch.Enabled = True
@@ -135,7 +135,7 @@ Partial Public Class BaseAttitude
 
     End Sub
 
-    Private Sub OnAxisChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnAxisChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkSimHeave.CheckedChanged
 
         If chkHeave.Checked Then
             udSimHeave.Enabled = True
@@ -172,7 +172,7 @@ Partial Public Class BaseAttitude
 
     End Function
 
-    Private Sub RefreshDockState(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RefreshDockState(ByVal sender As Object, ByVal e As EventArgs) Handles chkDynamic.CheckedChanged
 
         ' The list is refreshed before the count is checked.
         CloseDockedControls()

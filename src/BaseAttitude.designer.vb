@@ -22,7 +22,7 @@ Partial Class BaseAttitude
         Me.lblPortParameters = New System.Windows.Forms.Label()
         Me.Label100 = New System.Windows.Forms.Label()
         Me.btnStart = New System.Windows.Forms.Button()
-        Me.cmbPort = New System.Windows.Forms.ComboBox()
+        Me.cmbSelectedPort = New System.Windows.Forms.ComboBox()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.grpHeading = New System.Windows.Forms.GroupBox()
         Me.cmbAvailableHeadings = New System.Windows.Forms.ComboBox()
@@ -70,6 +70,8 @@ Partial Class BaseAttitude
         Me.udPitch = New System.Windows.Forms.NumericUpDown()
         Me.lblRoll = New System.Windows.Forms.Label()
         Me.udRoll = New System.Windows.Forms.NumericUpDown()
+        Me.lblHeadingRate = New System.Windows.Forms.Label()
+        Me.udHeadingRate = New System.Windows.Forms.NumericUpDown()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me._components)
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me._components)
         Me.tsFloat = New System.Windows.Forms.ToolStripMenuItem()
@@ -99,6 +101,7 @@ Partial Class BaseAttitude
         CType(Me.udHeave, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.udPitch, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.udRoll, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.udHeadingRate, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -280,11 +283,11 @@ Partial Class BaseAttitude
         '
         'cmbPort
         '
-        Me.cmbPort.FormattingEnabled = True
-        Me.cmbPort.Location = New System.Drawing.Point(76, 355)
-        Me.cmbPort.Name = StringTable.Strings2.SGC2ycnBcx(6106)
-        Me.cmbPort.Size = New System.Drawing.Size(87, 21)
-        Me.cmbPort.TabIndex = 52
+        Me.cmbSelectedPort.FormattingEnabled = True
+        Me.cmbSelectedPort.Location = New System.Drawing.Point(76, 355)
+        Me.cmbSelectedPort.Name = StringTable.Strings2.SGC2ycnBcx(6106)
+        Me.cmbSelectedPort.Size = New System.Drawing.Size(87, 21)
+        Me.cmbSelectedPort.TabIndex = 52
         '
         'GroupBox1
         '
@@ -361,6 +364,8 @@ Partial Class BaseAttitude
         Me.GroupBox9.Controls.Add(Me.cmbStatus)
         Me.GroupBox9.Controls.Add(Me.lblGPSposmode)
         Me.GroupBox9.Controls.Add(Me.cmbGPSPosMode)
+        Me.GroupBox9.Controls.Add(Me.lblHeadingRate)
+        Me.GroupBox9.Controls.Add(Me.udHeadingRate)
         Me.GroupBox9.Location = New System.Drawing.Point(11, 241)
         Me.GroupBox9.Name = StringTable.Strings2.SGC2ycnBcx(10910)
         Me.GroupBox9.Size = New System.Drawing.Size(362, 70)
@@ -448,6 +453,25 @@ Partial Class BaseAttitude
         Me.cmbGPSPosMode.TabIndex = 55
         Me.cmbGPSPosMode.Text = StringTable.Strings2.SGC2ycnBcx(7006)
         Me.ToolTip1.SetToolTip(Me.cmbGPSPosMode, StringTable.Strings2.SGC2ycnBcx(11384))
+        '
+        'lblHeadingRate
+        '
+        Me.lblHeadingRate.AutoSize = True
+        Me.lblHeadingRate.Location = New System.Drawing.Point(175, 17)
+        Me.lblHeadingRate.Size = New System.Drawing.Size(0, 13)
+        Me.lblHeadingRate.Visible = False
+        '
+        'udHeadingRate
+        '
+        Me.udHeadingRate.DecimalPlaces = 2
+        Me.udHeadingRate.Increment = New Decimal(New Integer() {1, 0, 0, 131072})
+        Me.udHeadingRate.Location = New System.Drawing.Point(254, 14)
+        Me.udHeadingRate.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
+        Me.udHeadingRate.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
+        Me.udHeadingRate.Name = StringTable.Strings2.SGC2ycnBcx(74992)
+        Me.udHeadingRate.Size = New System.Drawing.Size(60, 20)
+        Me.udHeadingRate.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.udHeadingRate.Visible = False
         '
         'GroupBox10
         '
@@ -850,8 +874,9 @@ Partial Class BaseAttitude
         Me.Controls.Add(Me.lblPortParameters)
         Me.Controls.Add(Me.Label100)
         Me.Controls.Add(Me.btnStart)
-        Me.Controls.Add(Me.cmbPort)
+        Me.Controls.Add(Me.cmbSelectedPort)
         Me.Controls.Add(Me.GroupBox1)
+        Me.ContextMenuStrip = Me.ContextMenuStrip1
         Me.Name = StringTable.Strings2.SGC2ycnBcx(12836)
         Me.Size = New System.Drawing.Size(593, 400)
         Me.TabText = StringTable.Strings2.SGC2ycnBcx(12864)
@@ -887,6 +912,7 @@ Partial Class BaseAttitude
         CType(Me.udHeave, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.udPitch, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.udRoll, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.udHeadingRate, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ContextMenuStrip1.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
