@@ -84,7 +84,7 @@ Public Class BaseAttitudeTests
 
             Dim row As dsInstruments.dtAttitudeRow = Rows.Select().Cast(Of dsInstruments.dtAttitudeRow)().Single(Function(r) r.ID = name)
             Assert.Equal("mast", row.Tag)
-            Assert.Contains(name, File.ReadAllText(Path.Combine(DataFolder(), "instruments.xml")))
+            Assert.Contains(name, File.ReadAllText(Path.Combine(Astronomy.AngleConverter.AppDataDirectory.FullName, "instruments.xml")))
             Assert.Single(Folder().Nodes.Find(name, False))
 
             Dim reopened As BaseAttitude = OpenTab(name)
