@@ -101,7 +101,7 @@ Namespace TD.SandDock
         End Sub
 
         Public Overridable Sub Open(method As WindowOpenMethod)
-            If DockSituation = DockSituation.None Then
+            If DockSituation = DockSituation.None OrElse DockSituation = DockSituation.Floating Then
                 OpenDocked()
             Else
                 Visible = True

@@ -47,6 +47,10 @@ Public Class SendingTests
         Dim received As String = SendAndRead("$GPZDA,120000.00,14,12,2026,00,00", True)
 
         Assert.Equal("$GPZDA,120000.00,14,12,2026,00,00*" & Checksum("GPZDA,120000.00,14,12,2026,00,00") & vbCrLf, received)
+        Dim until As Date = Date.Now.AddSeconds(3)
+        Do Until MainWindow().rtbTrace.Text.Contains("$GPZDA,120000.00,14,12,2026,00,00*") OrElse Date.Now > until
+            Pump(50)
+        Loop
         Assert.Contains("$GPZDA,120000.00,14,12,2026,00,00*", MainWindow().rtbTrace.Text)
     End Sub
 
