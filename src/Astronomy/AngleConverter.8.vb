@@ -158,7 +158,7 @@ Partial Module AngleConverter
             End Try
         End If
         If ExportPath.Rows.Count = 0 Then
-            ExportPath.Rows.Add(ExportPath.NewRow())
+            ExportPath.Rows.Add(NewGeneralSettingsRow())
         End If
         If TempPath.Rows.Count > 0 Then
             IsLogging = CBool(TempPath.Rows(0)(StringTable.Strings2.SGC2ycnBcx(15928)))
@@ -166,6 +166,31 @@ Partial Module AngleConverter
         LoadPortSettings()
         ApplyLoadedPortSettings()
     End Sub
+
+    ''' <summary>
+    ''' The general settings a first start begins with: exactly one choice in each group (west
+    ''' variation, nautical miles, version 2.30, ask before saving) and every option off.
+    ''' </summary>
+    Private Function NewGeneralSettingsRow() As FenteNix.dsSettings.dtGeneralSettingsRow
+        Dim generalRow As FenteNix.dsSettings.dtGeneralSettingsRow = CType(ExportPath.NewRow(), FenteNix.dsSettings.dtGeneralSettingsRow)
+        generalRow.MagVarEast = CStr(False)
+        generalRow.MagVarWest = CStr(True)
+        generalRow.NauticalMiles = CStr(True)
+        generalRow.Kilometers = CStr(False)
+        generalRow.Version220 = CStr(False)
+        generalRow.Version230 = CStr(True)
+        generalRow.SaveAlways = CStr(False)
+        generalRow.SaveNever = CStr(False)
+        generalRow.SaveAsk = CStr(True)
+        generalRow.LogDateTime = CStr(False)
+        generalRow.LogObjectId = CStr(False)
+        generalRow.LogPort = CStr(False)
+        generalRow.NewVersionCheck = CStr(False)
+        generalRow.AltitudeSim = CStr(False)
+        generalRow.AutoStart = CStr(False)
+        generalRow.IncludeBam = CStr(False)
+        Return generalRow
+    End Function
 
     ''' <summary>Gives each scanned port the settings of its communications row.</summary>
     Private Sub ApplyLoadedPortSettings()

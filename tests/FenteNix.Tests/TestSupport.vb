@@ -1,6 +1,8 @@
 Imports System.IO
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+' One collection, run by one thread: the main window and its timers belong to the thread that made
+' them (My.Forms keeps one default form per thread), and the send workers report to that thread.
+<Assembly: CollectionBehavior(CollectionBehavior.CollectionPerAssembly, MaxParallelThreads:=1)>
 
 ''' <summary>
 ''' What every test shares: the program keeps its state in the module AngleConverter and in the
