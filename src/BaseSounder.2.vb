@@ -120,7 +120,7 @@ Partial Public Class BaseSounder
         Next
     End Sub
 
-    Private Sub ShowUdpSettingsSummary(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowUdpSettingsSummary(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbSelectedPort.SelectedIndexChanged
         Dim SwitchIndex As Integer
         Dim dr As dsSettings.dtUDPsettingsRow
         Dim UdpText As StringBuilder

@@ -3,7 +3,7 @@ Imports System.Text
 Partial Class BaseSounder
     Inherits TD.SandDock.UserTabbedDocument
 
-    Private Sub SendDepthSentences(sender As Object, e As EventArgs)
+    Private Sub SendDepthSentences(sender As Object, e As EventArgs) Handles timerSounder.Tick
         Dim sentence As String
         Dim depth, offset, randomVariation, variation, feet, meters, fathoms As Double
         Dim dbtBuilder, dptBuilder, dbkBuilder, dbsBuilder As StringBuilder
@@ -49,7 +49,7 @@ Partial Class BaseSounder
         End If
 
         ' All enabled sentences in one call use the same varied depth, so they agree with each
-        ' other. The offset is not applied to this sentence or the two below it.
+        ' other. DBT is the depth below the transducer, so the offset is not applied to it.
         If GetCheckBoxChecked(GetDbtCheckBox(Me)) Then
             dbtBuilder = New StringBuilder()
             ' The prefix is the port text box text when that option is checked; otherwise one of
@@ -103,6 +103,12 @@ Partial Class BaseSounder
             RunBridgeOperation(GetTabText(Me), GetTextBoxText(GetDescriptionTextBox(Me)), _displayMode, sentence, GetCheckBoxChecked(GetChecksumCheckBox(Me)))
         End If
 
+        ' DBK and DBS give the depth below the keel and below the surface: the offset (in metres,
+        ' signed as DPT sends it) is added to the one whose reference is chosen.
+        If GetRadioChecked(GetToKeelRadioButton(Me)) Then
+            AddDepthOffset(feet, meters, fathoms, offset)
+        End If
+
         If GetCheckBoxChecked(GetDbkCheckBox(Me)) Then
             dbkBuilder = New StringBuilder()
             If GetRadioChecked(GetPortRadioButton(Me)) Then
@@ -121,6 +127,13 @@ Partial Class BaseSounder
             AppendToBuilder(dbkBuilder, StringTable.Strings2.SGC2ycnBcx(40382))
             sentence = CStr(BuilderToText(dbkBuilder))
             RunBridgeOperation(GetTabText(Me), GetTextBoxText(GetDescriptionTextBox(Me)), _displayMode, sentence, GetCheckBoxChecked(GetChecksumCheckBox(Me)))
+        End If
+
+        If GetRadioChecked(GetToKeelRadioButton(Me)) Then
+            AddDepthOffset(feet, meters, fathoms, -offset)
+        End If
+        If GetRadioChecked(GetToWaterlineRadioButton(Me)) Then
+            AddDepthOffset(feet, meters, fathoms, offset)
         End If
 
         If GetCheckBoxChecked(GetDbsCheckBox(Me)) Then

@@ -29,7 +29,7 @@ Partial Public Class BaseSounder
     ''' Handles the tab closing. It may save depending on the general settings, can be cancelled
     ''' from the prompt, and otherwise adds this sounder to the instrument tree.
     ''' </summary>
-    Private Sub BaseSounder_Closing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs)
+    Private Sub BaseSounder_Closing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
         Dim nodes As TreeNode()
         Dim newNode As TreeNode
 
@@ -60,6 +60,12 @@ Partial Public Class BaseSounder
             End If
         End If
 
+        If CBool(_generalSettings.SaveNever) Then
+            _isClosing = True
+            timerSounder.Stop()
+            ForwardToHelper(_displayMode, Me.TabText)
+        End If
+
         'add this sounder to the instruments tree
         For Each sounderRow As dsInstruments.dtSounderRow In Global.Astronomy.AngleConverter.DeviceConfigPath.Rows
             ' Only the first row whose sntype matches the tab text adds a node. Exit Sub ends the
@@ -69,7 +75,7 @@ Partial Public Class BaseSounder
                 My.Forms.MainForm.tvInstruments.SelectedNode = nodes(0)
                 newNode = New TreeNode()
                 newNode.Name = Me.TabText
-                newNode.Text = Me.TabText & StringTable.Strings2.SGC2ycnBcx(6756) & txtDescription.Text & StringTable.Strings2.SGC2ycnBcx(6764)
+                newNode.Text = Me.TabText & StringTable.Strings2.SGC2ycnBcx(6756) & tbDesc.Text & StringTable.Strings2.SGC2ycnBcx(6764)
                 My.Forms.MainForm.tvInstruments.SelectedNode.Nodes.Add(newNode)
                 My.Forms.MainForm.tvInstruments.Sort()
                 Exit Sub
@@ -81,17 +87,17 @@ Partial Public Class BaseSounder
 
 #Region "Serial Port"
 
-    Private Sub RefreshPorts(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RefreshPorts(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' If the settings table has no rows, the previous _generalSettings is kept.
         If Global.Astronomy.AngleConverter.ExportPath.Rows.Count > 0 Then
             _generalSettings = DirectCast(Global.Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
         End If
 
-        ' Names are appended without clearing cboPort, so each call adds them again.
+        ' Names are appended without clearing cmbSelectedPort, so each call adds them again.
         For Each port As SerialPort In Global.Astronomy.AngleConverter.PendingPorts
-            cboPort.Items.Add(port.PortName)
+            cmbSelectedPort.Items.Add(port.PortName)
         Next
-        Me.cboPort = Me.cboPort
+        Me.cmbSelectedPort = Global.Astronomy.AngleConverter.ConvertValue(Me.cmbSelectedPort)
 
         PopulateTreeNodes()
     End Sub
