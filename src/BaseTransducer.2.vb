@@ -5,7 +5,7 @@ Partial Class BaseTransducer
     ''' Builds the sentence from the prefix and the active sensors and passes it on. Nothing is sent
     ''' unless the transducer checkbox is checked.
     ''' </summary>
-    Private Sub OnStartButtonClick(sender As Object, e As EventArgs)
+    Private Sub OnStartButtonClick(sender As Object, e As EventArgs) Handles timerTransducer.Tick
         Dim s As String
         Dim ae As System.Text.StringBuilder
         s = String.Empty
@@ -110,7 +110,7 @@ Partial Class BaseTransducer
     ''' <summary>
     ''' Keeps the custom prefix box editable only while its option is selected.
     ''' </summary>
-    Private Sub UpdateButtonStates(sender As Object, e As EventArgs)
+    Private Sub UpdateButtonStates(sender As Object, e As EventArgs) Handles optP.CheckedChanged
         If IsRadioChecked(GetOptP(Me)) Then
             SetControlEnabled(GetStrP(Me), True)
         Else

@@ -62,6 +62,7 @@ Partial Class BaseTransducer
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.tsClose = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.timerTransducer = New System.Windows.Forms.Timer(Me.components)
         Me.tbS1Id = New System.Windows.Forms.TextBox()
         Me.tbS2Id = New System.Windows.Forms.TextBox()
         Me.tbS3Id = New System.Windows.Forms.TextBox()
@@ -741,6 +742,10 @@ Partial Class BaseTransducer
         Me.Label18.Size = New System.Drawing.Size(54, 15)
         Me.Label18.TabIndex = 63
         Me.Label18.Text = StringTable.Strings2.GetString(14874)
+        '
+        'timerTransducer
+        '
+        Me.timerTransducer.Interval = 1000
         '
         'BaseTransducer
         '

@@ -18,7 +18,7 @@ Partial Public Class BaseTransducer
     ''' <summary>
     ''' Both flags can be set at once: the rows are then saved first and the prompt still appears.
     ''' </summary>
-    Private Sub HandleDockClosing(ByVal e As Object, ByVal o As DockControlClosingEventArgs)
+    Private Sub HandleDockClosing(ByVal e As Object, ByVal o As DockControlClosingEventArgs) Handles Me.Closing
 
         Dim answer As DialogResult
         Dim instrNodes As TreeNode()
@@ -30,6 +30,12 @@ Partial Public Class BaseTransducer
             StopTimer(GetTransducerInfo(Me))
             DispatchSettingValue(_channelIndex, GetDockTabText(Me))
             SaveTransducerRows()
+        End If
+
+        If CBool(GetSaveNeverFlag(m_generalsettings_row)) Then
+            _isClosing = True
+            StopTimer(GetTransducerInfo(Me))
+            DispatchSettingValue(_channelIndex, GetDockTabText(Me))
         End If
 
         If CBool(GetSaveAskFlag(m_generalsettings_row)) Then
@@ -78,7 +84,7 @@ Partial Public Class BaseTransducer
 
     End Sub
 
-    Private Sub OnTransducerLoaded(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub OnTransducerLoaded(ByVal e As Object, ByVal o As EventArgs) Handles Me.Load
 
         If GetRowCount(GetTableRows(Astronomy.AngleConverter.ExportPath)) > 0 Then
             ' Only the first settings row is used; an empty table leaves m_generalsettings_row as
