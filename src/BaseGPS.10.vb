@@ -484,7 +484,7 @@ Partial Public Class BaseGPS
 
     <MethodImpl(MethodImplOptions.NoInlining)>
     Friend Shared Function ReadExternalEntry(value As Object) As Object
-        Return Astronomy.AngleConverter.JoinToString(value)
+        Return String.Concat(Enumerable.Range(0, DirectCast(value, CheckedListBox).Items.Count).Select(Function(index) CInt(DirectCast(value, CheckedListBox).GetItemCheckState(index)).ToString()))
     End Function
 
     <MethodImpl(MethodImplOptions.NoInlining)>

@@ -6,7 +6,7 @@ Partial Public Class BaseGPS
 
     Public PositionUpdateTimerInterval As Long
 
-    Private Sub PollGpsSerialPort(sender As Object, e As System.EventArgs)
+    Private Sub PollGpsSerialPort(sender As Object, e As System.EventArgs) Handles Me.Load
         Dim result As AngleConverter.ConversionResult
 
         ' The interval is reset to 1000 on every call.

@@ -176,8 +176,7 @@ Partial Public Class BaseGPS
                 ' The interval is in milliseconds, so 2000 becomes 2 seconds.
                 elapsedSeconds = PositionUpdateTimerInterval / 1000
             Else
-                elapsedSeconds = DateDiff(DateInterval.Second, _lastUpdateTime, Now)
-                elapsedSeconds = 1
+                elapsedSeconds = (Now - _lastUpdateTime).TotalSeconds
             End If
             ' This is stamped on every call, whichever branch set the elapsed time.
             _lastUpdateTime = Now

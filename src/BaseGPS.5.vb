@@ -45,7 +45,7 @@ Partial Public Class BaseGPS
     ''' Shows either the live values of a pending port picked by the sender's index, or the saved
     ''' settings row for the selected port.
     ''' </summary>
-    Private Sub AppendUdpSettingsLog(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub AppendUdpSettingsLog(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmbSelectedPort.SelectedIndexChanged
         Dim portIndex As Integer
         Dim drSettings As dsSettings.dtUDPsettingsRow
         Dim sReadyData As StringBuilder
@@ -151,7 +151,7 @@ Partial Public Class BaseGPS
         Return record
     End Function
 
-    Private Sub RefreshGpsStatus(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub RefreshGpsStatus(ByVal e As System.Object, ByVal o As System.EventArgs) Handles DegreesInputBox1.Validated
         Dim lon As Decimal
         Dim sLon As String
         ' Replace runs from position 1 with count -1, so every occurrence is swapped before the
@@ -175,15 +175,15 @@ Partial Public Class BaseGPS
         End If
     End Sub
 
-    Private Sub ResetGpsTimer(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ResetGpsTimer(ByVal e As System.Object, ByVal o As System.EventArgs) Handles DegreesInputBox1.Enter
         GetDegreesInputBox1(Me).SelectionStart = 0
     End Sub
 
-    Private Sub ResetPeerTimer(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ResetPeerTimer(ByVal e As System.Object, ByVal o As System.EventArgs) Handles DegreesInputBox2.Enter
         GetDegreesInputBox2(Me).SelectionStart = 0
     End Sub
 
-    Private Sub RefreshPeerStatus(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub RefreshPeerStatus(ByVal e As System.Object, ByVal o As System.EventArgs) Handles DegreesInputBox2.Validated
         Dim lat As Decimal
         Dim sLat As String
         sLat = Replace(GetMaskedTextBoxText(GetDegreesInputBox2(Me)), StringTable.Strings2.GetString(6750), StringTable.Strings2.GetString(7006), 1, -1, CompareMethod.Binary)
@@ -201,14 +201,14 @@ Partial Public Class BaseGPS
         End If
     End Sub
 
-    Private Sub HandleSpaceKeyDown(ByVal e As System.Object, ByVal o As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleSpaceKeyDown(ByVal e As System.Object, ByVal o As System.Windows.Forms.KeyEventArgs) Handles DegreesInputBox1.KeyDown, DegreesInputBox2.KeyDown
         ' SuppressKeyPress stops the space from ever reaching the box.
         If o.KeyCode = Keys.Space Then
             o.SuppressKeyPress = True
         End If
     End Sub
 
-    Private Sub UpdateConnectionLabel(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub UpdateConnectionLabel(ByVal e As System.Object, ByVal o As System.EventArgs) Handles lblEW.Click
         ' Any text other than the two values is first replaced by the 26258 text.
         If GetLabelText(GetLblEw(Me)) <> StringTable.Strings2.GetString(26258) Then
             GetLblEw(Me).Text = StringTable.Strings2.GetString(26258)

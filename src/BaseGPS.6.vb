@@ -66,7 +66,7 @@ Partial Public Class BaseGPS
                     _lineIndex = 0
                     FirstLine = CStr(_gpsLines.Item(_lineIndex))
 
-                    If Mid(FirstLine, 1, 6) = "" Then
+                    If FirstLine.StartsWith(StringTable.Strings2.GetString(33604)) Then
                         _currentRoute = ParseRecord(FirstLine)
 
                         'Latitude
@@ -86,7 +86,7 @@ Partial Public Class BaseGPS
                         _lineIndex += 1
                         NextLine = CStr(_gpsLines.Item(_lineIndex))
 
-                        If Mid(NextLine, 1, 6) = "" Then
+                        If NextLine.StartsWith(StringTable.Strings2.GetString(33604)) Then
                             ' The main form shows the path only after both records have passed the
                             ' check.
                             GetWplPathLabel(GetMainForm(GetSharedContext())).Text = GetHiddenFilePathLabel(Me).Text
@@ -147,7 +147,7 @@ Partial Public Class BaseGPS
 
 #Region "Control Event Handlers"
 
-    Private Sub OnUpdateTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnUpdateTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles udPosUpdate.ValueChanged
 
         ' Seconds are converted to milliseconds; 5 gives 5000.
         PositionUpdateTimerInterval = CLng(GetUdPosUpdate(Me).Value * 1000)

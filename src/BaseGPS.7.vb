@@ -8,10 +8,10 @@ Partial Public Class BaseGPS
     ''' copy from a followed tab, project the new position, steer along the route, then write the
     ''' position back. Later steps read text boxes that earlier steps fill.
     ''' </summary>
-    Private Sub ParseNmeaData(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub ParseNmeaData(ByVal e As Object, ByVal o As System.EventArgs) Handles BaseUpdateTimer.Tick
         ' Static values persist between ticks. posCounter adds up the update interval and moves
-        ' the clock by one second only when it reaches 1. With 0.4 per tick it goes 0.4, 0.8, 1.2,
-        ' then adds a second and resets to 0, so the 0.2 remainder is dropped.
+        ' the clock by its whole seconds, keeping the remainder. With 0.4 per tick it goes 0.4,
+        ' 0.8, 1.2, then adds a second and keeps 0.2; with 5 per tick it adds 5 seconds.
         Static posCounter As Double = 0
         ' Holds the last rudder value, so the rudder keeps turning the course on every tick even
         ' when the main form is closed.
@@ -57,7 +57,7 @@ Partial Public Class BaseGPS
 
         ' In UTC mode both pickers follow the system clock and are locked. Otherwise they run on
         ' the simulated clock.
-        If CBool(AppSettings.Utc) Then
+        If CBool(AppSettings.RealUtc) Then
             DateTimePicker1.Value = Date.UtcNow
             DateTimePicker2.Value = DateTimePicker1.Value
             DateTimePicker1.Enabled = False
@@ -66,8 +66,8 @@ Partial Public Class BaseGPS
             secondsToAdd = 0
             posCounter += CDbl(udPosUpdate.Value)
             If posCounter >= 1 Then
-                secondsToAdd = 1
-                posCounter = 0
+                secondsToAdd = CInt(Int(posCounter))
+                posCounter -= secondsToAdd
             End If
             DateTimePicker1.Value = DateAdd(StringTable.Strings2.GetString(21188), secondsToAdd, DateTimePicker1.Value)
             DateTimePicker1.Enabled = True
@@ -215,10 +215,13 @@ Partial Public Class BaseGPS
 
             If rbRoute.Checked Then
                 crossTrack = ComputeAngularDistance(previousWaypoint, waypointPos, currentPos)
-                ' Only positive values are capped at 9.99. The sign chooses the side text, and the
-                ' magnitude is shown without it.
+                ' The magnitude is capped at 9.99 on either side. The sign chooses the side text,
+                ' and the magnitude is shown without it.
                 If crossTrack > 9.99 Then
                     crossTrack = 9.99
+                End If
+                If crossTrack < -9.99 Then
+                    crossTrack = -9.99
                 End If
                 txtXte.Text = Replace(Format(Math.Abs(crossTrack), StringTable.Strings2.GetString(34216)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018))
                 If crossTrack < 0 Then

@@ -1,7 +1,7 @@
 Partial Public Class BaseGPS
     Inherits TD.SandDock.UserTabbedDocument
 
-    Private Sub BuildPositionReport(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BuildPositionReport(ByVal sender As Object, ByVal e As EventArgs) Handles BaseGpsTimer.Tick
         Dim sentence As String
         Dim fixQuality As String
         Dim latitude As String
@@ -177,15 +177,13 @@ Partial Public Class BaseGPS
             ' Hours are the offset truncated toward zero, so the sign stays on the hours field
             ' only.
             zoneHours = ToInt(TruncateDecimal(GetNumericUpDownValue(GetUdUtcOffset(Me))))
-            ' The fractional part of the offset is taken in tenths of an hour, made positive,
-            ' then multiplied by 6 to give minutes. For example, 5.5 gives 5 hours and 30
-            ' minutes, and -3.5 gives -3 hours and 30 minutes. Only tenths carry into the
-            ' minutes, in steps of 6.
-            zoneMinutes = ToInt((GetNumericUpDownValue(GetUdUtcOffset(Me)) - zoneHours) * 10)
+            ' The fractional part of the offset gives the minutes, made positive. For example,
+            ' 5.5 gives 5 hours and 30 minutes, 5.75 gives 5 hours and 45 minutes, and -3.5
+            ' gives -3 hours and 30 minutes.
+            zoneMinutes = ToInt((GetNumericUpDownValue(GetUdUtcOffset(Me)) - zoneHours) * 60)
             If zoneMinutes < 0 Then
                 zoneMinutes = zoneMinutes * -1
             End If
-            zoneMinutes = zoneMinutes * 6
             sentence = sentence & zoneHours.ToString() & StringTable.Strings2.GetString(7012)
             sentence = sentence & zoneMinutes.ToString()
             InvokeBridgeAction(GetDockControlTabText(Me), GetTextBoxText(GetDescriptionTextBox(Me)), _sentenceCount, sentence, IsCheckBoxChecked(GetAddDataCheckBox(Me)))
@@ -238,9 +236,8 @@ Partial Public Class BaseGPS
                 satBuilder.Length = 0
                 For index = 0 To GetItemCount(GetItems(GetAltSatelliteList(Me))) - 1
                     If GetCheckState(GetAltSatelliteList(Me), index) = CheckState.Checked Then
-                        ' The PRN is read from the main satellite list at the same index as
-                        ' the checked alternate entry, then shifted by 32.
-                        prnOffset = CInt(GetItemAt(GetItems(GetSatelliteList(Me)), index))
+                        ' The PRN is read from the checked alternate entry, then shifted by 32.
+                        prnOffset = CInt(GetItemAt(GetItems(GetAltSatelliteList(Me)), index))
                         satBuilder.Append(Format(prnOffset + 32, StringTable.Strings2.GetString(34486)))
                         satBuilder.Append(StringTable.Strings2.GetString(7012))
                         usedCount += 1
@@ -327,7 +324,7 @@ Partial Public Class BaseGPS
                             If GetCheckState(GetAltSatelliteList(Me), satIndex) = CheckState.Checked Then
                                 Randomize()
                                 gsvBuilder.Append(StringTable.Strings2.GetString(7012))
-                                altPrn = CInt(GetItemAt(GetItems(GetSatelliteList(Me)), satIndex))
+                                altPrn = CInt(GetItemAt(GetItems(GetAltSatelliteList(Me)), satIndex))
                                 gsvBuilder.Append(Format(altPrn + 32, StringTable.Strings2.GetString(34486)))
                                 gsvBuilder.Append(StringTable.Strings2.GetString(7012))
                                 gsvBuilder.Append(Math.Round(Rnd() * 90).ToString())
@@ -388,9 +385,9 @@ Partial Public Class BaseGPS
             ' including empty text, selects the second value.
             sentence = CStr(sentence & IIf(Mid(GetTextBoxText(GetTbSteerDirection(Me)), 1, 1) = StringTable.Strings2.GetString(21008), StringTable.Strings2.GetString(21158), StringTable.Strings2.GetString(21200)) & StringTable.Strings2.GetString(7012))
             ' The origin waypoint comes from the route line before _lineIndex and the
-            ' destination from the line at _lineIndex. So this needs _lineIndex to be at least
-            ' 1 and within _gpsLines.
-            _currentRoute = ParseRecord(CStr(GetListItem(_gpsLines, _lineIndex - 1)))
+            ' destination from the line at _lineIndex. At index 0 the origin wraps to the last
+            ' line of the route, as in the position update.
+            _currentRoute = ParseRecord(CStr(GetListItem(_gpsLines, If(_lineIndex = 0, _gpsLines.Count, _lineIndex) - 1)))
             sentence = sentence & _currentRoute.Text15 & StringTable.Strings2.GetString(7012)
             _currentRoute = ParseRecord(CStr(GetListItem(_gpsLines, _lineIndex)))
             sentence = sentence & _currentRoute.Text15 & StringTable.Strings2.GetString(7012)

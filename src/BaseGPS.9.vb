@@ -9,7 +9,7 @@ Partial Public Class BaseGPS
     Private TargetDistance As Decimal
     Private CurrentAltState As BaseGPS.altState
 
-    Private Sub UpdateDockState(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateDockState(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbNavigate.CheckedChanged, rbNormal.CheckedChanged
         If IsRadioButtonChecked(GetRadioButton1(Me)) Then
             SetEnabled(GetFrame4(Me), False)
         Else
@@ -42,7 +42,7 @@ Partial Public Class BaseGPS
         End If
     End Sub
 
-    Private Sub RefreshPanelVisibility(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RefreshPanelVisibility(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbAuto.CheckedChanged
         If IsRadioButtonChecked(GetRadioButton1(Me)) Then
             SetEnabled(GetFrame4(Me), False)
         Else
@@ -63,7 +63,7 @@ Partial Public Class BaseGPS
         End If
     End Sub
 
-    Private Sub ResetDisplayText(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ResetDisplayText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbAuto.CheckedChanged, rbNavigate.CheckedChanged
         ' Both radio buttons are tested; either one triggers an import, otherwise the paths and
         ' fields are blanked.
         If IsRadioButtonChecked(GetRadioButton3(Me)) Or IsRadioButtonChecked(GetRadioButton2(Me)) Then
@@ -78,7 +78,7 @@ Partial Public Class BaseGPS
         End If
     End Sub
 
-    Private Sub ArrangeDockControls(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ArrangeDockControls(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbSync.CheckedChanged
         If IsRadioButtonChecked(GetSlaveRadioButton(Me)) Then
             ' Refuse slave mode when this document's own tab title starts with the four characters
             ' the loop below looks for in other documents; revert to RadioButton1 and skip the
@@ -158,11 +158,11 @@ Partial Public Class BaseGPS
         Return value * ComputeCosine(0.017453292519943295 * difference)
     End Function
 
-    Private Sub SyncLayout(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SyncLayout(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker2.ValueChanged
         SetDateTimePickerValue(GetDateTimePicker1(Me), GetDateTimePickerValue(GetDateTimePicker2(Me)))
     End Sub
 
-    Private Sub LoadAltitudeState(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadAltitudeState(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkAltLoop.CheckedChanged
         If IsCheckBoxChecked(GetAltLoopCheckBox(Me)) Then
             ' These fields hold the increase, decrease and level seconds despite their names. They
             ' are loaded only when looping is checked; otherwise earlier values stay.
@@ -174,7 +174,7 @@ Partial Public Class BaseGPS
         End If
     End Sub
 
-    Private Sub UpdateEnableState(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateEnableState(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbRMCmode.SelectedIndexChanged
         If CompareStringsWithOption(GetControlText(GetComboBox1(Me)), StringTable.Strings2.GetString(124), False) = 0 Or CompareStringsWithOption(GetControlText(GetComboBox1(Me)), StringTable.Strings2.GetString(11082), False) = 0 Then
             SetEnabled(GetInputControl6(Me), True)
         Else
@@ -182,7 +182,7 @@ Partial Public Class BaseGPS
         End If
     End Sub
 
-    Private Sub UpdateCheckState(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateCheckState(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkGPS.SelectedIndexChanged
         ' More than 11 in TbSats unchecks the item just selected, which caps how many satellites
         ' can be chosen.
         If ParseDoubleValue(GetTextBoxText(GetTbSats(Me))) > 11 Then
@@ -191,14 +191,14 @@ Partial Public Class BaseGPS
         Me.RefreshSelection()
     End Sub
 
-    Private Sub UpdateCheckStates(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateCheckStates(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkWAAS.SelectedIndexChanged
         If ParseDoubleValue(GetTextBoxText(GetTbSats(Me))) > 11 Then
             SetCheckState(GetCheckedListBox2(Me), GetSelectedIndex(GetCheckedListBox2(Me)), CheckState.Unchecked)
         End If
         Me.RefreshSelection()
     End Sub
 
-    Private Sub ResetSelection(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ResetSelection(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabSatellites.SelectedIndexChanged
         Me.RefreshSelection()
     End Sub
 
