@@ -11,7 +11,7 @@ Partial Public Class BaseWeather
     ''' tree update below. With Yes or No, the refresh timer is stopped and the event is relayed.
     ''' Only Yes writes the form values back.
     ''' </summary>
-    Private Sub ConfirmSaveOnClose(ByVal sender As System.Object, ByVal e As TD.SandDock.DockControlClosingEventArgs)
+    Private Sub ConfirmSaveOnClose(ByVal sender As System.Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
         Dim result As DialogResult
         ' The save-always option is checked before the ask option. If both are set, the values are
         ' saved first and the prompt is still shown.
@@ -58,7 +58,7 @@ Partial Public Class BaseWeather
         Next
     End Sub
 
-    Private Sub LoadSerialPorts(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadSerialPorts(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Loads the first general-settings row, when there is one, into _generalSettings before
         ' anything reads it. The close handler reads its save options.
         If GetRowCount(GetTableRows(Astronomy.AngleConverter.ExportPath)) > 0 Then

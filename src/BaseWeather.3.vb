@@ -8,7 +8,7 @@ Partial Class BaseWeather
     ''' the MWV box. Disabling a radio button keeps its Checked state, so the last choice
     ''' survives re-enabling.
     ''' </summary>
-    Private Sub OnStartStopClicked(e As Object, o As EventArgs)
+    Private Sub OnStartStopClicked(e As Object, o As EventArgs) Handles chkMWV.CheckedChanged
         If IsCheckBoxChecked(GetMwvCheckBox(Me)) Then
             SetControlEnabled(GetWindAngleRelativeOption(Me), True)
             SetControlEnabled(GetWindAngleTrueOption2(Me), True)
@@ -22,7 +22,7 @@ Partial Class BaseWeather
     ''' The strP box is editable only while the option from GetParityOption is checked. Its text
     ''' is kept when it is disabled.
     ''' </summary>
-    Private Sub RefreshPanelVisibility(e As Object, o As EventArgs)
+    Private Sub RefreshPanelVisibility(e As Object, o As EventArgs) Handles optP.CheckedChanged
         If IsRadioChecked(GetParityOption(Me)) Then
             SetControlEnabled(GetStrPControl(Me), True)
         Else
@@ -51,7 +51,7 @@ Partial Class BaseWeather
         Next
     End Function
 
-    Private Sub ApplyDockLayout(e As Object, o As EventArgs)
+    Private Sub ApplyDockLayout(e As Object, o As EventArgs) Handles chkDynamic.CheckedChanged
         ' The list must be rebuilt before the count check, or the check would test a stale
         ' list of windows.
         ArrangeDockControls()
@@ -72,7 +72,7 @@ Partial Class BaseWeather
     ''' box is ticked, the other's handler leaves the group as it is, so change both handlers
     ''' together.
     ''' </summary>
-    Private Sub UpdateLinkToHeadingState(e As Object, o As EventArgs)
+    Private Sub UpdateLinkToHeadingState(e As Object, o As EventArgs) Handles chkVWR.CheckedChanged
         If IsCheckBoxChecked(GetVwrCheckBox(Me)) Then
             SetControlVisible(GetGrpLinkToHeading(Me), True)
         ElseIf Not IsCheckBoxChecked(GetVwtCheckBox(Me)) Then
@@ -83,7 +83,7 @@ Partial Class BaseWeather
     ''' <summary>
     ''' This mirrors UpdateLinkToHeadingState with VWT and VWR swapped.
     ''' </summary>
-    Private Sub UpdateWindOptionsState(e As Object, o As EventArgs)
+    Private Sub UpdateWindOptionsState(e As Object, o As EventArgs) Handles chkVWT.CheckedChanged
         If IsCheckBoxChecked(GetVwtCheckBox(Me)) Then
             SetControlVisible(GetGrpLinkToHeading(Me), True)
         ElseIf Not IsCheckBoxChecked(GetVwrCheckBox(Me)) Then
@@ -92,7 +92,6 @@ Partial Class BaseWeather
     End Sub
 
     Friend Shared Sub InitializeStaticData()
-        Global.Startup.Initializer.Prepare()
     End Sub
 
     ''' <summary>

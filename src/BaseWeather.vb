@@ -58,6 +58,7 @@ Partial Class BaseWeather
         Me.tsDock = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.tsClose = New System.Windows.Forms.ToolStripMenuItem()
+        Me.timerWeather = New System.Windows.Forms.Timer(Me.components)
         Me.GroupBox1.SuspendLayout
         Me.grpLinkToHeading.SuspendLayout
         Me.GroupBox5.SuspendLayout
@@ -628,6 +629,7 @@ Partial Class BaseWeather
         Me.Name = StringTable.Strings2.GetString(43522)
         Me.Size = New System.Drawing.Size(625, 422)
         Me.Text = StringTable.Strings2.GetString(43548)
+        Me.Tag = StringTable.Strings2.GetString(43548)
         Me.GroupBox1.ResumeLayout(false)
         Me.grpLinkToHeading.ResumeLayout(false)
         Me.grpLinkToHeading.PerformLayout
