@@ -24,21 +24,21 @@ Partial Public Class AIS_ClassA_Vessel
     ''' Runs when the vessel tab is closing; the tree node is only added if the close is not
     ''' cancelled.
     ''' </summary>
-    Private Sub DockControl_Closing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs)
+    Private Sub DockControl_Closing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
         Dim res As DialogResult
         Dim tn As TreeNode()
         Dim node As TreeNode
 
-        If CBool(_settings.AutoSaveOnClose) Then
+        If CBool(_settings.SaveAlways) Then
             _closeConfirmed = True
             timerMessage1.Stop()
             timerMessage5.Stop()
-            UI.ClearManagerNode(_lastSelectedIndex, Me.Text)
+            Astronomy.AngleConverter.ExportRecord(_lastSelectedIndex, Me.Text)
             SyncInstrumentTargets()
         End If
 
         ' Also runs after the auto-save branch, so with both settings on, the user is still asked.
-        If CBool(_settings.ConfirmOnClose) Then
+        If CBool(_settings.SaveAsk) Then
             res = MessageBox.Show("Do you want to save changes for " & Me.Text & "?", "Quick Save", MessageBoxButtons.YesNoCancel)
 
             Select Case res
@@ -51,7 +51,7 @@ Partial Public Class AIS_ClassA_Vessel
                     _closeConfirmed = True
                     timerMessage1.Stop()
                     timerMessage5.Stop()
-                    UI.ClearManagerNode(_lastSelectedIndex, Me.Text)
+                    Astronomy.AngleConverter.ExportRecord(_lastSelectedIndex, Me.Text)
                     SyncInstrumentTargets()
 
                 ' Stops the timers without calling SyncInstrumentTargets, so the instrument
@@ -60,18 +60,18 @@ Partial Public Class AIS_ClassA_Vessel
                     _closeConfirmed = True
                     timerMessage1.Stop()
                     timerMessage5.Stop()
-                    UI.ClearManagerNode(_lastSelectedIndex, Me.Text)
+                    Astronomy.AngleConverter.ExportRecord(_lastSelectedIndex, Me.Text)
 
             End Select
         End If
 
         ' Only the first row whose unit name matches adds a node; if none matches, nothing is
         ' added.
-        For Each targetRow As dsInstruments.dtTargetRow In Astronomy.AngleConverter.ArchivePath.dtTarget
+        For Each targetRow As dsInstruments.dtTargetRow In Astronomy.AngleConverter.ArchivePath.Rows
             If targetRow.UnitName = Me.Text Then
-                tn = UIManager.Instance.MainForm.shipyards.Nodes.Find(StringTable.Strings2.GetString(6740), True)
+                tn = My.Forms.frmMain.tvwAISvesselPieces.Nodes.Find(StringTable.Strings2.GetString(6740), True)
                 ' Find must return at least one node, or tn(0) throws.
-                UIManager.Instance.MainForm.shipyards.SelectedNode = tn(0)
+                My.Forms.frmMain.tvwAISvesselPieces.SelectedNode = tn(0)
 
                 node = New TreeNode
                 ' InStr gives a 1-based position, or 0 if absent, so the node name is that number
@@ -87,8 +87,8 @@ Partial Public Class AIS_ClassA_Vessel
 
                 node.ImageKey = StringTable.Strings2.GetString(6770)
 
-                UIManager.Instance.MainForm.shipyards.SelectedNode.Nodes.Add(node)
-                UIManager.Instance.MainForm.shipyards.Refresh()
+                My.Forms.frmMain.tvwAISvesselPieces.SelectedNode.Nodes.Add(node)
+                My.Forms.frmMain.tvwAISvesselPieces.Refresh()
                 Return
             End If
         Next

@@ -11,7 +11,7 @@ Partial Public Class AIS_ClassA_Vessel
     ''' Presets the form from the first general-settings row and the listed serial ports, then loads
     ''' targets and clears the pending index.
     ''' </summary>
-    Private Sub RefreshVesselDisplay(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RefreshVesselDisplay(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Dim position As AngleConverter.ConversionResult = Nothing
 
         PositionUpdateTimerInterval = 1000
@@ -25,9 +25,8 @@ Partial Public Class AIS_ClassA_Vessel
         For Each serialPort As IO.Ports.SerialPort In AngleConverter.PendingPorts
             cmbSerialPort.Items.Add(serialPort.PortName)
         Next
-        ' This runs after the ports are added, so the current text can match one of the listed
-        ' port names.
-        SelectSerialPort(cmbSerialPort.Text)
+        ' This runs after the serial ports are added, so the UDP entries follow them.
+        AngleConverter.ConvertValue(cmbSerialPort)
 
         txtLatitude.Mask = StringTable.Strings2.GetString(6802)
         txtLongitude.Mask = StringTable.Strings2.GetString(6838)
@@ -37,8 +36,8 @@ Partial Public Class AIS_ClassA_Vessel
 
         Dim latitude As Decimal = ParseLatitude(_generalSettings.Latitude)
         Dim longitude As Decimal = ParseLongitude(_generalSettings.Longitude)
-        Dim altitude As Decimal = CDec(CDbl(_generalSettings.Altitude))
-        ' Any altitude below 1, including zero or a negative value, becomes 10. For example, 0.5
+        Dim altitude As Decimal = CDec(CDbl(_generalSettings.InitRange))
+        ' Any range below 1, including zero or a negative value, becomes 10. For example, 0.5
         ' is converted as 10.
         If altitude < 1 Then
             altitude = 10
@@ -53,8 +52,6 @@ Partial Public Class AIS_ClassA_Vessel
         txtAISShipName.Text = Me.Name
         txtAISShipDestination.Text = CombineText(GetIdentifierSeed(), StringTable.Strings2.GetString(6968))
         txtAISShipCallsign.Text = Me.Name
-        txtStatusMessage.Text = StringTable.Strings2.GetString(6988)
-        txtTxFrequent.Text = CStr(50)
         txtDimensionToBow.Text = CStr(80)
         txtDimensionToStern.Text = CStr(20)
         txtDimensionToPort.Text = CStr(5)
@@ -65,11 +62,8 @@ Partial Public Class AIS_ClassA_Vessel
         txtAISShipIMO.Text = StringTable.Strings2.GetString(7006)
         ' The ship-type list must hold at least 16 items, or this assignment throws.
         cmbShipType.SelectedIndex = 15
-        cmbTransmissionMode.SelectedIndex = 0
         cmbEpfdType.SelectedIndex = 0
-        cmbManeuverIndicator.SelectedIndex = 0
         cmbNavigationalStatus.SelectedIndex = 0
-        chkAutoTransmit.Checked = False
 
         LoadTargets()
 
@@ -77,31 +71,31 @@ Partial Public Class AIS_ClassA_Vessel
     End Sub
 
     ''' <summary>
-    ''' Makes sure a target row exists whose TargetName equals Me.Name, then copies the form's
+    ''' Makes sure a target row exists whose ID equals the tab text, then copies the form's
     ''' current values into it.
     ''' </summary>
     Private Sub SyncInstrumentTargets()
         Dim targetRow As dsInstruments.dtTargetRow = Nothing
 
         For Each targetRow In AngleConverter.ArchivePath.Rows
-            If targetRow.TargetName = Me.Name Then
+            If targetRow.UnitName = Me.TabText Then
                 _rowsChanged = True
                 Exit For
             End If
         Next
 
-        ' The control's Name acts as the key, so a row is added only when no match was found.
+        ' The tab text acts as the key, so a row is added only when no match was found.
         If Not _rowsChanged Then
             targetRow = CType(AngleConverter.ArchivePath.NewRow(), dsInstruments.dtTargetRow)
-            targetRow.TargetName = Me.Name
+            targetRow.UnitName = Me.TabText
             AngleConverter.ArchivePath.Rows.Add(targetRow)
         End If
 
         Try
             ' Because of the Exit For below, only the first matching row is written.
             For Each targetRow In AngleConverter.ArchivePath.Rows
-                If targetRow.TargetName = Me.Name Then
-                    targetRow.TargetName = Me.Name
+                If targetRow.UnitName = Me.TabText Then
+                    targetRow.UnitName = Me.TabText
                     targetRow.TargetType = StringTable.Strings2.GetString(124)
                     targetRow.MMSI = txtAISShipMMSI.Text
                     targetRow.Latitude = txtLatitude.Text
@@ -115,13 +109,11 @@ Partial Public Class AIS_ClassA_Vessel
                     targetRow.DimensionToStarboard = txtDimensionToStarboard.Text
                     targetRow.Eta = CStr(dtpEta.Value)
                     targetRow.NavigationalStatus = cmbNavigationalStatus.SelectedIndex
-                    targetRow.ManeuverIndicator = cmbManeuverIndicator.SelectedIndex
-                    targetRow.PositionAccuracy = chkPositionAccuracy.Checked
+                    targetRow.ManeuverIndicator = CInt(chkSpecialManeuver.CheckState)
+                    targetRow.PositionAccuracy = _positionAccuracyComboBox.SelectedIndex
                     targetRow.EpfdType = cmbEpfdType.SelectedIndex
-                    targetRow.TransmissionMode = cmbTransmissionMode.SelectedIndex
-                    targetRow.Draught = CDbl(nudDraught.Value)
+                    targetRow.Draught = Val(_draughtTextBox.Text)
                     targetRow.RateOfTurn = CDbl(nudRateOfTurn.Value)
-                    targetRow.TransmitInterval = txtTxFrequent.Text
                     ' The text goes through a string replacement before CDbl parses it in the
                     ' current culture. If any conversion throws, the copy stops there; earlier
                     ' fields keep their new values and later fields are left unchanged.
@@ -130,15 +122,9 @@ Partial Public Class AIS_ClassA_Vessel
                     targetRow.TrueHeading = txtHeading.Text
                     targetRow.IMO = txtAISShipIMO.Text
                     targetRow.ShipType = CStr(cmbShipType.SelectedIndex)
-                    targetRow.RaimFlag = CStr(chkRaimFlag.Checked)
-                    targetRow.SignalState = CStr(CInt(chkSignalDetected.CheckState))
+                    targetRow.RAIM = chkRaimFlag.Checked
                     targetRow.SerialPortIndex = CStr(cmbSerialPort.SelectedIndex)
-                    targetRow.Dte = chkDte.Checked
-                    targetRow.AssignedMode = chkAssignedMode.Checked
                     targetRow.SpecialManeuver = CStr(chkSpecialManeuver.Checked)
-                    targetRow.LastUpdate = dtpLastUpdate.Value
-                    targetRow.IsTransmitting = CStr(chkTransmitEnabled.Checked)
-                    targetRow.DistanceFromYourShip = txtDistanceFromYourShip.Text
                     Exit For
                 End If
             Next

@@ -10,7 +10,7 @@ Partial Public Class AIS_ClassA_Vessel
         Try
 
             For Each item As dsInstruments.dtTargetRow In Astronomy.AngleConverter.ArchivePath.Rows
-                If item.iMMSI = Me.UniqueKey Then
+                If item.iMMSI = Me.TabText Then
                     cboOutputPort.SelectedIndex = CInt(item.vchOutputPort)
                     Me.TabText = item.iMMSI
                     ' Keeps at most the first 9 characters. Shorter names are unchanged.
@@ -19,43 +19,26 @@ Partial Public Class AIS_ClassA_Vessel
                     txtVesselLongitude4Summary.Text = item.vchLongitude
                     txtVesselSOG4Summary.Text = item.vchSOG
                     txtVesselCOG4Summary.Text = item.vchCOG
-                    txtVesselNavStatus.Text = item.vchNavStatus
+                    txtVesselNavStatus.SelectedIndex = CInt(item.vchNavStatus)
                     txtVesselDestination4Summary.Text = item.vchDestination
-                    txtVesselShipType.Text = item.vchShipType
-                    txtVesselBearing.Text = item.vchBearing
-                    txtVesselDistance.Text = item.vchDistance
-                    txtATD.Value = CDate(item.vchATD)
-                    txtDimensionA.SelectedIndex = item.iDimensionA
-                    txtDimensionB.SelectedIndex = item.iDimensionB
-                    txtVesselLength.Checked = item.bVesselLength
-                    txtDimensionC.SelectedIndex = item.iDimensionC
-                    txtDimensionD.SelectedIndex = item.iDimensionD
-                    txtVesselBeam.Value = CDec(item.dblBeam)
-                    txtDraught.Value = CDec(item.dblDraught)
-                    txtVesselShipDrawing.Text = item.vchShipDrawing
+                    txtVesselShipType.SelectedIndex = CInt(item.vchShipType)
+                    txtAISShipMMSI.Text = item.MMSI
+                    txtHeading.Text = item.TrueHeading
+                    dtpEta.Value = CDate(item.Eta)
+                    txtDimensionA.Text = item.DimensionToBow
+                    txtDimensionB.Text = item.DimensionToStern
+                    nudRateOfTurn.Value = CDec(item.RateOfTurn)
+                    txtDimensionC.Text = item.DimensionToPort
+                    txtDimensionD.Text = item.DimensionToStarboard
+                    txtDraught.Text = CStr(item.dblDraught)
                     txtVesselImo.Text = item.vchIMO
                     txtVesselCallSign.Text = item.vchCallSign
-                    txtVesselClass.Text = item.vchClass
-                    txtPosAccuracy.Text = item.vchPosAccuracy
+                    txtPosAccuracy.SelectedIndex = CInt(item.vchPosAccuracy)
                     cboEpfdType.SelectedIndex = CInt(item.vchEpfdType)
-                    chkMoored.Checked = CBool(item.vchMoored)
                     ' The stored number maps onto CheckState: 0 unchecked, 1 checked, 2
                     ' indeterminate.
                     chkRaim.CheckState = CType(CInt(item.vchRaim), CheckState)
-                    chkTurnLeft.Checked = item.bTurnLeft
-                    chkTurnRight.Checked = item.bTurnRight
-                    chkSartActive.Checked = CBool(item.vchSartActive)
-                    If chkSartActive.Checked Then
-                        'I enter in SART active state: start the timer to display countdown
-                        tmrSart.Countdown.StartTime = item.dtTsSART
-                        tmrSart.StartTime = item.dtTsSART
-                        tmrSart.Enabled = True
-                        chkSartActive.Checked = True
-                    End If
-
-
-                    chkAssignedMode.Checked = CBool(item.vchAssignedMode)
-                    txSpecialManouvre.Text = item.vchSpecialManouvre
+                    chkSpecialManeuver.CheckState = CType(item.ManeuverIndicator, CheckState)
 
                     ' Runs for each matching row, clearing this vessel's old entries from the main
                     ' tree before the tab is used.
@@ -67,20 +50,6 @@ Partial Public Class AIS_ClassA_Vessel
             Next
         Catch ex As Exception
         End Try
-
-        ' Runs even after a failed load. Draught is editable only while turn-right is checked, and
-        ' beam only while turn-left is checked.
-        If chkTurnRight.Checked Then
-            txtDraught.Enabled = True
-        Else
-            txtDraught.Enabled = False
-        End If
-
-        If chkTurnLeft.Checked Then
-            txtVesselBeam.Enabled = True
-        Else
-            txtVesselBeam.Enabled = False
-        End If
     End Sub
     Private Sub ProcessNodeTree(ByVal e As TreeNode)
         ' Iterates over a copy of the child list, because removing a node from the live collection
@@ -88,7 +57,7 @@ Partial Public Class AIS_ClassA_Vessel
         For Each nodo As TreeNode In e.Nodes.Cast(Of TreeNode)().ToList()
             ' A node matches when the text before its first space equals the vessel key. Text with
             ' no space is compared whole.
-            If nodo.Text.Split(" "c)(0) = Me.UniqueKey Then
+            If nodo.Text.Split(" "c)(0) = Me.TabText Then
                 nodo.Remove()
             End If
             ' Descends into every child, including one just removed, so matches at any depth go.
@@ -96,7 +65,7 @@ Partial Public Class AIS_ClassA_Vessel
             ProcessNodeTree(nodo)
         Next
     End Sub
-    Private Sub RefreshStatusText(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RefreshStatusText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSelectedPort.SelectedIndexChanged
         Dim nIndex As Integer
         Dim tRowSettings As dsSettings.dtUDPsettingsRow
 
@@ -181,18 +150,18 @@ Partial Public Class AIS_ClassA_Vessel
         End If
     End Sub
 
-    Private Sub ClearPrimarySelection(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClearPrimarySelection(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _degreesBox2.Click
         txtVesselLatitude.SelectionStart = 0
     End Sub
 
-    Private Sub ClearSecondarySelection(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClearSecondarySelection(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _degreesBox1.Click
         txtVesselLongitude4Summary.SelectionStart = 0
     End Sub
 
-    Private Sub HandleSpaceKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleSpaceKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _degreesBox2.KeyDown, _degreesBox1.KeyDown
         ' Marking the key handled keeps spaces out of the field.
         If e.KeyCode = Keys.Space Then
-            e.Handled = True
+            e.SuppressKeyPress = True
         End If
 
     End Sub

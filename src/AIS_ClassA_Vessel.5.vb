@@ -132,7 +132,7 @@ Partial Public Class AIS_ClassA_Vessel
                 txtCourse.Text = CStr(180)
             ElseIf sSouthCourse = CStr(180) Then
                 txtCourse.Text = CStr(0)
-            ElseIf sSouthCourse < CStr(180) Then
+            ElseIf CDbl(sSouthCourse) < 180 Then
                 txtCourse.Text = CStr(CDbl(txtCourse.Text) + 180)
             Else
                 txtCourse.Text = CStr(CDbl(txtCourse.Text) - 180)
@@ -149,7 +149,7 @@ Partial Public Class AIS_ClassA_Vessel
                 txtCourse.Text = CStr(180)
             ElseIf sNorthCourse = CStr(180) Then
                 txtCourse.Text = CStr(0)
-            ElseIf sNorthCourse < CStr(180) Then
+            ElseIf CDbl(sNorthCourse) < 180 Then
                 txtCourse.Text = CStr(CDbl(txtCourse.Text) + 180)
             Else
                 txtCourse.Text = CStr(CDbl(txtCourse.Text) - 180)
@@ -179,7 +179,7 @@ Partial Public Class AIS_ClassA_Vessel
     End Function
 #End Region
 
-    Private Sub HandleRefreshRequested(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleRefreshRequested(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkOwnShip.CheckedChanged
         ReloadDocumentControls()
     End Sub
 
@@ -208,7 +208,7 @@ Partial Public Class AIS_ClassA_Vessel
         End If
     End Sub
 
-    Private Sub HandleLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkLinkGPS.CheckedChanged
         If Astronomy.AngleConverter.IsInitialized Then
             RemoveDockedControls()
             ' Linking is switched off when no other document can be chosen.
@@ -239,7 +239,7 @@ Partial Public Class AIS_ClassA_Vessel
         Next
     End Function
 
-    Private Sub HandleShown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleShown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbGPS.SelectionChangeCommitted
         UpdateVesselState()
     End Sub
 End Class

@@ -99,7 +99,7 @@ Partial Public Class AIS_ClassA_Vessel
         Me.GroupBox1.Controls.Add(Me.GroupBox2)
         Me.GroupBox1.Controls.Add(Me.GroupBox3)
         Me.GroupBox1.Location = New System.Drawing.Point(3, 3)
-        Me.GroupBox1.Name = StringTable.Strings2.SGC2ycnBcx(130)
+        Me.GroupBox1.Name = StringTable.Strings2.SGC2ycnBcx(56914)
         Me.GroupBox1.Size = New System.Drawing.Size(643, 372)
         Me.GroupBox1.TabIndex = 6
         Me.GroupBox1.TabStop = False
@@ -495,7 +495,6 @@ Partial Public Class AIS_ClassA_Vessel
         '
         'Panel1
         '
-        Me.Panel1.BackgroundImage = CType(resources.GetObject(StringTable.Strings2.SGC2ycnBcx(2744)), System.Drawing.Image)
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel1.Location = New System.Drawing.Point(384, 101)
         Me.Panel1.Name = StringTable.Strings2.SGC2ycnBcx(2806)
@@ -866,7 +865,7 @@ Partial Public Class AIS_ClassA_Vessel
         Me.Font = New System.Drawing.Font(StringTable.Strings2.SGC2ycnBcx(6550), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Name = StringTable.Strings2.SGC2ycnBcx(6594)
         Me.Size = New System.Drawing.Size(660, 427)
-        Me.Text = StringTable.Strings2.SGC2ycnBcx(6632)
+        Me.Tag = StringTable.Strings2.SGC2ycnBcx(6632)
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.GroupBox2.ResumeLayout(False)

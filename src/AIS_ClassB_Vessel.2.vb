@@ -5,7 +5,7 @@ Partial Public Class AIS_ClassB_Vessel
         Dim found As Boolean = False
         Dim itemAIS As dsInstruments.dtTargetRow
 
-        For Each itemAIS In AppState.DataHelpers.ArchivePath.Rows
+        For Each itemAIS In Astronomy.AngleConverter.ArchivePath.Rows
             If itemAIS.ID = Me.Text Then
                 found = True
                 Exit For
@@ -15,18 +15,18 @@ Partial Public Class AIS_ClassB_Vessel
         ' A row keyed by the tab title is created only when none exists; the update loop below
         ' then writes to the first row with that ID.
         If Not found Then
-            itemAIS = CType(AppState.DataHelpers.ArchivePath.NewRow(), dsInstruments.dtTargetRow)
+            itemAIS = CType(Astronomy.AngleConverter.ArchivePath.NewRow(), dsInstruments.dtTargetRow)
             itemAIS.ID = Me.Text
-            AppState.DataHelpers.ArchivePath.Rows.Add(itemAIS)
+            Astronomy.AngleConverter.ArchivePath.Rows.Add(itemAIS)
         End If
 
         ' An exception from any assignment below is swallowed, so the fields after it keep their
         ' old values while the earlier ones are already written.
         Try
-            For Each itemAIS In AppState.DataHelpers.ArchivePath.Rows
+            For Each itemAIS In Astronomy.AngleConverter.ArchivePath.Rows
                 If itemAIS.ID = Me.Text Then
                     itemAIS.ID = Me.Text
-                    itemAIS.Type = ""
+                    itemAIS.Type = StringTable.Strings2.GetString(7402)
                     itemAIS.MMSI = Me.tbMmsi.Text
                     itemAIS.Latitude = Me.mtbLatitude.Text
                     itemAIS.Longitude = Me.mtbLongitude.Text
@@ -86,7 +86,7 @@ Partial Public Class AIS_ClassB_Vessel
     Private Sub RefreshTargetView()
 
         Try
-            For Each itemAIS As dsInstruments.dtTargetRow In AppState.DataHelpers.ArchivePath.Rows
+            For Each itemAIS As dsInstruments.dtTargetRow In Astronomy.AngleConverter.ArchivePath.Rows
                 If itemAIS.ID = Me.Text Then
                     ' The port index is restored first, so if this throws, the catch skips every
                     ' other field and only the enable states below are applied.
@@ -184,11 +184,11 @@ Partial Public Class AIS_ClassB_Vessel
 
         Dim tmpTreeNode As System.Windows.Forms.TreeNode
 
-        For Each tmpTreeNode In anode.Nodes
+        For Each tmpTreeNode In anode.Nodes.Cast(Of TreeNode)().ToList()
             ' A node matches on the text before its first space, so "ID anything" counts as this
             ' vessel; text with no space is compared whole.
             If tmpTreeNode.Text.Split(" "c)(0) = Me.Text Then
-                tmpTreeNode.EnsureVisible()
+                tmpTreeNode.Remove()
             End If
             VisitNodesRecursive(tmpTreeNode)
         Next

@@ -169,7 +169,7 @@ Partial Public Class AIS_ClassB_Vessel
     ''' <summary>
     ''' Re-checks the primary option against the other open documents.
     ''' </summary>
-    Private Sub HandleLayoutChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleLayoutChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkOwnShip.CheckedChanged
         RefreshDockControls()
     End Sub
 
@@ -207,7 +207,7 @@ Partial Public Class AIS_ClassB_Vessel
     ''' <summary>
     ''' Refreshes the list of linked documents and enables the selection when linking is checked.
     ''' </summary>
-    Private Sub HandleDocumentSelected(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleDocumentSelected(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkLinkGPS.CheckedChanged
         If AngleConverter.IsActive Then
             CleanUpDockControls()
             If Me.chkLinkDocument.Checked Then
@@ -242,8 +242,8 @@ Partial Public Class AIS_ClassB_Vessel
         Next
     End Function
 
-    Private Sub OnRefreshRequested(ByVal sender As Object, ByVal e As System.EventArgs)
-        RefreshPosition()
+    Private Sub OnRefreshRequested(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbGPS.SelectionChangeCommitted
+        LinkGpsDevice()
     End Sub
 
 End Class

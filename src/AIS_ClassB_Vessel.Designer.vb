@@ -101,7 +101,7 @@ Partial Class AIS_ClassB_Vessel
         Me.grpVessel.Controls.Add(Me.grpDynamic)
         Me.grpVessel.Controls.Add(Me.grpStatic)
         Me.grpVessel.Location = New System.Drawing.Point(3, 3)
-        Me.grpVessel.Name = StringTable.Strings2.SGC2ycnBcx(130)
+        Me.grpVessel.Name = StringTable.Strings2.SGC2ycnBcx(56914)
         Me.grpVessel.Size = New System.Drawing.Size(624, 359)
         Me.grpVessel.TabIndex = 18
         Me.grpVessel.TabStop = False
@@ -563,7 +563,6 @@ Partial Class AIS_ClassB_Vessel
         '
         'pnlShipDiagram
         '
-        Me.pnlShipDiagram.BackgroundImage = CType(resources.GetObject(StringTable.Strings2.SGC2ycnBcx(2744)), System.Drawing.Image)
         Me.pnlShipDiagram.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.pnlShipDiagram.Location = New System.Drawing.Point(383, 17)
         Me.pnlShipDiagram.Name = StringTable.Strings2.SGC2ycnBcx(2806)

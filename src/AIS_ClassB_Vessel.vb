@@ -11,7 +11,7 @@ Partial Public Class AIS_ClassB_Vessel
     ''' Runs when the tab is closing. Cancel in the prompt vetoes the close and leaves the tree
     ''' untouched; every other path goes on to add the vessel to the instruments tree.
     ''' </summary>
-    Private Sub OnDocumentClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs)
+    Private Sub OnDocumentClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
 
         Dim Result As System.Windows.Forms.DialogResult
         Dim foundNodes As System.Windows.Forms.TreeNode()
@@ -23,8 +23,11 @@ Partial Public Class AIS_ClassB_Vessel
 
             _closeConfirmed = True
 
+            StopTimer(InvokeVesselLookup(Me))
             StopTimer(GetVesselTimer(Me))
             StopTimer(InvokeVesselAccessor(Me))
+            StopTimer(InvokeVesselQuery(Me))
+            StopTimer(InvokeVesselLoad(Me))
 
             StoreIndexedValue(ActiveSessionId, GetDockTabText(Me))
 
@@ -120,7 +123,7 @@ Partial Public Class AIS_ClassB_Vessel
     ''' Fills defaults for a new vessel document. The values read at the start of the close handler
     ''' come from the settings row picked here.
     ''' </summary>
-    Private Sub OnViewLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnViewLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim positionLimits As Astronomy.AngleConverter.ConversionResult
         Dim myComPort As System.IO.Ports.SerialPort
