@@ -169,7 +169,8 @@ Partial Module AngleConverter
 
     ''' <summary>
     ''' The general settings a first start begins with: exactly one choice in each group (west
-    ''' variation, nautical miles, version 2.30, ask before saving) and every option off.
+    ''' variation, nautical miles, version 2.30, ask before saving), every option off, and the
+    ''' control panel's ranges.
     ''' </summary>
     Private Function NewGeneralSettingsRow() As FenteNix.dsSettings.dtGeneralSettingsRow
         Dim generalRow As FenteNix.dsSettings.dtGeneralSettingsRow = CType(ExportPath.NewRow(), FenteNix.dsSettings.dtGeneralSettingsRow)
@@ -189,6 +190,10 @@ Partial Module AngleConverter
         generalRow.AltitudeSim = CStr(False)
         generalRow.AutoStart = CStr(False)
         generalRow.IncludeBam = CStr(False)
+        ' The main window's own fallbacks when these are empty (frmMain.4.vb LoadSettings).
+        generalRow.MaxAltitude = "10000"
+        generalRow.MaxVelocity = "30"
+        generalRow.MaxRudder = "30"
         Return generalRow
     End Function
 
