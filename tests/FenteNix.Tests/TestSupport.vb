@@ -1,8 +1,6 @@
 Imports System.IO
 
-' One collection, run by one thread: the main window and its timers belong to the thread that made
-' them (My.Forms keeps one default form per thread), and the send workers report to that thread.
-<Assembly: CollectionBehavior(CollectionBehavior.CollectionPerAssembly, MaxParallelThreads:=1)>
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' What every test shares: the program keeps its state in the module AngleConverter and in the
