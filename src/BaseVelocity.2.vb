@@ -8,7 +8,7 @@ Partial Public Class BaseVelocity
     Inherits TD.SandDock.UserTabbedDocument
 #Region "Events"
 
-    Private Sub BuildVelocityReport(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BuildVelocityReport(ByVal sender As Object, ByVal e As EventArgs) Handles timerVelocity.Tick
         Dim sentence As String
         Dim tripDistance As Double
         Dim totalDistance As Double
@@ -36,7 +36,7 @@ Partial Public Class BaseVelocity
         GetWaterSpeedLongUpDown(Me).Value = CDec(speed)
 
         '/// Current Time
-        elapsedSeconds = DateDiff(DateInterval.Second, _lastUpdate, Now, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
+        elapsedSeconds = (Now - _lastUpdate).TotalSeconds
         ' The timestamp is reset on every call, so the next call measures only the time since this
         ' one.
         _lastUpdate = Now
@@ -90,8 +90,15 @@ Partial Public Class BaseVelocity
 
         '/// VHW
         If GetVHWCheckBox(Me).Checked Then
-            ' The magnetic value is the main form course plus the configured magnetic variation.
-            magneticHeading = CDbl(GetCourseControl(GetMainForm(GetSharedInstance())).Value) + CDbl(GetMagneticVariation(_settings))
+            ' The magnetic value is the main form course less an easterly magnetic variation (plus
+            ' a westerly one), brought back within 0 to 360.
+            magneticHeading = CDbl(GetCourseControl(GetMainForm(GetSharedInstance())).Value) + CDbl(GetMagneticVariation(_settings)) * If(CBool(GetMagneticVariationEast(_settings)), -1, 1)
+            If magneticHeading >= 360 Then
+                magneticHeading -= 360
+            End If
+            If magneticHeading < 0 Then
+                magneticHeading += 360
+            End If
             vhwText = New StringBuilder
             ' The prefix is the user's text, the native one, or the default, in that priority; VLW
             ' and VBW use the same choice.

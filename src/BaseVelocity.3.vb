@@ -1,7 +1,7 @@
 Partial Class BaseVelocity
     Inherits TD.SandDock.UserTabbedDocument
 
-    Private Sub OnStartButtonClick(sender As Object, e As EventArgs)
+    Private Sub OnStartButtonClick(sender As Object, e As EventArgs) Handles optP.CheckedChanged
         If optP.Checked Then
             strP.Enabled = True
         Else
@@ -9,7 +9,7 @@ Partial Class BaseVelocity
         End If
     End Sub
 
-    Private Sub OnHeadingLinkChanged(sender As Object, e As EventArgs)
+    Private Sub OnHeadingLinkChanged(sender As Object, e As EventArgs) Handles chkVHW.CheckedChanged
         If chkVHW.Checked Then
             grpLinkToHeading.Visible = True
         Else
@@ -33,7 +33,7 @@ Partial Class BaseVelocity
         Next
     End Function
 
-    Private Sub OnRefreshButtonClick(sender As Object, e As EventArgs)
+    Private Sub OnRefreshButtonClick(sender As Object, e As EventArgs) Handles chkDynamic.CheckedChanged
         IsAnyControlFloating()
         If chkDynamic.Checked Then
             If cmbAvailableHeading.Items.Count < 1 Then

@@ -10,7 +10,7 @@ Partial Public Class BaseVelocity
 	''' <summary>
 	''' handles the closing query of the document
 	''' </summary>
-	Private Sub HandleDockClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs)
+	Private Sub HandleDockClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles Me.Closing
 		Dim dR As System.Windows.Forms.DialogResult
 		Dim r_tnNode() As TreeNode
 		Dim tnNode As TreeNode
@@ -40,16 +40,19 @@ Partial Public Class BaseVelocity
 				ApplyIndexedValue(_selectedIndex, Me.TabText)
 			End If
 		End If
+		' Saved or not, a closed tab sends no more and gives up its port.
+		GetCurrentTabKey(Me).Stop()
+		ApplyIndexedValue(_selectedIndex, Me.TabText)
 		' A tree node is added only if the table holds a row with this TabText, saved now or
 		' earlier.
 		For Each drInstrument As dsInstruments.dtVelocityRow In Astronomy.AngleConverter.ReportPath.Rows
 			If GetVelocityRowId(drInstrument) = Me.TabText Then
-				r_tnNode = GetInstrumentsTree(GetMainForm(GetSharedInstance())).Nodes.Find("", True)
+				r_tnNode = GetInstrumentsTree(GetMainForm(GetSharedInstance())).Nodes.Find(StringTable.Strings2.GetString(20578), True)
 				' The first node found becomes the parent of the new node.
 				GetInstrumentsTree(GetMainForm(GetSharedInstance())).SelectedNode = r_tnNode(0)
 				tnNode = New TreeNode
 				tnNode.Name = Me.TabText
-				tnNode.Text = Me.TabText & "" & GetDescTextBox(Me).Text & ""
+				tnNode.Text = Me.TabText & StringTable.Strings2.GetString(6756) & GetDescTextBox(Me).Text & StringTable.Strings2.GetString(6764)
 				GetInstrumentsTree(GetMainForm(GetSharedInstance())).SelectedNode.Nodes.Add(tnNode)
 				GetInstrumentsTree(GetMainForm(GetSharedInstance())).Sort()
 				' Only one node is added per close, even if several rows share the id.
@@ -58,7 +61,7 @@ Partial Public Class BaseVelocity
 		Next
 	End Sub
 
-	Private Sub HandleSerialPortsRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub HandleSerialPortsRefresh(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 		' The general settings are replaced only when a first row exists; otherwise the previous
 		' value stays.
 		If Astronomy.AngleConverter.ExportPath.Rows.Count > 0 Then
