@@ -13,7 +13,7 @@ Partial Public Class BaseCustom
     ''' The port list must be filled before LoadCustomInstruments runs, because loading restores the
     ''' saved selected index into this combo.
     ''' </summary>
-    Private Sub ConnectSerialPort(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ConnectSerialPort(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If GetRowCount(GetDataRows(Astronomy.AngleConverter.ExportPath)) > 0 Then
             _generalSettings = GetRowAt(GetDataRows(Astronomy.AngleConverter.ExportPath), 0)
         End If
@@ -102,7 +102,9 @@ Partial Public Class BaseCustom
                     Try
                         SetTextBoxText(GetTbLat(Me), GetLatitude(row))
                         SetTextBoxText(GetTbLon(Me), GetLongitude(row))
-                        _instrumentName = GetGpsAvailability(row)
+                        SetCheckBoxChecked(GetChkControlCenter(Me), CBool(GetControlCenterText(row)))
+                        SetCheckBoxChecked(GetChkGps(Me), CBool(GetGpsText(row)))
+                        SetComboText(GetCmbAvailableGps(Me), GetGpsAvailability(row))
                     Catch ex As Exception
                         SetTextBoxText(GetTbLat(Me), "")
                         SetTextBoxText(GetTbLon(Me), "")
@@ -141,7 +143,7 @@ Partial Public Class BaseCustom
         Next
     End Sub
 
-    Private Sub UpdateUdpSettings(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpdateUdpSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbSelectedPort.SelectedIndexChanged
         Dim udpIndex As Integer
         Dim udpRow As dsSettings.dtUDPsettingsRow
         Dim udpText As StringBuilder
