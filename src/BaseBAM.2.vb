@@ -604,6 +604,7 @@ Partial Public Class BaseBAM
         Me.Font = New System.Drawing.Font(StringTable.Strings2.GetString(6550), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Name = "BAM"
         Me.Size = New System.Drawing.Size(654, 438)
+        Me.Tag = StringTable.Strings2.GetString(15662)
         Me.Text = StringTable.Strings2.GetString(15662)
         CType(Me.IntervalBox, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)

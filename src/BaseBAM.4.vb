@@ -6,7 +6,7 @@ Partial Public Class BaseBAM
 
 #Region "Other sub"
 
-    Private Sub PollSerialPort(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PollSerialPort(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' If the settings table is empty, _generalSettings keeps whatever value it had before.
         If Astronomy.AngleConverter.ExportPath.Rows.Count > 0 Then
@@ -18,6 +18,7 @@ Partial Public Class BaseBAM
             Me.SelectedPortCombo.Items.Add(Port.PortName)
 
         Next
+        Astronomy.AngleConverter.ConvertValue(Me.SelectedPortCombo)
 
         Me.SelectedPort = Me.SelectedPortCombo.SelectedItem
 
@@ -30,6 +31,7 @@ Partial Public Class BaseBAM
         Me.Timer1.Interval = 1000
         Me.Timer1.Start()
 
+        Astronomy.AngleConverter.IsScanning = False
         ReceiveNext()
 
     End Sub
@@ -124,7 +126,7 @@ Partial Public Class BaseBAM
 
     End Sub
 
-    Private Sub UpdateUdpStatus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateUdpStatus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSelectedPort.SelectedIndexChanged
 
         Dim index As Integer
         Dim udpRow As dsSettings.dtUDPsettingsRow
@@ -173,7 +175,7 @@ Partial Public Class BaseBAM
 
     End Sub
 
-    Public Sub btnbtnReceiveNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub btnbtnReceiveNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReceiveNext.Click
 
         ReceiveNext()
 

@@ -14,6 +14,11 @@ Partial Public Class BaseBAM
     Public Sub ReceiveNext()
         Dim text As String
 
+        If Me.InvokeRequired Then
+            Me.Invoke(New MethodInvoker(AddressOf ReceiveNext))
+            Exit Sub
+        End If
+
         _connectionState = 0
         GetBamSentencesBox(Me).Text = ""
         PrepareReceive()
@@ -74,7 +79,7 @@ Partial Public Class BaseBAM
         End If
     End Sub
 
-    Public Sub btnStop_Click(sender As Object, e As EventArgs)
+    Public Sub btnStop_Click(sender As Object, e As EventArgs) Handles btnStop.Click
         If GetStopButton(Me).Text = StringTable.Strings2.SGC2ycnBcx(15706) Then
             AngleConverter.IsScanning = False
             GetStopButton(Me).Text = StringTable.Strings2.SGC2ycnBcx(14012)
@@ -96,19 +101,19 @@ Partial Public Class BaseBAM
         End If
     End Sub
 
-    Private Sub HandleEmptyEvent(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub HandleEmptyEvent(ByVal e As Object, ByVal o As System.EventArgs) Handles ToolStripSeparator1.Click
 
     End Sub
 
-    Private Sub HandleDocumentAction(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub HandleDocumentAction(ByVal e As Object, ByVal o As EventArgs) Handles tsClose.Click
         Me.Close()
     End Sub
 
-    Private Sub OpenDocumentWindow(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub OpenDocumentWindow(ByVal e As Object, ByVal o As EventArgs) Handles tsDock.Click
         Me.Open(TD.SandDock.WindowOpenMethod.OnScreenActivate)
     End Sub
 
-    Private Sub HandleTabActivated(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub HandleTabActivated(ByVal e As Object, ByVal o As EventArgs) Handles tsFloat.Click
         Me.Activate()
     End Sub
 
@@ -135,10 +140,10 @@ Partial Public Class BaseBAM
 
             Try
 
-                If AngleConverter.BackupPath.dtUDPsettings.Count > 0 Then
+                If AngleConverter.BackupPath.Rows.Count > 0 Then
                     ' The settings row is the port index minus 9900, so 9903 reads row 3. A row
                     ' outside the table throws, and the catch shows it in a message box.
-                    IPPortData = CType(AngleConverter.BackupPath.dtUDPsettings(PortIndex - 9900), dsSettings.dtUDPsettingsRow)
+                    IPPortData = CType(AngleConverter.BackupPath.Rows(PortIndex - 9900), dsSettings.dtUDPsettingsRow)
                     PortLocal = CInt(Val(IPPortData.PortLocal))
                 Else
                     ' Without any UDP settings rows, listening falls back to local port 1100.
@@ -190,13 +195,13 @@ Partial Public Class BaseBAM
                 mainForm = CType(My.Application.OpenForms(StringTable.Strings2.SGC2ycnBcx(15722)), frmMain)
                 ' This runs on the worker thread, so the trace is written through Invoke on the
                 ' main form's thread.
-                mainForm.Invoke(New AngleConverter.LogMessageHandler(AddressOf mainForm.WriteToTrace), ReceiveString, Date.Now)
+                mainForm.Invoke(New AngleConverter.LogMessageHandler(AddressOf mainForm.WriteToTrace), ReceiveString, Color.Green)
                 ProcessSentence(returnData)
 
             Catch ex As Exception
                 ' A failed receive is logged, and the loop keeps running.
                 mainForm = CType(My.Application.OpenForms(StringTable.Strings2.SGC2ycnBcx(15722)), frmMain)
-                mainForm.Invoke(New AngleConverter.LogMessageHandler(AddressOf mainForm.WriteToTrace), ex.Message & " - Occur in cReceiveGuts.  May also occur as thread delegate to application delete.  May also occur where receiveclient is null, due to state of receive thread", Date.Now())
+                mainForm.Invoke(New AngleConverter.LogMessageHandler(AddressOf mainForm.WriteToTrace), ex.Message & " - Occur in cReceiveGuts.  May also occur as thread delegate to application delete.  May also occur where receiveclient is null, due to state of receive thread", Color.Red)
             End Try
         Loop
     End Sub
@@ -261,7 +266,7 @@ Partial Public Class BaseBAM
 
 #Region "Main menu tabcontrol"
 
-    Private Sub ResetStatusLabel(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub ResetStatusLabel(ByVal e As Object, ByVal o As EventArgs) Handles timerBAM.Tick
         RefreshStack()
         cSetStack(CType(GetSentencesInStackLabel(Me), Label), AngleConverter.PendingQueue.Count)
     End Sub
