@@ -4,7 +4,7 @@ Imports System.IO.Ports
 Partial Public Class AIS_Aid_To_Navigation
     Inherits TD.SandDock.UserTabbedDocument
 
-    Private Sub HandleRefreshClick(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub HandleRefreshClick(ByVal sender As System.Object, ByVal e As EventArgs) Handles MyBase.Load
         Dim positionInfo As Global.Astronomy.AngleConverter.ConversionResult
 
         ' GeneralSettingsRow is replaced only when the settings table has at least one row.
@@ -147,7 +147,7 @@ Partial Public Class AIS_Aid_To_Navigation
     End Sub
 
     Private Sub RemoveMatchingNodes(ByVal parentNode As TreeNode)
-        For Each node As TreeNode In GetChildTreeNodes(parentNode)
+        For Each node As TreeNode In New ArrayList(DirectCast(GetChildTreeNodes(parentNode), TreeNodeCollection))
             ' A node matches when the text before its first space equals the tab text, so "Buoy1
             ' (AIS)" matches a tab named "Buoy1". The walk then descends into every child, so
             ' matches are found at any depth.

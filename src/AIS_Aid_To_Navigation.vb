@@ -23,7 +23,7 @@ Partial Public Class AIS_Aid_To_Navigation
     ''' Both flags are checked separately, so when save-always and save-ask are both set, the
     ''' stop-and-forward steps can run twice.
     ''' </summary>
-    Private Sub OnDockControlClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs)
+    Private Sub OnDockControlClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
         If CBool(GetSaveAlwaysFlag(_settings)) Then
             _hasPendingChanges = True
             StopTimer(ReadNavigationAidState(Me))

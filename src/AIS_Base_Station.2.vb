@@ -88,7 +88,7 @@ Partial Public Class AIS_Base_Station
     End Sub
 
     Private Sub RemoveMatchingNodes(ByVal parentNode As TreeNode)
-        For Each childNode As TreeNode In GetChildTreeNodes(parentNode)
+        For Each childNode As TreeNode In New ArrayList(DirectCast(GetChildTreeNodes(parentNode), TreeNodeCollection))
             ' Only the text before the first space is compared, so a node "Station1 (AIS)" is
             ' removed for a tab titled "Station1", and its children are still searched below.
             If CType(SplitText(GetTreeNodeText(childNode), New Char() {" "c}), String())(0) = GetDockTabText(Me) Then
@@ -100,7 +100,7 @@ Partial Public Class AIS_Base_Station
 #End Region
 
 #Region " Form  - Private Methods - Targets "
-    Private Sub BuildStatusReport(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BuildStatusReport(ByVal sender As Object, ByVal e As EventArgs) Handles cmbSelectedPort.SelectedIndexChanged
         Dim portIndex As Integer
         Dim settingsRow As dsSettings.dtUDPsettingsRow
         Dim addressText As StringBuilder
@@ -191,7 +191,7 @@ Partial Public Class AIS_Base_Station
         End If
     End Sub
 
-    Private Sub HandleSpaceKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub HandleSpaceKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles DegreesInputBox1.KeyDown, DegreesInputBox2.KeyDown
         If GetKeyCode(e) = Keys.Space Then
             ' Stops a typed space from reaching the control's text.
             SetSuppressKeyPress(e, True)
@@ -199,12 +199,12 @@ Partial Public Class AIS_Base_Station
     End Sub
 
 #Region " Form - Events - Zoom on click "
-    Private Sub SelectFirstItemOnClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SelectFirstItemOnClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DegreesInputBox1.Click
         ' Clicking puts the caret at the start, so typing begins at the first mask position.
         SetSelectionStart(GetLatitudeBox(Me), 0)
     End Sub
 
-    Private Sub SelectSecondItemOnClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SelectSecondItemOnClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DegreesInputBox2.Click
         SetSelectionStart(GetLongitudeBox(Me), 0)
     End Sub
 #End Region

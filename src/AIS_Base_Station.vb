@@ -22,7 +22,7 @@ Partial Public Class AIS_Base_Station
     Private SuppressUpdates As Boolean
 
     ' This is called when the document is being docked/closed etc.
-    Private Sub HandleDockClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs)
+    Private Sub HandleDockClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
         Dim result As DialogResult
 
         ' If both save settings are on, these save steps run here and may run again after the
@@ -79,7 +79,7 @@ Partial Public Class AIS_Base_Station
         Next
     End Sub
 
-    Private Sub HandleFormLoad(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' With an empty settings table the row keeps its earlier value, and the reads below still
         ' use it.
         If (GetRowCount(GetTableRows(Astronomy.AngleConverter.ExportPath)) > 0) Then

@@ -6,7 +6,7 @@ Partial Public Class AIS_SAR_Aircraft
 
     Public PositionUpdateTimerInterval As Long
 
-    Private Sub OnConnectRequested(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnConnectRequested(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Dim result As Astronomy.AngleConverter.ConversionResult
 
         PositionUpdateTimerInterval = 1000
@@ -30,8 +30,8 @@ Partial Public Class AIS_SAR_Aircraft
         mtbLongitude.Text = StringTable.Strings2.GetString(6910)
 
         'Starting position from the general settings
-        Dim latitude As Decimal = CDec(GeneralSettingsRow.InitLatPos)
-        Dim longitude As Decimal = CDec(GeneralSettingsRow.InitLonPos)
+        Dim latitude As Decimal = Astronomy.AngleConverter.ParseLatitude(GeneralSettingsRow.InitLatPos)
+        Dim longitude As Decimal = Astronomy.AngleConverter.ParseLongitude(GeneralSettingsRow.InitLonPos)
         Dim range As Decimal = CDec(Val(GeneralSettingsRow.InitRange))
         ' Val returns 0 for text it cannot read, so a missing or unreadable range, like any range
         ' below 1, becomes 10.
@@ -39,8 +39,8 @@ Partial Public Class AIS_SAR_Aircraft
             range = 10
         End If
         result = ComputeFromThreeValues(latitude, longitude, range)
-        mtbLatitude.Text = CStr(result.Minimum)
-        mtbLongitude.Text = CStr(result.Maximum)
+        mtbLatitude.Text = Astronomy.AngleConverter.FormatLatitude(result.Minimum)
+        mtbLongitude.Text = Astronomy.AngleConverter.FormatLongitude(result.Maximum)
 
         ' The MMSI is nine characters, characters 2 to 10, of the current time formatted with the
         ' stored pattern.
@@ -142,7 +142,7 @@ Partial Public Class AIS_SAR_Aircraft
     End Sub
 
     Private Sub RemoveMatchingNode(ByVal node As TreeNode)
-        For Each child As TreeNode In node.Nodes
+        For Each child As TreeNode In New ArrayList(node.Nodes)
             ' A child node matches when the text before its first space equals the caption.
             ' Top-level nodes themselves are never compared.
             If child.Text.Split(New Char() {" "c})(0) = Me.Text Then
@@ -152,7 +152,7 @@ Partial Public Class AIS_SAR_Aircraft
         Next
     End Sub
 
-    Private Sub UpdateStatusDisplay(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateStatusDisplay(ByVal sender As Object, ByVal e As EventArgs) Handles SelectedPortComboBox.SelectedIndexChanged
         Dim index As Integer
         Dim udpRow As dsSettings.dtUDPsettingsRow
         Dim udpText As StringBuilder

@@ -7,32 +7,42 @@ Partial Public Class AIS_SAR_Aircraft
     Private Destination As String
     Private LastUpdateTime As DateTime
 
-    Private Sub PositionUpdateTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PositionUpdateTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PositionUpdateTimer.Tick
 
         Dim lon As Decimal
         Dim lat As Decimal
         Dim theMessage As clsBinaryAISMessage.SarPositionReport
+        Dim position As Astronomy.AngleConverter.ConversionResult
         Dim msgStr As String
         Dim sentencePrefix As String
         Dim sentence As String
 
         Course = CSng(Val(Replace(CourseTextBox.Text, StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018))))
         Speed = CSng(Val(Replace(SpeedTextBox.Text, StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018))))
-        lat = CDec(LatitudeMaskedTextBox.Text)
-        lon = CDec(LongitudeMaskedTextBox.Text)
+        lat = Astronomy.AngleConverter.ParseLatitude(LatitudeMaskedTextBox.Text)
+        lon = Astronomy.AngleConverter.ParseLongitude(LongitudeMaskedTextBox.Text)
+
+        position = TargetPosition(lat, lon, CDec(Course), CDec(Speed), nudInterval.Value)
+        LatitudeMaskedTextBox.Text = Astronomy.AngleConverter.FormatLatitude(position.Minimum)
+        LongitudeMaskedTextBox.Text = Astronomy.AngleConverter.FormatLongitude(position.Maximum)
 
         Try
-            ' While the toggle is on, the destination alternates between two values on each tick.
-            If CBool(DestinationToggle.Tag) Then
+            ' While the general settings choose alternating channels, the destination alternates
+            ' between the two on each tick.
+            If CBool(GeneralSettingsRow.ChannelAlternate) Then
                 If Destination = StringTable.Strings2.SGC2ycnBcx(124) Then
                     Destination = StringTable.Strings2.SGC2ycnBcx(7402)
                 Else
                     Destination = StringTable.Strings2.SGC2ycnBcx(124)
                 End If
+            ElseIf CBool(GeneralSettingsRow.ChannelB) Then
+                Destination = StringTable.Strings2.SGC2ycnBcx(7402)
+            Else
+                Destination = StringTable.Strings2.SGC2ycnBcx(124)
             End If
         Catch ex As Exception
-            ' A Tag that cannot be converted to Boolean resets the destination instead of stopping
-            ' the tick.
+            ' A channel setting that cannot be converted to Boolean resets the destination instead
+            ' of stopping the tick.
             Destination = StringTable.Strings2.SGC2ycnBcx(124)
         End Try
 
@@ -68,8 +78,8 @@ Partial Public Class AIS_SAR_Aircraft
 
             .pos_acc = CByte(Val(PositionAccuracyComboBox.Text))        '1 = DGPS, 0 = GNSS fix.
 
-            lat = CDec(LatitudeMaskedTextBox.Text)
-            lon = CDec(LongitudeMaskedTextBox.Text)
+            lat = Astronomy.AngleConverter.ParseLatitude(LatitudeMaskedTextBox.Text)
+            lon = Astronomy.AngleConverter.ParseLongitude(LongitudeMaskedTextBox.Text)
             ' Scaled by 10000 and rounded to an integer; for example 3030.5 becomes 30305000.
             .longitude = CInt(lon * 10000)
             .latitude = CInt(lat * 10000)
@@ -258,7 +268,7 @@ Partial Public Class AIS_SAR_Aircraft
 
     End Function
 
-    Private Sub UpdateButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartButton.Click
         UpdatePosition()
     End Sub
 

@@ -102,7 +102,7 @@ Partial Public Class AIS_SAR_Aircraft
         Me.GroupBox1.Controls.Add(Me.GroupBox2)
         Me.GroupBox1.Controls.Add(Me.GroupBox3)
         Me.GroupBox1.Location = New System.Drawing.Point(3, 3)
-        Me.GroupBox1.Name = StringTable.Strings2.GetString(130)
+        Me.GroupBox1.Name = StringTable.Strings2.GetString(56914)
         Me.GroupBox1.Size = New System.Drawing.Size(624, 328)
         Me.GroupBox1.TabIndex = 18
         Me.GroupBox1.TabStop = False
@@ -495,7 +495,7 @@ Partial Public Class AIS_SAR_Aircraft
         Me.Font = New System.Drawing.Font(StringTable.Strings2.GetString(6550), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Name = StringTable.Strings2.GetString(47874)
         Me.Size = New System.Drawing.Size(639, 393)
-        Me.Text = StringTable.Strings2.GetString(48226)
+        Me.Tag = StringTable.Strings2.GetString(48226)
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()

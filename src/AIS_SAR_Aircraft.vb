@@ -2,16 +2,7 @@ Imports FenteNix.dsInstruments
 Partial Public Class AIS_SAR_Aircraft
     Inherits TD.SandDock.UserTabbedDocument
 
-    Friend WithEvents cmbSelectedPort As System.Windows.Forms.ComboBox
-    Friend WithEvents tsFloat As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents tsDock As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents tsClose As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents chkChecksum As System.Windows.Forms.CheckBox
-    Friend WithEvents chkAssignedModeFlag As System.Windows.Forms.CheckBox
-    Friend WithEvents chkDTE As System.Windows.Forms.CheckBox
-    Friend WithEvents lblPortParameters As System.Windows.Forms.Label
     Friend WithEvents PositionUpdateTimer As System.Windows.Forms.Timer
-    Friend WithEvents timerMessage9 As System.Windows.Forms.Timer
 
     Private Channel As Integer
     Private m_saveandClose As Boolean
@@ -19,7 +10,7 @@ Partial Public Class AIS_SAR_Aircraft
     ''' <summary>
     ''' Handles the dock window's closing event; setting ex.Cancel keeps the window open.
     ''' </summary>
-    Private Sub ConfirmClosing(e As Object, ex As TD.SandDock.DockControlClosingEventArgs)
+    Private Sub ConfirmClosing(e As Object, ex As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
 		Dim res As DialogResult
 
 		If CBool(GetSaveAlwaysValue(m_Settings)) Then
@@ -46,6 +37,12 @@ Partial Public Class AIS_SAR_Aircraft
 				StopTimer(GetAircraftSnapshot(Me))
 				WriteLogEntry(Channel, GetDockTabText(Me))
 			End If
+		End If
+
+		If CBool(m_Settings.SaveNever) Then
+			m_saveandClose = True
+			StopTimer(GetAircraftSnapshot(Me))
+			WriteLogEntry(Channel, GetDockTabText(Me))
 		End If
 
         ' This runs whatever the save settings, and only the first row matching the tab text adds
