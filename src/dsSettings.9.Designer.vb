@@ -1079,6 +1079,34 @@ Partial Public Class dsSettings
         End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property InitLatitudePosition() As String
+            Get
+                If Me.IsNull(Me.tabledtGeneralSettings.tbInitLatPosColumn) Then
+                    Return Nothing
+                Else
+                    Return CType(Me(Me.tabledtGeneralSettings.tbInitLatPosColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tabledtGeneralSettings.tbInitLatPosColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property InitLongitudePosition() As String
+            Get
+                If Me.IsNull(Me.tabledtGeneralSettings.tbInitLonPosColumn) Then
+                    Return Nothing
+                Else
+                    Return CType(Me(Me.tabledtGeneralSettings.tbInitLonPosColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tabledtGeneralSettings.tbInitLonPosColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property InitLonPos() As String
             Get
                 If Me.IsNull(Me.tabledtGeneralSettings.tbInitLonPosColumn) Then
