@@ -18,8 +18,8 @@ Partial Class BaseRadar
     Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents optII As System.Windows.Forms.RadioButton
     Friend WithEvents optNative As System.Windows.Forms.RadioButton
-    Friend WithEvents DegreesInputBox2 As System.Windows.Forms.MaskedTextBox
-    Friend WithEvents DegreesInputBox1 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents DegreesInputBox2 As DegreesInputBox
+    Friend WithEvents DegreesInputBox1 As DegreesInputBox
     Friend WithEvents dtpUTC As System.Windows.Forms.DateTimePicker
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label

@@ -5,7 +5,7 @@ Partial Public Class BaseRadar
 
     Public PositionUpdateTimerInterval As Long
 
-    Private Sub RefreshPositionData(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RefreshPositionData(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim result As Astronomy.AngleConverter.ConversionResult
         Dim port As SerialPort
 
@@ -54,13 +54,13 @@ Partial Public Class BaseRadar
         End If
 
         result = BuildCoordinateResult(latitude, longitude, range)
-        DegreesInputBox1.Value = result.Minimum
-        DegreesInputBox2.Value = result.Maximum
+        DegreesInputBox1.Value = Astronomy.AngleConverter.FormatLatitude(result.Minimum)
+        DegreesInputBox2.Value = Astronomy.AngleConverter.FormatLongitude(result.Maximum)
 
         ' The own vessel starts at the same position as the target.
         result = BuildCoordinateResult(latitude, longitude, range)
-        OwnVesselDegreesInputBox1.Value = result.Minimum
-        OwnVesselDegreesInputBox2.Value = result.Maximum
+        OwnVesselDegreesInputBox1.Value = Astronomy.AngleConverter.FormatLatitude(result.Minimum)
+        OwnVesselDegreesInputBox2.Value = Astronomy.AngleConverter.FormatLongitude(result.Maximum)
 
         dtpUtc.Value = Date.UtcNow
         udUtcOffset.Value = CDec(generalSettings.UtcOffset)
@@ -69,6 +69,7 @@ Partial Public Class BaseRadar
 
         My.Forms.MainForm.tbRudder.Value = 0
         My.Forms.MainForm.udRudder.Value = 0
+        RestoreRadarRow()
 
         If chkTtm.Checked Then
             UpdateControlStates(True)

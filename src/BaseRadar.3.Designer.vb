@@ -18,13 +18,13 @@ Partial Class BaseRadar
     Friend WithEvents tsClose As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents udUTCOffset As System.Windows.Forms.NumericUpDown
-    Friend WithEvents strP As System.Windows.Forms.TextBox
+    Friend WithEvents tbStrP As System.Windows.Forms.TextBox
     Friend WithEvents optP As System.Windows.Forms.RadioButton
     Friend WithEvents cmbGPS As System.Windows.Forms.ComboBox
     Friend WithEvents chkLinkGPS As System.Windows.Forms.CheckBox
     Friend WithEvents grpOwnVessel As System.Windows.Forms.GroupBox
-    Friend WithEvents OwnVesselDegreesInputBox2 As System.Windows.Forms.MaskedTextBox
-    Friend WithEvents OwnVesselDegreesInputBox1 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents OwnVesselDegreesInputBox2 As DegreesInputBox
+    Friend WithEvents OwnVesselDegreesInputBox1 As DegreesInputBox
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents Label19 As System.Windows.Forms.Label
 End Class

@@ -1,7 +1,7 @@
 Partial Public Class BaseRadar
     Inherits TD.SandDock.UserTabbedDocument
 
-    Private Sub RecalculatePositionUpdateInterval(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RecalculatePositionUpdateInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbInterval.ValueChanged
         ' Zero or a negative interval stops the timer instead of giving it a zero interval.
         If DecimalToDouble(GetNumericUpDownValue(GetTbInterval(Me))) > 0 Then
             ' The interval box is read as seconds and converted to milliseconds, so 2.5 becomes
@@ -15,7 +15,7 @@ Partial Public Class BaseRadar
         End If
     End Sub
 
-    Private Sub SyncEnabledState(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SyncEnabledState(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optP.CheckedChanged
         If IsRadioButtonChecked(GetSyncRadioButton(Me)) Then
             SetControlEnabled(GetSyncTarget(Me), True)
         Else
@@ -23,8 +23,8 @@ Partial Public Class BaseRadar
         End If
     End Sub
 
-    Private Sub RefreshRadarDisplay(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If AppState.DataHelpers.IsCompactMode Then
+    Private Sub RefreshRadarDisplay(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkLinkGps.CheckedChanged
+        If Astronomy.AngleConverter.IsCompactMode Then
             ApplyDockVisibility(False)
             If IsCheckBoxChecked(GetSourceCheckBox(Me)) Then
                 ' In compact mode, a checked source with an empty list is refused. The user is
@@ -39,16 +39,16 @@ Partial Public Class BaseRadar
         SetComboEnabled(GetSourceCombo(Me), IsCheckBoxChecked(GetSourceCheckBox(Me)))
     End Sub
 
-    Private Sub OnRefreshTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnRefreshTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbGps.SelectedIndexChanged
         LayoutDockControls()
     End Sub
 
-    Private Sub OnLayoutChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnLayoutChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbOwnVesselGps.SelectedIndexChanged
         RestoreDockState()
     End Sub
 
     Private Sub UpdateRadarState(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If AppState.DataHelpers.IsCompactMode Then
+        If Astronomy.AngleConverter.IsCompactMode Then
             ApplyDockVisibility(False)
             If IsCheckBoxChecked(GetSourceCheckBox(Me)) Then
                 If GetComboItemCount(GetComboItems(GetSourceCombo(Me))) < 1 Then
@@ -60,8 +60,8 @@ Partial Public Class BaseRadar
         SetComboEnabled(GetSourceCombo(Me), IsCheckBoxChecked(GetSourceCheckBox(Me)))
     End Sub
 
-    Private Sub ApplyRadarLayout(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If AppState.DataHelpers.IsCompactMode Then
+    Private Sub ApplyRadarLayout(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkOwnVesselLinkGps.CheckedChanged
+        If Astronomy.AngleConverter.IsCompactMode Then
             ApplyDockVisibility(True)
             If IsCheckBoxChecked(GetSecondaryCheckBox(Me)) Then
                 If GetComboItemCount(GetComboItems(GetSecondaryCombo(Me))) < 1 Then
@@ -74,7 +74,7 @@ Partial Public Class BaseRadar
     End Sub
 
     Private Sub RefreshSweepState(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If AppState.DataHelpers.IsCompactMode Then
+        If Astronomy.AngleConverter.IsCompactMode Then
             ApplyDockVisibility(True)
             If IsCheckBoxChecked(GetSecondaryCheckBox(Me)) Then
                 If GetComboItemCount(GetComboItems(GetSecondaryCombo(Me))) < 1 Then
@@ -86,7 +86,7 @@ Partial Public Class BaseRadar
         SetComboEnabled(GetSecondaryCombo(Me), IsCheckBoxChecked(GetSecondaryCheckBox(Me)))
     End Sub
 
-    Private Sub ToggleVisibilityState(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToggleVisibilityState(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbType.SelectedIndexChanged
         ' The own-vessel group is enabled only when the mode text matches this string.
         If CompareStringValues(GetComboText(GetModeCombo(Me)), StringTable.Strings2.GetString(38004), False) <> 0 Then
             SetControlEnabled(GetGrpOwnVessel(Me), False)
@@ -95,7 +95,7 @@ Partial Public Class BaseRadar
         End If
     End Sub
 
-    Private Sub UpdateStatusBar(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateStatusBar(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkTtm.CheckedChanged
         If IsCheckBoxChecked(GetChkTtm(Me)) Then
             UpdateControlStates(True)
         Else
@@ -106,7 +106,7 @@ Partial Public Class BaseRadar
         End If
     End Sub
 
-    Private Sub ShowTemporaryMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowTemporaryMessage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles udDistance.ValueChanged
         ' Only values strictly above 999 are flagged, so 999 itself stays white.
         If CompareDecimals(GetNumericUpDownValue(GetUdDistance(Me)), New Decimal(999L)) > 0 Then
             SetUpDownBackColor(GetUdDistance(Me), GetRedColor())
@@ -121,15 +121,15 @@ Partial Public Class BaseRadar
         End If
     End Sub
 
-    Private Sub ResetRadar(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ResetRadar(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsFloat.Click
         OpenDockFloating(Me)
     End Sub
 
-    Private Sub OpenAsActiveDocument(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenAsActiveDocument(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsDock.Click
         OpenDockDocument(Me, TD.SandDock.WindowOpenMethod.OnScreenActivate)
     End Sub
 
-    Private Sub HandleRadarClosed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleRadarClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsClose.Click
         CloseDockControl(Me)
     End Sub
 

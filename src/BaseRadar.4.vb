@@ -15,7 +15,7 @@ Partial Public Class BaseRadar
     ''' It then recomputes range, bearing and CPA and passes each enabled sentence to
     ''' UpdateSentence.
     ''' </summary>
-    Private Sub BuildPositionReport(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub BuildPositionReport(ByVal e As Object, ByVal o As EventArgs) Handles PositionUpdateTimer.Tick
 
         Dim sentence As String
         Dim targetLatField As String
@@ -108,8 +108,8 @@ Partial Public Class BaseRadar
                 Dim distance As Decimal = GetDistanceValue(courseDistance)
                 ownSpeedValue = CDbl(Me.udOwnSpeed.Value)
                 ownCourseValue = CDbl(Me.udOwnCourse.Value)
-                targetSpeedValue = CDbl(Me.udSpeed.Value / 10D)
-                targetCourseValue = CDbl(Me.udCourse.Value / 10D)
+                targetSpeedValue = CDbl(Me.udSpeed.Value)
+                targetCourseValue = CDbl(Me.udCourse.Value)
                 distanceValue = CDbl(distance)
                 bearingValue = CDbl(cpaBearing)
                 ' If any step in this block throws, the distance, bearing and CPA controls keep
@@ -117,8 +117,7 @@ Partial Public Class BaseRadar
                 ' values.
                 cpaResult = CType(CalculateCpa(New clsCPA(), ownSpeedValue, ownCourseValue, targetSpeedValue, targetCourseValue, distanceValue, bearingValue), clsCPA.CPA_Dist_and_Time)
                 Me.udCpaDistance.Value = CDec(cpaResult.Distance)
-                ' The control shows Minutes divided by 10, so a result of 125 displays as 12.5.
-                Me.udCpaTime.Value = CDec(cpaResult.Minutes / 10)
+                Me.udCpaTime.Value = CDec(cpaResult.Minutes)
                 Me.udDistance.Value = CDec(distanceValue)
                 Me.udBearing.Value = CDec(bearingValue)
             Catch ex As Exception
@@ -253,7 +252,7 @@ Partial Public Class BaseRadar
                 osdBuilder.Append(StringTable.Strings2.GetString(34798))
             End If
             osdBuilder.Append(StringTable.Strings2.GetString(39244))
-            osdBuilder.Append(Replace(Format(Me.udOwnCourse.Value, StringTable.Strings2.GetString(34376)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018)))
+            osdBuilder.Append(Replace(Format(Me.udOwnHeading.Value, StringTable.Strings2.GetString(34376)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018)))
             osdBuilder.Append(StringTable.Strings2.GetString(7012))
             ' The whole combo text is sent here, not just its first character, so each item must
             ' be exactly the field value.

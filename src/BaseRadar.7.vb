@@ -28,8 +28,8 @@ Partial Public Class BaseRadar
                                 ' was.
                                 Me.udOwnCourse.Value = CDec(source.Controls(StringTable.Strings2.GetString(8340)).Controls(StringTable.Strings2.GetString(8362)).Text)
                                 Me.udOwnSpeed.Value = CDec(source.Controls(StringTable.Strings2.GetString(8340)).Controls(StringTable.Strings2.GetString(8382)).Text)
-                                Me.mtxOwnLongitude.Text = source.Controls(StringTable.Strings2.GetString(8340)).Controls(StringTable.Strings2.GetString(1674)).Text
-                                Me.mtxOwnLatitude.Text = source.Controls(StringTable.Strings2.GetString(8340)).Controls(StringTable.Strings2.GetString(1638)).Text
+                                Me.mtxOwnLatitude.Text = source.Controls(StringTable.Strings2.GetString(8340)).Controls(StringTable.Strings2.GetString(1674)).Text
+                                Me.mtxOwnLongitude.Text = source.Controls(StringTable.Strings2.GetString(8340)).Controls(StringTable.Strings2.GetString(1638)).Text
                                 found = True
                                 Exit For
                             End If
@@ -51,15 +51,15 @@ Partial Public Class BaseRadar
                                 If target.Tag = StringTable.Strings2.GetString(6632) Then
                                     Me.udOwnCourse.Value = CDec(target.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(202)).Controls(StringTable.Strings2.GetString(1900)).Text)
                                     Me.udOwnSpeed.Value = CDec(target.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(202)).Controls(StringTable.Strings2.GetString(1848)).Text)
-                                    Me.mtxOwnLongitude.Text = target.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(202)).Controls(StringTable.Strings2.GetString(1674)).Text
-                                    Me.mtxOwnLatitude.Text = target.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(202)).Controls(StringTable.Strings2.GetString(1638)).Text
+                                    Me.mtxOwnLatitude.Text = target.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(202)).Controls(StringTable.Strings2.GetString(1674)).Text
+                                    Me.mtxOwnLongitude.Text = target.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(202)).Controls(StringTable.Strings2.GetString(1638)).Text
                                     found = True
                                     Exit For
                                 ElseIf target.Tag = StringTable.Strings2.GetString(9696) Then
                                     Me.udOwnCourse.Value = CDec(target.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(8446)).Controls(StringTable.Strings2.GetString(1900)).Text)
                                     Me.udOwnSpeed.Value = CDec(target.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(8446)).Controls(StringTable.Strings2.GetString(1848)).Text)
-                                    Me.mtxOwnLongitude.Text = target.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(8446)).Controls(StringTable.Strings2.GetString(1674)).Text
-                                    Me.mtxOwnLatitude.Text = target.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(8446)).Controls(StringTable.Strings2.GetString(1638)).Text
+                                    Me.mtxOwnLatitude.Text = target.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(8446)).Controls(StringTable.Strings2.GetString(1674)).Text
+                                    Me.mtxOwnLongitude.Text = target.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(8446)).Controls(StringTable.Strings2.GetString(1638)).Text
                                     found = True
                                     Exit For
                                 Else
@@ -102,7 +102,7 @@ Partial Public Class BaseRadar
         Me.cmbHeadingStatus.Enabled = enable
     End Sub
 
-    Private Sub OnPanelLayoutChanged(sender As Object, e As EventArgs)
+    Private Sub OnPanelLayoutChanged(sender As Object, e As EventArgs) Handles chkOsd.CheckedChanged
         If Me.chkOSD.Checked Then
             Me.UpdateStatusControls(True)
         Else
@@ -110,7 +110,7 @@ Partial Public Class BaseRadar
         End If
     End Sub
 
-    Private Sub OnDockControlActivated(sender As Object, e As EventArgs)
+    Private Sub OnDockControlActivated(sender As Object, e As EventArgs) Handles chkTlb.CheckedChanged
         If Me.chkTLB.Checked Then
             Me.grpTLB.Enabled = True
         Else

@@ -12,6 +12,7 @@ Partial Public Class BaseRadar
         Me.cmbHeadingStatus = New System.Windows.Forms.ComboBox()
         Me.lblStatus = New System.Windows.Forms.Label()
         Me.chkOsd = New System.Windows.Forms.CheckBox()
+        Me.udOwnHeading = New System.Windows.Forms.NumericUpDown()
         Me.chkTtm = New System.Windows.Forms.CheckBox()
         Me.chkTll = New System.Windows.Forms.CheckBox()
         Me.GroupBox6 = New System.Windows.Forms.GroupBox()
@@ -43,8 +44,8 @@ Partial Public Class BaseRadar
         Me.udOwnSpeed = New System.Windows.Forms.NumericUpDown()
         Me.Label20 = New System.Windows.Forms.Label()
         Me.udOwnCourse = New System.Windows.Forms.NumericUpDown()
-        Me.OwnVesselDegreesInputBox2 = New System.Windows.Forms.MaskedTextBox()
-        Me.OwnVesselDegreesInputBox1 = New System.Windows.Forms.MaskedTextBox()
+        Me.OwnVesselDegreesInputBox2 = New DegreesInputBox()
+        Me.OwnVesselDegreesInputBox1 = New DegreesInputBox()
         Me.Label12 = New System.Windows.Forms.Label()
         Me.Label19 = New System.Windows.Forms.Label()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
@@ -77,8 +78,8 @@ Partial Public Class BaseRadar
         Me.tbName = New System.Windows.Forms.TextBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.udTargetNumber = New System.Windows.Forms.NumericUpDown()
-        Me.DegreesInputBox2 = New System.Windows.Forms.MaskedTextBox()
-        Me.DegreesInputBox1 = New System.Windows.Forms.MaskedTextBox()
+        Me.DegreesInputBox2 = New DegreesInputBox()
+        Me.DegreesInputBox1 = New DegreesInputBox()
         Me.udUtcOffset = New System.Windows.Forms.NumericUpDown()
         Me.dtpUtc = New System.Windows.Forms.DateTimePicker()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -89,9 +90,11 @@ Partial Public Class BaseRadar
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.tsClose = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.PositionUpdateTimer = New System.Windows.Forms.Timer(Me.components)
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox7.SuspendLayout()
         Me.GroupBox6.SuspendLayout()
+        CType(Me.udOwnHeading, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.tbInterval, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
         Me.grpOwnVessel.SuspendLayout()
@@ -129,6 +132,7 @@ Partial Public Class BaseRadar
         Me.GroupBox7.Controls.Add(Me.cmbHeadingStatus)
         Me.GroupBox7.Controls.Add(Me.lblStatus)
         Me.GroupBox7.Controls.Add(Me.chkOsd)
+        Me.GroupBox7.Controls.Add(Me.udOwnHeading)
         Me.GroupBox7.Controls.Add(Me.chkTtm)
         Me.GroupBox7.Controls.Add(Me.chkTll)
         Me.GroupBox7.Location = New System.Drawing.Point(7, 131)
@@ -180,6 +184,17 @@ Partial Public Class BaseRadar
         Me.chkOsd.Text = StringTable.Strings2.GetString(36674)
         Me.ToolTip1.SetToolTip(Me.chkOsd, StringTable.Strings2.GetString(36684))
         Me.chkOsd.UseVisualStyleBackColor = True
+        '
+        'udOwnHeading
+        '
+        Me.udOwnHeading.DecimalPlaces = 1
+        Me.udOwnHeading.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.udOwnHeading.Location = New System.Drawing.Point(67, 82)
+        Me.udOwnHeading.Maximum = New Decimal(New Integer() {360, 0, 0, 0})
+        Me.udOwnHeading.Name = "udOwnHeading"
+        Me.udOwnHeading.Size = New System.Drawing.Size(55, 21)
+        Me.udOwnHeading.TabIndex = 4
+        Me.udOwnHeading.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'chkTtm
         '
@@ -997,12 +1012,14 @@ Partial Public Class BaseRadar
         Me.Name = StringTable.Strings2.GetString(38682)
         Me.Size = New System.Drawing.Size(614, 400)
         Me.Text = StringTable.Strings2.GetString(36856)
+        Me.Tag = StringTable.Strings2.GetString(36856)
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
         Me.GroupBox7.ResumeLayout(False)
         Me.GroupBox7.PerformLayout()
         Me.GroupBox6.ResumeLayout(False)
         Me.GroupBox6.PerformLayout()
+        CType(Me.udOwnHeading, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tbInterval, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
         Me.grpOwnVessel.ResumeLayout(False)

@@ -27,12 +27,11 @@ Partial Public Class BaseRadar
     Private _vesselRowIndex As Integer
     Private _closeRequested As Boolean
 
-    Private Sub OnDockControlClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs)
+    Private Sub OnDockControlClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles Me.Closing
 
         Dim result As DialogResult
 
-        ' Saves without asking. If neither setting is on, updates are never stopped here, yet the
-        ' entry is still returned to the tree.
+        ' Saves without asking.
         If CBool(GetSaveAlwaysSetting(_settings)) Then
             _closeRequested = True
             StopTimer(ReadRadarState(Me))
@@ -59,6 +58,12 @@ Partial Public Class BaseRadar
                 StopTimer(ReadRadarState(Me))
                 ForwardIntegerMessage(_vesselRowIndex, GetDockTabText(Me))
             End If
+        End If
+
+        If Not _closeRequested Then
+            _closeRequested = True
+            StopTimer(ReadRadarState(Me))
+            ForwardIntegerMessage(_vesselRowIndex, GetDockTabText(Me))
         End If
 
         'Looks up the radar and puts it back in the instruments tree
