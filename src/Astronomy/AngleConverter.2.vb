@@ -51,6 +51,8 @@ Namespace Global.Astronomy
                                 End If
 
                                 Trace.WriteLine(traceText)
+                                ' Alert sentences received wait in PendingQueue for the alert management window.
+                                ParseReceivedLines(receivedText)
                             End If
                         Loop
                     End If
