@@ -4,49 +4,54 @@ Imports TD.SandDock
 Partial Public Class BaseCommSettings
     Inherits TD.SandDock.UserTabbedDocument
 
-    Private Sub HandleCommSettingsLoad(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleCommSettingsLoad(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Application.DoEvents()
         Try
             ' Binding errors are ignored so the port settings and handshaking state still load.
             dgvCommSettings.Rows.Clear()
-            dgvCommSettings.DataSource = AppState.DataHelpers.Collection
+            dgvCommSettings.DataSource = Astronomy.AngleConverter.Collection
+            BindingSource1.DataSource = Astronomy.AngleConverter.Settings
         Catch ex As Exception
         End Try
         ApplySerialPortSettings()
         RefreshComPortList()
-        If AppState.DataHelpers.TempPath.Rows.Count > 0 Then
-            currentSettingsRow = CType(AppState.DataHelpers.TempPath.Rows(0), dsSettings.dtGenericCommSettingsRow)
+        If Astronomy.AngleConverter.TempPath.Rows.Count > 0 Then
+            currentSettingsRow = CType(Astronomy.AngleConverter.TempPath.Rows(0), dsSettings.dtGenericCommSettingsRow)
             ' A missing HandShaking value means unchecked and logging off.
             If currentSettingsRow.HandShaking Is Nothing Then
                 chkHandShaking.Checked = False
-                AppState.DataHelpers.IsLogging = False
+                Astronomy.AngleConverter.IsLogging = False
             Else
                 chkHandShaking.Checked = CBool(currentSettingsRow.HandShaking)
-                AppState.DataHelpers.IsLogging = CBool(AppState.DataHelpers.TempPath.Rows(0)(StringTable.Strings2.SGC2ycnBcx(15928)))
+                Astronomy.AngleConverter.IsLogging = CBool(Astronomy.AngleConverter.TempPath.Rows(0)(StringTable.Strings2.SGC2ycnBcx(15928)))
             End If
         End If
     End Sub
 
-    Private Sub OnRefreshRequested(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnRefreshRequested(ByVal sender As Object, ByVal e As EventArgs) Handles ReloadButton.Click
         Application.DoEvents()
+        Astronomy.AngleConverter.ScanPorts()
+        ApplySerialPortSettings()
+        Astronomy.AngleConverter.LoadPortSettings()
+        RefreshComPortList()
     End Sub
 
 #Region "Update Comm"
     Friend Sub ApplySerialPortSettings()
-        If AppState.DataHelpers.Collection.Rows.Count = 0 Then
-            Stop
+        If Astronomy.AngleConverter.Collection.Rows.Count = 0 Then
+            Exit Sub
         End If
         ' A row's settings go to every pending port with the same name. Ports with no matching row
         ' keep their current settings.
-        For Each src As DataRow In AppState.DataHelpers.Collection.Rows
-            For Each com As SerialPort In AppState.DataHelpers.PendingPorts
+        For Each src As DataRow In Astronomy.AngleConverter.Collection.Rows
+            For Each com As SerialPort In Astronomy.AngleConverter.PendingPorts
                 If com.PortName = src(StringTable.Strings2.SGC2ycnBcx(16384)) Then
                     com.BaudRate = CInt(src(StringTable.Strings2.SGC2ycnBcx(16404)))
                     com.DataBits = CInt(src(StringTable.Strings2.SGC2ycnBcx(16640)))
                     ' The stored strings must convert to the enums. These loops are outside any
                     ' Try, so a failed cast ends the whole method.
-                    com.Parity = CType(CStr(src(StringTable.Strings2.SGC2ycnBcx(16684))), Parity)
-                    com.StopBits = CType(CStr(src(StringTable.Strings2.SGC2ycnBcx(16760))), StopBits)
+                    com.Parity = CType([Enum].Parse(GetType(Parity), CStr(src(StringTable.Strings2.SGC2ycnBcx(16684)))), Parity)
+                    com.StopBits = CType([Enum].Parse(GetType(StopBits), CStr(src(StringTable.Strings2.SGC2ycnBcx(16760)))), StopBits)
                 End If
             Next
         Next
@@ -55,20 +60,20 @@ Partial Public Class BaseCommSettings
                 ' Grid rows, Collection rows and PendingPorts are matched by index, so they must
                 ' stay in the same order and length. A mismatch throws, and the message box below
                 ' reports it.
-                If AppState.DataHelpers.Collection.Rows(gridRow.Index)(StringTable.Strings2.SGC2ycnBcx(16828)) IsNot System.DBNull.Value Then
-                    gridRow.Cells(StringTable.Strings2.SGC2ycnBcx(16828)).Value = CStr(AppState.DataHelpers.Collection.Rows(gridRow.Index)(StringTable.Strings2.SGC2ycnBcx(16828)))
+                If Astronomy.AngleConverter.Collection.Rows(gridRow.Index)(StringTable.Strings2.SGC2ycnBcx(16828)) IsNot System.DBNull.Value Then
+                    gridRow.Cells(StringTable.Strings2.SGC2ycnBcx(16828)).Value = CStr(Astronomy.AngleConverter.Collection.Rows(gridRow.Index)(StringTable.Strings2.SGC2ycnBcx(16828)))
                 End If
                 ' When this property is true, the port's queried IDs are shown and the whole row
                 ' is locked read-only.
-                If CBool(CallByName(AppState.DataHelpers.PendingPorts(gridRow.Index), StringTable.Strings2.SGC2ycnBcx(18136), CallType.Get)) Then
+                If CBool(CallByName(Astronomy.AngleConverter.PendingPorts(gridRow.Index), StringTable.Strings2.SGC2ycnBcx(18136), CallType.Get)) Then
                     Dim QueriedIDs As New ArrayList
-                    QueriedIDs = CType(AppState.DataHelpers.InvokeTarget(CStr(CallByName(AppState.DataHelpers.PendingPorts(gridRow.Index), StringTable.Strings2.SGC2ycnBcx(16384), CallType.Get))), ArrayList)
+                    QueriedIDs = CType(Astronomy.AngleConverter.InvokeTarget(CStr(CallByName(Astronomy.AngleConverter.PendingPorts(gridRow.Index), StringTable.Strings2.SGC2ycnBcx(16384), CallType.Get))), ArrayList)
 
                     Dim IDNs As String = ""
                     For Each ID As String In QueriedIDs
                         IDNs = IDNs & StringTable.Strings2.SGC2ycnBcx(7012) & ID
                     Next
-                    gridRow.Cells(StringTable.Strings2.SGC2ycnBcx(16990)).Value = Strings.Left(IDNs, 2)
+                    gridRow.Cells(StringTable.Strings2.SGC2ycnBcx(16990)).Value = Mid(IDNs, Len(StringTable.Strings2.SGC2ycnBcx(7012)) + 1)
 
                     For Each td As DataGridViewCell In gridRow.Cells
                         td.ReadOnly = True
@@ -81,28 +86,28 @@ Partial Public Class BaseCommSettings
         End Try
     End Sub
 
-    Private Sub OnSettingsApplied(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnSettingsApplied(ByVal sender As Object, ByVal e As EventArgs) Handles OkButton.Click
         Dim settingsRow As dsSettings.dtGenericCommSettingsRow
         UpdateComPortSettings()
         Application.DoEvents()
-        dgvCommSettings.DataSource = AppState.DataHelpers.Collection
+        dgvCommSettings.DataSource = Astronomy.AngleConverter.Collection
         ApplySerialPortSettings()
         ' TempPath always ends up with exactly one row. HandShaking is stored as "True"/"False",
         ' which the load handler reads back with CBool.
-        AppState.DataHelpers.TempPath.Clear()
-        settingsRow = CType(AppState.DataHelpers.TempPath.NewRow(), dsSettings.dtGenericCommSettingsRow)
+        Astronomy.AngleConverter.TempPath.Clear()
+        settingsRow = CType(Astronomy.AngleConverter.TempPath.NewRow(), dsSettings.dtGenericCommSettingsRow)
         settingsRow.HandShaking = CStr(chkHandShaking.Checked)
-        AppState.DataHelpers.TempPath.Rows.Add(settingsRow)
-        AppState.DataHelpers.IsLogging = chkHandShaking.Checked
+        Astronomy.AngleConverter.TempPath.Rows.Add(settingsRow)
+        Astronomy.AngleConverter.IsLogging = chkHandShaking.Checked
         ' These checks run after the port and handshaking settings are already applied and saved.
         ' An invalid UDP target only keeps the tab open and does not undo those changes.
-        For Each udp As dsSettings.dtUDPsettingsRow In AppState.DataHelpers.BackupPath.Rows
+        For Each udp As dsSettings.dtUDPsettingsRow In Astronomy.AngleConverter.BackupPath.Rows
             If IsNothing(udp.IP) Or udp.IP = "" Then Continue For
-            If Not IsValidIPAddress(udp.IP) Then
+            If Not Astronomy.AngleConverter.MatchesPattern(udp.IP) Then
                 MessageBox.Show(StringTable.Strings2.SGC2ycnBcx(18266) & udp.Name & StringTable.Strings2.SGC2ycnBcx(18316), StringTable.Strings2.SGC2ycnBcx(18352))
                 Return
             End If
-            If Not IsNumeric(udp.Port) Then
+            If Not IsNumeric(udp.LocalPort) Then
                 MessageBox.Show(StringTable.Strings2.SGC2ycnBcx(18392) & udp.Name & StringTable.Strings2.SGC2ycnBcx(18316), StringTable.Strings2.SGC2ycnBcx(18352))
                 Return
             End If
@@ -117,12 +122,13 @@ Partial Public Class BaseCommSettings
                 MessageBox.Show(StringTable.Strings2.SGC2ycnBcx(18522) & udp.Name & StringTable.Strings2.SGC2ycnBcx(18316), StringTable.Strings2.SGC2ycnBcx(18352))
                 Return
             End If
-            If Val(udp.TTL > 255) Then
+            If Val(udp.TTL) > 255 Then
                 MessageBox.Show(StringTable.Strings2.SGC2ycnBcx(18522) & udp.Name & StringTable.Strings2.SGC2ycnBcx(18316), StringTable.Strings2.SGC2ycnBcx(18352))
                 Return
             End If
         Next
         ' This is reached only when every UDP row passes.
+        Astronomy.AngleConverter.RebuildSchema()
         Me.Close()
     End Sub
 #End Region 'Update Comm

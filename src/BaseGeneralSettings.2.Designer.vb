@@ -1,9 +1,6 @@
 Partial Class BaseGeneralSettings
     Inherits TD.SandDock.UserTabbedDocument
 
-    Friend WithEvents OpenLogFileDialog As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents btnSaveSettings As System.Windows.Forms.Button
-    Friend WithEvents btnCancel As System.Windows.Forms.Button
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents tcGeneralSettings As System.Windows.Forms.TabControl
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage

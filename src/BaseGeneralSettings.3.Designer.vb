@@ -2,13 +2,8 @@ Partial Class BaseGeneralSettings
     Inherits TD.SandDock.UserTabbedDocument
 
     Friend WithEvents chkCheckSentenceLength As System.Windows.Forms.CheckBox
-    Friend WithEvents chk_c As System.Windows.Forms.CheckBox
-    Friend WithEvents chk_n As System.Windows.Forms.CheckBox
-    Friend WithEvents chk_s As System.Windows.Forms.CheckBox
-    Friend WithEvents chk_g As System.Windows.Forms.CheckBox
     Friend WithEvents chkSendTagBlock As System.Windows.Forms.CheckBox
     Friend WithEvents chkIncludeBAM As System.Windows.Forms.CheckBox
-    Friend WithEvents chkMulticastPrefix As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox18 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
     Friend WithEvents chkAutoStart As System.Windows.Forms.CheckBox

@@ -5,7 +5,7 @@ Partial Public Class BaseGeneralSettings
     ''' Fills the page from the first settings row only. Any exception is swallowed, so a failure
     ''' partway leaves later controls with their reset or designer values.
     ''' </summary>
-    Private Sub LoadGeneralSettings(sender As Object, e As EventArgs)
+    Private Sub LoadGeneralSettings(sender As Object, e As EventArgs) Handles Me.Load
         Dim generalSettings As dsSettings.dtGeneralSettingsRow
 
         Me.RefreshPending = False
@@ -55,7 +55,7 @@ Partial Public Class BaseGeneralSettings
                 Me.rbSaveNever.Checked = CBool(generalSettings.SaveNever)
                 Me.rbSaveAsk.Checked = CBool(generalSettings.SaveAsk)
                 If generalSettings.LogFilePath = "" Then
-                    generalSettings.LogFilePath = ""
+                    generalSettings.LogFilePath = Me.tbLogFilePath.Text
                 End If
                 Me.tbLogFilePath.Text = generalSettings.LogFilePath
                 Me.chkLogDateTime.Checked = CBool(generalSettings.LogDateTime)
@@ -100,7 +100,7 @@ Partial Public Class BaseGeneralSettings
                     Me.mtbInitLonPos.Text = generalSettings.InitLonPos
                 End If
                 ' An empty string counts the same as a missing value, and both give 5 decimals.
-                If generalSettings.IsDecimalsLatLonNull() Or generalSettings.DecimalsLatLon = String.Empty Then
+                If generalSettings.IsDecimalsLatLonNull() OrElse generalSettings.DecimalsLatLon = String.Empty Then
                     Me.udNoOfDecimals.Value = 5D
                 Else
                     Me.udNoOfDecimals.Value = CDec(generalSettings.DecimalsLatLon)
@@ -213,11 +213,11 @@ Partial Public Class BaseGeneralSettings
     ''' Only opens the log file dialog. Its result is not read here; the path reaches the text box
     ''' only through HandleClosing.
     ''' </summary>
-    Private Sub HandleApplyClick(sender As Object, e As EventArgs)
+    Private Sub HandleApplyClick(sender As Object, e As EventArgs) Handles btnBrowseLogFilePath.Click
         Me.sfdLogFile.ShowDialog()
     End Sub
 
-    Private Sub HandleClosing(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub HandleClosing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog2.FileOk
         ' Copies whatever FileName the dialog holds into the log path box.
         Me.tbLogFilePath.Text = Me.sfdLogFile.FileName
     End Sub

@@ -3,9 +3,6 @@ Partial Public Class BaseGeneralSettings
 
 #Region " Windows Form Designer generated code "
 
-    Friend WithEvents rbUTCTweaked As System.Windows.Forms.RadioButton
-    Friend WithEvents rbUTCReal As System.Windows.Forms.RadioButton
-    Friend WithEvents chkApplyROTtoVDO As System.Windows.Forms.CheckBox
 #End Region
 
 End Class
