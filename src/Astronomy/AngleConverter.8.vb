@@ -159,12 +159,31 @@ Partial Module AngleConverter
         End If
         If ExportPath.Rows.Count = 0 Then
             ExportPath.Rows.Add(NewGeneralSettingsRow())
+            AddDefaultUdpRows()
+            LogPath.Rows.Add(LogPath.NewRow())
+            LogPath.Rows(0)("AppsToRestore") = ""
         End If
         If TempPath.Rows.Count > 0 Then
             IsLogging = CBool(TempPath.Rows(0)(StringTable.Strings2.SGC2ycnBcx(15928)))
         End If
-        LoadPortSettings()
+        ' The saved rows configure the ports first; the rows are then made anew from the ports.
         ApplyLoadedPortSettings()
+        LoadPortSettings()
+    End Sub
+
+    ''' <summary>
+    ''' Sixteen UDP rows named by id 7024 and their number, as the other versions of this module
+    ''' make them, with no address yet: the communications settings fill them in.
+    ''' </summary>
+    Private Sub AddDefaultUdpRows()
+        For index As Integer = 0 To 15
+            Dim udpRow As FenteNix.dsSettings.dtUDPsettingsRow = CType(BackupPath.NewRow(), FenteNix.dsSettings.dtUDPsettingsRow)
+            udpRow.Name = StringTable.Strings2.GetString(7024) & index.ToString()
+            udpRow.IP = ""
+            udpRow.LocalPort = ""
+            udpRow.RemotePort = ""
+            BackupPath.Rows.Add(udpRow)
+        Next
     End Sub
 
     ''' <summary>
@@ -190,6 +209,8 @@ Partial Module AngleConverter
         generalRow.AltitudeSim = CStr(False)
         generalRow.AutoStart = CStr(False)
         generalRow.IncludeBam = CStr(False)
+        generalRow.RealUtc = CStr(True)
+        generalRow.TweakedUtc = CStr(False)
         ' The main window's own fallbacks when these are empty (frmMain.4.vb LoadSettings).
         generalRow.MaxAltitude = "10000"
         generalRow.MaxVelocity = "30"
