@@ -119,8 +119,8 @@ Partial Public Class frmMain
         Dim g As dsSettings.dtGeneralSettingsRow
         Dim objS As StringBuilder
         ' Without a general settings row there is nowhere to log, so nothing is written.
-        If Astronomy.AngleConverter.ExportPath.dtGeneralSettings.Count < 1 Then Exit Sub
-        g = Astronomy.AngleConverter.ExportPath.dtGeneralSettings(0)
+        If Astronomy.AngleConverter.Settings.dtGeneralSettings.Count < 1 Then Exit Sub
+        g = Astronomy.AngleConverter.Settings.dtGeneralSettings(0)
         If g.LogLocation = "" Or g.LogLocation Is Nothing Then
             g.LogLocation = Astronomy.AngleConverter.AppDataDirectory.FullName & "\Settings"
         End If
@@ -241,14 +241,6 @@ Partial Public Class frmMain
         NewDocument.TabText = mDocumentName
         NewDocument.Text = NewDocument.TabText
         NewDocument.Open()
-    End Sub
-
-    Private Sub HandleUpdateTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        UpdateIntoModel3()
-    End Sub
-
-    Private Sub OnFormLoaded(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        InitializeMainForm()
     End Sub
 
 End Class

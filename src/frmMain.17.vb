@@ -253,16 +253,6 @@ Partial Public Class frmMain
         CopyAll()
     End Sub
 
-    ''' <summary>Another version's name of the Load handler LoadSettings.</summary>
-    Private Sub InitializeMainForm()
-        LoadSettings(Me, EventArgs.Empty)
-    End Sub
-
-    ''' <summary>Another version's timer step: counts the idle ticks that ResetIdleTicks restarts.</summary>
-    Private Sub UpdateIntoModel3()
-        _idleTicks += 1
-    End Sub
-
     ' The module's start and stop steps, in the order LoadSettings and SaveDockLayoutOnClose call them.
 
     ''' <summary>The licence check: true only when the registry holds the activation key.</summary>
