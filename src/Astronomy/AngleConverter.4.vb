@@ -121,6 +121,9 @@ Partial Friend Module AngleConverter
             End If
         End If
 
+        ' While logging is on, every line that goes out is written to the log file too.
+        FenteNix.My.Forms.frmMain.LogSentLine(payload, portName, port)
+
         ' Port numbers below 9900 index PendingPorts. Higher numbers are UDP settings rows: a
         ' SerialPort that is never opened, whose name is the number, and whose message goes to the
         ' UDP worker.
