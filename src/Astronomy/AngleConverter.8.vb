@@ -64,7 +64,6 @@ Partial Module AngleConverter
                 Exit For
             End If
         Next
-        port.WriteTimeout = 1000
     End Sub
 
     ''' <summary>A port marked as an NMEA 2000 device gets its settings row applied again.</summary>
