@@ -101,8 +101,9 @@ Partial Public Class clsPlayFile
 
     Private Sub Ontimer_log(sender As Object, e As EventArgs) Handles logTimer.Elapsed
         ' Stopped here so Elapsed fires once per wait.
+        ' Elapsed runs on a thread-pool thread, which has no window messages to pump (under Mono a
+        ' DoEvents here reads the UI thread's X events); the waiting loop in Run pumps them.
         logTimer.Stop()
-        Application.DoEvents()
         stopTimer = True
     End Sub
 

@@ -149,7 +149,7 @@ Public Class AIS_ClassA_VesselTests
             Assert.Equal(expected, tab.cmbSelectedPort.Items.Cast(Of String)().ToList())
         Finally
             Forget(tab, "AisA3")
-            CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.RemoveAt(udpRow)
+            RemoveUdpRow(udpRow)
         End Try
     End Sub
 

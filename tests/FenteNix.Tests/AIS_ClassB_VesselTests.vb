@@ -171,7 +171,7 @@ Public Class AIS_ClassB_VesselTests
             Assert.Equal(expected, tab.cmbSelectedPort.Items.Cast(Of String)().ToList())
         Finally
             Forget(tab, "AisB4")
-            CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.RemoveAt(udpRow)
+            RemoveUdpRow(udpRow)
         End Try
     End Sub
 

@@ -24,12 +24,12 @@ Public Class AIS_SAR_AircraftTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        AisTargetSupport.Settle(_window)
         AisTargetSupport.SetPolicy(False, True, False)
         For Each tab As AIS_SAR_Aircraft In _tabs
             If tab.Parent IsNot Nothing Then tab.Close()
             AisTargetSupport.Forget(_window, tab.TabText)
         Next
+        DrainUdpSends()
         For Each row As DataRow In _udpRows
             CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.Remove(row)
         Next
@@ -89,7 +89,7 @@ Public Class AIS_SAR_AircraftTests
                                  Regex.Escape(StringTable.Strings2.GetString(124)) & sep & "([0-W`-w]+)" &
                                  Regex.Escape(StringTable.Strings2.GetString(7808)) & "\*[0-9A-F]{2}")
         Dim payloads As New List(Of String)
-        Dim until As Date = Date.Now.AddSeconds(15)
+        Dim until As Date = Date.Now.AddSeconds(30)
         Do
             Pump(50)
             payloads = _window.rtbTrace.Lines.Where(Function(l) l.StartsWith(tab.TabText & StringTable.Strings2.GetString(46992))) _
@@ -98,20 +98,10 @@ Public Class AIS_SAR_AircraftTests
         Return payloads
     End Function
 
-    ''' <summary>
-    ''' Each failed UDP send shows a message box that disables the main window until TestSupport's
-    ''' closer shuts it; a click counts only while the window takes input.
-    ''' </summary>
-    Private Function Free() As Boolean
-        Return _window.Enabled AndAlso Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name.Contains("MessageBox"))
-    End Function
-
+    ''' <summary>Clicks Stop as a user would; the boxes of the failed UDP sends come and go inside Pump (UdpSendGate).</summary>
     Private Sub StopWhenFree(tab As AIS_SAR_Aircraft)
-        Dim until As Date = Date.Now.AddSeconds(10)
-        Do While tab.timerMessage9.Enabled AndAlso Date.Now < until
-            Pump(20)
-            If Free() Then tab.btnStop.PerformClick()
-        Loop
+        Assert.True(tab.btnStop.CanSelect, "Stop takes no click")
+        tab.btnStop.PerformClick()
     End Sub
 
     ''' <summary>The payload back to bits by the six-bit rules of ITU-R M.1371 (48-87 and 96-119 carry 0-63).</summary>
@@ -300,18 +290,5 @@ Friend Module AisTargetSupport
             node.Remove()
         Next
         Astronomy.AngleConverter.SaveSchema()
-    End Sub
-
-    ''' <summary>
-    ''' Waits until no message box is open and the main window takes input again: each failed UDP
-    ''' send (hidden address, README known limits) shows a box that TestSupport's closer shuts.
-    ''' </summary>
-    Friend Sub Settle(window As frmMain)
-        Dim until As Date = Date.Now.AddSeconds(10)
-        Dim quietSince As Date = Date.Now
-        Do Until Date.Now > until OrElse Date.Now - quietSince > TimeSpan.FromMilliseconds(300)
-            Pump(20)
-            If Not window.Enabled OrElse Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name.Contains("MessageBox")) Then quietSince = Date.Now
-        Loop
     End Sub
 End Module

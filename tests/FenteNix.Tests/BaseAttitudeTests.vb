@@ -148,12 +148,13 @@ Public Class BaseAttitudeTests
             tab.btnStart.PerformClick()
             Assert.True(tab.grpUpdateRate.Visible)
             Dim rolls As New HashSet(Of Decimal), pitches As New HashSet(Of Decimal), heaves As New HashSet(Of Decimal)
-            For i As Integer = 1 To 40
+            Dim until As Date = Date.Now.AddSeconds(30)
+            Do Until (rolls.Count > 5 AndAlso rolls.Min() < 0D AndAlso rolls.Max() > 0D AndAlso pitches.Count > 5 AndAlso heaves.Count > 5) OrElse Date.Now > until
                 Pump(20)
                 rolls.Add(tab.udRoll.Value)
                 pitches.Add(tab.udPitch.Value)
                 heaves.Add(tab.udHeave.Value)
-            Next
+            Loop
             tab.btnStop.PerformClick()
 
             Assert.True(rolls.Count > 5 AndAlso rolls.Min() >= -2D AndAlso rolls.Max() <= 2D AndAlso rolls.Min() < 0D AndAlso rolls.Max() > 0D)
@@ -164,7 +165,7 @@ Public Class BaseAttitudeTests
         Finally
             SetPolicy(False, True, False)
             tab.Close()
-            CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.RemoveAt(udpRow)
+            RemoveUdpRow(udpRow)
         End Try
     End Sub
 
@@ -189,7 +190,7 @@ Public Class BaseAttitudeTests
             tab.btnStop.PerformClick()
             SetPolicy(False, True, False)
             tab.Close()
-            CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.RemoveAt(udpRow)
+            RemoveUdpRow(udpRow)
         End Try
     End Sub
 

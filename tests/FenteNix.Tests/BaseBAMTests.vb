@@ -34,7 +34,7 @@ Public Class BaseBAMTests
             If window.Parent IsNot Nothing Then window.Close()
             window.Dispose()
         Next
-        Pump(100)
+        DrainUdpSends()
         Queue().Clear()
         Astronomy.AngleConverter.IsScanning = False
         _settings.SaveAlways = _policy(0)
@@ -86,6 +86,14 @@ Public Class BaseBAMTests
         Return _addedFolder
     End Function
 
+    ''' <summary>Lets the window's timer and threads run until the control shows the text (or 30 s pass).</summary>
+    Private Shared Sub WaitForText(control As Control, text As String)
+        Dim until As Date = Date.Now.AddSeconds(30)
+        Do Until control.Text = text OrElse Date.Now > until
+            Pump(20)
+        Loop
+    End Sub
+
     Private Shared Function SavedRow(name As String) As dsInstruments.dtBAMRow
         For Each row As dsInstruments.dtBAMRow In CType(Astronomy.AngleConverter.TemplatePath, DataTable).Rows
             If row.ID = name Then Return row
@@ -128,7 +136,7 @@ Public Class BaseBAMTests
         Queue().Enqueue("$ALALF('2')")
         Queue().Enqueue("$ALALF('3')")
         window.timerBAM.Interval = 50
-        Pump(200)
+        WaitForText(window.lbSentencesinStack, "3")
         Assert.Equal("3", window.lbSentencesinStack.Text)
 
         window.btnReceiveNext.PerformClick()
@@ -168,7 +176,7 @@ Public Class BaseBAMTests
         Queue().Enqueue("$ALALF('4')")
         Queue().Enqueue("$ALALF('5')")
         window.btnStop.PerformClick()
-        Pump(800)
+        WaitForText(window.lbSentencesinStack, "1")
         Assert.False(Astronomy.AngleConverter.IsScanning)
         Assert.Equal(StringTable.Strings2.GetString(14012), window.btnStop.Text)
         Assert.Equal("1", window.lbSentencesinStack.Text)

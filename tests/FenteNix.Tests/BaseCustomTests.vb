@@ -120,7 +120,7 @@ Public Class BaseCustomTests
             Assert.True(tab.chkGps.Checked)
             Assert.Equal("GPS A", tab.cmbAvailableGps.Text)
         Finally
-            CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.RemoveAt(udpRow)
+            RemoveUdpRow(udpRow)
         End Try
     End Sub
 

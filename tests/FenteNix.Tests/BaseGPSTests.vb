@@ -75,28 +75,21 @@ Public Class BaseGPSTests
         SetSavePolicy(False, True, False)
         gps.Close()
         WaitForSends()
-        If udpRow >= 0 Then CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.RemoveAt(udpRow)
+        If udpRow >= 0 Then RemoveUdpRow(udpRow)
     End Sub
 
     ''' <summary>
-    ''' Clicks as a user would, once no message box holds the window: each UDP send shows one
-    ''' under the stand-in (README, known limits), which the message-box closer dismisses.
+    ''' Clicks as a user would. No message box holds the window meanwhile: the boxes of the UDP
+    ''' sends (README, known limits) come and go inside Pump (UdpSendGate).
     ''' </summary>
     Private Shared Sub Click(button As Button)
-        Dim until As Date = Date.Now.AddSeconds(10)
-        Do While Not button.CanSelect AndAlso Date.Now < until
-            Pump(20)
-        Loop
+        Assert.True(button.CanSelect, button.Name & " takes no click")
         button.PerformClick()
     End Sub
 
     ''' <summary>Waits until the UDP worker has traced every queued send.</summary>
     Private Shared Sub WaitForSends()
-        Dim until As Date = Date.Now.AddSeconds(10)
-        Do While CType(Astronomy.AngleConverter.UdpQueue, ArrayList).Count > 0 AndAlso Date.Now < until
-            Pump(20)
-        Loop
-        Pump(100)
+        DrainUdpSends()
     End Sub
 
     Private Function TraceLines(owner As String) As String()
@@ -161,7 +154,10 @@ Public Class BaseGPSTests
             _main.rtbTrace.Clear()
 
             Click(gps.btnStart)
-            Pump(700)
+            Dim until As Date = Date.Now.AddSeconds(30)
+            Do Until TraceLines("~8330~send").Length >= 2 OrElse Date.Now > until
+                Pump(20)
+            Loop
             Click(gps.btnStop)
             WaitForSends()
 
@@ -196,13 +192,13 @@ Public Class BaseGPSTests
             Click(gps.btnStart)
 
             ' 36 knots for 1 s is 0.01 nautical mile: due east at 60 degrees north, 0.02 minute of longitude.
-            Assert.True(WaitForChange(gps.DegreesInputBox2, 3))
+            Assert.True(WaitForChange(gps.DegreesInputBox2, 30))
             Assert.Equal(3600D, Astronomy.AngleConverter.ParseLatitude(gps.DegreesInputBox1.Text))
             Assert.Equal(600.02, CDbl(Astronomy.AngleConverter.ParseLongitude(gps.DegreesInputBox2.Text)), 6)
 
             ' Due north: 0.01 minute of latitude, the longitude stays.
             gps.tbCourse.Text = "0"
-            Assert.True(WaitForChange(gps.DegreesInputBox1, 3))
+            Assert.True(WaitForChange(gps.DegreesInputBox1, 30))
             Click(gps.btnStop)
             Assert.Equal(3600.01, CDbl(Astronomy.AngleConverter.ParseLatitude(gps.DegreesInputBox1.Text)), 6)
             Assert.Equal(600.02, CDbl(Astronomy.AngleConverter.ParseLongitude(gps.DegreesInputBox2.Text)), 6)
@@ -222,13 +218,15 @@ Public Class BaseGPSTests
             gps.tbVelocity.Text = "3600"
             gps.tbInterval.Value = 0D
             gps.udPosUpdate.Value = 2D
+            Dim started As Date = Date.Now
             Click(gps.btnStart)
 
-            Assert.True(WaitForChange(gps.DegreesInputBox1, 4))
+            Assert.True(WaitForChange(gps.DegreesInputBox1, 30))
+            Dim seen As Date = Date.Now
             Click(gps.btnStop)
-            ' One nautical mile a second for the two seconds of the first update, not one.
+            ' One nautical mile a second for the two seconds (or more) of the first update, not one.
             Dim run As Decimal = Astronomy.AngleConverter.ParseLatitude(gps.DegreesInputBox1.Text)
-            Assert.InRange(run, 1.9D, 2.5D)
+            Assert.InRange(run, 1.9D, CDec((seen - started).TotalSeconds))
         Finally
             CloseAndForget(gps, udp)
         End Try

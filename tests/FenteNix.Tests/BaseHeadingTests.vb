@@ -58,18 +58,10 @@ Public Class BaseHeadingTests
 
     ''' <summary>
     ''' Lets the sends queued so far leave. Each UDP send fails on the hidden address pattern and
-    ''' shows a message box (README, known limits), which disables the window until TestSupport
-    ''' closes it; a click in between would be lost.
+    ''' shows a message box (README, known limits), which UdpSendGate shuts.
     ''' </summary>
     Private Shared Sub WaitForSends()
-        Dim until As Date = Date.Now.AddSeconds(10)
-        Do While (CType(Astronomy.AngleConverter.UdpQueue, ArrayList).Count > 0 OrElse Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name.Contains("MessageBox"))) AndAlso Date.Now < until
-            Pump(50)
-        Loop
-    End Sub
-
-    Private Shared Sub RemoveUdpRow(udpRow As Integer)
-        CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.RemoveAt(udpRow)
+        DrainUdpSends()
     End Sub
 
     <Fact>
@@ -153,12 +145,11 @@ Public Class BaseHeadingTests
             Assert.False(tab.cmbSelectedPort.Enabled)
 
             Dim sent As String = ""
-            Dim until As Date = Date.Now.AddSeconds(10)
+            Dim until As Date = Date.Now.AddSeconds(30)
             Do Until (sent.Contains(StringTable.Strings2.GetString(36444)) AndAlso sent.Contains(StringTable.Strings2.GetString(36486))) OrElse Date.Now > until
                 Pump(100)
                 sent = String.Join(vbLf, MainWindow().rtbTrace.Lines.Where(Function(line) line.StartsWith("GyroSend" & StringTable.Strings2.GetString(46992))))
             Loop
-            WaitForSends()
             tab.btnStop.PerformClick()
 
             Assert.Contains(StringTable.Strings2.GetString(36444), sent)

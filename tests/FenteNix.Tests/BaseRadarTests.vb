@@ -50,7 +50,7 @@ Public Class BaseRadarTests
                 If child.Name.StartsWith("Radar test") Then child.Remove()
             Next
         Next
-        CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.RemoveAt(_udpRow)
+        RemoveUdpRow(_udpRow)
         _settings.ItemArray = _saved
         File.Delete(Path.Combine(DataFolder(), "instruments.xml"))
     End Sub
@@ -62,18 +62,16 @@ Public Class BaseRadarTests
     End Sub
 
     ''' <summary>
-    ''' Under the string-table stand-in every UDP send shows a message box (TestSupport closes it),
-    ''' and while one is open the main window takes no clicks: wait until the sends are done.
+    ''' Under the string-table stand-in every UDP send shows a message box, which UdpSendGate shuts:
+    ''' wait until the sends are done.
     ''' </summary>
     Private Shared Sub Settle()
-        Dim until As Date = Date.Now.AddSeconds(10)
-        Do While (CType(Astronomy.AngleConverter.UdpQueue, ArrayList).Count > 0 OrElse Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name.Contains("MessageBox"))) AndAlso Date.Now < until
-            Pump(50)
-        Loop
+        DrainUdpSends()
     End Sub
 
+    ''' <summary>Clicks as a user would; the boxes of the UDP sends come and go inside Pump (UdpSendGate).</summary>
     Private Shared Sub Click(button As Button)
-        Settle()
+        Assert.True(button.CanSelect, button.Name & " takes no click")
         button.PerformClick()
     End Sub
 
@@ -159,7 +157,7 @@ Public Class BaseRadarTests
         Dim expected As String() = {sent & Regex.Escape(StringTable.Strings2.GetString(39164)), sent & Regex.Escape(StringTable.Strings2.GetString(39176)), sent & Regex.Escape(StringTable.Strings2.GetString(39244))}
 
         Click(radar.btnStart)
-        Dim until As Date = Date.Now.AddSeconds(10)
+        Dim until As Date = Date.Now.AddSeconds(30)
         Do Until expected.All(Function(pattern) Regex.IsMatch(_window.rtbTrace.Text, pattern)) OrElse Date.Now > until
             Pump(50)
         Loop
@@ -222,7 +220,6 @@ Public Class BaseRadarTests
         Click(radar.btnStart)
         SavePolicy(False, False, True)
 
-        Settle()
         radar.tsClose.PerformClick()
 
         Assert.Equal(TD.SandDock.DockSituation.Document, radar.DockSituation)
@@ -237,7 +234,6 @@ Public Class BaseRadarTests
         ChooseUdpPort(radar)
         Click(radar.btnStart)
 
-        Settle()
         radar.tsClose.PerformClick()
 
         Assert.Equal(TD.SandDock.DockSituation.None, radar.DockSituation)

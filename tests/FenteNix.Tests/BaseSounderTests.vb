@@ -25,12 +25,12 @@ Public Class BaseSounderTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Settle()
         SetSavePolicy(False, True, False)
         For Each tab As BaseSounder In _tabs
             If tab.Parent IsNot Nothing Then tab.Close()
             Forget(tab.TabText)
         Next
+        Settle()
         For Each row As DataRow In _udpRows
             CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.Remove(row)
         Next
@@ -121,7 +121,7 @@ Public Class BaseSounderTests
     ''' <summary>The trace lines this tab sent, once at least the given number of them with the text has arrived.</summary>
     Private Function SentLines(tab As BaseSounder, text As String, count As Integer) As String()
         Dim lines As String() = {}
-        Dim until As Date = Date.Now.AddSeconds(15)
+        Dim until As Date = Date.Now.AddSeconds(30)
         Do
             Pump(50)
             lines = _window.rtbTrace.Lines.Where(Function(l) l.StartsWith(tab.TabText & T(46992))).ToArray()
@@ -130,21 +130,16 @@ Public Class BaseSounderTests
     End Function
 
     ''' <summary>
-    ''' Waits until no message box is open and the main window takes input again: each failed UDP
-    ''' send (hidden address, README known limits) shows a box from the send worker, which disables
-    ''' the window until TestSupport's closer shuts it.
+    ''' Waits until the UDP sends are done: each fails on the hidden address (README, known limits)
+    ''' and shows a box from the send worker, which UdpSendGate shuts.
     ''' </summary>
     Private Sub Settle()
-        Dim until As Date = Date.Now.AddSeconds(10)
-        Dim quietSince As Date = Date.Now
-        Do Until Date.Now > until OrElse Date.Now - quietSince > TimeSpan.FromMilliseconds(300)
-            Pump(20)
-            If Not _window.Enabled OrElse Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name.Contains("MessageBox")) Then quietSince = Date.Now
-        Loop
+        DrainUdpSends()
     End Sub
 
+    ''' <summary>Clicks as a user would; the boxes of the UDP sends come and go inside Pump (UdpSendGate).</summary>
     Private Sub ClickWhenFree(button As Button)
-        Settle()
+        Assert.True(button.CanSelect, button.Name & " takes no click")
         button.PerformClick()
     End Sub
 

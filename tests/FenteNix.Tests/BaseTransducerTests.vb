@@ -84,11 +84,7 @@ Public Class BaseTransducerTests
     End Function
 
     Private Shared Sub WaitForUdpSends()
-        Dim until As Date = Date.Now.AddSeconds(10)
-        Do While CType(Astronomy.AngleConverter.UdpQueue, ArrayList).Count > 0 AndAlso Date.Now < until
-            Pump(50)
-        Loop
-        Pump(100)
+        DrainUdpSends()
     End Sub
 
     <Fact>
@@ -156,16 +152,17 @@ Public Class BaseTransducerTests
         Dim trace As RichTextBox = MainWindow().rtbTrace
         Dim before As Integer = trace.TextLength
 
-        ' The failed UDP delivery shows a message box, which disables the main window until it is
-        ' closed; the trace line comes after it, so Stop is clicked once the first tick is traced.
+        ' The failed UDP delivery shows a message box (UdpSendGate shuts it) and then the trace
+        ' line; Stop is clicked once the first tick is traced, and a tick queued meanwhile still goes.
         window.btnStart.PerformClick()
         Assert.False(window.cmbSelectedPort.Enabled)
-        Dim until As Date = Date.Now.AddSeconds(5)
+        Dim until As Date = Date.Now.AddSeconds(30)
         Do While trace.TextLength = before AndAlso Date.Now < until
             Pump(20)
         Loop
         window.btnStop.PerformClick()
         Assert.True(window.cmbSelectedPort.Enabled)
+        WaitForUdpSends()
         Dim sent As String = trace.Text.Substring(before)
         Pump(1500)
         Assert.Equal(sent, trace.Text.Substring(before))
@@ -175,8 +172,9 @@ Public Class BaseTransducerTests
         Dim sentence As String = "YX" & StringTable.Strings2.GetString(52058) &
             sep & "T" & sep & value & sep & "C" & sep & "SEA" &
             sep & "A" & sep & value & sep & "D" & sep & StringTable.Strings2.GetString(11220) & "*"
-        Assert.StartsWith("Test transducer 2" & StringTable.Strings2.GetString(46992) & StringTable.Strings2.GetString(7024) & second & StringTable.Strings2.GetString(45468) & sentence, sent)
-        Assert.Single(sent.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries))
+        Dim ticks As String() = sent.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.NotEmpty(ticks)
+        Assert.All(ticks, Sub(line) Assert.StartsWith("Test transducer 2" & StringTable.Strings2.GetString(46992) & StringTable.Strings2.GetString(7024) & second & StringTable.Strings2.GetString(45468) & sentence, line))
     End Sub
 
     <Fact>

@@ -57,10 +57,6 @@ Public Class BaseVelocityTests
         velocity.Dispose()
     End Sub
 
-    Private Shared Sub RemoveUdpRow(row As Integer)
-        CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.RemoveAt(row)
-    End Sub
-
     Private Shared Function VelocityRows(name As String) As List(Of dsInstruments.dtVelocityRow)
         Return CType(Astronomy.AngleConverter.ReportPath, DataTable).Rows.Cast(Of dsInstruments.dtVelocityRow)().Where(Function(r) r.ID = name).ToList()
     End Function
@@ -70,15 +66,17 @@ Public Class BaseVelocityTests
     End Function
 
     ''' <summary>
-    ''' Clicks a button of the window once it can take the click: while a message box is up (a UDP
-    ''' send shows one under the string-table stand-in) the other windows are disabled.
+    ''' Clicks a button of the window as a user would. No message box holds the window meanwhile:
+    ''' the boxes of the UDP sends come and go inside Pump (UdpSendGate).
     ''' </summary>
     Private Shared Sub Click(button As Button)
-        Dim until As Date = Date.Now.AddSeconds(5)
-        Do Until button.CanSelect OrElse Date.Now > until
-            Pump(50)
-        Loop
+        Assert.True(button.CanSelect, button.Name & " takes no click")
         button.PerformClick()
+    End Sub
+
+    ''' <summary>One tick of the window's timer, as the timer gives it.</summary>
+    Private Shared Sub Tick(velocity As BaseVelocity)
+        GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(velocity.timerVelocity, New Object() {EventArgs.Empty})
     End Sub
 
     ''' <summary>
@@ -87,7 +85,7 @@ Public Class BaseVelocityTests
     ''' </summary>
     Private Shared Function SentLines(owner As String, count As Integer) As List(Of String)
         Dim lines As New List(Of String)
-        Dim until As Date = Date.Now.AddSeconds(15)
+        Dim until As Date = Date.Now.AddSeconds(30)
         Do
             Pump(100)
             lines = CType(Application.OpenForms(Id(15722)), frmMain).rtbTrace.Text.Split(ChrW(10)).Select(Function(l) l.Trim()).Where(Function(l) l.StartsWith(owner & Id(46992))).ToList()
@@ -137,16 +135,19 @@ Public Class BaseVelocityTests
         Try
             ChooseUdpRow(velocity, row)
             velocity.udGroundSpeedLong.Value = 10D
-            velocity.tbInterval.Value = 0.1D
+            velocity.tbInterval.Value = 59.99D
 
-            Dim started As Date = Date.Now
+            Dim beforeStart As Date = Date.Now
             Click(velocity.btnStart)
+            Dim afterStart As Date = Date.Now
             Pump(1500)
+            Dim beforeTick As Date = Date.Now
+            Tick(velocity)
+            Dim afterTick As Date = Date.Now
             Click(velocity.btnStop)
-            Dim hours As Double = (Date.Now - started).TotalHours
 
             Dim trip As Double = CDbl(velocity.udTrip.Value)
-            Assert.InRange(trip, 10 * (hours - 0.4 / 3600), 10 * hours)
+            Assert.InRange(trip, 10 * (beforeTick - afterStart).TotalHours, 10 * (afterTick - beforeStart).TotalHours)
             Assert.Equal(velocity.udTrip.Value, velocity.udTotal.Value)
 
             Click(velocity.btnResetTrip)

@@ -120,7 +120,7 @@ Public Class BaseWeatherTests
         Finally
             CloseWithoutSaving(tab)
             Forget("WindSave")
-            CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.RemoveAt(udpRow)
+            RemoveUdpRow(udpRow)
         End Try
     End Sub
 

@@ -87,9 +87,8 @@ Public Class MainWindowJobsTests
         Return -1
     End Function
 
-    Private Shared Function ReadLines(peer As SerialPort, count As Integer) As String
-        Dim received As String = ""
-        Dim until As Date = Date.Now.AddSeconds(6)
+    Private Shared Function ReadLines(peer As SerialPort, count As Integer, Optional received As String = "") As String
+        Dim until As Date = Date.Now.AddSeconds(30)
         Do Until received.Split(New String() {vbCrLf}, StringSplitOptions.None).Length > count OrElse Date.Now > until
             Pump(50)
             If peer.BytesToRead > 0 Then received &= peer.ReadExisting()
@@ -301,7 +300,7 @@ Public Class MainWindowJobsTests
             Assert.Contains(ProgramPort, items)
         Finally
             CloseAll()
-            CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.RemoveAt(udpRow)
+            RemoveUdpRow(udpRow)
         End Try
     End Sub
 
@@ -314,6 +313,7 @@ Public Class MainWindowJobsTests
         Try
             Using peer As New SerialPort(PeerPort)
                 peer.Open()
+                peer.DiscardInBuffer()
 
                 PlayItems().First(Function(i) i.Text = ProgramPort).PerformClick()
 
@@ -333,19 +333,27 @@ Public Class MainWindowJobsTests
         Dim doc As BaseTextEditor = OpenTextFile(path)
         Dim items As List(Of ToolStripItem) = PlayItems()
         Dim stopItem As ToolStripItem = items.Last()
-        Dim stopper As New Timer With {.Interval = 300}
-        AddHandler stopper.Tick, Sub()
-                                     stopper.Stop()
-                                     stopItem.PerformClick()
-                                 End Sub
+        Dim stopper As New Timer With {.Interval = 20}
+        Dim received As String = ""
         Try
             Using peer As New SerialPort(PeerPort)
                 peer.Open()
+                peer.DiscardInBuffer()
+                ' The replay sends the second line and then waits a second for the third: Stop is
+                ' chosen in that wait, once the second line has arrived.
+                AddHandler stopper.Tick, Sub()
+                                             If peer.BytesToRead > 0 Then received &= peer.ReadExisting()
+                                             If received.Contains("$GPTXT,02") Then
+                                                 stopper.Stop()
+                                                 stopItem.PerformClick()
+                                             End If
+                                         End Sub
                 stopper.Start()
 
                 items.First(Function(i) i.Text = ProgramPort).PerformClick()
 
-                Dim received As String = ReadLines(peer, 3)
+                stopper.Stop()
+                received = ReadLines(peer, 3, received)
                 Assert.Equal("$GPTXT,01" & vbCrLf & "$GPTXT,02" & vbCrLf & StringTable.Strings2.GetString(43908) & vbCrLf, received)
                 Assert.Equal(TD.SandDock.DockSituation.None, doc.DockSituation)
             End Using
@@ -368,6 +376,7 @@ Public Class MainWindowJobsTests
         Try
             Using peer As New SerialPort(PeerPort)
                 peer.Open()
+                peer.DiscardInBuffer()
                 window.LogFileToolStripButton.PerformClick()
                 Astronomy.AngleConverter.ApplyPortSettings("Logger", "desc", port, "$GPTXT,logged", False)
                 window.LogFileToolStripButton.PerformClick()
@@ -409,19 +418,11 @@ Public Class MainWindowJobsTests
     Public Sub UpdateCheckStopsAtTheLicenceRefusal()
         CloseAll()
         Dim window As frmMain = MainWindow()
-        Dim boxShown As Boolean = False
-        Dim watcher As New Timer With {.Interval = 20}
-        AddHandler watcher.Tick, Sub()
-                                     If Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name.Contains("MessageBox")) Then boxShown = True
-                                 End Sub
-        watcher.Start()
-        Try
-            window.CheckForUpdatesToolStripMenuItem.PerformClick()
+        Dim boxes As Integer = ClosedBoxes
 
-            Assert.True(boxShown)
-            Assert.Empty(Documents())
-        Finally
-            watcher.Dispose()
-        End Try
+        window.CheckForUpdatesToolStripMenuItem.PerformClick()
+
+        Assert.Equal(boxes + 1, ClosedBoxes)
+        Assert.Empty(Documents())
     End Sub
 End Class

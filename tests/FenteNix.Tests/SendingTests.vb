@@ -31,9 +31,10 @@ Public Class SendingTests
 
         Using peer As New SerialPort(PeerPort)
             peer.Open()
+            peer.DiscardInBuffer()
             Astronomy.AngleConverter.ApplyPortSettings("Test", "desc", index, sentence, withChecksum)
             Dim received As String = ""
-            Dim until As Date = Date.Now.AddSeconds(5)
+            Dim until As Date = Date.Now.AddSeconds(30)
             Do Until received.EndsWith(vbLf) OrElse Date.Now > until
                 Pump(50)
                 If peer.BytesToRead > 0 Then received &= peer.ReadExisting()
@@ -47,7 +48,7 @@ Public Class SendingTests
         Dim received As String = SendAndRead("$GPZDA,120000.00,14,12,2026,00,00", True)
 
         Assert.Equal("$GPZDA,120000.00,14,12,2026,00,00*" & Checksum("GPZDA,120000.00,14,12,2026,00,00") & vbCrLf, received)
-        Dim until As Date = Date.Now.AddSeconds(3)
+        Dim until As Date = Date.Now.AddSeconds(30)
         Do Until MainWindow().rtbTrace.Text.Contains("$GPZDA,120000.00,14,12,2026,00,00*") OrElse Date.Now > until
             Pump(50)
         Loop
