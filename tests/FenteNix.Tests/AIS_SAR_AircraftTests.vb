@@ -98,12 +98,6 @@ Public Class AIS_SAR_AircraftTests
         Return payloads
     End Function
 
-    ''' <summary>Clicks Stop as a user would; the boxes of the failed UDP sends come and go inside Pump (UdpSendGate).</summary>
-    Private Sub StopWhenFree(tab As AIS_SAR_Aircraft)
-        Assert.True(tab.btnStop.CanSelect, "Stop takes no click")
-        tab.btnStop.PerformClick()
-    End Sub
-
     ''' <summary>The payload back to bits by the six-bit rules of ITU-R M.1371 (48-87 and 96-119 carry 0-63).</summary>
     Private Shared Function Bits(payload As String) As String
         Dim result As New Text.StringBuilder()
@@ -181,7 +175,7 @@ Public Class AIS_SAR_AircraftTests
         Assert.True(tab.timerMessage9.Enabled)
         Assert.False(tab.cmbSelectedPort.Enabled)
         Dim payloads As List(Of String) = SentPayloads(tab, 2)
-        StopWhenFree(tab)
+        Click(tab.btnStop)
 
         Assert.False(tab.timerMessage9.Enabled)
         Assert.True(tab.btnStart.Enabled)

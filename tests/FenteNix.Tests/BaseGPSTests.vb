@@ -74,22 +74,8 @@ Public Class BaseGPSTests
     Private Sub CloseAndForget(gps As BaseGPS, udpRow As Integer)
         SetSavePolicy(False, True, False)
         gps.Close()
-        WaitForSends()
-        If udpRow >= 0 Then RemoveUdpRow(udpRow)
-    End Sub
-
-    ''' <summary>
-    ''' Clicks as a user would. No message box holds the window meanwhile: the boxes of the UDP
-    ''' sends (README, known limits) come and go inside Pump (UdpSendGate).
-    ''' </summary>
-    Private Shared Sub Click(button As Button)
-        Assert.True(button.CanSelect, button.Name & " takes no click")
-        button.PerformClick()
-    End Sub
-
-    ''' <summary>Waits until the UDP worker has traced every queued send.</summary>
-    Private Shared Sub WaitForSends()
         DrainUdpSends()
+        If udpRow >= 0 Then RemoveUdpRow(udpRow)
     End Sub
 
     Private Function TraceLines(owner As String) As String()
@@ -159,7 +145,7 @@ Public Class BaseGPSTests
                 Pump(20)
             Loop
             Click(gps.btnStop)
-            WaitForSends()
+            DrainUdpSends()
 
             Dim sent As String() = TraceLines("~8330~send")
             Dim talker As String = StringTable.Strings2.GetString(45468) & "PQ"
@@ -246,7 +232,7 @@ Public Class BaseGPSTests
 
             Click(gps.btnStart)
             Click(gps.btnStop)
-            WaitForSends()
+            DrainUdpSends()
 
             Dim separator As String = StringTable.Strings2.GetString(7012)
             Dim zda As String = Assert.Single(TraceLines("~8330~zda"))

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' Issue #8: the heading window BaseHeading, opened as the main window's palette button opens it,
@@ -53,15 +52,7 @@ Public Class BaseHeadingTests
 
     ''' <summary>One tick of the sending timer, as the timer raises it.</summary>
     Private Shared Sub Tick(tab As BaseHeading)
-        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tab.timerHeading, New Object() {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>
-    ''' Lets the sends queued so far leave. Each UDP send fails on the hidden address pattern and
-    ''' shows a message box (README, known limits), which UdpSendGate shuts.
-    ''' </summary>
-    Private Shared Sub WaitForSends()
-        DrainUdpSends()
+        FireTick(tab.timerHeading)
     End Sub
 
     <Fact>
@@ -159,7 +150,7 @@ Public Class BaseHeadingTests
             Assert.True(tab.btnStart.Enabled)
             Assert.True(tab.cmbSelectedPort.Enabled)
         Finally
-            WaitForSends()
+            DrainUdpSends()
             CloseWithoutSaving(tab)
             RemoveUdpRow(udpRow)
         End Try

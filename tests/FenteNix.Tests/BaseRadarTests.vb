@@ -31,7 +31,7 @@ Public Class BaseRadarTests
         _settings.NauticalMiles = "True"
         SavePolicy(False, True, False)
         _udpRow = AddUdpRow(47600)
-        Settle()
+        DrainUdpSends()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -40,7 +40,7 @@ Public Class BaseRadarTests
             If radar.DockSituation <> TD.SandDock.DockSituation.None Then radar.Close()
             radar.Dispose()
         Next
-        Settle()
+        DrainUdpSends()
         Dim radars As DataTable = CType(Astronomy.AngleConverter.InstrumentCachePath, DataTable)
         For Each row As dsInstruments.dtRadarRow In radars.Rows.Cast(Of dsInstruments.dtRadarRow)().ToArray()
             If row.RadarId.StartsWith("Radar test") Then radars.Rows.Remove(row)
@@ -59,20 +59,6 @@ Public Class BaseRadarTests
         _settings.SaveAlways = CStr(always)
         _settings.SaveNever = CStr(never)
         _settings.SaveAsk = CStr(ask)
-    End Sub
-
-    ''' <summary>
-    ''' Under the string-table stand-in every UDP send shows a message box, which UdpSendGate shuts:
-    ''' wait until the sends are done.
-    ''' </summary>
-    Private Shared Sub Settle()
-        DrainUdpSends()
-    End Sub
-
-    ''' <summary>Clicks as a user would; the boxes of the UDP sends come and go inside Pump (UdpSendGate).</summary>
-    Private Shared Sub Click(button As Button)
-        Assert.True(button.CanSelect, button.Name & " takes no click")
-        button.PerformClick()
     End Sub
 
     ''' <summary>As frmMain.OpenRadarInstrument does once the name is chosen.</summary>
@@ -121,7 +107,7 @@ Public Class BaseRadarTests
         ChooseUdpPort(radar)
         SavePolicy(True, False, False)
 
-        Settle()
+        DrainUdpSends()
         radar.tsClose.PerformClick()
 
         Assert.Equal(TD.SandDock.DockSituation.None, radar.DockSituation)

@@ -30,7 +30,7 @@ Public Class BaseSounderTests
             If tab.Parent IsNot Nothing Then tab.Close()
             Forget(tab.TabText)
         Next
-        Settle()
+        DrainUdpSends()
         For Each row As DataRow In _udpRows
             CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.Remove(row)
         Next
@@ -129,20 +129,6 @@ Public Class BaseSounderTests
         Return lines
     End Function
 
-    ''' <summary>
-    ''' Waits until the UDP sends are done: each fails on the hidden address (README, known limits)
-    ''' and shows a box from the send worker, which UdpSendGate shuts.
-    ''' </summary>
-    Private Sub Settle()
-        DrainUdpSends()
-    End Sub
-
-    ''' <summary>Clicks as a user would; the boxes of the UDP sends come and go inside Pump (UdpSendGate).</summary>
-    Private Sub ClickWhenFree(button As Button)
-        Assert.True(button.CanSelect, button.Name & " takes no click")
-        button.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub StartSendsTheTickedSentencesInTheChosenUnitEachTickAndStopEndsThem()
         Dim udp As Integer = NewUdpRow()
@@ -170,7 +156,7 @@ Public Class BaseSounderTests
         Assert.False(tab.cmbSelectedPort.Enabled)
         Dim dbt As String = DepthSentence("$XS", 40360, 10)
         Dim lines As String() = SentLines(tab, dbt, 2)
-        ClickWhenFree(tab.btnStop)
+        Click(tab.btnStop)
 
         Assert.False(tab.timerSounder.Enabled)
         Assert.True(tab.btnStart.Enabled)
@@ -200,7 +186,7 @@ Public Class BaseSounderTests
         tab.optToKeel.Checked = True
         tab.btnStart.PerformClick()
         Dim lines As String() = SentLines(tab, "$XO", 2)
-        ClickWhenFree(tab.btnStop)
+        Click(tab.btnStop)
         Assert.Contains(lines, Function(l) l.Contains(DepthSentence("$XO", 40402, 8)))
         Assert.Contains(lines, Function(l) l.Contains(DepthSentence("$XO", 40414, 10)))
 

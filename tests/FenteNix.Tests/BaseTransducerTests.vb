@@ -32,7 +32,7 @@ Public Class BaseTransducerTests
             If window.Parent IsNot Nothing Then window.Close()
             window.Dispose()
         Next
-        WaitForUdpSends()
+        DrainUdpSends()
         _settings.SaveAlways = _policy(0)
         _settings.SaveNever = _policy(1)
         _settings.SaveAsk = _policy(2)
@@ -82,10 +82,6 @@ Public Class BaseTransducerTests
     Private Shared Function UdpEntry(udpRow As Integer) As Integer
         Return Astronomy.AngleConverter.PendingPorts.Count + udpRow
     End Function
-
-    Private Shared Sub WaitForUdpSends()
-        DrainUdpSends()
-    End Sub
 
     <Fact>
     Public Sub SavedOnCloseAndRestoredOnReopen()
@@ -148,7 +144,7 @@ Public Class BaseTransducerTests
         window.strP.Text = "YX"
         window.tbInterval.Value = 1D
         window.cmbSelectedPort.SelectedIndex = UdpEntry(second)
-        WaitForUdpSends()
+        DrainUdpSends()
         Dim trace As RichTextBox = MainWindow().rtbTrace
         Dim before As Integer = trace.TextLength
 
@@ -162,7 +158,7 @@ Public Class BaseTransducerTests
         Loop
         window.btnStop.PerformClick()
         Assert.True(window.cmbSelectedPort.Enabled)
-        WaitForUdpSends()
+        DrainUdpSends()
         Dim sent As String = trace.Text.Substring(before)
         Pump(1500)
         Assert.Equal(sent, trace.Text.Substring(before))

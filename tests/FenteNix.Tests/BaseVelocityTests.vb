@@ -66,20 +66,6 @@ Public Class BaseVelocityTests
     End Function
 
     ''' <summary>
-    ''' Clicks a button of the window as a user would. No message box holds the window meanwhile:
-    ''' the boxes of the UDP sends come and go inside Pump (UdpSendGate).
-    ''' </summary>
-    Private Shared Sub Click(button As Button)
-        Assert.True(button.CanSelect, button.Name & " takes no click")
-        button.PerformClick()
-    End Sub
-
-    ''' <summary>One tick of the window's timer, as the timer gives it.</summary>
-    Private Shared Sub Tick(velocity As BaseVelocity)
-        GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(velocity.timerVelocity, New Object() {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>
     ''' The trace lines written for sends of this tab (in the main window the send path writes to),
     ''' waiting until count of them are there.
     ''' </summary>
@@ -142,7 +128,7 @@ Public Class BaseVelocityTests
             Dim afterStart As Date = Date.Now
             Pump(1500)
             Dim beforeTick As Date = Date.Now
-            Tick(velocity)
+            FireTick(velocity.timerVelocity)
             Dim afterTick As Date = Date.Now
             Click(velocity.btnStop)
 

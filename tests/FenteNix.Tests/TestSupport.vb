@@ -77,6 +77,20 @@ Friend Module TestSupport
         Loop While Date.Now < until
     End Sub
 
+    ''' <summary>
+    ''' Clicks a button as a user would; it must take the click. No message box holds the window
+    ''' meanwhile: the boxes of the UDP sends come and go inside Pump (UdpSendGate).
+    ''' </summary>
+    Friend Sub Click(button As Button)
+        Assert.True(button.CanSelect, button.Name & " takes no click")
+        button.PerformClick()
+    End Sub
+
+    ''' <summary>One tick of a window's timer, as the timer gives it.</summary>
+    Friend Sub FireTick(timer As Timer)
+        GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(timer, New Object() {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Pumps until every queued UDP send has gone, as a test does before it takes away the row they go to.</summary>
     Friend Sub DrainUdpSends()
         Dim until As Date = Date.Now.AddSeconds(60)
