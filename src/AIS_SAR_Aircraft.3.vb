@@ -54,7 +54,7 @@ Partial Public Class AIS_SAR_Aircraft
             .userid = CUInt(Val(MmsiTextBox.Text))              'MMSI: UInt 30
 
             'altitude 12 ( 4095 m if not available )
-            If CInt(AltitudeTextBox.Text) = 4095 Then
+            If CInt(AltitudeTextBox.Text) = 4095 OrElse CInt(AltitudeTextBox.Text) < 0 Then
                 .altitude = 4095
             ElseIf CInt(AltitudeTextBox.Text) <= 4095 Then
                 .altitude = CUShort(AltitudeTextBox.Text)
