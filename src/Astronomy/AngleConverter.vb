@@ -111,12 +111,10 @@ Partial Module AngleConverter
             ' A ReadTimeout of -1 is SerialPort.InfiniteTimeout, so reads wait until data arrives.
             _CurrentPort.ReadTimeout = -1
 
-            If Not PendingPorts.Contains(_CurrentPort) Then
+            If Not InvokeTarget.ContainsKey(pname) Then
                 PendingPorts.Add(_CurrentPort)
                 Try
                     Dim listeners As ArrayList = New ArrayList
-                    ' Hashtable.Add throws on a port name that is already a key. The catch below
-                    ' swallows that, and AddHandler is then skipped for that port.
                     InvokeTarget.Add(_CurrentPort.PortName, listeners)
                     ' SerialPort raises DataReceived on a worker thread, and only while the port
                     ' is open. Opening is left to other code.
