@@ -122,7 +122,8 @@ Inherits TD.SandDock.UserTabbedDocument
     ''' Only the children of the node passed in are checked. Top-level tree nodes are never removed.
     ''' </summary>
     Private Sub VisitTreeNodes(ByVal e As TreeNode)
-        For Each n As TreeNode In e.Nodes
+        For i As Integer = e.Nodes.Count - 1 To 0 Step -1
+            Dim n As TreeNode = e.Nodes(i)
             ' Only the first space-separated word is compared. For example, "Attitude1 (COM3)"
             ' yields "Attitude1".
             If n.Text.Split(" "c)(0) = Me.Text Then
