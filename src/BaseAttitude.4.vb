@@ -82,6 +82,9 @@ Partial Public Class BaseAttitude
                 ' A False result ends the handler here, skipping the settings display, the rates
                 ' update and the timer.
                 If CallSharedHelper(_listenPort, UdpReceiver) = False Then
+                    btnStop.Enabled = False
+                    btnStart.Enabled = True
+                    My.Forms.MainForm.StatusStrip.Text = ""
                     Exit Sub
                 End If
             End If
@@ -90,6 +93,7 @@ Partial Public Class BaseAttitude
             ' name.
             LoadUdpSettings(cboPort, Nothing)
         Catch ex As Exception
+            ttHelp.Show(ex.Message, cboPort, 5000)
         End Try
 
         UpdateRates(StringTable.Strings2.GetString(6092))
