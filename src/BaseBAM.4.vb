@@ -20,11 +20,10 @@ Partial Public Class BaseBAM
         Next
         Astronomy.AngleConverter.ConvertValue(Me.SelectedPortCombo)
 
-        Me.SelectedPort = Me.SelectedPortCombo.SelectedItem
-
         ' Must run after the combo is filled, because it restores SelectedIndex from the saved
         ' PortIndex.
         BuildInstrumentTree()
+        Me.SelectedPort = Me.SelectedPortCombo.SelectedItem
         Application.DoEvents()
 
         ' The timer ticks once per second.
@@ -89,7 +88,9 @@ Partial Public Class BaseBAM
                 If objBAM.HowManyBAM = Me.HowManyBAM Then
 
                     Me.DescBox.Text = objBAM.Description
-                    Me.SelectedPortCombo.SelectedIndex = objBAM.PortIndex
+                    If objBAM.PortIndex >= -1 AndAlso objBAM.PortIndex < Me.SelectedPortCombo.Items.Count Then
+                        Me.SelectedPortCombo.SelectedIndex = objBAM.PortIndex
+                    End If
                     Me.IntervalBox.Value = objBAM.Interval
                     Me.ChecksumCheckBox.Checked = objBAM.Checksum
 
