@@ -60,7 +60,9 @@ Partial Public Class BaseBAM
             My.Forms.frmMain.ToolStripStatusLabel_status1.Text = ""
         End If
 
-        If Not GetSelectedPortCombo(Me).Text.Contains(StringTable.Strings2.SGC2ycnBcx(7024)) Then
+        If GetSelectedPortCombo(Me).Text = "" Then
+            ' With no port chosen, no receiver is started; the queue is still shown.
+        ElseIf Not GetSelectedPortCombo(Me).Text.Contains(StringTable.Strings2.SGC2ycnBcx(7024)) Then
             InitializeReceiveCOMclient(Me.TabText, _currentPort)
         Else
             _currentPort = 9900 + CInt(GetSelectedPortCombo(Me).Text.Substring(4))
@@ -156,8 +158,10 @@ Partial Public Class BaseBAM
                     receivingUdpClient = New UdpClient(PortLocal)
                 End If
 
-                Me.ThreadReceive = New Thread(New ParameterizedThreadStart(AddressOf cReceiveUDPMessages))
-                ThreadReceive.Start(BAMTabText)
+                If ThreadReceive Is Nothing OrElse Not ThreadReceive.IsAlive OrElse (ThreadReceive.ThreadState And System.Threading.ThreadState.AbortRequested) <> 0 Then
+                    Me.ThreadReceive = New Thread(New ParameterizedThreadStart(AddressOf cReceiveUDPMessages))
+                    ThreadReceive.Start(BAMTabText)
+                End If
 
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -207,9 +211,8 @@ Partial Public Class BaseBAM
     End Sub
 
     Public Sub cNewInitialize()
-        ' ReceiveNext runs on a new thread, and the reference replaces the previous ThreadReceive.
-        ThreadReceive = New Thread(New ParameterizedThreadStart(AddressOf ReceiveNext))
-        ThreadReceive.Start()
+        ' ReceiveNext runs on the control's thread, queued without waiting for it.
+        Me.BeginInvoke(New MethodInvoker(AddressOf ReceiveNext))
     End Sub
 
 #Region "Delegate"
