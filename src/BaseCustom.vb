@@ -69,7 +69,7 @@ Partial Public Class BaseCustom
 
                     ' Custom sentences go to a separate file named after the tab text. Passing
                     ' False overwrites the file instead of appending. Any exception here is
-                    ' swallowed, and RunExternalSequence still runs.
+                    ' shown to the user, and RunExternalSequence still runs.
                     Dim writer As New StreamWriter(GetFullPath(Astronomy.AngleConverter.AppDataDirectory) & StringTable.Strings2.GetString(20918) & GetDockTabText(Me) & StringTable.Strings2.GetString(20946), False)
                     WriteText(writer, GetTextBoxText(GetTbCustomSentences(Me)))
                     CloseWriter(writer)
@@ -77,6 +77,7 @@ Partial Public Class BaseCustom
                 End If
             Next
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
         RunExternalSequence()
@@ -132,7 +133,8 @@ Partial Public Class BaseCustom
     End Sub
 
     Private Sub RemoveTreeNodes(ByVal parentNode As TreeNode)
-        For Each node As TreeNode In GetChildTreeNodes(parentNode)
+        For i As Integer = GetChildTreeNodes(parentNode).Count - 1 To 0 Step -1
+            Dim node As TreeNode = GetChildTreeNodes(parentNode)(i)
             ' Only the first space-separated word of a node's text is compared. A node "X more"
             ' matches tab "X".
             If SplitByChars(GetNodeText(node), New Char() {" "c})(0) = GetDockTabText(Me) Then
