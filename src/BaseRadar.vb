@@ -31,16 +31,14 @@ Partial Public Class BaseRadar
 
         Dim result As DialogResult
 
-        ' Saves without asking.
-        If CBool(GetSaveAlwaysSetting(_settings)) Then
+        ' Saves without asking, unless the user is to be asked.
+        If CBool(GetSaveAlwaysSetting(_settings)) AndAlso Not CBool(GetSaveAskSetting(_settings)) Then
             _closeRequested = True
             StopTimer(ReadRadarState(Me))
             ForwardIntegerMessage(_vesselRowIndex, GetDockTabText(Me))
             LoadRadarRows()
         End If
 
-        ' This check is separate from the save-always one, so with both settings on, the user is
-        ' still asked after the save has run.
         If CBool(GetSaveAskSetting(_settings)) Then
             result = MessageBox.Show(StringTable.Strings2.GetString(6666) & GetDockTabText(Me) & StringTable.Strings2.GetString(6694), StringTable.Strings2.GetString(6700), MessageBoxButtons.YesNoCancel)
             ' Cancel keeps the tab open and exits before the tree step, so the radar is not put
