@@ -32,7 +32,7 @@ Partial Public Class BaseTransducer
             SaveTransducerRows()
         End If
 
-        If CBool(GetSaveNeverFlag(m_generalsettings_row)) Then
+        If Not CBool(GetSaveAlwaysFlag(m_generalsettings_row)) AndAlso Not CBool(GetSaveAskFlag(m_generalsettings_row)) Then
             _isClosing = True
             StopTimer(GetTransducerInfo(Me))
             DispatchSettingValue(_channelIndex, GetDockTabText(Me))
@@ -234,7 +234,7 @@ Partial Public Class BaseTransducer
 
     Private Sub ProcessTreeNodes(ByVal e As TreeNode)
 
-        For Each node As TreeNode In GetTreeNodeChildren(e)
+        For Each node As TreeNode In New System.Collections.ArrayList(CType(GetTreeNodeChildren(e), System.Collections.ICollection))
             ' Matches on the node text up to the first space.
             If SplitText(GetTreeNodeText(node), New Char() {" "c})(0) = GetDockTabText(Me) Then
                 RemoveTreeNode(node)
