@@ -13,9 +13,8 @@ Partial Public Class BaseWeather
     ''' </summary>
     Private Sub ConfirmSaveOnClose(ByVal sender As System.Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
         Dim result As DialogResult
-        ' The save-always option is checked before the ask option. If both are set, the values are
-        ' saved first and the prompt is still shown.
-        If CBool(GetSaveAlwaysOption(_generalSettings)) Then
+        ' With both options set, the ask option wins: nothing is saved or stopped before the prompt.
+        If CBool(GetSaveAlwaysOption(_generalSettings)) AndAlso Not CBool(GetAskSaveOption(_generalSettings)) Then
             _isDirty = True
             StopTimer(InvokeRefresh(Me))
             RelayEvent(_rowIndex, GetDockTabText(Me))
@@ -176,7 +175,9 @@ Partial Public Class BaseWeather
     ''' space equals the tab text. The close handler builds node text that starts with the tab text.
     ''' </summary>
     Private Sub RemoveMatchingNodes(ByVal parentNode As TreeNode)
-        For Each node As TreeNode In parentNode.Nodes
+        Dim childNodes(parentNode.Nodes.Count - 1) As TreeNode
+        parentNode.Nodes.CopyTo(childNodes, 0)
+        For Each node As TreeNode In childNodes
             If node.Text.Split(" "c)(0) = GetDockTabText(Me) Then
                 RemoveTreeNode(node)
             End If
