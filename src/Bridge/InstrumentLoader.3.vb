@@ -50,7 +50,7 @@ Partial Module InstrumentLoader
     End Sub
     Public Sub SaveSchema2()
         ' Replaces the whole file and embeds the schema so LoadInstruments can read it back.
-        AppSettings.WriteXml(AppDataFolder & "\dsInstruments.xml", XmlWriteMode.WriteSchema)
+        DataSetTarget.WriteXml(AppDataFolder & "\dsInstruments.xml", XmlWriteMode.WriteSchema)
     End Sub
 
 #End Region
