@@ -83,7 +83,9 @@ Namespace Global.Bridge
                 AddRow(RowsOf(ReadyText), stateRow)
 
                 ClearTable(DebugText)
-                SetGenericCommValue(CType(NewRowOf(DebugText), FenteNix.dsSettings.dtGenericCommSettingsRow), ColumnNameResources.StringLookup.GetString(43804))
+                Dim debugRow As FenteNix.dsSettings.dtGenericCommSettingsRow = CType(NewRowOf(DebugText), FenteNix.dsSettings.dtGenericCommSettingsRow)
+                SetGenericCommValue(debugRow, ColumnNameResources.StringLookup.GetString(43804))
+                AddRow(RowsOf(DebugText), debugRow)
                 IsVerbose = False
                 Return
             End If
