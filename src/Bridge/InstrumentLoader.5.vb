@@ -176,8 +176,8 @@ Partial Module InstrumentLoader
                     ' written.
                     Dim udpSettingsRow As dsSettings.dtUDPsettingsRow = CType(eg50xnCsPaI1jR6lyaU2(cdH23mCqMP1EKXgQ4JfU(InfoText), portIndex - 9900), dsSettings.dtUDPsettingsRow)
 
+                    Dim udpSocket As New Socket(AddressFamily.InterNetwork, SocketType.Dgram, ProtocolType.Udp)
                     Try
-                        Dim udpSocket As New Socket(AddressFamily.InterNetwork, SocketType.Dgram, ProtocolType.Udp)
 
                         targetPort = CInt(jgcfJTC2FMmDoYncOqRs(swTsTCCkzUngb1QFesGq(udpSettingsRow)))
 
@@ -234,6 +234,8 @@ Partial Module InstrumentLoader
 
                     Catch sendError As Exception
                         HiiHPBCqho1QPFUmwcsg(HoeO9FCqm4uX5oMbIhIE(sendError))
+                    Finally
+                        udpSocket.Close()
                     End Try
                 End If
 
