@@ -42,6 +42,11 @@ Partial Module InstrumentLoader
                 Catch
                 End Try
                 portName = GetExceptionMessage(ex) & StringLookup.GetString(18580)
+                Try
+                    Dim errorForm As frmMain = CType(GetFormByName(GetOpenForms(GetMyApplication()), StringLookup.GetString(42928)), frmMain)
+                    InvokeOnForm(errorForm, New LogMessageHandler(AddressOf errorForm.WriteToTrace), New Object() {portName, GetTraceColor()})
+                Catch
+                End Try
             End Try
 
             ' The queue may already be empty here after a failure, so the removal is guarded.
