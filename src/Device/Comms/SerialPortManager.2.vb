@@ -39,13 +39,17 @@ Namespace Global.Device.Comms
             Try
                 For Each port As SerialPort In CommandQueue
                     If port.IsOpen Then
-                        ' Zero timeouts and emptied buffers keep Close from waiting on pending
-                        ' data.
-                        port.ReadTimeout = 0
-                        port.WriteTimeout = 0
-                        port.DiscardInBuffer()
-                        port.DiscardOutBuffer()
-                        port.Close()
+                        Try
+                            ' Zero timeouts and emptied buffers keep Close from waiting on pending
+                            ' data.
+                            port.ReadTimeout = 0
+                            port.WriteTimeout = 0
+                            port.DiscardInBuffer()
+                            port.DiscardOutBuffer()
+                            port.Close()
+                        Catch ex As Exception
+                            ShowMessage(ex.Message)
+                        End Try
                     End If
                 Next
             Catch ex As Exception
@@ -117,6 +121,7 @@ Namespace Global.Device.Comms
                     End If
                 End If
             Catch ex As Exception
+                ShowMessage(ex.Message)
             End Try
         End Sub
 
