@@ -54,12 +54,14 @@ Namespace Global.Device.Comms
         ''' Saves the settings to their XML file.
         ''' </summary>
         Public Sub SaveInstruments()
-            ' The delete runs before the write, so if the write fails there is no file left at the
-            ' deleted path.
-            DeleteFile(ConcatTwoStrings(GetFullPath(ConfigSource), StringLookup.Literals.GetString(78168)))
+            ' The data is written to a temporary file first, and the old file is deleted only
+            ' after that write succeeds.
+            Dim tempPath As String = ConcatTwoStrings(GetFullPath(ConfigSource), StringLookup.Literals.GetString(78220)) & ".tmp"
             ' WriteSchema puts the schema inline with the data, so a reader using
             ' XmlReadMode.ReadSchema can rebuild the typed tables.
-            WriteDataSetXml(Settings, ConcatTwoStrings(GetFullPath(ConfigSource), StringLookup.Literals.GetString(78220)), XmlWriteMode.WriteSchema)
+            WriteDataSetXml(Settings, tempPath, XmlWriteMode.WriteSchema)
+            DeleteFile(ConcatTwoStrings(GetFullPath(ConfigSource), StringLookup.Literals.GetString(78168)))
+            System.IO.File.Move(tempPath, ConcatTwoStrings(GetFullPath(ConfigSource), StringLookup.Literals.GetString(78220)))
         End Sub
 
         ''' <summary>
@@ -164,6 +166,7 @@ Namespace Global.Device.Comms
                 ClearTable(Parity)
                 genericCommRow = CreateTableRow(Parity)
                 SetHandShakingRtsFlag(genericCommRow, StringLookup.Literals.GetString(78590))
+                AddDataRow(GetTableRows(Parity), genericCommRow)
                 ' With no settings file, the default is always disabled.
                 Enabled = False
             End If
