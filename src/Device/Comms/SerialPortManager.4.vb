@@ -176,6 +176,8 @@ Partial Module SerialPortManager
                 End If
             Catch ex As SocketException
                 command = ex.Message & Literals.GetString(79144)
+            Finally
+                If udpSocket IsNot Nothing Then udpSocket.Close()
             End Try
         End If
 
