@@ -62,22 +62,22 @@ Partial Module SerialPortManager
         ' blocking the loop indefinitely.
         SetPortWriteTimeout(port, 1000)
         SetReadTimeout(port, 1000)
-        Try
-            ' The device's current speed is not known, so the command for the chosen speed is
-            ' written once at each of the seven speeds from 4800 to 230400. The port is opened and
-            ' closed around each write so the new speed takes effect.
-            For baudIndex As Integer = 2 To 8
+        ' The device's current speed is not known, so the command for the chosen speed is
+        ' written once at each of the seven speeds from 4800 to 230400. The port is opened and
+        ' closed around each write so the new speed takes effect.
+        For baudIndex As Integer = 2 To 8
+            Try
                 SetPortBaudRate(port, bauds(baudIndex))
                 OpenPort(port)
                 WriteToPort(port, commands(selected))
                 ClosePort(port)
-            Next
-        Catch ex As Exception
-            DiscardPortOutput(port)
-            If IsPortOpen(port) Then
-                ClosePort(port)
-            End If
-        End Try
+            Catch ex As Exception
+                If IsPortOpen(port) Then
+                    DiscardPortOutput(port)
+                    ClosePort(port)
+                End If
+            End Try
+        Next
         ' This runs after the Try block, so the speed read at the start is put back whether every
         ' write succeeded or one failed.
         LateSetMember(GetListItem(CommandQueue, index), Nothing, StringLookup.Literals.GetString(80588), New Object() {originalBaud}, Nothing, Nothing, False, True)
