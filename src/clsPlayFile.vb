@@ -38,6 +38,7 @@ Partial Public Class clsPlayFile
                     End If
                     Dim sLine As String = sr.ReadLine
                     sendto(sLine, outPort)
+                    Call WeitFormessageBufferRX(1000)
                     ' Pumps window messages until the Elapsed handler sets stopTimer, so the form
                     ' stays responsive and ReadingActive can change while waiting.
                     Do While (stopTimer <> True)
@@ -45,19 +46,20 @@ Partial Public Class clsPlayFile
                     Loop
                     contaLine = contaLine + 1
                     Application.DoEvents()
-                    Call WeitFormessageBufferRX(1000)
                 Loop
 
             Catch ex As Exception
+                Throw
             Finally
                 ' Runs even when a send throws, so ConnectionLost always returns to False.
                 sr.Close()
                 logTimer.Stop()
+                stopTimer = True
                 Astronomy.AngleConverter.ConnectionLost = False
             End Try
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub sendto(ByVal sout As String, ByVal outPort As String)
