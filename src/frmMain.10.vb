@@ -15,9 +15,10 @@ Partial Public Class frmMain
             ' is being iterated.
             Dim Docs() As SandDock.DockControl = Me.DockSite1.GetDockControls()
             For Each doc As SandDock.DockControl In Docs
+                Try
                 If (doc.DockSituation = SandDock.DockSituation.Document) Then
                     ' The key is characters two to four of the tab title, so "Xabc1" gives "abc".
-                    Dim extension As String = (doc.Text.Substring(1, 3))
+                    Dim extension As String = Mid(doc.Text, 2, 3)
                     Select Case extension
                         Case StringTable.Strings2.SGC2ycnBcx(6740), _
                              StringTable.Strings2.SGC2ycnBcx(8330), _
@@ -40,9 +41,13 @@ Partial Public Class frmMain
                             doc.Close()
                     End Select
                 End If
+                Catch exDoc As Exception
+                    MessageBox.Show(exDoc.Message)
+                End Try
             Next
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -81,7 +86,7 @@ Partial Public Class frmMain
         testname = (extension.Substring(1, 3))
         docs = Me.DockSite1.GetDockControls(SandDock.DockSituation.Document)
         For Each doc As SandDock.TabbedDocument In docs
-            If (doc.Text.Substring(1, 3) = testname) Then
+            If (Mid(doc.Text, 2, 3) = testname) Then
                 ' Nothing is removed from this list here, so titles added by earlier calls also
                 ' count as taken.
                 Astronomy.AngleConverter.EventLog.Add(doc.Text)
