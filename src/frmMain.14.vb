@@ -65,6 +65,7 @@ Partial Public Class frmMain
 
         ' Print characters that fit on a single page.
         e.Graphics.DrawString(_printText, printFont, System.Drawing.Brushes.Black, e.MarginBounds, StringFormat.GenericTypographic)
+        printFont.Dispose()
 
         ' Strip off text that was already printed.
         _printText = _printText.Substring(charactersOnPage)
