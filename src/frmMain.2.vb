@@ -34,6 +34,8 @@ Partial Public Class frmMain
         Catch ex As Exception
             ShowMessageBox(GetExceptionMessage(ex))
             Exit Sub
+        Finally
+            fo.Dispose()
         End Try
         ' The editor stays a plain Object when nothing below matches, so the late-bound Manager
         ' assignment throws and the catch shows the error message instead of opening a document.
@@ -103,7 +105,7 @@ Partial Public Class frmMain
             MyTextEditor = CType(AllFormDockControls(i), TabbedDocument)
             AddToArrayList(AllTextEditors, GetDockControlTabText(MyTextEditor))
         Next
-        Dim fo As New frmOpenInstrument("*.pdi", AllTextEditors)
+        Using fo As New frmOpenInstrument("*.pdi", AllTextEditors)
         ' Unlike OpenInstrumentAndRun, exceptions from the dialog are not caught here.
         If ShowFormDialog(fo) = Windows.Forms.DialogResult.OK Then
             FileName = ToStringValue(InvokeOpenInstrumentMethod(fo))
@@ -122,6 +124,7 @@ Partial Public Class frmMain
             SetDockControlText(MyNewTextEditor, GetDockControlTabText(MyNewTextEditor))
             OpenTabbedDocument(MyNewTextEditor)
         End If
+        End Using
     End Sub
 
     Private Sub ImportBamInstrument(ByVal e As System.Object, ByVal o As System.EventArgs) Handles btnBAM.Click
@@ -136,7 +139,7 @@ Partial Public Class frmMain
             MyTextEditor = CType(AllFormDockControls(i), TabbedDocument)
             AddToArrayList(AllTextEditors, GetDockControlTabText(MyTextEditor))
         Next
-        Dim fo As New frmOpenInstrument("*.pdi", AllTextEditors)
+        Using fo As New frmOpenInstrument("*.pdi", AllTextEditors)
         If ShowFormDialog(fo) = Windows.Forms.DialogResult.OK Then
             FileName = ToStringValue(InvokeOpenInstrumentMethod(fo))
             Dim DocumentTitle As String = "*.pdi"
@@ -152,6 +155,7 @@ Partial Public Class frmMain
             SetDockControlText(MyNewTextEditor, GetDockControlTabText(MyNewTextEditor))
             OpenTabbedDocument(MyNewTextEditor)
         End If
+        End Using
     End Sub
 
     Private Sub UpdateControlStates(ByVal e As System.Object, ByVal o As System.EventArgs) Handles CommunicationsSettingsToolStripMenuItem.Click
