@@ -194,16 +194,20 @@ Partial Public Class frmMain
         'disconect and close all comports active
         Try
             ' Only open ports are touched. Timeouts go to zero and both buffers are discarded so
-            ' Close does not wait on pending I/O. The Try wraps the whole loop, so the first port
-            ' that throws ends it and later ports are skipped.
+            ' Close does not wait on pending I/O. Each port has its own Try, so a port that throws
+            ' is skipped and later ports are still closed.
             For Each SerialPortObj As SerialPort In Astronomy.AngleConverter.PendingPorts
-                If SerialPortObj.IsOpen Then
-                    SerialPortObj.WriteTimeout = 0
-                    SerialPortObj.ReadTimeout = 0
-                    SerialPortObj.DiscardInBuffer()
-                    SerialPortObj.DiscardOutBuffer()
-                    SerialPortObj.Close()
-                End If
+                Try
+                    If SerialPortObj.IsOpen Then
+                        SerialPortObj.WriteTimeout = 0
+                        SerialPortObj.ReadTimeout = 0
+                        SerialPortObj.DiscardInBuffer()
+                        SerialPortObj.DiscardOutBuffer()
+                        SerialPortObj.Close()
+                    End If
+                Catch ex As Exception
+
+                End Try
             Next SerialPortObj
         Catch ex As Exception
 
