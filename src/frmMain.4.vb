@@ -136,7 +136,7 @@ Partial Public Class frmMain
         End If
 
         If GetToolStripItemText(GetLogFileButton(Me)) <> StringTable.Strings2.GetString(56690) Then
-            SetToolStripItemEnabled(GetPlaybackButton(Me), True)
+            SetToolStripItemEnabled(GetPlaybackButton(Me), False)
         Else
             SetToolStripItemEnabled(GetPlaybackButton(Me), True)
         End If
