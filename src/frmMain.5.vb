@@ -31,7 +31,7 @@ Partial Public Class frmMain
             GetCutButton(Me).Enabled = False
             GetCopyButton(Me).Enabled = False
             GetPasteButton(Me).Enabled = False
-            GetDeleteButton(Me).Enabled = True
+            GetDeleteButton(Me).Enabled = False
         Else
             GetEditMenuItem(Me).Enabled = True
             GetCutButton(Me).Enabled = True
