@@ -176,7 +176,7 @@ Partial Public Class frmMain
                     ' leaves it set. Other exception types are not caught here.
                     myEditor.IsModified = False
                 Catch ex As System.IO.IOException
-                    GetExceptionMessage(ex)
+                    ShowMessageBox(GetExceptionMessage(ex))
                 End Try
             End If
         End If
@@ -208,7 +208,7 @@ Partial Public Class frmMain
                     SaveRichTextFile(myRichText, myPath, RichTextBoxStreamType.PlainText)
                     myEditor.IsModified = False
                 Catch ex As System.IO.IOException
-                    GetExceptionMessage(ex)
+                    ShowMessageBox(GetExceptionMessage(ex))
                 End Try
             End If
         End If
