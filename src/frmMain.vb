@@ -80,6 +80,7 @@ Partial Public Class frmMain
             dataInstrument.Open()
 
         End If
+        GGAInstrument.Dispose()
     End Sub
 
     ''' <summary>
@@ -126,6 +127,7 @@ Partial Public Class frmMain
             dataInstrument.Open()
 
         End If
+        MTWInstrument.Dispose()
     End Sub
 
     ''' <summary>
@@ -172,6 +174,7 @@ Partial Public Class frmMain
             dataInstrument.Open()
 
         End If
+        NMEAHDTInstrument.Dispose()
     End Sub
 
     ''' <summary>
@@ -218,6 +221,7 @@ Partial Public Class frmMain
             dataInstrument.Open()
 
         End If
+        NMEAMWVInstrument.Dispose()
     End Sub
 
     ''' <summary>
@@ -264,6 +268,7 @@ Partial Public Class frmMain
             dataInstrument.Open()
 
         End If
+        NMEADPTInstrument.Dispose()
     End Sub
 
     ''' <summary>
@@ -310,6 +315,7 @@ Partial Public Class frmMain
             dataInstrument.Open()
 
         End If
+        instrument.Dispose()
     End Sub
 
     ''' <summary>
@@ -356,6 +362,7 @@ Partial Public Class frmMain
             dataInstrument.Open()
 
         End If
+        NMEADBTInstrument.Dispose()
     End Sub
 
 #End Region
