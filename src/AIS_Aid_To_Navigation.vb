@@ -20,11 +20,10 @@ Partial Public Class AIS_Aid_To_Navigation
     Dim _hasPendingChanges As Boolean
 
     ''' <summary>
-    ''' Both flags are checked separately, so when save-always and save-ask are both set, the
-    ''' stop-and-forward steps can run twice.
+    ''' When save-always and save-ask are both set, only the prompt runs.
     ''' </summary>
     Private Sub OnDockControlClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
-        If CBool(GetSaveAlwaysFlag(_settings)) Then
+        If CBool(GetSaveAlwaysFlag(_settings)) AndAlso Not CBool(GetSaveAskFlag(_settings)) Then
             _hasPendingChanges = True
             StopTimer(ReadNavigationAidState(Me))
             ForwardToHost(_selectedIndex, GetTabText(Me))

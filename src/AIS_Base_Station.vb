@@ -25,9 +25,8 @@ Partial Public Class AIS_Base_Station
     Private Sub HandleDockClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
         Dim result As DialogResult
 
-        ' If both save settings are on, these save steps run here and may run again after the
-        ' prompt below.
-        If (ParseBoolean(GetSaveAlwaysSetting(_generalSettingsRow))) Then
+        ' If both save settings are on, only the prompt below runs.
+        If (ParseBoolean(GetSaveAlwaysSetting(_generalSettingsRow))) AndAlso Not ParseBoolean(GetSaveAskSetting(_generalSettingsRow)) Then
             SuppressUpdates = True
             StopTimer(ReadStationData(Me))
             ApplyIndexedValue(SelectedIndex, GetDockTabText(Me))

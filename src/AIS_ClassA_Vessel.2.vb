@@ -29,7 +29,7 @@ Partial Public Class AIS_ClassA_Vessel
         Dim tn As TreeNode()
         Dim node As TreeNode
 
-        If CBool(_settings.SaveAlways) Then
+        If CBool(_settings.SaveAlways) AndAlso Not CBool(_settings.SaveAsk) Then
             _closeConfirmed = True
             timerMessage1.Stop()
             timerMessage5.Stop()
@@ -37,7 +37,7 @@ Partial Public Class AIS_ClassA_Vessel
             SyncInstrumentTargets()
         End If
 
-        ' Also runs after the auto-save branch, so with both settings on, the user is still asked.
+        ' With both settings on, only the user's answer decides.
         If CBool(_settings.SaveAsk) Then
             res = MessageBox.Show("Do you want to save changes for " & Me.Text & "?", "Quick Save", MessageBoxButtons.YesNoCancel)
 

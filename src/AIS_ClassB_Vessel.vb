@@ -17,9 +17,8 @@ Partial Public Class AIS_ClassB_Vessel
         Dim foundNodes As System.Windows.Forms.TreeNode()
         Dim vesselNode As System.Windows.Forms.TreeNode
 
-        ' The two save settings are checked independently, so if both are set, the vessel is
-        ' stored and then the prompt still appears.
-        If ParseBoolean(GetRbSaveAlways(_generalSettingsRow)) Then
+        ' If both save settings are set, only the prompt runs.
+        If ParseBoolean(GetRbSaveAlways(_generalSettingsRow)) AndAlso Not ParseBoolean(GetRbSaveAsk(_generalSettingsRow)) Then
 
             _closeConfirmed = True
 

@@ -13,7 +13,7 @@ Partial Public Class AIS_SAR_Aircraft
     Private Sub ConfirmClosing(e As Object, ex As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
 		Dim res As DialogResult
 
-		If CBool(GetSaveAlwaysValue(m_Settings)) Then
+		If CBool(GetSaveAlwaysValue(m_Settings)) AndAlso Not CBool(GetSaveAskValue(m_Settings)) Then
 			m_saveandClose = True
 			StopTimer(GetAircraftSnapshot(Me))
 			WriteLogEntry(Channel, GetDockTabText(Me))
@@ -39,7 +39,7 @@ Partial Public Class AIS_SAR_Aircraft
 			End If
 		End If
 
-		If CBool(m_Settings.SaveNever) Then
+		If Not CBool(GetSaveAlwaysValue(m_Settings)) AndAlso Not CBool(GetSaveAskValue(m_Settings)) Then
 			m_saveandClose = True
 			StopTimer(GetAircraftSnapshot(Me))
 			WriteLogEntry(Channel, GetDockTabText(Me))

@@ -13,7 +13,7 @@ Partial Public Class BaseAttitude
         Dim l_lstNodes() As TreeNode
         Dim l_nodeNew As TreeNode
 
-        If _generalSettings.AutoCloseAttitude Then
+        If _generalSettings.AutoCloseAttitude AndAlso Not _generalSettings.ConfirmAttitude Then
             Me._closeConfirmed = True
             Me.timerAttitude.Stop()
             CloseListener(_listenPort, Me.Text)

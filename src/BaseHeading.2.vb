@@ -14,22 +14,21 @@ Partial Public Class BaseHeading
     Private _rudderAngle As Decimal
 
     ''' <summary>
-    ''' Both options are checked, so with save-always and save-ask both on, the save runs and the
-    ''' prompt still appears.
+    ''' With save-always and save-ask both on, only the prompt runs.
     ''' </summary>
     Private Sub ConfirmAndSaveOnClose(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
         Dim result As System.Windows.Forms.DialogResult
         Dim foundNodes As TreeNode()
         Dim newNode As TreeNode
 
-        If ParseBoolean(GetSaveAlwaysOption(_generalSettings)) Then
+        If ParseBoolean(GetSaveAlwaysOption(_generalSettings)) AndAlso Not ParseBoolean(GetSaveAskOption(_generalSettings)) Then
             _isModified = True
             StopTimer(ReadHeadingState(Me))
             DispatchCommand(_cachedIndex, GetDockTabText(Me))
             LoadHeadings()
         End If
 
-        If ParseBoolean(_generalSettings.SaveNever) Then
+        If Not ParseBoolean(GetSaveAlwaysOption(_generalSettings)) AndAlso Not ParseBoolean(GetSaveAskOption(_generalSettings)) Then
             _isModified = True
             StopTimer(ReadHeadingState(Me))
             DispatchCommand(_cachedIndex, GetDockTabText(Me))

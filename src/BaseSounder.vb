@@ -33,9 +33,8 @@ Partial Public Class BaseSounder
         Dim nodes As TreeNode()
         Dim newNode As TreeNode
 
-        ' When both SaveAlways and SaveAsk are set, this save runs first and the prompt is still
-        ' shown afterwards.
-        If CBool(_generalSettings.SaveAlways) Then
+        ' When both SaveAlways and SaveAsk are set, only the prompt runs.
+        If CBool(_generalSettings.SaveAlways) AndAlso Not CBool(_generalSettings.SaveAsk) Then
             _isClosing = True
             timerSounder.Stop()
             ForwardToHelper(_displayMode, Me.TabText)
@@ -60,7 +59,7 @@ Partial Public Class BaseSounder
             End If
         End If
 
-        If CBool(_generalSettings.SaveNever) Then
+        If Not CBool(_generalSettings.SaveAlways) AndAlso Not CBool(_generalSettings.SaveAsk) Then
             _isClosing = True
             timerSounder.Stop()
             ForwardToHelper(_displayMode, Me.TabText)

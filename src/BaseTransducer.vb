@@ -16,7 +16,7 @@ Partial Public Class BaseTransducer
 
 #Region " Private Members "
     ''' <summary>
-    ''' Both flags can be set at once: the rows are then saved first and the prompt still appears.
+    ''' Both flags can be set at once: the prompt then decides, and nothing is saved before it.
     ''' </summary>
     Private Sub HandleDockClosing(ByVal e As Object, ByVal o As DockControlClosingEventArgs) Handles Me.Closing
 
@@ -24,8 +24,8 @@ Partial Public Class BaseTransducer
         Dim instrNodes As TreeNode()
         Dim groupNode As TreeNode
 
-        ' With this flag set, the rows are saved without asking.
-        If CBool(GetSaveAlwaysFlag(m_generalsettings_row)) Then
+        ' With this flag set, and the ask flag not, the rows are saved without asking.
+        If CBool(GetSaveAlwaysFlag(m_generalsettings_row)) AndAlso Not CBool(GetSaveAskFlag(m_generalsettings_row)) Then
             _isClosing = True
             StopTimer(GetTransducerInfo(Me))
             DispatchSettingValue(_channelIndex, GetDockTabText(Me))

@@ -14,9 +14,8 @@ Partial Public Class BaseVelocity
 		Dim dR As System.Windows.Forms.DialogResult
 		Dim r_tnNode() As TreeNode
 		Dim tnNode As TreeNode
-		' When both settings are on, the rows are saved here before the prompt, so answering No
-		' does not undo that save.
-		If CBool(GetSaveAlwaysSetting(_generalSettings)) Then
+		' When both settings are on, only the prompt runs.
+		If CBool(GetSaveAlwaysSetting(_generalSettings)) AndAlso Not CBool(GetSaveAskSetting(_generalSettings)) Then
 			_isDirty = True
 			GetCurrentTabKey(Me).Stop()
 			ApplyIndexedValue(_selectedIndex, Me.TabText)
