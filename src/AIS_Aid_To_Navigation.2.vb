@@ -116,7 +116,9 @@ Partial Public Class AIS_Aid_To_Navigation
         Try
             For Each row As dsInstruments.dtTargetRow In GetRows(Global.Astronomy.AngleConverter.ArchivePath)
                 If GetTargetId(row) = GetTabText(Me) Then
-                    SetComboSelectedIndex(cbPort, CInt(GetTargetSelectedPort(row)))
+                    If CInt(GetTargetSelectedPort(row)) < cbPort.Items.Count Then
+                        SetComboSelectedIndex(cbPort, CInt(GetTargetSelectedPort(row)))
+                    End If
                     SetTabText(Me, GetTargetId(row))
                     SetTextBoxText(txtMmsi, GetSubstring(GetTargetMmsi(row), 1, 9))
                     SetMaskedTextText(mtbLatitude, GetTargetLatitude(row))

@@ -63,7 +63,9 @@ Partial Public Class AIS_Base_Station
         Try
             For Each row As dsInstruments.dtTargetRow In GetTableRows(Astronomy.AngleConverter.ArchivePath)
                 If GetTargetId(row) = GetDockTabText(Me) Then
-                    SetComboSelectedIndex(GetPortCombo(Me), ParseInteger(GetTargetSelectedPort(row)))
+                    If ParseInteger(GetTargetSelectedPort(row)) < GetPortCombo(Me).Items.Count Then
+                        SetComboSelectedIndex(GetPortCombo(Me), ParseInteger(GetTargetSelectedPort(row)))
+                    End If
                     SetDockTabText(Me, GetTargetId(row))
                     SetTextBoxText(GetNameBox(Me), GetTargetName(row))
                     ' Shows only a nine-character span of the stored identity number.

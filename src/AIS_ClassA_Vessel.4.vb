@@ -11,7 +11,9 @@ Partial Public Class AIS_ClassA_Vessel
 
             For Each item As dsInstruments.dtTargetRow In Astronomy.AngleConverter.ArchivePath.Rows
                 If item.iMMSI = Me.TabText Then
-                    cboOutputPort.SelectedIndex = CInt(item.vchOutputPort)
+                    If CInt(item.vchOutputPort) < cboOutputPort.Items.Count Then
+                        cboOutputPort.SelectedIndex = CInt(item.vchOutputPort)
+                    End If
                     Me.TabText = item.iMMSI
                     ' Keeps at most the first 9 characters. Shorter names are unchanged.
                     txtVesselName4Summary.Text = Mid(item.vchName, 1, 9)

@@ -90,7 +90,9 @@ Partial Public Class AIS_ClassB_Vessel
                 If itemAIS.ID = Me.Text Then
                     ' The port index is restored first, so if this throws, the catch skips every
                     ' other field and only the enable states below are applied.
-                    Me.cmbSelectedPort.SelectedIndex = CInt(itemAIS.SelectedPort)
+                    If CInt(itemAIS.SelectedPort) < Me.cmbSelectedPort.Items.Count Then
+                        Me.cmbSelectedPort.SelectedIndex = CInt(itemAIS.SelectedPort)
+                    End If
                     Me.Text = itemAIS.ID
                     ' Only the first nine characters are shown; Mid returns a shorter string
                     ' whole.

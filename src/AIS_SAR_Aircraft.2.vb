@@ -116,7 +116,9 @@ Partial Public Class AIS_SAR_Aircraft
                 If row.TargetID = Me.Text Then
                     ' An exception on any field here, such as a stored index outside the port
                     ' list, leaves the fields after it unloaded.
-                    cboSelectedPort.SelectedIndex = CInt(row.SelectedPort)
+                    If CInt(row.SelectedPort) < cboSelectedPort.Items.Count Then
+                        cboSelectedPort.SelectedIndex = CInt(row.SelectedPort)
+                    End If
                     Me.Text = row.TargetID
                     ' Stored MMSI text longer than nine characters is cut to nine.
                     txtMMSI.Text = Mid(row.MMSI, 1, 9)

@@ -76,7 +76,9 @@ Inherits TD.SandDock.UserTabbedDocument
                     Try
                         Me.tbTag.Text = e.Tag
                         Me.chkChecksum.Checked = e.CheckSum
-                        Me.cbPort.SelectedIndex = e.SelectedPort
+                        If e.SelectedPort < Me.cbPort.Items.Count Then
+                            Me.cbPort.SelectedIndex = e.SelectedPort
+                        End If
                         ' A NumericUpDown throws if the stored value is outside its
                         ' Minimum/Maximum, and a stale port index throws too. Both are caught by
                         ' the inner Try.

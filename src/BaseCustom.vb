@@ -89,7 +89,9 @@ Partial Public Class BaseCustom
                 If GetInstrumentId(row) = GetDockTabText(Me) Then
                     SetTextBoxText(GetTbDesc(Me), GetTagText(row))
                     SetCheckBoxChecked(GetChkBurstMode(Me), GetBurstModeFlag(row))
-                    SetComboSelectedIndex(GetCmbSelectedPort(Me), GetSelectedPortIndex(row))
+                    If GetSelectedPortIndex(row) < GetCmbSelectedPort(Me).Items.Count Then
+                        SetComboSelectedIndex(GetCmbSelectedPort(Me), GetSelectedPortIndex(row))
+                    End If
                     ' A non-numeric interval throws here. The outer Catch then ends loading, so
                     ' the remaining fields, the sentence file and the tree cleanup are skipped.
                     SetNumericValue(GetTbInterval(Me), CDec(GetIntervalText(row)))

@@ -132,7 +132,9 @@ Partial Public Class BaseHeading
                     SetCheckBoxChecked(GetChecksumCheckBox(Me), IsCheckSumChecked(row))
                     ' The port is restored by position, so it depends on the combo holding the
                     ' same item order as when it was saved.
-                    SetSelectedIndex(GetCmbSelectedPort(Me), GetSelectedPort(row))
+                    If GetSelectedPort(row) < GetCmbSelectedPort(Me).Items.Count Then
+                        SetSelectedIndex(GetCmbSelectedPort(Me), GetSelectedPort(row))
+                    End If
                     SetNumericValue(GetTbInterval(Me), CDec(GetInterval(row)))
 
                     ' Tree pruning runs once for each row whose id matches this tab, after its

@@ -92,7 +92,9 @@ Partial Public Class BaseSounder
                     SetCheckBoxChecked(GetDbkCheckBox(Me), GetRowCheckDbk(Row))
                     SetCheckBoxChecked(GetDbsCheckBox(Me), GetRowCheckDbs(Row))
                     SetCheckBoxChecked(GetChecksumCheckBox(Me), GetRowCheckSum(Row))
-                    SetComboSelectedIndex(GetSelectedPortComboBox(Me), GetSelectedPort(Row))
+                    If GetSelectedPort(Row) < GetSelectedPortComboBox(Me).Items.Count Then
+                        SetComboSelectedIndex(GetSelectedPortComboBox(Me), GetSelectedPort(Row))
+                    End If
                     SetUpDownValue(GetIntervalUpDown(Me), CDec(GetRowInterval(Row)))
                     ' Nodes for this sounder are removed from every top-level node of the
                     ' instruments tree once the matching row has been loaded.

@@ -217,7 +217,9 @@ Partial Public Class BaseTransducer
                     SetTextBoxText(GetStrP(Me), GetStringP(row))
                     SetCheckBoxChecked(GetChkXdr(Me), CBool(GetXdrText(row)))
                     SetCheckBoxChecked(GetChkChecksum(Me), GetCheckSumEnabled(row))
-                    SetComboSelectedIndex(GetCmbSelectedPort(Me), GetSelectedPort(row))
+                    If GetSelectedPort(row) < GetCmbSelectedPort(Me).Items.Count Then
+                        SetComboSelectedIndex(GetCmbSelectedPort(Me), GetSelectedPort(row))
+                    End If
                     SetValue(GetTbInterval(Me), CDec(GetIntervalText(row)))
 
                     ' Removes this transducer's existing tree nodes while it is open; closing adds

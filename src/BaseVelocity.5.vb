@@ -50,7 +50,9 @@ Partial Public Class BaseVelocity
                     tbInterval.Value = CDec(drInstrument.tbInterval)
                     chkChecksum.Checked = drInstrument.chkCheckSum
                     ' The port is restored by position in the list, as it was saved.
-                    cmbSelectedPort.SelectedIndex = drInstrument.cmbSelectedPort
+                    If drInstrument.cmbSelectedPort < cmbSelectedPort.Items.Count Then
+                        cmbSelectedPort.SelectedIndex = drInstrument.cmbSelectedPort
+                    End If
                 Catch ex As Exception
                 End Try
                 For Each folder As TreeNode In GetInstrumentsTree(GetMainForm(GetSharedInstance())).Nodes.Find(StringTable.Strings2.GetString(20578), True)

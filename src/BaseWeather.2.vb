@@ -157,7 +157,9 @@ Partial Public Class BaseWeather
                     SetCheckBoxChecked(GetVwtCheckBox(Me), GetChkVWT(row))
                     SetCheckBoxChecked(GetMtwCheckBox(Me), GetChkMTW(row))
                     SetCheckBoxChecked(GetChecksumCheckBox(Me), GetCheckSum(row))
-                    SetSelectedIndex(GetSelectedPortCombo(Me), GetSelectedPort(row))
+                    If GetSelectedPort(row) < GetSelectedPortCombo(Me).Items.Count Then
+                        SetSelectedIndex(GetSelectedPortCombo(Me), GetSelectedPort(row))
+                    End If
                     SetNumericValue(GetIntervalTextBox(Me), CDec(GetInterval(row)))
                     ' While the tab is open, its tree node is removed. The close handler adds a
                     ' fresh node with the current description.
