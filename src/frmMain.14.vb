@@ -225,7 +225,9 @@ Partial Public Class frmMain
         NewFile = New frmOpenInstrument(g_LanguageLibrary.GetString("NewInstrument"), mS)
         If NewFile.ShowDialog = Windows.Forms.DialogResult.OK Then
             mFileToOpen = CStr(NewFile.Tag)
+            NewFile.Dispose()
         Else
+            NewFile.Dispose()
             Exit Sub 'user cancelled operation;)
         End If
         Dim mDocumentName As String

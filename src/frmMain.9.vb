@@ -185,6 +185,7 @@ Partial Public Class frmMain
         If tmpImportForm.ShowDialog() = Windows.Forms.DialogResult.OK Then
             MsgBox(CStr(tmpImportForm.SelectedInstrument))
         End If
+        tmpImportForm.Dispose()
 
     End Sub
 
