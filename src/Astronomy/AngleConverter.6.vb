@@ -47,6 +47,11 @@ Partial Module AngleConverter
                 Catch
                 End Try
                 message = ex.Message & StringTable.Strings2.GetString(15740)
+                Try
+                    Dim mainForm As FenteNix.frmMain = CType(FenteNix.My.Application.OpenForms(StringTable.Strings2.GetString(15722)), FenteNix.frmMain)
+                    mainForm.Invoke(New LogMessageHandler(AddressOf mainForm.WriteToTrace), New Object() {message, Color.Blue})
+                Catch
+                End Try
             End Try
             ' After the queue has been cleared there is nothing to remove, so the removal is
             ' guarded.
@@ -91,8 +96,8 @@ Partial Module AngleConverter
                 Try
                     If BackupPath.Rows.Count > 0 Then
                         Dim udpRow As FenteNix.dsSettings.dtUDPsettingsRow = CType(BackupPath.Rows(port - 9900), FenteNix.dsSettings.dtUDPsettingsRow)
+                        Dim udpSocket As New Socket(AddressFamily.InterNetwork, SocketType.Dgram, ProtocolType.Udp)
                         Try
-                            Dim udpSocket As New Socket(AddressFamily.InterNetwork, SocketType.Dgram, ProtocolType.Udp)
                             remotePort = CInt(Val(udpRow.Port))
                             If MatchesPattern(udpRow.IP) Then
                                 targetAddress = IPAddress.Parse(udpRow.IP)
@@ -131,6 +136,8 @@ Partial Module AngleConverter
                             End If
                         Catch ex As Exception
                             MessageBox.Show(ex.Message)
+                        Finally
+                            udpSocket.Close()
                         End Try
                     End If
                 Catch ex As SocketException
