@@ -173,10 +173,10 @@ Namespace Global.Astronomy
             BeginPortShutdown()
             ReleasePortHandlers()
 
-            ' The Catch is outside the loop, so an exception on one port leaves the later ports
-            ' unclosed.
-            Try
-                For Each comPort As SerialPort In PendingPorts
+            ' Each port has its own Try, so an exception on one port does not leave the later
+            ' ports unclosed.
+            For Each comPort As SerialPort In PendingPorts
+                Try
                     If comPort.IsOpen Then
                         comPort.ReadTimeout = 0
                         comPort.WriteTimeout = 0
@@ -184,9 +184,9 @@ Namespace Global.Astronomy
                         comPort.DiscardOutBuffer()
                         comPort.Close()
                     End If
-                Next
-            Catch ex As Exception
-            End Try
+                Catch ex As Exception
+                End Try
+            Next
         End Sub
 
         Public Function TryInvokePortMethod(ByVal portIndex As Integer, ByVal item As Object) As Object

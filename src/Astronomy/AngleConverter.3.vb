@@ -24,6 +24,7 @@ Partial Module AngleConverter
                             End If
                         End If
                     Catch ex As Exception
+                        MessageBox.Show(ex.Message)
                     End Try
                 Catch ex As Exception
                 End Try
@@ -80,9 +81,11 @@ Partial Module AngleConverter
     End Sub
 
     Public Sub RebuildSchema()
-        ' File.Delete raises no error when the file does not exist.
+        ' The settings go to a temporary file first, and the old file is replaced only after that
+        ' write succeeds. File.Delete raises no error when the file does not exist.
+        Settings.WriteXml(Path.Combine(AppDataDirectory.FullName, "settings.xml.tmp"), XmlWriteMode.WriteSchema)
         File.Delete(Path.Combine(AppDataDirectory.FullName, "settings.xml"))
-        Settings.WriteXml(Path.Combine(AppDataDirectory.FullName, "settings.xml"), XmlWriteMode.WriteSchema)
+        File.Move(Path.Combine(AppDataDirectory.FullName, "settings.xml.tmp"), Path.Combine(AppDataDirectory.FullName, "settings.xml"))
     End Sub
 
 #End Region
