@@ -76,12 +76,10 @@ Partial Module InstrumentLoader
             ' -1 is SerialPort.InfiniteTimeout, so a read on this port waits for data instead of
             ' timing out.
             CurrentPort.ReadTimeout = -1
-            If Not OpenPorts.Contains(CurrentPort) Then
+            If Not CachedLists.ContainsKey(AllPorts(i)) Then
                 OpenPorts.Add(CurrentPort)
                 Try
                     Dim buffer As New ArrayList
-                    ' Hashtable.Add throws on a port name already present; the catch then skips
-                    ' attaching the handler for that port, though it stays in OpenPorts.
                     CachedLists.Add(CurrentPort.PortName, buffer)
                     AddHandler CurrentPort.DataReceived, AddressOf OnDataReceived
                 Catch ex As Exception

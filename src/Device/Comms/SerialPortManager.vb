@@ -64,6 +64,7 @@ Partial Module SerialPortManager
         ClearTable2(PortGroups)
         Dim portNames As String() = GetAvailablePortNames()
         For Each portName As String In portNames
+            If PortGroups.ContainsKey(portName) Then Continue For
             ReleaseResource(New System.IO.Ports.SerialPort(portName))
             ' A read timeout of -1 means a line read waits with no time limit until a full line
             ' arrives.
