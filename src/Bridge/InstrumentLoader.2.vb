@@ -64,8 +64,8 @@ Partial Friend Module InstrumentLoader
 
         Application.DoEvents()
 
-        Try
-            For Each mySerial As SerialPort In OpenPorts
+        For Each mySerial As SerialPort In OpenPorts
+            Try
                 If mySerial.IsOpen Then
                     mySerial.ReadTimeout = 0
                     mySerial.WriteTimeout = 0
@@ -73,10 +73,10 @@ Partial Friend Module InstrumentLoader
                     mySerial.DiscardOutBuffer()
                     mySerial.Close()
                 End If
-            Next
-        Catch ex As Exception
+            Catch ex As Exception
 
-        End Try
+            End Try
+        Next
     End Sub
 
     Public Function TryConfigurePort(ByVal portIndex As Integer, ByVal command As Object) As Object
