@@ -194,6 +194,16 @@ Public Class AIS_SAR_AircraftTests
         Assert.InRange(Field(first, 89, 27, True), 30305000L - stepSouth - 2, 30305000L - stepSouth + 2)
         Assert.InRange(Field(first, 89, 27, True) - Field(second, 89, 27, True), stepSouth - 2, stepSouth + 2)
         Assert.Equal(-7252500L, Field(second, 61, 28, True))
+
+        ' A negative altitude goes out as 4095, not available, and the reports go on.
+        DrainUdpSends()
+        Dim sent As Integer = SentPayloads(tab, 0).Count
+        tab.tbAltitude.Text = "-20"
+        tab.btnStart.PerformClick()
+        Dim afterNegative As List(Of String) = SentPayloads(tab, sent + 1)
+        Click(tab.btnStop)
+        Assert.True(afterNegative.Count > sent)
+        Assert.Equal(4095L, Field(Bits(afterNegative(sent)), 38, 12))
     End Sub
 
     <Fact>

@@ -110,6 +110,8 @@ Public Class MainWindowJobsTests
     Public Sub StopAllClosesEveryInstrumentThroughItsOwnClose()
         CloseAll()
         SavePolicy(True, False, False)
+        ' A title shorter than the kind's four characters is closed too, and the close goes on.
+        Open(New BaseTextEditor(), "ab")
         Open(New BaseWeather(), "Gauge mast")
         Open(New BaseSounder(), "Echo keel")
         Try
@@ -310,16 +312,32 @@ Public Class MainWindowJobsTests
         Dim path As String = TempFile("$GPTXT,01", "$GPTXT,02", "$GPTXT,03")
         OpenProgramPort()
         OpenTextFile(path)
+        Dim watcher As New Timer With {.Interval = 20}
+        Dim clock As Stopwatch = Stopwatch.StartNew()
+        Dim received As String = ""
+        Dim firstAt As Long = -1
+        Dim secondAt As Long = -1
         Try
             Using peer As New SerialPort(PeerPort)
                 peer.Open()
                 peer.DiscardInBuffer()
+                ' The replay runs while the click is handled, so the arrivals are watched meanwhile.
+                AddHandler watcher.Tick, Sub()
+                                             If peer.BytesToRead > 0 Then received &= peer.ReadExisting()
+                                             If firstAt < 0 AndAlso received.Contains("$GPTXT,01") Then firstAt = clock.ElapsedMilliseconds
+                                             If secondAt < 0 AndAlso received.Contains("$GPTXT,02") Then secondAt = clock.ElapsedMilliseconds
+                                         End Sub
+                watcher.Start()
 
                 PlayItems().First(Function(i) i.Text = ProgramPort).PerformClick()
 
-                Assert.Equal("$GPTXT,01" & vbCrLf & "$GPTXT,02" & vbCrLf & "$GPTXT,03" & vbCrLf, ReadLines(peer, 3))
+                watcher.Stop()
+                Assert.Equal("$GPTXT,01" & vbCrLf & "$GPTXT,02" & vbCrLf & "$GPTXT,03" & vbCrLf, ReadLines(peer, 3, received))
+                ' A line a second: the second line waits a second after the first one.
+                Assert.True(secondAt - firstAt >= 500, "second line " & (secondAt - firstAt) & " ms after the first")
             End Using
         Finally
+            watcher.Dispose()
             CloseAll()
             File.Delete(path)
         End Try
