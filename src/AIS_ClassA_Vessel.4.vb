@@ -74,7 +74,7 @@ Partial Public Class AIS_ClassA_Vessel
         Dim strOnlyString As StringBuilder
         Dim strAllInstructions As StringBuilder
 
-        If cboOutputPort.Text.StartsWith(StringTable.Strings2.SGC2ycnBcx(7024)) Then
+        If cboOutputPort.Text.StartsWith(StringTable.Strings2.GetString(7024)) Then
             ' A text of 3 characters or fewer selects row 0. Otherwise the digits from position 4
             ' on are the row, e.g. a 5-character text ending in "12" selects row 12.
             If cboOutputPort.Text.Length <= 3 Then
@@ -86,24 +86,24 @@ Partial Public Class AIS_ClassA_Vessel
 
             strOnlyString = New StringBuilder()
             strOnlyString.Append(tRowSettings.vchDescription)
-            strOnlyString.Append(StringTable.Strings2.SGC2ycnBcx(7012))
+            strOnlyString.Append(StringTable.Strings2.GetString(7012))
             strOnlyString.Append(tRowSettings.vchRemoteHost)
-            strOnlyString.Append(StringTable.Strings2.SGC2ycnBcx(7012))
+            strOnlyString.Append(StringTable.Strings2.GetString(7012))
             strOnlyString.Append(tRowSettings.vchRemotePort)
 
             rtxtDescription.Text = strOnlyString.ToString
         Else
             ' Remembers the sender's selected index, which then picks the entry in PendingPorts.
-            _lastSelectedIndex = CInt(CallByName(sender, StringTable.Strings2.SGC2ycnBcx(7034), CallType.Get))
+            _lastSelectedIndex = CInt(CallByName(sender, StringTable.Strings2.GetString(7034), CallType.Get))
 
             strAllInstructions = New StringBuilder()
-            strAllInstructions.Append(CallByName(Astronomy.AngleConverter.PendingPorts(_lastSelectedIndex), StringTable.Strings2.SGC2ycnBcx(7064), CallType.Get).ToString())
-            strAllInstructions.Append(StringTable.Strings2.SGC2ycnBcx(7012))
-            strAllInstructions.Append(CallByName(Astronomy.AngleConverter.PendingPorts(_lastSelectedIndex), StringTable.Strings2.SGC2ycnBcx(7084), CallType.Get).ToString())
-            strAllInstructions.Append(StringTable.Strings2.SGC2ycnBcx(7012))
-            strAllInstructions.Append(CallByName(Astronomy.AngleConverter.PendingPorts(_lastSelectedIndex), StringTable.Strings2.SGC2ycnBcx(7104), CallType.Get).ToString())
-            strAllInstructions.Append(StringTable.Strings2.SGC2ycnBcx(7012))
-            strAllInstructions.Append(CallByName(Astronomy.AngleConverter.PendingPorts(_lastSelectedIndex), StringTable.Strings2.SGC2ycnBcx(7120), CallType.Get).ToString())
+            strAllInstructions.Append(CallByName(Astronomy.AngleConverter.PendingPorts(_lastSelectedIndex), StringTable.Strings2.GetString(7064), CallType.Get).ToString())
+            strAllInstructions.Append(StringTable.Strings2.GetString(7012))
+            strAllInstructions.Append(CallByName(Astronomy.AngleConverter.PendingPorts(_lastSelectedIndex), StringTable.Strings2.GetString(7084), CallType.Get).ToString())
+            strAllInstructions.Append(StringTable.Strings2.GetString(7012))
+            strAllInstructions.Append(CallByName(Astronomy.AngleConverter.PendingPorts(_lastSelectedIndex), StringTable.Strings2.GetString(7104), CallType.Get).ToString())
+            strAllInstructions.Append(StringTable.Strings2.GetString(7012))
+            strAllInstructions.Append(CallByName(Astronomy.AngleConverter.PendingPorts(_lastSelectedIndex), StringTable.Strings2.GetString(7120), CallType.Get).ToString())
 
             rtxtDescription.Text = strAllInstructions.ToString
         End If
@@ -113,17 +113,17 @@ Partial Public Class AIS_ClassA_Vessel
         Dim strValue As String
         Dim decValue As Decimal
 
-        strValue = Replace(txtVesselLatitude.Text, StringTable.Strings2.SGC2ycnBcx(6750), StringTable.Strings2.SGC2ycnBcx(7006))
+        strValue = Replace(txtVesselLatitude.Text, StringTable.Strings2.GetString(6750), StringTable.Strings2.GetString(7006))
         ' Positions 4 and 14 are overwritten with the same separator replaced above, so the masked
         ' text can be parsed by CDec.
-        Mid(strValue, 4, 1) = StringTable.Strings2.SGC2ycnBcx(6750)
-        Mid(strValue, 14, 1) = StringTable.Strings2.SGC2ycnBcx(6750)
+        Mid(strValue, 4, 1) = StringTable.Strings2.GetString(6750)
+        Mid(strValue, 14, 1) = StringTable.Strings2.GetString(6750)
         decValue = CDec(strValue)
         ' While the converter reports completion and closing is not confirmed, the tooltip shows
         ' for 5000 ms and the text is left as typed.
         If Astronomy.AngleConverter.IsCompleted And Not _closeConfirmed Then
-            tipValidation.ToolTipTitle = StringTable.Strings2.SGC2ycnBcx(7140)
-            tipValidation.Show(StringTable.Strings2.SGC2ycnBcx(7188), txtVesselLatitude, 5000)
+            tipValidation.ToolTipTitle = StringTable.Strings2.GetString(7140)
+            tipValidation.Show(StringTable.Strings2.GetString(7188), txtVesselLatitude, 5000)
             txtVesselLatitude.Focus()
             ' The title is cleared after showing so later tooltips from this component appear
             ' without it.
@@ -137,14 +137,14 @@ Partial Public Class AIS_ClassA_Vessel
         Dim strValue As String
         Dim decValue As Decimal
 
-        strValue = Replace(txtVesselLongitude4Summary.Text, StringTable.Strings2.SGC2ycnBcx(6750), StringTable.Strings2.SGC2ycnBcx(7006))
+        strValue = Replace(txtVesselLongitude4Summary.Text, StringTable.Strings2.GetString(6750), StringTable.Strings2.GetString(7006))
         ' Same masking as latitude, shifted one position later.
-        Mid(strValue, 5, 1) = StringTable.Strings2.SGC2ycnBcx(6750)
-        Mid(strValue, 15, 1) = StringTable.Strings2.SGC2ycnBcx(6750)
+        Mid(strValue, 5, 1) = StringTable.Strings2.GetString(6750)
+        Mid(strValue, 15, 1) = StringTable.Strings2.GetString(6750)
         decValue = CDec(strValue)
         If Astronomy.AngleConverter.IsCompleted And Not _closeConfirmed Then
-            tipValidation.ToolTipTitle = StringTable.Strings2.SGC2ycnBcx(7140)
-            tipValidation.Show(StringTable.Strings2.SGC2ycnBcx(7292), txtVesselLongitude4Summary, 5000)
+            tipValidation.ToolTipTitle = StringTable.Strings2.GetString(7140)
+            tipValidation.Show(StringTable.Strings2.GetString(7292), txtVesselLongitude4Summary, 5000)
             txtVesselLongitude4Summary.Focus()
             tipValidation.ToolTipTitle = ""
         Else

@@ -17,8 +17,8 @@ Partial Public Class AIS_SAR_Aircraft
         Dim sentencePrefix As String
         Dim sentence As String
 
-        Course = CSng(Val(Replace(CourseTextBox.Text, StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018))))
-        Speed = CSng(Val(Replace(SpeedTextBox.Text, StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018))))
+        Course = CSng(Val(Replace(CourseTextBox.Text, StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018))))
+        Speed = CSng(Val(Replace(SpeedTextBox.Text, StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018))))
         lat = Astronomy.AngleConverter.ParseLatitude(LatitudeMaskedTextBox.Text)
         lon = Astronomy.AngleConverter.ParseLongitude(LongitudeMaskedTextBox.Text)
 
@@ -30,20 +30,20 @@ Partial Public Class AIS_SAR_Aircraft
             ' While the general settings choose alternating channels, the destination alternates
             ' between the two on each tick.
             If CBool(GeneralSettingsRow.ChannelAlternate) Then
-                If Destination = StringTable.Strings2.SGC2ycnBcx(124) Then
-                    Destination = StringTable.Strings2.SGC2ycnBcx(7402)
+                If Destination = StringTable.Strings2.GetString(124) Then
+                    Destination = StringTable.Strings2.GetString(7402)
                 Else
-                    Destination = StringTable.Strings2.SGC2ycnBcx(124)
+                    Destination = StringTable.Strings2.GetString(124)
                 End If
             ElseIf CBool(GeneralSettingsRow.ChannelB) Then
-                Destination = StringTable.Strings2.SGC2ycnBcx(7402)
+                Destination = StringTable.Strings2.GetString(7402)
             Else
-                Destination = StringTable.Strings2.SGC2ycnBcx(124)
+                Destination = StringTable.Strings2.GetString(124)
             End If
         Catch ex As Exception
             ' A channel setting that cannot be converted to Boolean resets the destination instead
             ' of stopping the tick.
-            Destination = StringTable.Strings2.SGC2ycnBcx(124)
+            Destination = StringTable.Strings2.GetString(124)
         End Try
 
         theMessage = New clsBinaryAISMessage.SarPositionReport
@@ -100,19 +100,19 @@ Partial Public Class AIS_SAR_Aircraft
         msgStr = New clsBinaryAISMessage().Encode_Binary_Message(theMessage)
 
         If OwnShipCheckBox.Checked Then
-            sentencePrefix = StringTable.Strings2.SGC2ycnBcx(7762)
+            sentencePrefix = StringTable.Strings2.GetString(7762)
         Else
-            sentencePrefix = StringTable.Strings2.SGC2ycnBcx(7778)
+            sentencePrefix = StringTable.Strings2.GetString(7778)
         End If
 
         Dim sb As New System.Text.StringBuilder()
         sb.Append(sentencePrefix)
-        sb.Append(StringTable.Strings2.SGC2ycnBcx(7794))
-        sb.Append(StringTable.Strings2.SGC2ycnBcx(7012))
+        sb.Append(StringTable.Strings2.GetString(7794))
+        sb.Append(StringTable.Strings2.GetString(7012))
         sb.Append(Destination)
-        sb.Append(StringTable.Strings2.SGC2ycnBcx(7012))
+        sb.Append(StringTable.Strings2.GetString(7012))
         sb.Append(msgStr)
-        sb.Append(StringTable.Strings2.SGC2ycnBcx(7808))
+        sb.Append(StringTable.Strings2.GetString(7808))
         sentence = sb.ToString()
 
         SendSentence(Me.TabText, NameTextBox.Text, Channel, sentence, LogCheckBox.Checked)
@@ -230,7 +230,7 @@ Partial Public Class AIS_SAR_Aircraft
             Else
                 CourseTextBox.Text = CStr(CDbl(CourseTextBox.Text) + 180)
             End If
-            LatitudeMaskedTextBox.Text = StringTable.Strings2.SGC2ycnBcx(7864)
+            LatitudeMaskedTextBox.Text = StringTable.Strings2.GetString(7864)
             latitudeMinutes = -5399
         End If
 
@@ -245,7 +245,7 @@ Partial Public Class AIS_SAR_Aircraft
             Else
                 CourseTextBox.Text = CStr(CDbl(CourseTextBox.Text) + 180)
             End If
-            LatitudeMaskedTextBox.Text = StringTable.Strings2.SGC2ycnBcx(7896)
+            LatitudeMaskedTextBox.Text = StringTable.Strings2.GetString(7896)
             latitudeMinutes = 5399
         End If
 

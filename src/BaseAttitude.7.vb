@@ -30,24 +30,24 @@ Partial Public Class BaseAttitude
         Select Case s
             ' Select Case takes the first matching entry, so if two table entries are equal, only
             ' the earlier case runs.
-            Case StringTable.Strings2.SGC2ycnBcx(13366)
+            Case StringTable.Strings2.GetString(13366)
                 LblRollAccuracy.Visible = True
                 UdRollAccuracy.Visible = True
-                LblRollAccuracy.Text = StringTable.Strings2.SGC2ycnBcx(13656)
+                LblRollAccuracy.Text = StringTable.Strings2.GetString(13656)
                 LblPitchAccuracy.Visible = True
                 UdPitchAccuracy.Visible = True
-                LblPitchAccuracy.Text = StringTable.Strings2.SGC2ycnBcx(13656)
+                LblPitchAccuracy.Text = StringTable.Strings2.GetString(13656)
                 ' In this format the heave box takes the heading value once and is locked, so the
                 ' user cannot edit it here.
                 UdHeave.Value = UdHeading.Value
-                LblHeave.Text = StringTable.Strings2.SGC2ycnBcx(13288)
+                LblHeave.Text = StringTable.Strings2.GetString(13288)
                 UdHeave.Enabled = False
                 LblHeaveAccuracy.Visible = True
                 UdHeaveAccuracy.Visible = True
-                LblHeaveAccuracy.Text = StringTable.Strings2.SGC2ycnBcx(13656)
+                LblHeaveAccuracy.Text = StringTable.Strings2.GetString(13656)
                 FieldA.Visible = False
                 FieldB.Visible = False
-                LblExtra.Text = StringTable.Strings2.SGC2ycnBcx(11330)
+                LblExtra.Text = StringTable.Strings2.GetString(11330)
                 LblExtra.Visible = False
                 ExtraField.Visible = False
                 ' The alternates take the slots of the hidden FieldA and FieldB. Other formats
@@ -56,14 +56,14 @@ Partial Public Class BaseAttitude
                 AltFieldB.Location = FieldB.Location
                 AltFieldA.Visible = True
                 AltFieldB.Visible = True
-            Case StringTable.Strings2.SGC2ycnBcx(10814)
+            Case StringTable.Strings2.GetString(10814)
                 LblRollAccuracy.Visible = False
                 UdRollAccuracy.Visible = False
                 LblPitchAccuracy.Visible = False
                 UdPitchAccuracy.Visible = False
                 LblHeaveAccuracy.Visible = False
                 UdHeaveAccuracy.Visible = False
-                LblHeave.Text = StringTable.Strings2.SGC2ycnBcx(12562)
+                LblHeave.Text = StringTable.Strings2.GetString(12562)
                 UdHeave.Enabled = True
                 FieldA.Visible = False
                 FieldB.Visible = False
@@ -71,33 +71,33 @@ Partial Public Class BaseAttitude
                 ExtraField.Visible = False
                 AltFieldA.Visible = False
                 AltFieldB.Visible = False
-            Case StringTable.Strings2.SGC2ycnBcx(10796)
+            Case StringTable.Strings2.GetString(10796)
                 LblRollAccuracy.Visible = True
                 UdRollAccuracy.Visible = True
-                LblRollAccuracy.Text = StringTable.Strings2.SGC2ycnBcx(12372)
+                LblRollAccuracy.Text = StringTable.Strings2.GetString(12372)
                 LblPitchAccuracy.Visible = True
                 UdPitchAccuracy.Visible = True
-                LblPitchAccuracy.Text = StringTable.Strings2.SGC2ycnBcx(12372)
+                LblPitchAccuracy.Text = StringTable.Strings2.GetString(12372)
                 LblHeaveAccuracy.Visible = True
                 UdHeaveAccuracy.Visible = True
-                LblHeaveAccuracy.Text = StringTable.Strings2.SGC2ycnBcx(12372)
-                LblHeave.Text = StringTable.Strings2.SGC2ycnBcx(12562)
+                LblHeaveAccuracy.Text = StringTable.Strings2.GetString(12372)
+                LblHeave.Text = StringTable.Strings2.GetString(12562)
                 UdHeave.Enabled = True
                 FieldA.Visible = True
                 FieldB.Visible = True
-                LblExtra.Text = StringTable.Strings2.SGC2ycnBcx(11330)
+                LblExtra.Text = StringTable.Strings2.GetString(11330)
                 LblExtra.Visible = True
                 ExtraField.Visible = True
                 AltFieldA.Visible = False
                 AltFieldB.Visible = False
-            Case StringTable.Strings2.SGC2ycnBcx(10830)
+            Case StringTable.Strings2.GetString(10830)
                 LblRollAccuracy.Visible = False
                 UdRollAccuracy.Visible = False
                 LblPitchAccuracy.Visible = False
                 UdPitchAccuracy.Visible = False
                 LblHeaveAccuracy.Visible = False
                 UdHeaveAccuracy.Visible = False
-                LblHeave.Text = StringTable.Strings2.SGC2ycnBcx(12562)
+                LblHeave.Text = StringTable.Strings2.GetString(12562)
                 UdHeave.Enabled = True
                 FieldA.Visible = False
                 FieldB.Visible = False
@@ -108,7 +108,7 @@ Partial Public Class BaseAttitude
                 ' The lines above hide ExtraField and LblExtra; these later assignments win, so
                 ' this format ends with both visible and a different caption.
                 ExtraField.Visible = True
-                LblExtra.Text = StringTable.Strings2.SGC2ycnBcx(13684)
+                LblExtra.Text = StringTable.Strings2.GetString(13684)
                 LblExtra.Visible = True
         End Select
     End Sub

@@ -26,22 +26,22 @@ Partial Public Class BaseBAM
         GetReceiveNextButton(Me).Enabled = True
 
         If GetSelectedPortCombo(Me).Text = "" Then
-            GetToolTip(Me).ToolTipTitle = StringTable.Strings2.SGC2ycnBcx(15672)
-            GetToolTip(Me).Show(StringTable.Strings2.SGC2ycnBcx(7636), GetSelectedPortCombo(Me), 5000)
+            GetToolTip(Me).ToolTipTitle = StringTable.Strings2.GetString(15672)
+            GetToolTip(Me).Show(StringTable.Strings2.GetString(7636), GetSelectedPortCombo(Me), 5000)
             GetStopButton(Me).Enabled = False
             GetReceiveNextButton(Me).Enabled = True
             GetSelectedPortCombo(Me).Focus()
             GetToolTip(Me).ToolTipTitle = ""
         Else
-            My.Forms.frmMain.ToolStripStatusLabel_status1.Text = StringTable.Strings2.SGC2ycnBcx(7710) & GetSelectedPortCombo(Me).Text & StringTable.Strings2.SGC2ycnBcx(7740)
+            My.Forms.frmMain.ToolStripStatusLabel_status1.Text = StringTable.Strings2.GetString(7710) & GetSelectedPortCombo(Me).Text & StringTable.Strings2.GetString(7740)
             RefreshStack()
 
             Try
-                If GetSelectedPortCombo(Me).Text = StringTable.Strings2.SGC2ycnBcx(7024) Then
-                    GetSelectedPortCombo(Me).Text = StringTable.Strings2.SGC2ycnBcx(7750)
+                If GetSelectedPortCombo(Me).Text = StringTable.Strings2.GetString(7024) Then
+                    GetSelectedPortCombo(Me).Text = StringTable.Strings2.GetString(7750)
                 End If
 
-                If GetSelectedPortCombo(Me).Text.Contains(StringTable.Strings2.SGC2ycnBcx(7024)) Then
+                If GetSelectedPortCombo(Me).Text.Contains(StringTable.Strings2.GetString(7024)) Then
                     ' The text after the fourth character must be a number, added to 9900 to give
                     ' the port index. For example, a suffix of 3 gives 9903.
                     _currentPort = 9900 + CInt(GetSelectedPortCombo(Me).Text.Substring(4))
@@ -62,7 +62,7 @@ Partial Public Class BaseBAM
 
         If GetSelectedPortCombo(Me).Text = "" Then
             ' With no port chosen, no receiver is started; the queue is still shown.
-        ElseIf Not GetSelectedPortCombo(Me).Text.Contains(StringTable.Strings2.SGC2ycnBcx(7024)) Then
+        ElseIf Not GetSelectedPortCombo(Me).Text.Contains(StringTable.Strings2.GetString(7024)) Then
             InitializeReceiveCOMclient(Me.TabText, _currentPort)
         Else
             _currentPort = 9900 + CInt(GetSelectedPortCombo(Me).Text.Substring(4))
@@ -82,14 +82,14 @@ Partial Public Class BaseBAM
     End Sub
 
     Public Sub btnStop_Click(sender As Object, e As EventArgs) Handles btnStop.Click
-        If GetStopButton(Me).Text = StringTable.Strings2.SGC2ycnBcx(15706) Then
+        If GetStopButton(Me).Text = StringTable.Strings2.GetString(15706) Then
             AngleConverter.IsScanning = False
-            GetStopButton(Me).Text = StringTable.Strings2.SGC2ycnBcx(14012)
+            GetStopButton(Me).Text = StringTable.Strings2.GetString(14012)
             cNewInitialize()
         Else
             AngleConverter.IsScanning = True
             GetSelectedPortCombo(Me).Enabled = True
-            GetStopButton(Me).Text = StringTable.Strings2.SGC2ycnBcx(15706)
+            GetStopButton(Me).Text = StringTable.Strings2.GetString(15706)
             GetReceiveNextButton(Me).Enabled = True
             GetGroupBox1(Me).Enabled = True
 
@@ -123,7 +123,7 @@ Partial Public Class BaseBAM
         Dim text As String
 
         ' Only tabs whose first three characters match this string generate sentences.
-        If Mid(BAMTabText, 1, 3) = StringTable.Strings2.SGC2ycnBcx(15662) Then
+        If Mid(BAMTabText, 1, 3) = StringTable.Strings2.GetString(15662) Then
             GenerateSentences(Me.TabText, GetDescBox(Me).Text, _currentPort, "", GetChecksumCheckBox(Me).Checked)
             RefreshStack()
 
@@ -138,7 +138,7 @@ Partial Public Class BaseBAM
         Dim PortLocal As Integer
         Dim IPPortData As dsSettings.dtUDPsettingsRow
 
-        If Mid(BAMTabText, 1, 3) = StringTable.Strings2.SGC2ycnBcx(15662) Then
+        If Mid(BAMTabText, 1, 3) = StringTable.Strings2.GetString(15662) Then
 
             Try
 
@@ -194,9 +194,9 @@ Partial Public Class BaseBAM
                 returnData = String.Empty
                 ' Bytes outside ASCII decode to '?'.
                 returnData = returnData & New String(Encoding.ASCII.GetChars(bufferRX))
-                ReceiveString = Responsetext & StringTable.Strings2.SGC2ycnBcx(6750) & Responselabel & StringTable.Strings2.SGC2ycnBcx(6750) & returnData
+                ReceiveString = Responsetext & StringTable.Strings2.GetString(6750) & Responselabel & StringTable.Strings2.GetString(6750) & returnData
 
-                mainForm = CType(My.Application.OpenForms(StringTable.Strings2.SGC2ycnBcx(15722)), frmMain)
+                mainForm = CType(My.Application.OpenForms(StringTable.Strings2.GetString(15722)), frmMain)
                 ' This runs on the worker thread, so the trace is written through Invoke on the
                 ' main form's thread.
                 mainForm.Invoke(New AngleConverter.LogMessageHandler(AddressOf mainForm.WriteToTrace), ReceiveString, Color.Green)
@@ -204,7 +204,7 @@ Partial Public Class BaseBAM
 
             Catch ex As Exception
                 ' A failed receive is logged, and the loop keeps running.
-                mainForm = CType(My.Application.OpenForms(StringTable.Strings2.SGC2ycnBcx(15722)), frmMain)
+                mainForm = CType(My.Application.OpenForms(StringTable.Strings2.GetString(15722)), frmMain)
                 mainForm.Invoke(New AngleConverter.LogMessageHandler(AddressOf mainForm.WriteToTrace), ex.Message & " - Occur in cReceiveGuts.  May also occur as thread delegate to application delete.  May also occur where receiveclient is null, due to state of receive thread", Color.Red)
             End Try
         Loop

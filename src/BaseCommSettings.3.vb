@@ -23,7 +23,7 @@ Partial Public Class BaseCommSettings
                 Astronomy.AngleConverter.IsLogging = False
             Else
                 chkHandShaking.Checked = CBool(currentSettingsRow.HandShaking)
-                Astronomy.AngleConverter.IsLogging = CBool(Astronomy.AngleConverter.TempPath.Rows(0)(StringTable.Strings2.SGC2ycnBcx(15928)))
+                Astronomy.AngleConverter.IsLogging = CBool(Astronomy.AngleConverter.TempPath.Rows(0)(StringTable.Strings2.GetString(15928)))
             End If
         End If
     End Sub
@@ -45,13 +45,13 @@ Partial Public Class BaseCommSettings
         ' keep their current settings.
         For Each src As DataRow In Astronomy.AngleConverter.Collection.Rows
             For Each com As SerialPort In Astronomy.AngleConverter.PendingPorts
-                If com.PortName = src(StringTable.Strings2.SGC2ycnBcx(16384)) Then
-                    com.BaudRate = CInt(src(StringTable.Strings2.SGC2ycnBcx(16404)))
-                    com.DataBits = CInt(src(StringTable.Strings2.SGC2ycnBcx(16640)))
+                If com.PortName = src(StringTable.Strings2.GetString(16384)) Then
+                    com.BaudRate = CInt(src(StringTable.Strings2.GetString(16404)))
+                    com.DataBits = CInt(src(StringTable.Strings2.GetString(16640)))
                     ' The stored strings must convert to the enums. These loops are outside any
                     ' Try, so a failed cast ends the whole method.
-                    com.Parity = CType([Enum].Parse(GetType(Parity), CStr(src(StringTable.Strings2.SGC2ycnBcx(16684)))), Parity)
-                    com.StopBits = CType([Enum].Parse(GetType(StopBits), CStr(src(StringTable.Strings2.SGC2ycnBcx(16760)))), StopBits)
+                    com.Parity = CType([Enum].Parse(GetType(Parity), CStr(src(StringTable.Strings2.GetString(16684)))), Parity)
+                    com.StopBits = CType([Enum].Parse(GetType(StopBits), CStr(src(StringTable.Strings2.GetString(16760)))), StopBits)
                 End If
             Next
         Next
@@ -60,20 +60,20 @@ Partial Public Class BaseCommSettings
                 ' Grid rows, Collection rows and PendingPorts are matched by index, so they must
                 ' stay in the same order and length. A mismatch throws, and the message box below
                 ' reports it.
-                If Astronomy.AngleConverter.Collection.Rows(gridRow.Index)(StringTable.Strings2.SGC2ycnBcx(16828)) IsNot System.DBNull.Value Then
-                    gridRow.Cells(StringTable.Strings2.SGC2ycnBcx(16828)).Value = CStr(Astronomy.AngleConverter.Collection.Rows(gridRow.Index)(StringTable.Strings2.SGC2ycnBcx(16828)))
+                If Astronomy.AngleConverter.Collection.Rows(gridRow.Index)(StringTable.Strings2.GetString(16828)) IsNot System.DBNull.Value Then
+                    gridRow.Cells(StringTable.Strings2.GetString(16828)).Value = CStr(Astronomy.AngleConverter.Collection.Rows(gridRow.Index)(StringTable.Strings2.GetString(16828)))
                 End If
                 ' When this property is true, the port's queried IDs are shown and the whole row
                 ' is locked read-only.
-                If CBool(CallByName(Astronomy.AngleConverter.PendingPorts(gridRow.Index), StringTable.Strings2.SGC2ycnBcx(18136), CallType.Get)) Then
+                If CBool(CallByName(Astronomy.AngleConverter.PendingPorts(gridRow.Index), StringTable.Strings2.GetString(18136), CallType.Get)) Then
                     Dim QueriedIDs As New ArrayList
-                    QueriedIDs = CType(Astronomy.AngleConverter.InvokeTarget(CStr(CallByName(Astronomy.AngleConverter.PendingPorts(gridRow.Index), StringTable.Strings2.SGC2ycnBcx(16384), CallType.Get))), ArrayList)
+                    QueriedIDs = CType(Astronomy.AngleConverter.InvokeTarget(CStr(CallByName(Astronomy.AngleConverter.PendingPorts(gridRow.Index), StringTable.Strings2.GetString(16384), CallType.Get))), ArrayList)
 
                     Dim IDNs As String = ""
                     For Each ID As String In QueriedIDs
-                        IDNs = IDNs & StringTable.Strings2.SGC2ycnBcx(7012) & ID
+                        IDNs = IDNs & StringTable.Strings2.GetString(7012) & ID
                     Next
-                    gridRow.Cells(StringTable.Strings2.SGC2ycnBcx(16990)).Value = Mid(IDNs, Len(StringTable.Strings2.SGC2ycnBcx(7012)) + 1)
+                    gridRow.Cells(StringTable.Strings2.GetString(16990)).Value = Mid(IDNs, Len(StringTable.Strings2.GetString(7012)) + 1)
 
                     For Each td As DataGridViewCell In gridRow.Cells
                         td.ReadOnly = True
@@ -82,7 +82,7 @@ Partial Public Class BaseCommSettings
                 End If
             Next
         Catch ex As Exception
-            MessageBox.Show(StringTable.Strings2.SGC2ycnBcx(18152) & ex.Message)
+            MessageBox.Show(StringTable.Strings2.GetString(18152) & ex.Message)
         End Try
     End Sub
 
@@ -104,26 +104,26 @@ Partial Public Class BaseCommSettings
         For Each udp As dsSettings.dtUDPsettingsRow In Astronomy.AngleConverter.BackupPath.Rows
             If IsNothing(udp.IP) Or udp.IP = "" Then Continue For
             If Not Astronomy.AngleConverter.MatchesPattern(udp.IP) Then
-                MessageBox.Show(StringTable.Strings2.SGC2ycnBcx(18266) & udp.Name & StringTable.Strings2.SGC2ycnBcx(18316), StringTable.Strings2.SGC2ycnBcx(18352))
+                MessageBox.Show(StringTable.Strings2.GetString(18266) & udp.Name & StringTable.Strings2.GetString(18316), StringTable.Strings2.GetString(18352))
                 Return
             End If
             If Not IsNumeric(udp.LocalPort) Then
-                MessageBox.Show(StringTable.Strings2.SGC2ycnBcx(18392) & udp.Name & StringTable.Strings2.SGC2ycnBcx(18316), StringTable.Strings2.SGC2ycnBcx(18352))
+                MessageBox.Show(StringTable.Strings2.GetString(18392) & udp.Name & StringTable.Strings2.GetString(18316), StringTable.Strings2.GetString(18352))
                 Return
             End If
             If Not IsNumeric(udp.Port) Then
-                MessageBox.Show(StringTable.Strings2.SGC2ycnBcx(18456) & udp.Name & StringTable.Strings2.SGC2ycnBcx(18316), StringTable.Strings2.SGC2ycnBcx(18352))
+                MessageBox.Show(StringTable.Strings2.GetString(18456) & udp.Name & StringTable.Strings2.GetString(18316), StringTable.Strings2.GetString(18352))
                 Return
             End If
             ' A blank TTL skips the remaining checks for this row, just as a blank IP skips the
             ' whole row.
             If IsNothing(udp.TTL) Or udp.TTL = "" Then Continue For
             If Not IsNumeric(udp.TTL) Then
-                MessageBox.Show(StringTable.Strings2.SGC2ycnBcx(18522) & udp.Name & StringTable.Strings2.SGC2ycnBcx(18316), StringTable.Strings2.SGC2ycnBcx(18352))
+                MessageBox.Show(StringTable.Strings2.GetString(18522) & udp.Name & StringTable.Strings2.GetString(18316), StringTable.Strings2.GetString(18352))
                 Return
             End If
             If Val(udp.TTL) > 255 Then
-                MessageBox.Show(StringTable.Strings2.SGC2ycnBcx(18522) & udp.Name & StringTable.Strings2.SGC2ycnBcx(18316), StringTable.Strings2.SGC2ycnBcx(18352))
+                MessageBox.Show(StringTable.Strings2.GetString(18522) & udp.Name & StringTable.Strings2.GetString(18316), StringTable.Strings2.GetString(18352))
                 Return
             End If
         Next

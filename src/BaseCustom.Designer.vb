@@ -62,16 +62,16 @@ Partial Class BaseCustom
         Me.chkChecksum.Checked = True
         Me.chkChecksum.CheckState = System.Windows.Forms.CheckState.Checked
         Me.chkChecksum.Location = New System.Drawing.Point(423, 89)
-        Me.chkChecksum.Name = StringTable.Strings2.SGC2ycnBcx(5954)
+        Me.chkChecksum.Name = StringTable.Strings2.GetString(5954)
         Me.chkChecksum.Size = New System.Drawing.Size(106, 19)
         Me.chkChecksum.TabIndex = 18
-        Me.chkChecksum.Text = StringTable.Strings2.SGC2ycnBcx(5980)
+        Me.chkChecksum.Text = StringTable.Strings2.GetString(5980)
         Me.chkChecksum.UseVisualStyleBackColor = True
         '
         'tbDesc
         '
         Me.tbDesc.Location = New System.Drawing.Point(313, 10)
-        Me.tbDesc.Name = StringTable.Strings2.SGC2ycnBcx(13996)
+        Me.tbDesc.Name = StringTable.Strings2.GetString(13996)
         Me.tbDesc.Size = New System.Drawing.Size(213, 21)
         Me.tbDesc.TabIndex = 58
         '
@@ -79,29 +79,29 @@ Partial Class BaseCustom
         '
         Me.Label12.AutoSize = True
         Me.Label12.Location = New System.Drawing.Point(275, 13)
-        Me.Label12.Name = StringTable.Strings2.SGC2ycnBcx(6412)
+        Me.Label12.Name = StringTable.Strings2.GetString(6412)
         Me.Label12.Size = New System.Drawing.Size(31, 15)
         Me.Label12.TabIndex = 59
-        Me.Label12.Text = StringTable.Strings2.SGC2ycnBcx(6430)
+        Me.Label12.Text = StringTable.Strings2.GetString(6430)
         '
         'btnStop
         '
         Me.btnStop.Location = New System.Drawing.Point(383, 383)
-        Me.btnStop.Name = StringTable.Strings2.SGC2ycnBcx(6008)
+        Me.btnStop.Name = StringTable.Strings2.GetString(6008)
         Me.btnStop.Size = New System.Drawing.Size(63, 23)
         Me.btnStop.TabIndex = 57
-        Me.btnStop.Text = StringTable.Strings2.SGC2ycnBcx(6026)
+        Me.btnStop.Text = StringTable.Strings2.GetString(6026)
         Me.btnStop.UseVisualStyleBackColor = True
         '
         'Label11
         '
         Me.Label11.AutoSize = True
-        Me.Label11.Font = New System.Drawing.Font(StringTable.Strings2.SGC2ycnBcx(6550), 8.25!)
+        Me.Label11.Font = New System.Drawing.Font(StringTable.Strings2.GetString(6550), 8.25!)
         Me.Label11.Location = New System.Drawing.Point(210, 388)
-        Me.Label11.Name = StringTable.Strings2.SGC2ycnBcx(10308)
+        Me.Label11.Name = StringTable.Strings2.GetString(10308)
         Me.Label11.Size = New System.Drawing.Size(87, 13)
         Me.Label11.TabIndex = 56
-        Me.Label11.Text = StringTable.Strings2.SGC2ycnBcx(10326)
+        Me.Label11.Text = StringTable.Strings2.GetString(10326)
         '
         'tbInterval
         '
@@ -109,7 +109,7 @@ Partial Class BaseCustom
         Me.tbInterval.Increment = New Decimal(New Integer() {1, 0, 0, 131072})
         Me.tbInterval.Location = New System.Drawing.Point(313, 384)
         Me.tbInterval.Maximum = New Decimal(New Integer() {5999, 0, 0, 131072})
-        Me.tbInterval.Name = StringTable.Strings2.SGC2ycnBcx(10366)
+        Me.tbInterval.Name = StringTable.Strings2.GetString(10366)
         Me.tbInterval.Size = New System.Drawing.Size(59, 21)
         Me.tbInterval.TabIndex = 52
         Me.tbInterval.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -119,33 +119,33 @@ Partial Class BaseCustom
         '
         Me.Label100.AutoSize = True
         Me.Label100.Location = New System.Drawing.Point(61, 388)
-        Me.Label100.Name = StringTable.Strings2.SGC2ycnBcx(6038)
+        Me.Label100.Name = StringTable.Strings2.GetString(6038)
         Me.Label100.Size = New System.Drawing.Size(32, 15)
         Me.Label100.TabIndex = 55
-        Me.Label100.Text = StringTable.Strings2.SGC2ycnBcx(6058)
+        Me.Label100.Text = StringTable.Strings2.GetString(6058)
         '
         'lblPortParameters
         '
         Me.lblPortParameters.AutoSize = True
         Me.lblPortParameters.Location = New System.Drawing.Point(93, 407)
-        Me.lblPortParameters.Name = StringTable.Strings2.SGC2ycnBcx(6140)
+        Me.lblPortParameters.Name = StringTable.Strings2.GetString(6140)
         Me.lblPortParameters.Size = New System.Drawing.Size(0, 15)
         Me.lblPortParameters.TabIndex = 54
         '
         'btnStart
         '
         Me.btnStart.Location = New System.Drawing.Point(475, 383)
-        Me.btnStart.Name = StringTable.Strings2.SGC2ycnBcx(6072)
+        Me.btnStart.Name = StringTable.Strings2.GetString(6072)
         Me.btnStart.Size = New System.Drawing.Size(63, 23)
         Me.btnStart.TabIndex = 53
-        Me.btnStart.Text = StringTable.Strings2.SGC2ycnBcx(6092)
+        Me.btnStart.Text = StringTable.Strings2.GetString(6092)
         Me.btnStart.UseVisualStyleBackColor = True
         '
         'cmbSelectedPort
         '
         Me.cmbSelectedPort.FormattingEnabled = True
         Me.cmbSelectedPort.Location = New System.Drawing.Point(96, 383)
-        Me.cmbSelectedPort.Name = StringTable.Strings2.SGC2ycnBcx(6106)
+        Me.cmbSelectedPort.Name = StringTable.Strings2.GetString(6106)
         Me.cmbSelectedPort.Size = New System.Drawing.Size(87, 23)
         Me.cmbSelectedPort.TabIndex = 51
         '
@@ -154,11 +154,11 @@ Partial Class BaseCustom
         Me.GroupBox1.Controls.Add(Me.GroupBox4)
         Me.GroupBox1.Controls.Add(Me.GroupBox3)
         Me.GroupBox1.Location = New System.Drawing.Point(9, 28)
-        Me.GroupBox1.Name = StringTable.Strings2.SGC2ycnBcx(8340)
+        Me.GroupBox1.Name = StringTable.Strings2.GetString(8340)
         Me.GroupBox1.Size = New System.Drawing.Size(549, 349)
         Me.GroupBox1.TabIndex = 50
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = StringTable.Strings2.SGC2ycnBcx(10390)
+        Me.GroupBox1.Text = StringTable.Strings2.GetString(10390)
         '
         'GroupBox4
         '
@@ -176,28 +176,28 @@ Partial Class BaseCustom
         Me.GroupBox4.Controls.Add(Me.btnCourse)
         Me.GroupBox4.Controls.Add(Me.btnAltitude)
         Me.GroupBox4.Location = New System.Drawing.Point(7, 221)
-        Me.GroupBox4.Name = StringTable.Strings2.SGC2ycnBcx(19556)
+        Me.GroupBox4.Name = StringTable.Strings2.GetString(19556)
         Me.GroupBox4.Size = New System.Drawing.Size(532, 122)
         Me.GroupBox4.TabIndex = 1
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = StringTable.Strings2.SGC2ycnBcx(19578)
+        Me.GroupBox4.Text = StringTable.Strings2.GetString(19578)
         '
         'btnLon
         '
         Me.btnLon.Location = New System.Drawing.Point(451, 35)
-        Me.btnLon.Name = StringTable.Strings2.SGC2ycnBcx(19828)
+        Me.btnLon.Name = StringTable.Strings2.GetString(19828)
         Me.btnLon.Size = New System.Drawing.Size(71, 23)
         Me.btnLon.TabIndex = 26
-        Me.btnLon.Text = StringTable.Strings2.SGC2ycnBcx(1970)
+        Me.btnLon.Text = StringTable.Strings2.GetString(1970)
         Me.btnLon.UseVisualStyleBackColor = True
         '
         'btnLat
         '
         Me.btnLat.Location = New System.Drawing.Point(366, 35)
-        Me.btnLat.Name = StringTable.Strings2.SGC2ycnBcx(19844)
+        Me.btnLat.Name = StringTable.Strings2.GetString(19844)
         Me.btnLat.Size = New System.Drawing.Size(71, 23)
         Me.btnLat.TabIndex = 25
-        Me.btnLat.Text = StringTable.Strings2.SGC2ycnBcx(2008)
+        Me.btnLat.Text = StringTable.Strings2.GetString(2008)
         Me.btnLat.UseVisualStyleBackColor = True
         '
         'chkControlCenter
@@ -206,21 +206,21 @@ Partial Class BaseCustom
         Me.chkControlCenter.Checked = True
         Me.chkControlCenter.CheckState = System.Windows.Forms.CheckState.Checked
         Me.chkControlCenter.Location = New System.Drawing.Point(6, 64)
-        Me.chkControlCenter.Name = StringTable.Strings2.SGC2ycnBcx(19860)
+        Me.chkControlCenter.Name = StringTable.Strings2.GetString(19860)
         Me.chkControlCenter.Size = New System.Drawing.Size(132, 19)
         Me.chkControlCenter.TabIndex = 24
-        Me.chkControlCenter.Text = StringTable.Strings2.SGC2ycnBcx(19896)
-        Me.ToolTip1.SetToolTip(Me.chkControlCenter, StringTable.Strings2.SGC2ycnBcx(19938))
+        Me.chkControlCenter.Text = StringTable.Strings2.GetString(19896)
+        Me.ToolTip1.SetToolTip(Me.chkControlCenter, StringTable.Strings2.GetString(19938))
         Me.chkControlCenter.UseVisualStyleBackColor = True
         '
         'lblGps
         '
         Me.lblGps.AutoSize = True
         Me.lblGps.Location = New System.Drawing.Point(150, 70)
-        Me.lblGps.Name = StringTable.Strings2.SGC2ycnBcx(20066)
+        Me.lblGps.Name = StringTable.Strings2.GetString(20066)
         Me.lblGps.Size = New System.Drawing.Size(79, 15)
         Me.lblGps.TabIndex = 23
-        Me.lblGps.Text = StringTable.Strings2.SGC2ycnBcx(20082)
+        Me.lblGps.Text = StringTable.Strings2.GetString(20082)
         Me.lblGps.Visible = False
         '
         'cmbAvailableGps
@@ -228,94 +228,94 @@ Partial Class BaseCustom
         Me.cmbAvailableGps.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbAvailableGps.FormattingEnabled = True
         Me.cmbAvailableGps.Location = New System.Drawing.Point(150, 87)
-        Me.cmbAvailableGps.Name = StringTable.Strings2.SGC2ycnBcx(20110)
+        Me.cmbAvailableGps.Name = StringTable.Strings2.GetString(20110)
         Me.cmbAvailableGps.Size = New System.Drawing.Size(75, 23)
         Me.cmbAvailableGps.TabIndex = 22
-        Me.ToolTip1.SetToolTip(Me.cmbAvailableGps, StringTable.Strings2.SGC2ycnBcx(20144))
+        Me.ToolTip1.SetToolTip(Me.cmbAvailableGps, StringTable.Strings2.GetString(20144))
         Me.cmbAvailableGps.Visible = False
         '
         'chkGps
         '
         Me.chkGps.AutoSize = True
         Me.chkGps.Location = New System.Drawing.Point(6, 89)
-        Me.chkGps.Name = StringTable.Strings2.SGC2ycnBcx(20234)
+        Me.chkGps.Name = StringTable.Strings2.GetString(20234)
         Me.chkGps.Size = New System.Drawing.Size(118, 19)
         Me.chkGps.TabIndex = 21
-        Me.chkGps.Text = StringTable.Strings2.SGC2ycnBcx(20250)
-        Me.ToolTip1.SetToolTip(Me.chkGps, StringTable.Strings2.SGC2ycnBcx(19938))
+        Me.chkGps.Text = StringTable.Strings2.GetString(20250)
+        Me.ToolTip1.SetToolTip(Me.chkGps, StringTable.Strings2.GetString(19938))
         Me.chkGps.UseVisualStyleBackColor = True
         '
         'btnRudder
         '
         Me.btnRudder.Location = New System.Drawing.Point(294, 35)
-        Me.btnRudder.Name = StringTable.Strings2.SGC2ycnBcx(20286)
+        Me.btnRudder.Name = StringTable.Strings2.GetString(20286)
         Me.btnRudder.Size = New System.Drawing.Size(58, 23)
         Me.btnRudder.TabIndex = 20
-        Me.btnRudder.Text = StringTable.Strings2.SGC2ycnBcx(20308)
+        Me.btnRudder.Text = StringTable.Strings2.GetString(20308)
         Me.btnRudder.UseVisualStyleBackColor = True
         '
         'chkBurstMode
         '
         Me.chkBurstMode.AutoSize = True
         Me.chkBurstMode.Location = New System.Drawing.Point(330, 89)
-        Me.chkBurstMode.Name = StringTable.Strings2.SGC2ycnBcx(20324)
+        Me.chkBurstMode.Name = StringTable.Strings2.GetString(20324)
         Me.chkBurstMode.Size = New System.Drawing.Size(89, 19)
         Me.chkBurstMode.TabIndex = 19
-        Me.chkBurstMode.Text = StringTable.Strings2.SGC2ycnBcx(20352)
-        Me.ToolTip1.SetToolTip(Me.chkBurstMode, StringTable.Strings2.SGC2ycnBcx(20376))
+        Me.chkBurstMode.Text = StringTable.Strings2.GetString(20352)
+        Me.ToolTip1.SetToolTip(Me.chkBurstMode, StringTable.Strings2.GetString(20376))
         Me.chkBurstMode.UseVisualStyleBackColor = True
         '
         'btnUtc
         '
         Me.btnUtc.Location = New System.Drawing.Point(222, 35)
-        Me.btnUtc.Name = StringTable.Strings2.SGC2ycnBcx(20526)
+        Me.btnUtc.Name = StringTable.Strings2.GetString(20526)
         Me.btnUtc.Size = New System.Drawing.Size(58, 23)
         Me.btnUtc.TabIndex = 3
-        Me.btnUtc.Text = StringTable.Strings2.SGC2ycnBcx(20542)
+        Me.btnUtc.Text = StringTable.Strings2.GetString(20542)
         Me.btnUtc.UseVisualStyleBackColor = True
         '
         'btnVelocity
         '
         Me.btnVelocity.Location = New System.Drawing.Point(150, 35)
-        Me.btnVelocity.Name = StringTable.Strings2.SGC2ycnBcx(20552)
+        Me.btnVelocity.Name = StringTable.Strings2.GetString(20552)
         Me.btnVelocity.Size = New System.Drawing.Size(58, 23)
         Me.btnVelocity.TabIndex = 2
-        Me.btnVelocity.Text = StringTable.Strings2.SGC2ycnBcx(20578)
+        Me.btnVelocity.Text = StringTable.Strings2.GetString(20578)
         Me.btnVelocity.UseVisualStyleBackColor = True
         '
         'btnCourse
         '
         Me.btnCourse.Location = New System.Drawing.Point(78, 35)
-        Me.btnCourse.Name = StringTable.Strings2.SGC2ycnBcx(20598)
+        Me.btnCourse.Name = StringTable.Strings2.GetString(20598)
         Me.btnCourse.Size = New System.Drawing.Size(58, 23)
         Me.btnCourse.TabIndex = 1
-        Me.btnCourse.Text = StringTable.Strings2.SGC2ycnBcx(20620)
+        Me.btnCourse.Text = StringTable.Strings2.GetString(20620)
         Me.btnCourse.UseVisualStyleBackColor = True
         '
         'btnAltitude
         '
         Me.btnAltitude.Location = New System.Drawing.Point(6, 35)
-        Me.btnAltitude.Name = StringTable.Strings2.SGC2ycnBcx(20636)
+        Me.btnAltitude.Name = StringTable.Strings2.GetString(20636)
         Me.btnAltitude.Size = New System.Drawing.Size(58, 23)
         Me.btnAltitude.TabIndex = 0
-        Me.btnAltitude.Text = StringTable.Strings2.SGC2ycnBcx(20662)
+        Me.btnAltitude.Text = StringTable.Strings2.GetString(20662)
         Me.btnAltitude.UseVisualStyleBackColor = True
         '
         'GroupBox3
         '
         Me.GroupBox3.Controls.Add(Me.tbCustomSentences)
         Me.GroupBox3.Location = New System.Drawing.Point(7, 19)
-        Me.GroupBox3.Name = StringTable.Strings2.SGC2ycnBcx(13306)
+        Me.GroupBox3.Name = StringTable.Strings2.GetString(13306)
         Me.GroupBox3.Size = New System.Drawing.Size(532, 196)
         Me.GroupBox3.TabIndex = 0
         Me.GroupBox3.TabStop = False
-        Me.GroupBox3.Text = StringTable.Strings2.SGC2ycnBcx(20682)
+        Me.GroupBox3.Text = StringTable.Strings2.GetString(20682)
         '
         'tbCustomSentences
         '
         Me.tbCustomSentences.Location = New System.Drawing.Point(6, 19)
         Me.tbCustomSentences.Multiline = True
-        Me.tbCustomSentences.Name = StringTable.Strings2.SGC2ycnBcx(20782)
+        Me.tbCustomSentences.Name = StringTable.Strings2.GetString(20782)
         Me.tbCustomSentences.ScrollBars = System.Windows.Forms.ScrollBars.Both
         Me.tbCustomSentences.Size = New System.Drawing.Size(516, 171)
         Me.tbCustomSentences.TabIndex = 0
@@ -324,36 +324,36 @@ Partial Class BaseCustom
         'ContextMenuStrip1
         '
         Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsFloat, Me.tsDock, Me.ToolStripSeparator1, Me.tsClose})
-        Me.ContextMenuStrip1.Name = StringTable.Strings2.SGC2ycnBcx(6178)
+        Me.ContextMenuStrip1.Name = StringTable.Strings2.GetString(6178)
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(149, 76)
         '
         'tsFloat
         '
-        Me.tsFloat.Name = StringTable.Strings2.SGC2ycnBcx(6216)
+        Me.tsFloat.Name = StringTable.Strings2.GetString(6216)
         Me.tsFloat.Size = New System.Drawing.Size(148, 22)
-        Me.tsFloat.Text = StringTable.Strings2.SGC2ycnBcx(6234)
+        Me.tsFloat.Text = StringTable.Strings2.GetString(6234)
         '
         'tsDock
         '
-        Me.tsDock.Name = StringTable.Strings2.SGC2ycnBcx(6262)
+        Me.tsDock.Name = StringTable.Strings2.GetString(6262)
         Me.tsDock.Size = New System.Drawing.Size(148, 22)
-        Me.tsDock.Text = StringTable.Strings2.SGC2ycnBcx(6278)
+        Me.tsDock.Text = StringTable.Strings2.GetString(6278)
         '
         'ToolStripSeparator1
         '
-        Me.ToolStripSeparator1.Name = StringTable.Strings2.SGC2ycnBcx(6304)
+        Me.ToolStripSeparator1.Name = StringTable.Strings2.GetString(6304)
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(145, 6)
         '
         'tsClose
         '
-        Me.tsClose.Name = StringTable.Strings2.SGC2ycnBcx(6346)
+        Me.tsClose.Name = StringTable.Strings2.GetString(6346)
         Me.tsClose.Size = New System.Drawing.Size(148, 22)
-        Me.tsClose.Text = StringTable.Strings2.SGC2ycnBcx(6364)
+        Me.tsClose.Text = StringTable.Strings2.GetString(6364)
         '
         'tbAlt
         '
         Me.tbAlt.Location = New System.Drawing.Point(554, 66)
-        Me.tbAlt.Name = StringTable.Strings2.SGC2ycnBcx(20820)
+        Me.tbAlt.Name = StringTable.Strings2.GetString(20820)
         Me.tbAlt.Size = New System.Drawing.Size(43, 21)
         Me.tbAlt.TabIndex = 60
         Me.tbAlt.Visible = False
@@ -361,7 +361,7 @@ Partial Class BaseCustom
         'tbCourse
         '
         Me.tbCourse.Location = New System.Drawing.Point(554, 92)
-        Me.tbCourse.Name = StringTable.Strings2.SGC2ycnBcx(8362)
+        Me.tbCourse.Name = StringTable.Strings2.GetString(8362)
         Me.tbCourse.Size = New System.Drawing.Size(43, 21)
         Me.tbCourse.TabIndex = 61
         Me.tbCourse.Visible = False
@@ -369,7 +369,7 @@ Partial Class BaseCustom
         'tbVelocity
         '
         Me.tbVelocity.Location = New System.Drawing.Point(554, 118)
-        Me.tbVelocity.Name = StringTable.Strings2.SGC2ycnBcx(8382)
+        Me.tbVelocity.Name = StringTable.Strings2.GetString(8382)
         Me.tbVelocity.Size = New System.Drawing.Size(43, 21)
         Me.tbVelocity.TabIndex = 62
         Me.tbVelocity.Visible = False
@@ -377,7 +377,7 @@ Partial Class BaseCustom
         'tbRudder
         '
         Me.tbRudder.Location = New System.Drawing.Point(554, 144)
-        Me.tbRudder.Name = StringTable.Strings2.SGC2ycnBcx(6392)
+        Me.tbRudder.Name = StringTable.Strings2.GetString(6392)
         Me.tbRudder.Size = New System.Drawing.Size(43, 21)
         Me.tbRudder.TabIndex = 63
         Me.tbRudder.Visible = False
@@ -385,7 +385,7 @@ Partial Class BaseCustom
         'tbLat
         '
         Me.tbLat.Location = New System.Drawing.Point(554, 171)
-        Me.tbLat.Name = StringTable.Strings2.SGC2ycnBcx(20834)
+        Me.tbLat.Name = StringTable.Strings2.GetString(20834)
         Me.tbLat.Size = New System.Drawing.Size(43, 21)
         Me.tbLat.TabIndex = 64
         Me.tbLat.Visible = False
@@ -393,7 +393,7 @@ Partial Class BaseCustom
         'tbLon
         '
         Me.tbLon.Location = New System.Drawing.Point(554, 198)
-        Me.tbLon.Name = StringTable.Strings2.SGC2ycnBcx(20848)
+        Me.tbLon.Name = StringTable.Strings2.GetString(20848)
         Me.tbLon.Size = New System.Drawing.Size(43, 21)
         Me.tbLon.TabIndex = 65
         Me.tbLon.Visible = False
@@ -425,10 +425,10 @@ Partial Class BaseCustom
         DockingRules1.AllowFloat = True
         DockingRules1.AllowTab = True
         Me.DockingRules = DockingRules1
-        Me.Font = New System.Drawing.Font(StringTable.Strings2.SGC2ycnBcx(6550), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Name = StringTable.Strings2.SGC2ycnBcx(20862)
+        Me.Font = New System.Drawing.Font(StringTable.Strings2.GetString(6550), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Name = StringTable.Strings2.GetString(20862)
         Me.Size = New System.Drawing.Size(621, 436)
-        Me.Tag = StringTable.Strings2.SGC2ycnBcx(20886)
+        Me.Tag = StringTable.Strings2.GetString(20886)
         CType(Me.tbInterval, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox4.ResumeLayout(False)

@@ -33,7 +33,7 @@ Partial Public Class BaseHeading
 		' the fixed prefix and an open document tab has exactly that name. Only the first matching
 		' document is used.
 		If IsCheckBoxChecked(GetChkDynamic(Me)) Then
-			If CompareTextValues(ExtractSubstring(GetComboText(GetCmbAvailableGPS(Me)), 1, 3), StringTable.Strings2.SGC2ycnBcx(8330), False) = 0 Then
+			If CompareTextValues(ExtractSubstring(GetComboText(GetCmbAvailableGPS(Me)), 1, 3), StringTable.Strings2.GetString(8330), False) = 0 Then
 				For Each gpsDock As DockControl In DirectCast(GetDockControlList(GetMainFormState(GetMainForm(GetSessionCurrent()))), DockControl())
 					If GetDockSituation(gpsDock) = DockSituation.Document Then
 						isDynamic = False
@@ -41,7 +41,7 @@ Partial Public Class BaseHeading
 							' The heading text is read from a control nested inside the GPS
 							' document. It goes through the same replacement used on outgoing
 							' values before it is parsed.
-							SetNumericValue(GetHeadingControl(Me), New Decimal(ParseDouble(ReplaceText(GetControlText(GetControlByName(GetControlCollection(GetControlByName(GetControlCollection(gpsDock), StringTable.Strings2.SGC2ycnBcx(8340))), StringTable.Strings2.SGC2ycnBcx(8362))), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))))
+							SetNumericValue(GetHeadingControl(Me), New Decimal(ParseDouble(ReplaceText(GetControlText(GetControlByName(GetControlCollection(GetControlByName(GetControlCollection(gpsDock), StringTable.Strings2.GetString(8340))), StringTable.Strings2.GetString(8362))), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))))
 							isDynamic = True
 							Exit For
 						End If
@@ -56,12 +56,12 @@ Partial Public Class BaseHeading
 		'Magnetic heading taken from a GPS document
 		isDynamicMagnetic = False
 		If IsCheckBoxChecked(GetChkDynamicMagnetic(Me)) Then
-			If CompareTextValues(ExtractSubstring(GetComboText(GetCmbAvailableGPSMagnetic(Me)), 1, 3), StringTable.Strings2.SGC2ycnBcx(8330), False) = 0 Then
+			If CompareTextValues(ExtractSubstring(GetComboText(GetCmbAvailableGPSMagnetic(Me)), 1, 3), StringTable.Strings2.GetString(8330), False) = 0 Then
 				For Each gpsDock As DockControl In DirectCast(GetDockControlList(GetMainFormState(GetMainForm(GetSessionCurrent()))), DockControl())
 					If GetDockSituation(gpsDock) = DockSituation.Document Then
 						isDynamicMagnetic = False
 						If CompareTextValues(GetDockTabText(gpsDock), GetComboText(GetCmbAvailableGPSMagnetic(Me)), False) = 0 Then
-							SetNumericValue(GetHeadingMagneticControl(Me), New Decimal(ParseDouble(ReplaceText(GetControlText(GetControlByName(GetControlCollection(GetControlByName(GetControlCollection(gpsDock), StringTable.Strings2.SGC2ycnBcx(8340))), StringTable.Strings2.SGC2ycnBcx(8362))), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))))
+							SetNumericValue(GetHeadingMagneticControl(Me), New Decimal(ParseDouble(ReplaceText(GetControlText(GetControlByName(GetControlCollection(GetControlByName(GetControlCollection(gpsDock), StringTable.Strings2.GetString(8340))), StringTable.Strings2.GetString(8362))), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))))
 							isDynamicMagnetic = True
 							Exit For
 						End If
@@ -95,31 +95,31 @@ Partial Public Class BaseHeading
 			If IsRadioChecked(GetOptPControl(Me)) Then
 				AppendText(hdgBuilder, GetTextBoxText(GetStrPControl(Me)))
 			ElseIf IsRadioChecked(GetOptNativeControl(Me)) Then
-				AppendText(hdgBuilder, StringTable.Strings2.SGC2ycnBcx(36378))
+				AppendText(hdgBuilder, StringTable.Strings2.GetString(36378))
 			Else
-				AppendText(hdgBuilder, StringTable.Strings2.SGC2ycnBcx(34798))
+				AppendText(hdgBuilder, StringTable.Strings2.GetString(34798))
 			End If
-			AppendText(hdgBuilder, StringTable.Strings2.SGC2ycnBcx(36388))
+			AppendText(hdgBuilder, StringTable.Strings2.GetString(36388))
 			' Every numeric field is formatted and then passed through the same replacement, so
 			' all sentences write numbers the same way.
-			AppendText(hdgBuilder, ReplaceText(FormatText(GetNumericValue(GetHeadingMagneticControl(Me)), StringTable.Strings2.SGC2ycnBcx(36400)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-			AppendText(hdgBuilder, StringTable.Strings2.SGC2ycnBcx(7012))
-			AppendText(hdgBuilder, ReplaceText(FormatText(GetNumericValue(GetMagDevControl(Me)), StringTable.Strings2.SGC2ycnBcx(36400)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-			AppendText(hdgBuilder, StringTable.Strings2.SGC2ycnBcx(7012))
+			AppendText(hdgBuilder, ReplaceText(FormatText(GetNumericValue(GetHeadingMagneticControl(Me)), StringTable.Strings2.GetString(36400)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+			AppendText(hdgBuilder, StringTable.Strings2.GetString(7012))
+			AppendText(hdgBuilder, ReplaceText(FormatText(GetNumericValue(GetMagDevControl(Me)), StringTable.Strings2.GetString(36400)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+			AppendText(hdgBuilder, StringTable.Strings2.GetString(7012))
 			' The deviation and variation values are sent unsigned. Their direction goes in the
 			' following field, chosen by the East radio buttons.
 			If IsRadioChecked(GetOptEastDev(Me)) Then
-				AppendText(hdgBuilder, StringTable.Strings2.SGC2ycnBcx(26252))
+				AppendText(hdgBuilder, StringTable.Strings2.GetString(26252))
 			Else
-				AppendText(hdgBuilder, StringTable.Strings2.SGC2ycnBcx(26258))
+				AppendText(hdgBuilder, StringTable.Strings2.GetString(26258))
 			End If
-			AppendText(hdgBuilder, StringTable.Strings2.SGC2ycnBcx(7012))
-			AppendText(hdgBuilder, ReplaceText(FormatText(GetNumericValue(GetMagVarControl(Me)), StringTable.Strings2.SGC2ycnBcx(36400)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-			AppendText(hdgBuilder, StringTable.Strings2.SGC2ycnBcx(7012))
+			AppendText(hdgBuilder, StringTable.Strings2.GetString(7012))
+			AppendText(hdgBuilder, ReplaceText(FormatText(GetNumericValue(GetMagVarControl(Me)), StringTable.Strings2.GetString(36400)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+			AppendText(hdgBuilder, StringTable.Strings2.GetString(7012))
 			If IsRadioChecked(GetOptEastVar(Me)) Then
-				AppendText(hdgBuilder, StringTable.Strings2.SGC2ycnBcx(26252))
+				AppendText(hdgBuilder, StringTable.Strings2.GetString(26252))
 			Else
-				AppendText(hdgBuilder, StringTable.Strings2.SGC2ycnBcx(26258))
+				AppendText(hdgBuilder, StringTable.Strings2.GetString(26258))
 			End If
 			sSentence = CStr(BuilderToText(hdgBuilder))
 			' Each enabled sentence is handed on separately, in the order HDG, HDM, HDT, THS, ROT,
@@ -150,13 +150,13 @@ Partial Public Class BaseHeading
 			If IsRadioChecked(GetOptPControl(Me)) Then
 				AppendText(hdmBuilder, GetTextBoxText(GetStrPControl(Me)))
 			ElseIf IsRadioChecked(GetOptNativeControl(Me)) Then
-				AppendText(hdmBuilder, StringTable.Strings2.SGC2ycnBcx(36414))
+				AppendText(hdmBuilder, StringTable.Strings2.GetString(36414))
 			Else
-				AppendText(hdmBuilder, StringTable.Strings2.SGC2ycnBcx(34798))
+				AppendText(hdmBuilder, StringTable.Strings2.GetString(34798))
 			End If
-			AppendText(hdmBuilder, StringTable.Strings2.SGC2ycnBcx(36424))
-			AppendText(hdmBuilder, ReplaceText(FormatText(magHeading, StringTable.Strings2.SGC2ycnBcx(36400)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-			AppendText(hdmBuilder, StringTable.Strings2.SGC2ycnBcx(36436))
+			AppendText(hdmBuilder, StringTable.Strings2.GetString(36424))
+			AppendText(hdmBuilder, ReplaceText(FormatText(magHeading, StringTable.Strings2.GetString(36400)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+			AppendText(hdmBuilder, StringTable.Strings2.GetString(36436))
 			sSentence = CStr(BuilderToText(hdmBuilder))
 			SetSupportValue(GetDockTabText(Me), GetTextBoxText(GetTbDesc(Me)), _cachedIndex, sSentence, IsCheckBoxChecked(GetChecksumCheckBox(Me)))
 		End If
@@ -177,9 +177,9 @@ Partial Public Class BaseHeading
 			If IsRadioChecked(GetOptPControl(Me)) Then
 				AppendText(hdtBuilder, GetTextBoxText(GetStrPControl(Me)))
 			ElseIf IsRadioChecked(GetOptNativeControl(Me)) Then
-				AppendText(hdtBuilder, StringTable.Strings2.SGC2ycnBcx(36414))
+				AppendText(hdtBuilder, StringTable.Strings2.GetString(36414))
 			Else
-				AppendText(hdtBuilder, StringTable.Strings2.SGC2ycnBcx(34798))
+				AppendText(hdtBuilder, StringTable.Strings2.GetString(34798))
 			End If
 			' Rounding can produce 360.0 from values such as 359.96. The next check sends that as
 			' 0.
@@ -187,9 +187,9 @@ Partial Public Class BaseHeading
 			If DecimalToDouble(hdtValue) > 359.9 Then
 				hdtValue = 0D
 			End If
-			AppendText(hdtBuilder, StringTable.Strings2.SGC2ycnBcx(36444))
-			AppendText(hdtBuilder, ReplaceText(FormatText(hdtValue, StringTable.Strings2.SGC2ycnBcx(36400)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-			AppendText(hdtBuilder, StringTable.Strings2.SGC2ycnBcx(36456))
+			AppendText(hdtBuilder, StringTable.Strings2.GetString(36444))
+			AppendText(hdtBuilder, ReplaceText(FormatText(hdtValue, StringTable.Strings2.GetString(36400)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+			AppendText(hdtBuilder, StringTable.Strings2.GetString(36456))
 			sSentence = CStr(BuilderToText(hdtBuilder))
 			SetSupportValue(GetDockTabText(Me), GetTextBoxText(GetTbDesc(Me)), _cachedIndex, sSentence, IsCheckBoxChecked(GetChecksumCheckBox(Me)))
 		End If
@@ -212,13 +212,13 @@ Partial Public Class BaseHeading
 			If IsRadioChecked(GetOptPControl(Me)) Then
 				AppendText(thsBuilder, GetTextBoxText(GetStrPControl(Me)))
 			ElseIf IsRadioChecked(GetOptNativeControl(Me)) Then
-				AppendText(thsBuilder, StringTable.Strings2.SGC2ycnBcx(36414))
+				AppendText(thsBuilder, StringTable.Strings2.GetString(36414))
 			Else
-				AppendText(thsBuilder, StringTable.Strings2.SGC2ycnBcx(34798))
+				AppendText(thsBuilder, StringTable.Strings2.GetString(34798))
 			End If
-			AppendText(thsBuilder, StringTable.Strings2.SGC2ycnBcx(36464))
-			AppendText(thsBuilder, ReplaceText(FormatText(thsValue, StringTable.Strings2.SGC2ycnBcx(36400)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-			AppendText(thsBuilder, StringTable.Strings2.SGC2ycnBcx(7012))
+			AppendText(thsBuilder, StringTable.Strings2.GetString(36464))
+			AppendText(thsBuilder, ReplaceText(FormatText(thsValue, StringTable.Strings2.GetString(36400)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+			AppendText(thsBuilder, StringTable.Strings2.GetString(7012))
 			' The mode text from the combo box is appended as it stands, with no check.
 			AppendText(thsBuilder, GetComboText(GetCmbTHSmode(Me)))
 			sSentence = CStr(BuilderToText(thsBuilder))
@@ -231,14 +231,14 @@ Partial Public Class BaseHeading
 			If IsRadioChecked(GetOptPControl(Me)) Then
 				AppendText(rotBuilder, GetTextBoxText(GetStrPControl(Me)))
 			ElseIf IsRadioChecked(GetOptNativeControl(Me)) Then
-				AppendText(rotBuilder, StringTable.Strings2.SGC2ycnBcx(36476))
+				AppendText(rotBuilder, StringTable.Strings2.GetString(36476))
 			Else
-				AppendText(rotBuilder, StringTable.Strings2.SGC2ycnBcx(34798))
+				AppendText(rotBuilder, StringTable.Strings2.GetString(34798))
 			End If
-			AppendText(rotBuilder, StringTable.Strings2.SGC2ycnBcx(36486))
+			AppendText(rotBuilder, StringTable.Strings2.GetString(36486))
 			' This is the same rate-of-turn value that advanced the heading above.
-			AppendText(rotBuilder, ReplaceText(FormatText(GetNumericValue(GetUdROT(Me)), StringTable.Strings2.SGC2ycnBcx(36400)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-			AppendText(rotBuilder, StringTable.Strings2.SGC2ycnBcx(36498))
+			AppendText(rotBuilder, ReplaceText(FormatText(GetNumericValue(GetUdROT(Me)), StringTable.Strings2.GetString(36400)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+			AppendText(rotBuilder, StringTable.Strings2.GetString(36498))
 			sSentence = CStr(BuilderToText(rotBuilder))
 			SetSupportValue(GetDockTabText(Me), GetTextBoxText(GetTbDesc(Me)), _cachedIndex, sSentence, IsCheckBoxChecked(GetChecksumCheckBox(Me)))
 		End If
@@ -249,21 +249,21 @@ Partial Public Class BaseHeading
 			If IsRadioChecked(GetOptPControl(Me)) Then
 				AppendText(rsaBuilder, GetTextBoxText(GetStrPControl(Me)))
 			ElseIf IsRadioChecked(GetOptIIControl(Me)) Then
-				AppendText(rsaBuilder, StringTable.Strings2.SGC2ycnBcx(34798))
+				AppendText(rsaBuilder, StringTable.Strings2.GetString(34798))
 			Else
-				AppendText(rsaBuilder, StringTable.Strings2.SGC2ycnBcx(34798))
+				AppendText(rsaBuilder, StringTable.Strings2.GetString(34798))
 			End If
-			AppendText(rsaBuilder, StringTable.Strings2.SGC2ycnBcx(36506))
+			AppendText(rsaBuilder, StringTable.Strings2.GetString(36506))
 			' The rudder angle comes from the main form's rudder control, not from this panel. The
 			' combo choice decides which field of the sentence carries it.
-			If CompareTextValues(GetComboText(GetCmbRSArudder(Me)), StringTable.Strings2.SGC2ycnBcx(34862), False) = 0 Then
-				AppendText(rsaBuilder, ReplaceText(FormatText(GetNumericValue(GetRudderControl(GetMainForm(GetSessionCurrent()))), StringTable.Strings2.SGC2ycnBcx(36400)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-				AppendText(rsaBuilder, StringTable.Strings2.SGC2ycnBcx(36498))
-				AppendText(rsaBuilder, StringTable.Strings2.SGC2ycnBcx(36518))
+			If CompareTextValues(GetComboText(GetCmbRSArudder(Me)), StringTable.Strings2.GetString(34862), False) = 0 Then
+				AppendText(rsaBuilder, ReplaceText(FormatText(GetNumericValue(GetRudderControl(GetMainForm(GetSessionCurrent()))), StringTable.Strings2.GetString(36400)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+				AppendText(rsaBuilder, StringTable.Strings2.GetString(36498))
+				AppendText(rsaBuilder, StringTable.Strings2.GetString(36518))
 			Else
-				AppendText(rsaBuilder, StringTable.Strings2.SGC2ycnBcx(34290))
-				AppendText(rsaBuilder, ReplaceText(FormatText(GetNumericValue(GetRudderControl(GetMainForm(GetSessionCurrent()))), StringTable.Strings2.SGC2ycnBcx(36400)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-				AppendText(rsaBuilder, StringTable.Strings2.SGC2ycnBcx(36498))
+				AppendText(rsaBuilder, StringTable.Strings2.GetString(34290))
+				AppendText(rsaBuilder, ReplaceText(FormatText(GetNumericValue(GetRudderControl(GetMainForm(GetSessionCurrent()))), StringTable.Strings2.GetString(36400)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+				AppendText(rsaBuilder, StringTable.Strings2.GetString(36498))
 			End If
 			sSentence = CStr(BuilderToText(rsaBuilder))
 			SetSupportValue(GetDockTabText(Me), GetTextBoxText(GetTbDesc(Me)), _cachedIndex, sSentence, IsCheckBoxChecked(GetChecksumCheckBox(Me)))

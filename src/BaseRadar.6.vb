@@ -16,7 +16,7 @@ Partial Public Class BaseRadar
 
                 ' The first three characters of the source name choose which child-control path
                 ' the values are read through.
-                If Mid(cmbSource.Text, 1, 3) = StringTable.Strings2.SGC2ycnBcx(8330) Then
+                If Mid(cmbSource.Text, 1, 3) = StringTable.Strings2.GetString(8330) Then
 
                     'checking the dockcontrol of MDI is exist for the radarbase
                     Dim dockcontrols As TD.SandDock.DockControl() = My.Forms.MainForm.SandDockManager1.GetDockControls()
@@ -34,10 +34,10 @@ Partial Public Class BaseRadar
                                 ' CDec throws on empty or non-numeric text, as does a missing
                                 ' child control; the Catch then leaves any fields already copied
                                 ' changed and skips the chkLinked update.
-                                udCourse.Value = CDec(baseradarDock.Controls(StringTable.Strings2.SGC2ycnBcx(8340)).Controls(StringTable.Strings2.SGC2ycnBcx(8362)).Text)
-                                udSpeed.Value = CDec(baseradarDock.Controls(StringTable.Strings2.SGC2ycnBcx(8340)).Controls(StringTable.Strings2.SGC2ycnBcx(8382)).Text)
-                                mtbLatitude.Text = baseradarDock.Controls(StringTable.Strings2.SGC2ycnBcx(8340)).Controls(StringTable.Strings2.SGC2ycnBcx(1674)).Text
-                                mtbLongitude.Text = baseradarDock.Controls(StringTable.Strings2.SGC2ycnBcx(8340)).Controls(StringTable.Strings2.SGC2ycnBcx(1638)).Text
+                                udCourse.Value = CDec(baseradarDock.Controls(StringTable.Strings2.GetString(8340)).Controls(StringTable.Strings2.GetString(8362)).Text)
+                                udSpeed.Value = CDec(baseradarDock.Controls(StringTable.Strings2.GetString(8340)).Controls(StringTable.Strings2.GetString(8382)).Text)
+                                mtbLatitude.Text = baseradarDock.Controls(StringTable.Strings2.GetString(8340)).Controls(StringTable.Strings2.GetString(1674)).Text
+                                mtbLongitude.Text = baseradarDock.Controls(StringTable.Strings2.GetString(8340)).Controls(StringTable.Strings2.GetString(1638)).Text
 
                                 ' Exit For means that with duplicate tab titles the first window
                                 ' in GetDockControls order wins.
@@ -49,7 +49,7 @@ Partial Public Class BaseRadar
                     Next
                 End If
 
-                If Mid(cmbSource.Text, 1, 3) = StringTable.Strings2.SGC2ycnBcx(6740) Then
+                If Mid(cmbSource.Text, 1, 3) = StringTable.Strings2.GetString(6740) Then
 
                     Dim dockcontrols2 As TD.SandDock.DockControl() = My.Forms.MainForm.SandDockManager1.GetDockControls()
 
@@ -63,19 +63,19 @@ Partial Public Class BaseRadar
 
                                 ' The Tag decides which nested panel holds the fields; a window
                                 ' with any other Tag is skipped and the search continues.
-                                If gg.Tag = StringTable.Strings2.SGC2ycnBcx(6632) Then
-                                    udCourse.Value = CDec(gg.Controls(StringTable.Strings2.SGC2ycnBcx(130)).Controls(StringTable.Strings2.SGC2ycnBcx(202)).Controls(StringTable.Strings2.SGC2ycnBcx(1900)).Text)
-                                    udSpeed.Value = CDec(gg.Controls(StringTable.Strings2.SGC2ycnBcx(130)).Controls(StringTable.Strings2.SGC2ycnBcx(202)).Controls(StringTable.Strings2.SGC2ycnBcx(1848)).Text)
-                                    mtbLatitude.Text = gg.Controls(StringTable.Strings2.SGC2ycnBcx(130)).Controls(StringTable.Strings2.SGC2ycnBcx(202)).Controls(StringTable.Strings2.SGC2ycnBcx(1674)).Text
-                                    mtbLongitude.Text = gg.Controls(StringTable.Strings2.SGC2ycnBcx(130)).Controls(StringTable.Strings2.SGC2ycnBcx(202)).Controls(StringTable.Strings2.SGC2ycnBcx(1638)).Text
+                                If gg.Tag = StringTable.Strings2.GetString(6632) Then
+                                    udCourse.Value = CDec(gg.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(202)).Controls(StringTable.Strings2.GetString(1900)).Text)
+                                    udSpeed.Value = CDec(gg.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(202)).Controls(StringTable.Strings2.GetString(1848)).Text)
+                                    mtbLatitude.Text = gg.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(202)).Controls(StringTable.Strings2.GetString(1674)).Text
+                                    mtbLongitude.Text = gg.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(202)).Controls(StringTable.Strings2.GetString(1638)).Text
 
                                     flag = True
                                     Exit For
-                                ElseIf gg.Tag = StringTable.Strings2.SGC2ycnBcx(9696) Then
-                                    udCourse.Value = CDec(gg.Controls(StringTable.Strings2.SGC2ycnBcx(130)).Controls(StringTable.Strings2.SGC2ycnBcx(8446)).Controls(StringTable.Strings2.SGC2ycnBcx(1900)).Text)
-                                    udSpeed.Value = CDec(gg.Controls(StringTable.Strings2.SGC2ycnBcx(130)).Controls(StringTable.Strings2.SGC2ycnBcx(8446)).Controls(StringTable.Strings2.SGC2ycnBcx(1848)).Text)
-                                    mtbLatitude.Text = gg.Controls(StringTable.Strings2.SGC2ycnBcx(130)).Controls(StringTable.Strings2.SGC2ycnBcx(8446)).Controls(StringTable.Strings2.SGC2ycnBcx(1674)).Text
-                                    mtbLongitude.Text = gg.Controls(StringTable.Strings2.SGC2ycnBcx(130)).Controls(StringTable.Strings2.SGC2ycnBcx(8446)).Controls(StringTable.Strings2.SGC2ycnBcx(1638)).Text
+                                ElseIf gg.Tag = StringTable.Strings2.GetString(9696) Then
+                                    udCourse.Value = CDec(gg.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(8446)).Controls(StringTable.Strings2.GetString(1900)).Text)
+                                    udSpeed.Value = CDec(gg.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(8446)).Controls(StringTable.Strings2.GetString(1848)).Text)
+                                    mtbLatitude.Text = gg.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(8446)).Controls(StringTable.Strings2.GetString(1674)).Text
+                                    mtbLongitude.Text = gg.Controls(StringTable.Strings2.GetString(130)).Controls(StringTable.Strings2.GetString(8446)).Controls(StringTable.Strings2.GetString(1638)).Text
 
                                     flag = True
                                     Exit For
@@ -94,7 +94,7 @@ Partial Public Class BaseRadar
             chkLinked.Checked = flag
 
         Catch ex As Exception
-            MsgBox(StringTable.Strings2.SGC2ycnBcx(39256))
+            MsgBox(StringTable.Strings2.GetString(39256))
         End Try
 
     End Sub

@@ -16,10 +16,10 @@ Partial Class BaseSounder
         variation = depth * randomVariation / 100
         ' Clear the range label in this case; otherwise it shows the bounds of the random range.
         ' It must be built here, before the next line replaces depth with the varied value.
-        If DecimalToDouble(GetNumericValue(GetRandomVarUpDown(Me))) = ParseDouble(StringTable.Strings2.SGC2ycnBcx(7006)) Then
+        If DecimalToDouble(GetNumericValue(GetRandomVarUpDown(Me))) = ParseDouble(StringTable.Strings2.GetString(7006)) Then
             SetLabelText(GetLabel3(Me), "")
         Else
-            SetLabelText(GetLabel3(Me), ConcatStrings(New String() {StringTable.Strings2.SGC2ycnBcx(40238), CStr(ReplaceText(FormatValue(depth + variation, StringTable.Strings2.SGC2ycnBcx(34376)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary)), StringTable.Strings2.SGC2ycnBcx(40336), CStr(ReplaceText(FormatValue(depth - variation, StringTable.Strings2.SGC2ycnBcx(34376)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary)), StringTable.Strings2.SGC2ycnBcx(6764)}))
+            SetLabelText(GetLabel3(Me), ConcatStrings(New String() {StringTable.Strings2.GetString(40238), CStr(ReplaceText(FormatValue(depth + variation, StringTable.Strings2.GetString(34376)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary)), StringTable.Strings2.GetString(40336), CStr(ReplaceText(FormatValue(depth - variation, StringTable.Strings2.GetString(34376)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary)), StringTable.Strings2.GetString(6764)}))
         End If
         ' The result is the lower bound (depth − variation) plus the span (2 × variation) scaled
         ' by NextRandom. For example, depth 20 and 10% give bounds 18 to 22, and NextRandom 0.25
@@ -57,19 +57,19 @@ Partial Class BaseSounder
             If GetRadioChecked(GetPortRadioButton(Me)) Then
                 AppendToBuilder(dbtBuilder, GetTextBoxText(GetPortTextBox(Me)))
             ElseIf GetRadioChecked(GetNativeRadioButton(Me)) Then
-                AppendToBuilder(dbtBuilder, StringTable.Strings2.SGC2ycnBcx(40350))
+                AppendToBuilder(dbtBuilder, StringTable.Strings2.GetString(40350))
             Else
-                AppendToBuilder(dbtBuilder, StringTable.Strings2.SGC2ycnBcx(34798))
+                AppendToBuilder(dbtBuilder, StringTable.Strings2.GetString(34798))
             End If
-            AppendToBuilder(dbtBuilder, StringTable.Strings2.SGC2ycnBcx(40360))
+            AppendToBuilder(dbtBuilder, StringTable.Strings2.GetString(40360))
             ' Each number is formatted and then passed through the same text replacement, so every
             ' field in every sentence gets the same treatment.
-            AppendToBuilder(dbtBuilder, ReplaceText(FormatValue(feet, StringTable.Strings2.SGC2ycnBcx(36400)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-            AppendToBuilder(dbtBuilder, StringTable.Strings2.SGC2ycnBcx(40372))
-            AppendToBuilder(dbtBuilder, ReplaceText(FormatValue(meters, StringTable.Strings2.SGC2ycnBcx(36400)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-            AppendToBuilder(dbtBuilder, StringTable.Strings2.SGC2ycnBcx(34410))
-            AppendToBuilder(dbtBuilder, ReplaceText(FormatValue(fathoms, StringTable.Strings2.SGC2ycnBcx(36400)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-            AppendToBuilder(dbtBuilder, StringTable.Strings2.SGC2ycnBcx(40382))
+            AppendToBuilder(dbtBuilder, ReplaceText(FormatValue(feet, StringTable.Strings2.GetString(36400)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+            AppendToBuilder(dbtBuilder, StringTable.Strings2.GetString(40372))
+            AppendToBuilder(dbtBuilder, ReplaceText(FormatValue(meters, StringTable.Strings2.GetString(36400)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+            AppendToBuilder(dbtBuilder, StringTable.Strings2.GetString(34410))
+            AppendToBuilder(dbtBuilder, ReplaceText(FormatValue(fathoms, StringTable.Strings2.GetString(36400)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+            AppendToBuilder(dbtBuilder, StringTable.Strings2.GetString(40382))
             sentence = CStr(BuilderToText(dbtBuilder))
             ' Each sentence is sent on its own, with the same tab text, description, display mode
             ' and checksum setting.
@@ -81,22 +81,22 @@ Partial Class BaseSounder
             If GetRadioChecked(GetPortRadioButton(Me)) Then
                 AppendToBuilder(dptBuilder, GetTextBoxText(GetPortTextBox(Me)))
             ElseIf GetRadioChecked(GetNativeRadioButton(Me)) Then
-                AppendToBuilder(dptBuilder, StringTable.Strings2.SGC2ycnBcx(40350))
+                AppendToBuilder(dptBuilder, StringTable.Strings2.GetString(40350))
             Else
-                AppendToBuilder(dptBuilder, StringTable.Strings2.SGC2ycnBcx(34798))
+                AppendToBuilder(dptBuilder, StringTable.Strings2.GetString(34798))
             End If
-            AppendToBuilder(dptBuilder, StringTable.Strings2.SGC2ycnBcx(40390))
+            AppendToBuilder(dptBuilder, StringTable.Strings2.GetString(40390))
             ' This sentence carries meters only, followed by the offset exactly as entered,
             ' without unit conversion.
-            AppendToBuilder(dptBuilder, ReplaceText(FormatValue(meters, StringTable.Strings2.SGC2ycnBcx(34376)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-            AppendToBuilder(dptBuilder, StringTable.Strings2.SGC2ycnBcx(7012))
-            AppendToBuilder(dptBuilder, ReplaceText(FormatValue(offset, StringTable.Strings2.SGC2ycnBcx(34376)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
+            AppendToBuilder(dptBuilder, ReplaceText(FormatValue(meters, StringTable.Strings2.GetString(34376)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+            AppendToBuilder(dptBuilder, StringTable.Strings2.GetString(7012))
+            AppendToBuilder(dptBuilder, ReplaceText(FormatValue(offset, StringTable.Strings2.GetString(34376)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
             ' The extra field is added only when the general version setting is on. Its separator
             ' is still added when the maximum range is zero, so the field is then left empty.
             If ToBooleanValue(GetGeneralVersion(AppConfig)) Then
-                AppendToBuilder(dptBuilder, StringTable.Strings2.SGC2ycnBcx(7012))
+                AppendToBuilder(dptBuilder, StringTable.Strings2.GetString(7012))
                 If CompareDecimals(GetNumericValue(GetMaxRangeUpDown(Me)), Decimal.Zero) > 0 Then
-                    AppendToBuilder(dptBuilder, ReplaceText(FormatValue(GetNumericValue(GetMaxRangeUpDown(Me)), StringTable.Strings2.SGC2ycnBcx(34376)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
+                    AppendToBuilder(dptBuilder, ReplaceText(FormatValue(GetNumericValue(GetMaxRangeUpDown(Me)), StringTable.Strings2.GetString(34376)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
                 End If
             End If
             sentence = CStr(BuilderToText(dptBuilder))
@@ -114,17 +114,17 @@ Partial Class BaseSounder
             If GetRadioChecked(GetPortRadioButton(Me)) Then
                 AppendToBuilder(dbkBuilder, GetTextBoxText(GetPortTextBox(Me)))
             ElseIf GetRadioChecked(GetNativeRadioButton(Me)) Then
-                AppendToBuilder(dbkBuilder, StringTable.Strings2.SGC2ycnBcx(40350))
+                AppendToBuilder(dbkBuilder, StringTable.Strings2.GetString(40350))
             Else
-                AppendToBuilder(dbkBuilder, StringTable.Strings2.SGC2ycnBcx(34798))
+                AppendToBuilder(dbkBuilder, StringTable.Strings2.GetString(34798))
             End If
-            AppendToBuilder(dbkBuilder, StringTable.Strings2.SGC2ycnBcx(40402))
-            AppendToBuilder(dbkBuilder, ReplaceText(FormatValue(feet, StringTable.Strings2.SGC2ycnBcx(36400)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-            AppendToBuilder(dbkBuilder, StringTable.Strings2.SGC2ycnBcx(40372))
-            AppendToBuilder(dbkBuilder, ReplaceText(FormatValue(meters, StringTable.Strings2.SGC2ycnBcx(36400)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-            AppendToBuilder(dbkBuilder, StringTable.Strings2.SGC2ycnBcx(34410))
-            AppendToBuilder(dbkBuilder, ReplaceText(FormatValue(fathoms, StringTable.Strings2.SGC2ycnBcx(36400)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-            AppendToBuilder(dbkBuilder, StringTable.Strings2.SGC2ycnBcx(40382))
+            AppendToBuilder(dbkBuilder, StringTable.Strings2.GetString(40402))
+            AppendToBuilder(dbkBuilder, ReplaceText(FormatValue(feet, StringTable.Strings2.GetString(36400)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+            AppendToBuilder(dbkBuilder, StringTable.Strings2.GetString(40372))
+            AppendToBuilder(dbkBuilder, ReplaceText(FormatValue(meters, StringTable.Strings2.GetString(36400)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+            AppendToBuilder(dbkBuilder, StringTable.Strings2.GetString(34410))
+            AppendToBuilder(dbkBuilder, ReplaceText(FormatValue(fathoms, StringTable.Strings2.GetString(36400)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+            AppendToBuilder(dbkBuilder, StringTable.Strings2.GetString(40382))
             sentence = CStr(BuilderToText(dbkBuilder))
             RunBridgeOperation(GetTabText(Me), GetTextBoxText(GetDescriptionTextBox(Me)), _displayMode, sentence, GetCheckBoxChecked(GetChecksumCheckBox(Me)))
         End If
@@ -141,17 +141,17 @@ Partial Class BaseSounder
             If GetRadioChecked(GetPortRadioButton(Me)) Then
                 AppendToBuilder(dbsBuilder, GetTextBoxText(GetPortTextBox(Me)))
             ElseIf GetRadioChecked(GetNativeRadioButton(Me)) Then
-                AppendToBuilder(dbsBuilder, StringTable.Strings2.SGC2ycnBcx(40350))
+                AppendToBuilder(dbsBuilder, StringTable.Strings2.GetString(40350))
             Else
-                AppendToBuilder(dbsBuilder, StringTable.Strings2.SGC2ycnBcx(34798))
+                AppendToBuilder(dbsBuilder, StringTable.Strings2.GetString(34798))
             End If
-            AppendToBuilder(dbsBuilder, StringTable.Strings2.SGC2ycnBcx(40414))
-            AppendToBuilder(dbsBuilder, ReplaceText(FormatValue(feet, StringTable.Strings2.SGC2ycnBcx(36400)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-            AppendToBuilder(dbsBuilder, StringTable.Strings2.SGC2ycnBcx(40372))
-            AppendToBuilder(dbsBuilder, ReplaceText(FormatValue(meters, StringTable.Strings2.SGC2ycnBcx(36400)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-            AppendToBuilder(dbsBuilder, StringTable.Strings2.SGC2ycnBcx(34410))
-            AppendToBuilder(dbsBuilder, ReplaceText(FormatValue(fathoms, StringTable.Strings2.SGC2ycnBcx(36400)), StringTable.Strings2.SGC2ycnBcx(7012), StringTable.Strings2.SGC2ycnBcx(7018), 1, -1, CompareMethod.Binary))
-            AppendToBuilder(dbsBuilder, StringTable.Strings2.SGC2ycnBcx(40382))
+            AppendToBuilder(dbsBuilder, StringTable.Strings2.GetString(40414))
+            AppendToBuilder(dbsBuilder, ReplaceText(FormatValue(feet, StringTable.Strings2.GetString(36400)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+            AppendToBuilder(dbsBuilder, StringTable.Strings2.GetString(40372))
+            AppendToBuilder(dbsBuilder, ReplaceText(FormatValue(meters, StringTable.Strings2.GetString(36400)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+            AppendToBuilder(dbsBuilder, StringTable.Strings2.GetString(34410))
+            AppendToBuilder(dbsBuilder, ReplaceText(FormatValue(fathoms, StringTable.Strings2.GetString(36400)), StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018), 1, -1, CompareMethod.Binary))
+            AppendToBuilder(dbsBuilder, StringTable.Strings2.GetString(40382))
             sentence = CStr(BuilderToText(dbsBuilder))
             RunBridgeOperation(GetTabText(Me), GetTextBoxText(GetDescriptionTextBox(Me)), _displayMode, sentence, GetCheckBoxChecked(GetChecksumCheckBox(Me)))
         End If

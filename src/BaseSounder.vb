@@ -70,11 +70,11 @@ Partial Public Class BaseSounder
             ' Only the first row whose sntype matches the tab text adds a node. Exit Sub ends the
             ' loop there.
             If sounderRow.sntype = Me.TabText Then
-                nodes = My.Forms.MainForm.tvInstruments.Nodes.Find(StringTable.Strings2.SGC2ycnBcx(40220), True)
+                nodes = My.Forms.MainForm.tvInstruments.Nodes.Find(StringTable.Strings2.GetString(40220), True)
                 My.Forms.MainForm.tvInstruments.SelectedNode = nodes(0)
                 newNode = New TreeNode()
                 newNode.Name = Me.TabText
-                newNode.Text = Me.TabText & StringTable.Strings2.SGC2ycnBcx(6756) & tbDesc.Text & StringTable.Strings2.SGC2ycnBcx(6764)
+                newNode.Text = Me.TabText & StringTable.Strings2.GetString(6756) & tbDesc.Text & StringTable.Strings2.GetString(6764)
                 My.Forms.MainForm.tvInstruments.SelectedNode.Nodes.Add(newNode)
                 My.Forms.MainForm.tvInstruments.Sort()
                 Exit Sub

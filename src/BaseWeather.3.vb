@@ -40,7 +40,7 @@ Partial Class BaseWeather
                 ' Only windows docked as documents are candidates, and only those whose
                 ' tab-text slice (GetSubstring with 1 and 7) compares equal to string-table
                 ' entry 13288. Floating or tool-window docks are skipped whatever their title.
-                If CompareStrings(GetSubstring(GetDockTabText(o), 1, 7), StringTable.Strings2.SGC2ycnBcx(13288), False) = 0 Then
+                If CompareStrings(GetSubstring(GetDockTabText(o), 1, 7), StringTable.Strings2.GetString(13288), False) = 0 Then
                     AddComboItem(GetComboItems(GetAvailableHeadingCombo(Me)), GetDockTabText(o))
                     ' This runs after every match, so once the loop ends the combo text shows
                     ' the first matching window. If nothing matches, the list stays empty and
@@ -58,7 +58,7 @@ Partial Class BaseWeather
         ' Dynamic mode needs at least one heading source. With an empty list, the user is told
         ' why and the box is unticked again.
         If IsCheckBoxChecked(GetDynamicCheckBox(Me)) AndAlso GetComboItemCount(GetComboItems(GetAvailableHeadingCombo(Me))) < 1 Then
-            ShowMessage(StringTable.Strings2.SGC2ycnBcx(13876))
+            ShowMessage(StringTable.Strings2.GetString(13876))
             SetCheckBoxChecked(GetDynamicCheckBox(Me), False)
         End If
         ' This must come after the possible untick, so the combo is hidden whenever dynamic

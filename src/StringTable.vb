@@ -1,14 +1,10 @@
 ' Stand-in for the program's own hidden string table, whose data is not in the sources.
-' It decodes nothing: each id gives the token "~id~", the same for GetString and SGC2ycnBcx,
-' so a name made through an id and looked up through the same id meets itself.
+' It decodes nothing: each id gives the token "~id~", so a name made through an id and looked
+' up through the same id meets itself.
 Namespace StringTable
     Friend NotInheritable Class Strings2
         Friend Shared Function GetString(id As Integer) As String
             Return "~" & id & "~"
-        End Function
-
-        Friend Shared Function SGC2ycnBcx(id As Integer) As String
-            Return GetString(id)
         End Function
 
         ''' <summary>

@@ -20,21 +20,21 @@ Partial Public Class frmMain
                     ' The key is characters two to four of the tab title, so "Xabc1" gives "abc".
                     Dim extension As String = Mid(doc.Text, 2, 3)
                     Select Case extension
-                        Case StringTable.Strings2.SGC2ycnBcx(6740), _
-                             StringTable.Strings2.SGC2ycnBcx(8330), _
-                             StringTable.Strings2.SGC2ycnBcx(12956), _
-                             StringTable.Strings2.SGC2ycnBcx(15662), _
-                             StringTable.Strings2.SGC2ycnBcx(44060), _
-                             StringTable.Strings2.SGC2ycnBcx(44070), _
-                             StringTable.Strings2.SGC2ycnBcx(44080), _
-                             StringTable.Strings2.SGC2ycnBcx(44090), _
-                             StringTable.Strings2.SGC2ycnBcx(44100), _
-                             StringTable.Strings2.SGC2ycnBcx(44110), _
-                             StringTable.Strings2.SGC2ycnBcx(57636)
+                        Case StringTable.Strings2.GetString(6740), _
+                             StringTable.Strings2.GetString(8330), _
+                             StringTable.Strings2.GetString(12956), _
+                             StringTable.Strings2.GetString(15662), _
+                             StringTable.Strings2.GetString(44060), _
+                             StringTable.Strings2.GetString(44070), _
+                             StringTable.Strings2.GetString(44080), _
+                             StringTable.Strings2.GetString(44090), _
+                             StringTable.Strings2.GetString(44100), _
+                             StringTable.Strings2.GetString(44110), _
+                             StringTable.Strings2.GetString(57636)
                             Astronomy.AngleConverter.ErrorState = True
                             ' These kinds are closed by calling a method by name through late
                             ' binding, so the document's own routine runs instead of Close.
-                            CallByName(doc, StringTable.Strings2.SGC2ycnBcx(57678), CallType.Method, Nothing, Nothing)
+                            CallByName(doc, StringTable.Strings2.GetString(57678), CallType.Method, Nothing, Nothing)
                         Case Else
                             Astronomy.AngleConverter.ErrorState = True
                             Astronomy.AngleConverter.ReadingActive = True
@@ -54,19 +54,19 @@ Partial Public Class frmMain
     Private Sub FreezeMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFreeze.Click
         ' The menu text itself holds the freeze state, and both menu entries are kept in step with
         ' it.
-        If (Me.mnuFreeze.Text = StringTable.Strings2.SGC2ycnBcx(56582)) Then
+        If (Me.mnuFreeze.Text = StringTable.Strings2.GetString(56582)) Then
             Me.ctxFreeze.Checked = True
-            Me.mnuFreeze.Text = StringTable.Strings2.SGC2ycnBcx(56562)
-            Me.ctxFreeze.Text = StringTable.Strings2.SGC2ycnBcx(56562)
+            Me.mnuFreeze.Text = StringTable.Strings2.GetString(56562)
+            Me.ctxFreeze.Text = StringTable.Strings2.GetString(56562)
         Else
-            Me.mnuFreeze.Text = StringTable.Strings2.SGC2ycnBcx(56582)
+            Me.mnuFreeze.Text = StringTable.Strings2.GetString(56582)
             Me.ctxFreeze.Checked = False
-            Me.ctxFreeze.Text = StringTable.Strings2.SGC2ycnBcx(56582)
+            Me.ctxFreeze.Text = StringTable.Strings2.GetString(56582)
         End If
     End Sub
 
     Private Sub SaveLayoutMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveLayoutToolStripMenuItem.Click
-        If (MessageBox.Show(StringTable.Strings2.SGC2ycnBcx(57708), StringTable.Strings2.SGC2ycnBcx(57798), MessageBoxButtons.OKCancel) = DialogResult.OK) Then
+        If (MessageBox.Show(StringTable.Strings2.GetString(57708), StringTable.Strings2.GetString(57798), MessageBoxButtons.OKCancel) = DialogResult.OK) Then
             SaveDockLayoutOnClose(Nothing, Nothing)
         End If
     End Sub

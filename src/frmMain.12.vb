@@ -41,11 +41,11 @@ Partial Public Class frmMain
 
             Select Case selection
 
-                Case StringTable.Strings2.SGC2ycnBcx(8330)
+                Case StringTable.Strings2.GetString(8330)
 
                     ' Split keeps the text before the first separator. If the separator is absent,
                     ' the whole node text becomes the title.
-                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.SGC2ycnBcx(6750))(0)
+                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.GetString(6750))(0)
 
                     Dim newGPS As New BaseGPS()
                     newGPS.Manager = Me.SandDockManager1
@@ -70,7 +70,7 @@ Partial Public Class frmMain
 
                 Case "WHR"
 
-                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.SGC2ycnBcx(6750))(0)
+                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.GetString(6750))(0)
 
                     Dim newWHR As New BaseWeather()
                     newWHR.Manager = Me.SandDockManager1
@@ -91,7 +91,7 @@ Partial Public Class frmMain
 
                 Case "VDR"
 
-                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.SGC2ycnBcx(6750))(0)
+                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.GetString(6750))(0)
 
                     Dim newVDR As New BaseSounder()
                     newVDR.Manager = Me.SandDockManager1
@@ -112,7 +112,7 @@ Partial Public Class frmMain
 
                 Case "VHW"
 
-                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.SGC2ycnBcx(6750))(0)
+                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.GetString(6750))(0)
 
                     Dim newVHW As New BaseVelocity()
                     newVHW.Manager = Me.SandDockManager1
@@ -133,7 +133,7 @@ Partial Public Class frmMain
 
                 Case "DBK"
 
-                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.SGC2ycnBcx(6750))(0)
+                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.GetString(6750))(0)
 
                     Dim newDBK As New BaseTransducer()
                     newDBK.Manager = Me.SandDockManager1
@@ -152,9 +152,9 @@ Partial Public Class frmMain
 
                     Exit Select
 
-                Case StringTable.Strings2.SGC2ycnBcx(57636)
+                Case StringTable.Strings2.GetString(57636)
 
-                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.SGC2ycnBcx(6750))(0)
+                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.GetString(6750))(0)
 
                     Dim newAttitude As New BaseAttitude()
                     newAttitude.Manager = Me.SandDockManager1
@@ -173,9 +173,9 @@ Partial Public Class frmMain
 
                     Exit Select
 
-                Case StringTable.Strings2.SGC2ycnBcx(44070)
+                Case StringTable.Strings2.GetString(44070)
 
-                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.SGC2ycnBcx(6750))(0)
+                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.GetString(6750))(0)
 
                     Dim newRadar As New BaseRadar()
                     newRadar.Manager = Me.SandDockManager1
@@ -194,9 +194,9 @@ Partial Public Class frmMain
 
                     Exit Select
 
-                Case StringTable.Strings2.SGC2ycnBcx(44060)
+                Case StringTable.Strings2.GetString(44060)
 
-                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.SGC2ycnBcx(6750))(0)
+                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.GetString(6750))(0)
 
                     Dim newCustom As New BaseCustom()
                     newCustom.Manager = Me.SandDockManager1
@@ -215,9 +215,9 @@ Partial Public Class frmMain
 
                     Exit Select
 
-                Case StringTable.Strings2.SGC2ycnBcx(15662)
+                Case StringTable.Strings2.GetString(15662)
 
-                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.SGC2ycnBcx(6750))(0)
+                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.GetString(6750))(0)
 
                     Dim newBAM As New BaseBAM()
                     newBAM.Manager = Me.SandDockManager1
@@ -236,9 +236,9 @@ Partial Public Class frmMain
 
                     Exit Select
 
-                Case StringTable.Strings2.SGC2ycnBcx(12956)
+                Case StringTable.Strings2.GetString(12956)
 
-                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.SGC2ycnBcx(6750))(0)
+                    Dim line As String = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.GetString(6750))(0)
 
                     Dim newHeading As New BaseHeading()
                     newHeading.Manager = Me.SandDockManager1
@@ -257,9 +257,9 @@ Partial Public Class frmMain
 
                     Exit Select
 
-                Case StringTable.Strings2.SGC2ycnBcx(6740)
+                Case StringTable.Strings2.GetString(6740)
 
-                    Dim parts As String() = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.SGC2ycnBcx(6750))
+                    Dim parts As String() = Split(Me.tvInstruments.SelectedNode.Text, StringTable.Strings2.GetString(6750))
                     Dim targetId As String
                     Dim target As Object = New Object()
                     Dim first As String = parts(0)
@@ -267,7 +267,7 @@ Partial Public Class frmMain
                     ' A node whose text before the separator is exactly the AIS prefix is the
                     ' group entry itself, not a target. It runs OpenInstrumentAndRun and returns
                     ' without looking up any target row.
-                    If first = StringTable.Strings2.SGC2ycnBcx(6740) Then
+                    If first = StringTable.Strings2.GetString(6740) Then
                         OpenInstrumentAndRun(Nothing, Nothing)
                         Return
                     End If
@@ -284,15 +284,15 @@ Partial Public Class frmMain
                             Dim targetType As String = row.TargetType
 
                             Select Case targetType
-                                Case StringTable.Strings2.SGC2ycnBcx(124)
+                                Case StringTable.Strings2.GetString(124)
                                     target = New AIS_ClassA_Vessel()
-                                Case StringTable.Strings2.SGC2ycnBcx(7402)
+                                Case StringTable.Strings2.GetString(7402)
                                     target = New AIS_ClassB_Vessel()
-                                Case StringTable.Strings2.SGC2ycnBcx(21194)
+                                Case StringTable.Strings2.GetString(21194)
                                     target = New AIS_Base_Station()
-                                Case StringTable.Strings2.SGC2ycnBcx(11082)
+                                Case StringTable.Strings2.GetString(11082)
                                     target = New AIS_SAR_Aircraft()
-                                Case StringTable.Strings2.SGC2ycnBcx(26252)
+                                Case StringTable.Strings2.GetString(26252)
                                     target = New AIS_Aid_To_Navigation()
                             End Select
                         End If
@@ -308,7 +308,7 @@ Partial Public Class frmMain
                         target.Text = target.TabText
                         target.Open()
                     Catch ex As Exception
-                        MsgBox(StringTable.Strings2.SGC2ycnBcx(56466))
+                        MsgBox(StringTable.Strings2.GetString(56466))
                     End Try
 
             End Select

@@ -440,7 +440,7 @@ Partial Class frmMain
         'The freeze captions are compared with id 56582 (frmMain.10), so they start as it.
         Me.ctxFreeze.CheckOnClick = True
         Me.ctxFreeze.Name = "ctxFreeze"
-        Me.ctxFreeze.Text = StringTable.Strings2.SGC2ycnBcx(56582)
+        Me.ctxFreeze.Text = StringTable.Strings2.GetString(56582)
         Me.ctxFreeze.Visible = False
         '
         'cmnuTrace
@@ -459,7 +459,7 @@ Partial Class frmMain
         Me.mnuTraceClear.Text = "Clear"
         Me.ToolStripSeparator9.Name = "ToolStripSeparator9"
         Me.mnuFreeze.Name = "mnuFreeze"
-        Me.mnuFreeze.Text = StringTable.Strings2.SGC2ycnBcx(56582)
+        Me.mnuFreeze.Text = StringTable.Strings2.GetString(56582)
         '
         'DockContainer1: the instruments palette, left
         '
@@ -677,7 +677,7 @@ Partial Class frmMain
         Me.KeyPreview = True
         Me.MainMenuStrip = Me.MenuStrip1
         'Astronomy.AngleConverter finds this form among the open forms by this name.
-        Me.Name = StringTable.Strings2.SGC2ycnBcx(15722)
+        Me.Name = StringTable.Strings2.GetString(15722)
         Me.Text = "frmMain"
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()

@@ -177,11 +177,11 @@ Partial Public Class frmMain
     Private Sub UpdateStatusText(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ctxFreeze.CheckedChanged
         ' Both freeze menu entries get the same label, chosen by the context menu's check state.
         If cmnuFreeze.Checked Then
-            cmnuFreeze.Text = StringTable.Strings2.SGC2ycnBcx(56562)
-            mnuFreeze.Text = StringTable.Strings2.SGC2ycnBcx(56562)
+            cmnuFreeze.Text = StringTable.Strings2.GetString(56562)
+            mnuFreeze.Text = StringTable.Strings2.GetString(56562)
         Else
-            cmnuFreeze.Text = StringTable.Strings2.SGC2ycnBcx(56582)
-            mnuFreeze.Text = StringTable.Strings2.SGC2ycnBcx(56582)
+            cmnuFreeze.Text = StringTable.Strings2.GetString(56582)
+            mnuFreeze.Text = StringTable.Strings2.GetString(56582)
         End If
     End Sub
 
@@ -240,7 +240,7 @@ Partial Public Class frmMain
         For i As Integer = 0 To intpage
             sbTabs.Append(szTemp(i))
             If i < intpage Then
-                sbTabs.Append(StringTable.Strings2.SGC2ycnBcx(56598))
+                sbTabs.Append(StringTable.Strings2.GetString(56598))
             End If
         Next
 

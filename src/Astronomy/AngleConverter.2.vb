@@ -42,8 +42,8 @@ Namespace Global.Astronomy
                             receivedText = comPort.ReadExisting()
 
                             If Len(receivedText) > 0 Then
-                                traceText = comPort.PortName & StringTable.Strings2.SGC2ycnBcx(45468) & receivedText
-                                mainForm = CType(FenteNix.My.Application.OpenForms(StringTable.Strings2.SGC2ycnBcx(15722)), FenteNix.frmMain)
+                                traceText = comPort.PortName & StringTable.Strings2.GetString(45468) & receivedText
+                                mainForm = CType(FenteNix.My.Application.OpenForms(StringTable.Strings2.GetString(15722)), FenteNix.frmMain)
 
                                 If ErrorState = False Then
                                     mainForm.Invoke(New LogMessageHandler(AddressOf mainForm.WriteToTrace), _
@@ -66,8 +66,8 @@ Namespace Global.Astronomy
                     ' ShutdownPorts must not run between these two assignments.
                     ErrorState = True
 
-                    Dim errorText As String = CurrentPort.PortName & StringTable.Strings2.SGC2ycnBcx(45476) & exIOException.Message
-                    Dim errorForm As FenteNix.frmMain = CType(FenteNix.My.Application.OpenForms(StringTable.Strings2.SGC2ycnBcx(15722)), FenteNix.frmMain)
+                    Dim errorText As String = CurrentPort.PortName & StringTable.Strings2.GetString(45476) & exIOException.Message
+                    Dim errorForm As FenteNix.frmMain = CType(FenteNix.My.Application.OpenForms(StringTable.Strings2.GetString(15722)), FenteNix.frmMain)
                     errorForm.Invoke(New LogMessageHandler(AddressOf errorForm.WriteToTrace), _
                         New Object() {errorText, Color.Red})
 
@@ -77,9 +77,9 @@ Namespace Global.Astronomy
             Catch exMain As Exception
 
                 If Not ErrorState = True Then
-                    Dim errorText As String = CurrentPort.PortName & StringTable.Strings2.SGC2ycnBcx(45514) & _
-                        exMain.Message & StringTable.Strings2.SGC2ycnBcx(15740)
-                    Dim errorForm As FenteNix.frmMain = CType(FenteNix.My.Application.OpenForms(StringTable.Strings2.SGC2ycnBcx(15722)), FenteNix.frmMain)
+                    Dim errorText As String = CurrentPort.PortName & StringTable.Strings2.GetString(45514) & _
+                        exMain.Message & StringTable.Strings2.GetString(15740)
+                    Dim errorForm As FenteNix.frmMain = CType(FenteNix.My.Application.OpenForms(StringTable.Strings2.GetString(15722)), FenteNix.frmMain)
                     errorForm.Invoke(New LogMessageHandler(AddressOf errorForm.WriteToTrace), _
                         New Object() {errorText, Color.Red})
                 End If
@@ -103,16 +103,16 @@ Namespace Global.Astronomy
             commandLines = CType(receivedData, String).Split(New Char() {ChrW(13)})
 
             For idxCommandLine = 0 To commandLines.Count - 1
-                indexMarker = commandLines(idxCommandLine).IndexOf(StringTable.Strings2.SGC2ycnBcx(15778))
+                indexMarker = commandLines(idxCommandLine).IndexOf(StringTable.Strings2.GetString(15778))
                 ' Mid is 1-based, so start indexMarker + 4 is 0-based index indexMarker + 3. For a
                 ' marker at index 5, characters 8 to 10 are taken. If the marker is missing,
                 ' IndexOf gives -1 and Mid starts at index 2. Short lines give a shorter or empty
                 ' code, not an exception.
                 sensorCode = Mid(commandLines(idxCommandLine), indexMarker + 4, 3)
 
-                If sensorCode = StringTable.Strings2.SGC2ycnBcx(15748) OrElse _
-                   sensorCode = StringTable.Strings2.SGC2ycnBcx(15758) OrElse _
-                   sensorCode = StringTable.Strings2.SGC2ycnBcx(15768) Then
+                If sensorCode = StringTable.Strings2.GetString(15748) OrElse _
+                   sensorCode = StringTable.Strings2.GetString(15758) OrElse _
+                   sensorCode = StringTable.Strings2.GetString(15768) Then
                     CType(PendingQueue, Queue).Enqueue(commandLines(idxCommandLine))
                 End If
             Next idxCommandLine
@@ -128,8 +128,8 @@ Namespace Global.Astronomy
             ' for other reasons are skipped.
             For Each settingRow As DataRow In CType(Collection, DataTable).Rows
                 Try
-                    If settingRow(StringTable.Strings2.SGC2ycnBcx(16828)) IsNot DBNull.Value Then
-                        savedSettings.Add(settingRow(StringTable.Strings2.SGC2ycnBcx(16384)), settingRow(StringTable.Strings2.SGC2ycnBcx(16828)))
+                    If settingRow(StringTable.Strings2.GetString(16828)) IsNot DBNull.Value Then
+                        savedSettings.Add(settingRow(StringTable.Strings2.GetString(16384)), settingRow(StringTable.Strings2.GetString(16828)))
                     End If
                 Catch exArgument As ArgumentException
                 Catch ex As Exception
@@ -148,7 +148,7 @@ Namespace Global.Astronomy
                 ' Values must match the table's column order. A port with no saved value gets an
                 ' empty string.
                 CType(Collection, DataTable).Rows.Add(New Object() {comPort.PortName, comPort.BaudRate, comPort.Parity, _
-                    comPort.DataBits, comPort.StopBits, portSetting, StringTable.Strings2.SGC2ycnBcx(19406)})
+                    comPort.DataBits, comPort.StopBits, portSetting, StringTable.Strings2.GetString(19406)})
             Next
         End Sub
 
@@ -196,40 +196,40 @@ Namespace Global.Astronomy
             Try
                 ' The port is configured and opened only when this property reads False. A bad
                 ' portIndex lands in the ArgumentOutOfRangeException handler.
-                If Not CallByName(CType(PendingPorts, ArrayList)(portIndex), StringTable.Strings2.SGC2ycnBcx(18136), CallType.Get) Then
+                If Not CallByName(CType(PendingPorts, ArrayList)(portIndex), StringTable.Strings2.GetString(18136), CallType.Get) Then
                     Try
                         ApplyPortSettings(portIndex)
-                        CallByName(CType(PendingPorts, ArrayList)(portIndex), StringTable.Strings2.SGC2ycnBcx(45590), CallType.Let, -1)
+                        CallByName(CType(PendingPorts, ArrayList)(portIndex), StringTable.Strings2.GetString(45590), CallType.Let, -1)
 
                         If IsLogging Then
-                            CallByName(CType(PendingPorts, ArrayList)(portIndex), StringTable.Strings2.SGC2ycnBcx(45616), CallType.Let, Handshake.RequestToSend)
+                            CallByName(CType(PendingPorts, ArrayList)(portIndex), StringTable.Strings2.GetString(45616), CallType.Let, Handshake.RequestToSend)
                         Else
-                            CallByName(CType(PendingPorts, ArrayList)(portIndex), StringTable.Strings2.SGC2ycnBcx(45616), CallType.Let, Handshake.None)
+                            CallByName(CType(PendingPorts, ArrayList)(portIndex), StringTable.Strings2.GetString(45616), CallType.Let, Handshake.None)
                         End If
 
-                        CallByName(CType(PendingPorts, ArrayList)(portIndex), StringTable.Strings2.SGC2ycnBcx(45638), CallType.Method)
-                        CallByName(CType(PendingPorts, ArrayList)(portIndex), StringTable.Strings2.SGC2ycnBcx(45650), CallType.Method)
+                        CallByName(CType(PendingPorts, ArrayList)(portIndex), StringTable.Strings2.GetString(45638), CallType.Method)
+                        CallByName(CType(PendingPorts, ArrayList)(portIndex), StringTable.Strings2.GetString(45650), CallType.Method)
                     Catch ex As Exception
-                        Console.WriteLine(StringTable.Strings2.SGC2ycnBcx(45686))
+                        Console.WriteLine(StringTable.Strings2.GetString(45686))
                         result = False
                         Return result
                     End Try
                 End If
 
             Catch exRange As ArgumentOutOfRangeException
-                MsgBox(item & StringTable.Strings2.SGC2ycnBcx(45834), , StringTable.Strings2.SGC2ycnBcx(45926))
+                MsgBox(item & StringTable.Strings2.GetString(45834), , StringTable.Strings2.GetString(45926))
                 result = False
                 Return result
 
             Catch exMain As Exception
-                MsgBox(item & StringTable.Strings2.SGC2ycnBcx(45468) & exMain.Message, , StringTable.Strings2.SGC2ycnBcx(45926))
+                MsgBox(item & StringTable.Strings2.GetString(45468) & exMain.Message, , StringTable.Strings2.GetString(45926))
                 result = False
                 Return result
             End Try
 
             registeredItems = New ArrayList
             ' Assumes InvokeTarget already holds an ArrayList under this port's key.
-            registeredItems = CType(CType(InvokeTarget, Hashtable)(CallByName(CType(PendingPorts, ArrayList)(portIndex), StringTable.Strings2.SGC2ycnBcx(16384), CallType.Get)), ArrayList)
+            registeredItems = CType(CType(InvokeTarget, Hashtable)(CallByName(CType(PendingPorts, ArrayList)(portIndex), StringTable.Strings2.GetString(16384), CallType.Get)), ArrayList)
 
             For Each registeredItem As Object In registeredItems
                 ' Items are compared as strings. A repeat returns True without being added again.
@@ -240,7 +240,7 @@ Namespace Global.Astronomy
             Next
 
             registeredItems.Add(item)
-            CType(InvokeTarget, Hashtable)(CallByName(CType(PendingPorts, ArrayList)(portIndex), StringTable.Strings2.SGC2ycnBcx(16384), CallType.Get)) = registeredItems
+            CType(InvokeTarget, Hashtable)(CallByName(CType(PendingPorts, ArrayList)(portIndex), StringTable.Strings2.GetString(16384), CallType.Get)) = registeredItems
 
             result = True
             Return result

@@ -20,7 +20,7 @@ Partial Module AngleConverter
                         If a.Count = 0 Then
                             If PendingPorts(e).IsOpen Then
                                 PendingPorts(e).Close()
-                                Collection.Rows(e).Item(StringTable.Strings2.SGC2ycnBcx(16990)) = StringTable.Strings2.SGC2ycnBcx(19406)
+                                Collection.Rows(e).Item(StringTable.Strings2.GetString(16990)) = StringTable.Strings2.GetString(19406)
                             End If
                         End If
                     Catch ex As Exception

@@ -56,11 +56,11 @@ Partial Module AngleConverter
         Dim port As SerialPort = CType(PendingPorts(portIndex), SerialPort)
 
         For Each row As DataRow In CType(Collection, DataTable).Rows
-            If CStr(row(StringTable.Strings2.SGC2ycnBcx(16384))) = port.PortName Then
-                port.BaudRate = CInt(row(StringTable.Strings2.SGC2ycnBcx(16404)))
-                port.DataBits = CInt(row(StringTable.Strings2.SGC2ycnBcx(16640)))
-                port.Parity = CType([Enum].Parse(GetType(Parity), CStr(row(StringTable.Strings2.SGC2ycnBcx(16684)))), Parity)
-                port.StopBits = CType([Enum].Parse(GetType(StopBits), CStr(row(StringTable.Strings2.SGC2ycnBcx(16760)))), StopBits)
+            If CStr(row(StringTable.Strings2.GetString(16384))) = port.PortName Then
+                port.BaudRate = CInt(row(StringTable.Strings2.GetString(16404)))
+                port.DataBits = CInt(row(StringTable.Strings2.GetString(16640)))
+                port.Parity = CType([Enum].Parse(GetType(Parity), CStr(row(StringTable.Strings2.GetString(16684)))), Parity)
+                port.StopBits = CType([Enum].Parse(GetType(StopBits), CStr(row(StringTable.Strings2.GetString(16760)))), StopBits)
                 Exit For
             End If
         Next
@@ -163,7 +163,7 @@ Partial Module AngleConverter
             LogPath.Rows(0)("AppsToRestore") = ""
         End If
         If TempPath.Rows.Count > 0 Then
-            IsLogging = CBool(TempPath.Rows(0)(StringTable.Strings2.SGC2ycnBcx(15928)))
+            IsLogging = CBool(TempPath.Rows(0)(StringTable.Strings2.GetString(15928)))
         End If
         ' The saved rows configure the ports first; the rows are then made anew from the ports.
         ApplyLoadedPortSettings()

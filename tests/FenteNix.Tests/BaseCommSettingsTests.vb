@@ -115,9 +115,9 @@ Public Class BaseCommSettingsTests
         If wasOpen Then port.Close()
         Dim tab As BaseCommSettings = OpenFromMenu(window)
         Try
-            row(StringTable.Strings2.SGC2ycnBcx(16404)) = "4800"
-            row(StringTable.Strings2.SGC2ycnBcx(16684)) = Parity.Even.ToString()
-            row(StringTable.Strings2.SGC2ycnBcx(16760)) = StopBits.Two.ToString()
+            row(StringTable.Strings2.GetString(16404)) = "4800"
+            row(StringTable.Strings2.GetString(16684)) = Parity.Even.ToString()
+            row(StringTable.Strings2.GetString(16760)) = StopBits.Two.ToString()
 
             tab.Close()
 
@@ -125,9 +125,9 @@ Public Class BaseCommSettingsTests
             Assert.Equal(Parity.Even, port.Parity)
             Assert.Equal(StopBits.Two, port.StopBits)
         Finally
-            row(StringTable.Strings2.SGC2ycnBcx(16404)) = "9600"
-            row(StringTable.Strings2.SGC2ycnBcx(16684)) = Parity.None.ToString()
-            row(StringTable.Strings2.SGC2ycnBcx(16760)) = StopBits.One.ToString()
+            row(StringTable.Strings2.GetString(16404)) = "9600"
+            row(StringTable.Strings2.GetString(16684)) = Parity.None.ToString()
+            row(StringTable.Strings2.GetString(16760)) = StopBits.One.ToString()
             port.BaudRate = 9600
             port.Parity = Parity.None
             port.StopBits = StopBits.One

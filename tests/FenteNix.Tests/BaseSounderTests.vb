@@ -105,7 +105,7 @@ Public Class BaseSounderTests
     End Sub
 
     Private Shared Function T(id As Integer) As String
-        Return StringTable.Strings2.SGC2ycnBcx(id)
+        Return StringTable.Strings2.GetString(id)
     End Function
 
     ''' <summary>A depth field as the tick writes it (format id 36400).</summary>

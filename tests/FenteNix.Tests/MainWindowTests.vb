@@ -57,7 +57,7 @@ Public Class MainWindowTests
             names.Add(port.PortName)
         Next
         For Each row As DataRow In CType(Astronomy.AngleConverter.Collection, DataTable).Rows
-            Assert.Contains(CStr(row(StringTable.Strings2.SGC2ycnBcx(16384))), names)
+            Assert.Contains(CStr(row(StringTable.Strings2.GetString(16384))), names)
         Next
     End Sub
 
