@@ -9,7 +9,7 @@ Partial Public Class clsPlayFile
     Private stopTimer As Boolean
     Private sbCtrlCommand As StringBuilder
     Private nItem As Integer
-    Private MeMP4Xksun As dsSettings.dtGeneralSettingsRow
+    Private generalSettingsRow As dsSettings.dtGeneralSettingsRow
 
     Public Sub New()
         sJsonnew = ""
@@ -18,7 +18,7 @@ Partial Public Class clsPlayFile
         stopTimer = True
         sbCtrlCommand = New StringBuilder
         If Astronomy.AngleConverter.ExportPath.Rows.Count > 0 Then
-            MeMP4Xksun = CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+            generalSettingsRow = CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
         End If
         logTimer.Interval = 1000
     End Sub
