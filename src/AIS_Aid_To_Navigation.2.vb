@@ -9,8 +9,8 @@ Partial Public Class AIS_Aid_To_Navigation
 
         ' GeneralSettingsRow is replaced only when the settings table has at least one row.
         ' Otherwise it keeps its earlier value.
-        If GetRowCount(GetRows(Global.Astronomy.AngleConverter.ExportPath)) > 0 Then
-            GeneralSettingsRow = GetRowAt(GetRows(Global.Astronomy.AngleConverter.ExportPath), 0)
+        If GetRowCount(GetRows(Global.Astronomy.AngleConverter.GeneralSettingsTable)) > 0 Then
+            GeneralSettingsRow = GetRowAt(GetRows(Global.Astronomy.AngleConverter.GeneralSettingsTable), 0)
         End If
 
         For Each sp As SerialPort In Global.Astronomy.AngleConverter.PendingPorts
@@ -61,7 +61,7 @@ Partial Public Class AIS_Aid_To_Navigation
 
         found = False
         'Just in case There already are targets associated to this document:
-        For Each row In GetRows(Global.Astronomy.AngleConverter.ArchivePath)
+        For Each row In GetRows(Global.Astronomy.AngleConverter.TargetTable)
             If GetTargetId(row) = GetTabText(Me) Then
                 found = True
                 Exit For
@@ -69,13 +69,13 @@ Partial Public Class AIS_Aid_To_Navigation
         Next
 
         If Not found Then
-            row = CreateNewRow(Global.Astronomy.AngleConverter.ArchivePath)
+            row = CreateNewRow(Global.Astronomy.AngleConverter.TargetTable)
             SetTargetId(row, GetTabText(Me))
-            AddDataRow(GetRows(Global.Astronomy.AngleConverter.ArchivePath), row)
+            AddDataRow(GetRows(Global.Astronomy.AngleConverter.TargetTable), row)
         End If
 
         Try
-            For Each row In GetRows(Global.Astronomy.AngleConverter.ArchivePath)
+            For Each row In GetRows(Global.Astronomy.AngleConverter.TargetTable)
                 If GetTargetId(row) = GetTabText(Me) Then
                     SetTargetId(row, GetTabText(Me))
                     SetTargetType(row, StringTable.Strings2.GetString(26252))
@@ -114,7 +114,7 @@ Partial Public Class AIS_Aid_To_Navigation
 
     Private Sub RebuildTreeNodes()
         Try
-            For Each row As dsInstruments.dtTargetRow In GetRows(Global.Astronomy.AngleConverter.ArchivePath)
+            For Each row As dsInstruments.dtTargetRow In GetRows(Global.Astronomy.AngleConverter.TargetTable)
                 If GetTargetId(row) = GetTabText(Me) Then
                     If CInt(GetTargetSelectedPort(row)) < cbPort.Items.Count Then
                         SetComboSelectedIndex(cbPort, CInt(GetTargetSelectedPort(row)))

@@ -52,7 +52,7 @@ Partial Public Class AIS_Aid_To_Navigation
         End If
 
         ' Only the first target row whose id equals the tab text gets a node.
-        For Each t As dsInstruments.dtTargetRow In GetRows(Astronomy.AngleConverter.ArchivePath)
+        For Each t As dsInstruments.dtTargetRow In GetRows(Astronomy.AngleConverter.TargetTable)
             If GetTargetId(t) <> GetTabText(Me) Then
                 Continue For
             End If

@@ -13,7 +13,7 @@ Partial Public Class AIS_Base_Station
         Dim row As dsInstruments.dtTargetRow
 
         found = False
-        For Each row In GetTableRows(Astronomy.AngleConverter.ArchivePath)
+        For Each row In GetTableRows(Astronomy.AngleConverter.TargetTable)
             If GetTargetId(row) = GetDockTabText(Me) Then
                 found = True
                 Exit For
@@ -23,13 +23,13 @@ Partial Public Class AIS_Base_Station
         ' Rows are keyed by the tab text, so a target saved for the first time gets its row added
         ' here before the pass below writes its fields into it.
         If Not found Then
-            row = CreateTableRow(Astronomy.AngleConverter.ArchivePath)
+            row = CreateTableRow(Astronomy.AngleConverter.TargetTable)
             SetTargetId(row, GetDockTabText(Me))
-            AddTableRow(GetTableRows(Astronomy.AngleConverter.ArchivePath), row)
+            AddTableRow(GetTableRows(Astronomy.AngleConverter.TargetTable), row)
         End If
 
         Try
-            For Each row In GetTableRows(Astronomy.AngleConverter.ArchivePath)
+            For Each row In GetTableRows(Astronomy.AngleConverter.TargetTable)
                 ' Only the first row whose key equals the tab text is written; any other row with
                 ' the same key is left unchanged.
                 If GetTargetId(row) = GetDockTabText(Me) Then
@@ -61,7 +61,7 @@ Partial Public Class AIS_Base_Station
         Dim node As TreeNode
 
         Try
-            For Each row As dsInstruments.dtTargetRow In GetTableRows(Astronomy.AngleConverter.ArchivePath)
+            For Each row As dsInstruments.dtTargetRow In GetTableRows(Astronomy.AngleConverter.TargetTable)
                 If GetTargetId(row) = GetDockTabText(Me) Then
                     If ParseInteger(GetTargetSelectedPort(row)) < GetPortCombo(Me).Items.Count Then
                         SetComboSelectedIndex(GetPortCombo(Me), ParseInteger(GetTargetSelectedPort(row)))
@@ -117,7 +117,7 @@ Partial Public Class AIS_Base_Station
                 portIndex = ParseInteger(SubstringFrom(GetComboBoxText(GetPortCombo(Me)), 4))
             End If
 
-            settingsRow = GetRowByIndex(GetTableRows(Astronomy.AngleConverter.BackupPath), portIndex)
+            settingsRow = GetRowByIndex(GetTableRows(Astronomy.AngleConverter.UdpSettingsTable), portIndex)
             addressText = New StringBuilder
             ' Shows the address, local port and remote port of that settings row, joined by one
             ' separator string.

@@ -60,7 +60,7 @@ Partial Public Class AIS_Base_Station
 
         ' Only the first target row whose id matches the tab text, ignoring case, gets a tree
         ' node, because the loop returns after adding it.
-        For Each row As dsInstruments.dtTargetRow In GetTableRows(Astronomy.AngleConverter.ArchivePath)
+        For Each row As dsInstruments.dtTargetRow In GetTableRows(Astronomy.AngleConverter.TargetTable)
             If (CompareStrings(GetTargetId(row), GetDockTabText(Me), False) = 0) Then
                 Dim foundNodes As TreeNode() = FindTreeNodes(GetTreeNodes(GetInstrumentsTree(GetMainForm(GetAppInstance()))), StringTable.Strings2.GetString(6740), True)
                 ' This assumes the search finds at least one node; an empty result fails on this
@@ -81,8 +81,8 @@ Partial Public Class AIS_Base_Station
     Private Sub HandleFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' With an empty settings table the row keeps its earlier value, and the reads below still
         ' use it.
-        If (GetRowCount(GetTableRows(Astronomy.AngleConverter.ExportPath)) > 0) Then
-            _generalSettingsRow = GetRowByIndex(GetTableRows(Astronomy.AngleConverter.ExportPath), 0)
+        If (GetRowCount(GetTableRows(Astronomy.AngleConverter.GeneralSettingsTable)) > 0) Then
+            _generalSettingsRow = GetRowByIndex(GetTableRows(Astronomy.AngleConverter.GeneralSettingsTable), 0)
         End If
 
         For Each port As SerialPort In Astronomy.AngleConverter.PendingPorts

@@ -67,7 +67,7 @@ Partial Public Class AIS_ClassA_Vessel
 
         ' Only the first row whose unit name matches adds a node; if none matches, nothing is
         ' added.
-        For Each targetRow As dsInstruments.dtTargetRow In Astronomy.AngleConverter.ArchivePath.Rows
+        For Each targetRow As dsInstruments.dtTargetRow In Astronomy.AngleConverter.TargetTable.Rows
             If targetRow.UnitName = Me.Text Then
                 tn = My.Forms.frmMain.tvwAISvesselPieces.Nodes.Find(StringTable.Strings2.GetString(6740), True)
                 ' Find must return at least one node, or tn(0) throws.

@@ -18,8 +18,8 @@ Partial Public Class AIS_ClassA_Vessel
 
         ' Only row 0 is read; if the table is empty, _generalSettings keeps whatever value it
         ' already had.
-        If AngleConverter.ExportPath.Rows.Count > 0 Then
-            _generalSettings = CType(AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+        If AngleConverter.GeneralSettingsTable.Rows.Count > 0 Then
+            _generalSettings = CType(AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         End If
 
         For Each serialPort As IO.Ports.SerialPort In AngleConverter.PendingPorts
@@ -77,7 +77,7 @@ Partial Public Class AIS_ClassA_Vessel
     Private Sub SyncInstrumentTargets()
         Dim targetRow As dsInstruments.dtTargetRow = Nothing
 
-        For Each targetRow In AngleConverter.ArchivePath.Rows
+        For Each targetRow In AngleConverter.TargetTable.Rows
             If targetRow.UnitName = Me.TabText Then
                 _rowsChanged = True
                 Exit For
@@ -86,14 +86,14 @@ Partial Public Class AIS_ClassA_Vessel
 
         ' The tab text acts as the key, so a row is added only when no match was found.
         If Not _rowsChanged Then
-            targetRow = CType(AngleConverter.ArchivePath.NewRow(), dsInstruments.dtTargetRow)
+            targetRow = CType(AngleConverter.TargetTable.NewRow(), dsInstruments.dtTargetRow)
             targetRow.UnitName = Me.TabText
-            AngleConverter.ArchivePath.Rows.Add(targetRow)
+            AngleConverter.TargetTable.Rows.Add(targetRow)
         End If
 
         Try
             ' Because of the Exit For below, only the first matching row is written.
-            For Each targetRow In AngleConverter.ArchivePath.Rows
+            For Each targetRow In AngleConverter.TargetTable.Rows
                 If targetRow.UnitName = Me.TabText Then
                     targetRow.UnitName = Me.TabText
                     targetRow.TargetType = StringTable.Strings2.GetString(124)

@@ -9,7 +9,7 @@ Partial Public Class AIS_ClassA_Vessel
         ' their new values.
         Try
 
-            For Each item As dsInstruments.dtTargetRow In Astronomy.AngleConverter.ArchivePath.Rows
+            For Each item As dsInstruments.dtTargetRow In Astronomy.AngleConverter.TargetTable.Rows
                 If item.iMMSI = Me.TabText Then
                     If CInt(item.vchOutputPort) < cboOutputPort.Items.Count Then
                         cboOutputPort.SelectedIndex = CInt(item.vchOutputPort)
@@ -82,7 +82,7 @@ Partial Public Class AIS_ClassA_Vessel
             Else
                 nIndex = CInt(Mid(cboOutputPort.Text, 4))
             End If
-            tRowSettings = CType(Astronomy.AngleConverter.BackupPath.Rows(nIndex), dsSettings.dtUDPsettingsRow)
+            tRowSettings = CType(Astronomy.AngleConverter.UdpSettingsTable.Rows(nIndex), dsSettings.dtUDPsettingsRow)
 
             strOnlyString = New StringBuilder()
             strOnlyString.Append(tRowSettings.vchDescription)

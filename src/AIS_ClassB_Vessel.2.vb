@@ -5,7 +5,7 @@ Partial Public Class AIS_ClassB_Vessel
         Dim found As Boolean = False
         Dim itemAIS As dsInstruments.dtTargetRow
 
-        For Each itemAIS In Astronomy.AngleConverter.ArchivePath.Rows
+        For Each itemAIS In Astronomy.AngleConverter.TargetTable.Rows
             If itemAIS.ID = Me.Text Then
                 found = True
                 Exit For
@@ -15,15 +15,15 @@ Partial Public Class AIS_ClassB_Vessel
         ' A row keyed by the tab title is created only when none exists; the update loop below
         ' then writes to the first row with that ID.
         If Not found Then
-            itemAIS = CType(Astronomy.AngleConverter.ArchivePath.NewRow(), dsInstruments.dtTargetRow)
+            itemAIS = CType(Astronomy.AngleConverter.TargetTable.NewRow(), dsInstruments.dtTargetRow)
             itemAIS.ID = Me.Text
-            Astronomy.AngleConverter.ArchivePath.Rows.Add(itemAIS)
+            Astronomy.AngleConverter.TargetTable.Rows.Add(itemAIS)
         End If
 
         ' An exception from any assignment below is swallowed, so the fields after it keep their
         ' old values while the earlier ones are already written.
         Try
-            For Each itemAIS In Astronomy.AngleConverter.ArchivePath.Rows
+            For Each itemAIS In Astronomy.AngleConverter.TargetTable.Rows
                 If itemAIS.ID = Me.Text Then
                     itemAIS.ID = Me.Text
                     itemAIS.Type = StringTable.Strings2.GetString(7402)
@@ -86,7 +86,7 @@ Partial Public Class AIS_ClassB_Vessel
     Private Sub RefreshTargetView()
 
         Try
-            For Each itemAIS As dsInstruments.dtTargetRow In Astronomy.AngleConverter.ArchivePath.Rows
+            For Each itemAIS As dsInstruments.dtTargetRow In Astronomy.AngleConverter.TargetTable.Rows
                 If itemAIS.ID = Me.Text Then
                     ' The port index is restored first, so if this throws, the catch skips every
                     ' other field and only the enable states below are applied.

@@ -74,7 +74,7 @@ Partial Public Class AIS_ClassB_Vessel
         End If
 
         'We add the vessel to the instruments tree
-        For Each targetRow As FenteNix.dsInstruments.dtTargetRow In GetDataRows(Astronomy.AngleConverter.ArchivePath)
+        For Each targetRow As FenteNix.dsInstruments.dtTargetRow In GetDataRows(Astronomy.AngleConverter.TargetTable)
 
             ' Only a target row whose id equals the tab text adds a node, and the method returns
             ' after the first match.
@@ -131,8 +131,8 @@ Partial Public Class AIS_ClassB_Vessel
 
         ' The settings row is replaced only when a row exists. Otherwise the earlier value is kept
         ' for the reads below.
-        If GetRowCount(GetDataRows(Astronomy.AngleConverter.ExportPath)) > 0 Then
-            _generalSettingsRow = CType(GetRowAt(GetDataRows(Astronomy.AngleConverter.ExportPath), 0), FenteNix.dsSettings.dtGeneralSettingsRow)
+        If GetRowCount(GetDataRows(Astronomy.AngleConverter.GeneralSettingsTable)) > 0 Then
+            _generalSettingsRow = CType(GetRowAt(GetDataRows(Astronomy.AngleConverter.GeneralSettingsTable), 0), FenteNix.dsSettings.dtGeneralSettingsRow)
         End If
 
         'We list every available COM port

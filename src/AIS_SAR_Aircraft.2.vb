@@ -12,10 +12,10 @@ Partial Public Class AIS_SAR_Aircraft
         PositionUpdateTimerInterval = 1000
         nudInterval.Value = 10
 
-        If Astronomy.AngleConverter.ExportPath.Rows.Count > 0 Then
+        If Astronomy.AngleConverter.GeneralSettingsTable.Rows.Count > 0 Then
             ' Only the first general settings row is used. With no rows, GeneralSettingsRow keeps
             ' whatever value it already had.
-            GeneralSettingsRow = CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+            GeneralSettingsRow = CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         End If
 
         'Fill the list of available ports
@@ -63,7 +63,7 @@ Partial Public Class AIS_SAR_Aircraft
         Dim row As dsInstruments.dtTargetRow
 
         found = False
-        For Each row In Astronomy.AngleConverter.ArchivePath.Rows
+        For Each row In Astronomy.AngleConverter.TargetTable.Rows
             If row.TargetID = Me.Text Then
                 found = True
                 Exit For
@@ -71,15 +71,15 @@ Partial Public Class AIS_SAR_Aircraft
         Next
 
         If Not found Then
-            row = CType(Astronomy.AngleConverter.ArchivePath.NewRow(), dsInstruments.dtTargetRow)
+            row = CType(Astronomy.AngleConverter.TargetTable.NewRow(), dsInstruments.dtTargetRow)
             row.TargetID = Me.Text
-            Astronomy.AngleConverter.ArchivePath.Rows.Add(row)
+            Astronomy.AngleConverter.TargetTable.Rows.Add(row)
         End If
 
         Try
             ' The tab caption is the key, and only the first row whose TargetID matches it is
             ' written.
-            For Each row In Astronomy.AngleConverter.ArchivePath.Rows
+            For Each row In Astronomy.AngleConverter.TargetTable.Rows
                 If row.TargetID = Me.Text Then
                     row.TargetID = Me.Text
                     row.TargetType = StringTable.Strings2.GetString(11082)
@@ -112,7 +112,7 @@ Partial Public Class AIS_SAR_Aircraft
     ''' </summary>
     Private Sub RebuildTargetTree()
         Try
-            For Each row As dsInstruments.dtTargetRow In Astronomy.AngleConverter.ArchivePath.Rows
+            For Each row As dsInstruments.dtTargetRow In Astronomy.AngleConverter.TargetTable.Rows
                 If row.TargetID = Me.Text Then
                     ' An exception on any field here, such as a stored index outside the port
                     ' list, leaves the fields after it unloaded.
@@ -169,7 +169,7 @@ Partial Public Class AIS_SAR_Aircraft
                 ' characters followed by "2" give row 2. A non-numeric remainder makes CInt throw.
                 index = CInt(Mid(cboSelectedPort.Text, 4))
             End If
-            udpRow = CType(Astronomy.AngleConverter.BackupPath.Rows(index), dsSettings.dtUDPsettingsRow)
+            udpRow = CType(Astronomy.AngleConverter.UdpSettingsTable.Rows(index), dsSettings.dtUDPsettingsRow)
             udpText = New StringBuilder
             udpText.Append(udpRow.UdpIpAddress)
             udpText.Append(StringTable.Strings2.GetString(7012))

@@ -47,7 +47,7 @@ Partial Public Class AIS_SAR_Aircraft
 
         ' This runs whatever the save settings, and only the first row matching the tab text adds
         ' a node.
-        For Each dr As dtTargetRow In Astronomy.AngleConverter.ArchivePath.Rows
+        For Each dr As dtTargetRow In Astronomy.AngleConverter.TargetTable.Rows
 
             If GetTargetId(dr) = GetDockTabText(Me) Then
                 Dim myTreeNode() As TreeNode

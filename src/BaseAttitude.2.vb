@@ -49,7 +49,7 @@ Partial Public Class BaseAttitude
 
         ' Only the first row whose Alias matches this tab's text is filed, and Exit For keeps it
         ' from being added twice.
-        For Each r As dsInstruments.dtAttitudeRow In Astronomy.AngleConverter.StatePath.Rows
+        For Each r As dsInstruments.dtAttitudeRow In Astronomy.AngleConverter.AttitudeTable.Rows
             If r.Alias = Me.Text Then
                 l_lstNodes = My.Forms.frmMain.tvwInstruments.Nodes.Find(StringTable.Strings2.GetString(12898), True)
                 ' Nodes.Find searches every level; the attitude folder must exist, or indexing the
@@ -69,8 +69,8 @@ Partial Public Class BaseAttitude
 
     Private Sub HandleLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only the first settings row is used; with no rows, the earlier settings stay.
-        If Astronomy.AngleConverter.ExportPath.Rows.Count > 0 Then
-            _generalSettings = CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+        If Astronomy.AngleConverter.GeneralSettingsTable.Rows.Count > 0 Then
+            _generalSettings = CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         End If
 
         For Each l_objPort As SerialPort In Astronomy.AngleConverter.PendingPorts

@@ -10,20 +10,20 @@ Inherits TD.SandDock.UserTabbedDocument
     Private Sub LoadAttitudeRows()
         Dim bIsExisting As Boolean = False
         Dim rAttitude As dsInstruments.dtAttitudeRow
-        For Each rAttitude In Astronomy.AngleConverter.StatePath.Rows
+        For Each rAttitude In Astronomy.AngleConverter.AttitudeTable.Rows
             If rAttitude.Id = Me.Text Then
                 bIsExisting = True
                 Exit For
             End If
         Next
         If bIsExisting = False Then
-            rAttitude = Astronomy.AngleConverter.StatePath.NewRow
+            rAttitude = Astronomy.AngleConverter.AttitudeTable.NewRow
             rAttitude.Id = Me.Text
-            Astronomy.AngleConverter.StatePath.Rows.Add(rAttitude)
+            Astronomy.AngleConverter.AttitudeTable.Rows.Add(rAttitude)
         End If
         ' A row with Id = Me.Text exists at this point, so this loop always finds one to fill.
         Try
-            For Each rAttitude In Astronomy.AngleConverter.StatePath.Rows
+            For Each rAttitude In Astronomy.AngleConverter.AttitudeTable.Rows
                 If rAttitude.Id = Me.Text Then
                     rAttitude.Id = Me.Text
                     rAttitude.Tag = Me.tbTag.Text
@@ -69,7 +69,7 @@ Inherits TD.SandDock.UserTabbedDocument
 
     Private Sub PopulateAttitudeFields()
         Try
-            For Each e As dsInstruments.dtAttitudeRow In Astronomy.AngleConverter.StatePath.Rows
+            For Each e As dsInstruments.dtAttitudeRow In Astronomy.AngleConverter.AttitudeTable.Rows
                 If e.Id = Me.Text Then
                     ' If any field fails, the fields after it are left unchanged and the earlier
                     ' ones keep their new values. The tree pass below still runs.

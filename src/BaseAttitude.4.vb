@@ -18,7 +18,7 @@ Partial Public Class BaseAttitude
                 PortIndex = CInt(Mid(cboPort.Text, 4))
             End If
             ' The suffix is a row index and must exist in dtUDPsettings, or Rows throws.
-            UDPSetting = CType(Astronomy.AngleConverter.BackupPath.Rows(PortIndex), dsSettings.dtUDPsettingsRow)
+            UDPSetting = CType(Astronomy.AngleConverter.UdpSettingsTable.Rows(PortIndex), dsSettings.dtUDPsettingsRow)
             '----------------------------------------------
             Str2B = New System.Text.StringBuilder
             With Str2B

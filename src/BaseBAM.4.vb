@@ -9,8 +9,8 @@ Partial Public Class BaseBAM
     Private Sub PollSerialPort(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' If the settings table is empty, _generalSettings keeps whatever value it had before.
-        If Astronomy.AngleConverter.ExportPath.Rows.Count > 0 Then
-            Me._generalSettings = CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+        If Astronomy.AngleConverter.GeneralSettingsTable.Rows.Count > 0 Then
+            Me._generalSettings = CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         End If
 
         For Each Port As SerialPort In Astronomy.AngleConverter.PendingPorts
@@ -40,7 +40,7 @@ Partial Public Class BaseBAM
         Dim findOK As Boolean = False
         Dim objBAM As dsInstruments.dtBAMRow = Nothing
 
-        For Each objBAM In Astronomy.AngleConverter.TemplatePath.Rows
+        For Each objBAM In Astronomy.AngleConverter.BamTable.Rows
 
             If objBAM.HowManyBAM = Me.HowManyBAM Then
                 findOK = True
@@ -52,14 +52,14 @@ Partial Public Class BaseBAM
 
             ' Ensures a row for this HowManyBAM exists, so the update loop below always has one to
             ' write into.
-            objBAM = CType(Astronomy.AngleConverter.TemplatePath.NewRow(), dsInstruments.dtBAMRow)
+            objBAM = CType(Astronomy.AngleConverter.BamTable.NewRow(), dsInstruments.dtBAMRow)
             objBAM.HowManyBAM = Me.HowManyBAM
-            Astronomy.AngleConverter.TemplatePath.Rows.Add(objBAM)
+            Astronomy.AngleConverter.BamTable.Rows.Add(objBAM)
 
         End If
 
         Try
-            For Each objBAM In Astronomy.AngleConverter.TemplatePath.Rows
+            For Each objBAM In Astronomy.AngleConverter.BamTable.Rows
 
                 If objBAM.HowManyBAM = Me.HowManyBAM Then
 
@@ -83,7 +83,7 @@ Partial Public Class BaseBAM
     Private Sub BuildInstrumentTree()
 
         Try
-            For Each objBAM As dsInstruments.dtBAMRow In Astronomy.AngleConverter.TemplatePath.Rows
+            For Each objBAM As dsInstruments.dtBAMRow In Astronomy.AngleConverter.BamTable.Rows
 
                 If objBAM.HowManyBAM = Me.HowManyBAM Then
 
@@ -144,7 +144,7 @@ Partial Public Class BaseBAM
                 index = 0
             End If
 
-            udpRow = CType(Astronomy.AngleConverter.BackupPath.Rows(index), dsSettings.dtUDPsettingsRow)
+            udpRow = CType(Astronomy.AngleConverter.UdpSettingsTable.Rows(index), dsSettings.dtUDPsettingsRow)
 
             sbUdp = New StringBuilder()
             sbUdp.Append(udpRow.RemoteIP)

@@ -142,10 +142,10 @@ Partial Public Class BaseBAM
 
             Try
 
-                If AngleConverter.BackupPath.Rows.Count > 0 Then
+                If AngleConverter.UdpSettingsTable.Rows.Count > 0 Then
                     ' The settings row is the port index minus 9900, so 9903 reads row 3. A row
                     ' outside the table throws, and the catch shows it in a message box.
-                    IPPortData = CType(AngleConverter.BackupPath.Rows(PortIndex - 9900), dsSettings.dtUDPsettingsRow)
+                    IPPortData = CType(AngleConverter.UdpSettingsTable.Rows(PortIndex - 9900), dsSettings.dtUDPsettingsRow)
                     PortLocal = CInt(Val(IPPortData.PortLocal))
                 Else
                     ' Without any UDP settings rows, listening falls back to local port 1100.

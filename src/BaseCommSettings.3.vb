@@ -9,21 +9,21 @@ Partial Public Class BaseCommSettings
         Try
             ' Binding errors are ignored so the port settings and handshaking state still load.
             dgvCommSettings.Rows.Clear()
-            dgvCommSettings.DataSource = Astronomy.AngleConverter.Collection
+            dgvCommSettings.DataSource = Astronomy.AngleConverter.CommSettingsTable
             BindingSource1.DataSource = Astronomy.AngleConverter.Settings
         Catch ex As Exception
         End Try
         ApplySerialPortSettings()
         RefreshComPortList()
-        If Astronomy.AngleConverter.TempPath.Rows.Count > 0 Then
-            currentSettingsRow = CType(Astronomy.AngleConverter.TempPath.Rows(0), dsSettings.dtGenericCommSettingsRow)
+        If Astronomy.AngleConverter.GenericCommSettingsTable.Rows.Count > 0 Then
+            currentSettingsRow = CType(Astronomy.AngleConverter.GenericCommSettingsTable.Rows(0), dsSettings.dtGenericCommSettingsRow)
             ' A missing HandShaking value means unchecked and logging off.
             If currentSettingsRow.HandShaking Is Nothing Then
                 chkHandShaking.Checked = False
                 Astronomy.AngleConverter.IsLogging = False
             Else
                 chkHandShaking.Checked = CBool(currentSettingsRow.HandShaking)
-                Astronomy.AngleConverter.IsLogging = CBool(Astronomy.AngleConverter.TempPath.Rows(0)(StringTable.Strings2.GetString(15928)))
+                Astronomy.AngleConverter.IsLogging = CBool(Astronomy.AngleConverter.GenericCommSettingsTable.Rows(0)(StringTable.Strings2.GetString(15928)))
             End If
         End If
     End Sub
@@ -38,12 +38,12 @@ Partial Public Class BaseCommSettings
 
 #Region "Update Comm"
     Friend Sub ApplySerialPortSettings()
-        If Astronomy.AngleConverter.Collection.Rows.Count = 0 Then
+        If Astronomy.AngleConverter.CommSettingsTable.Rows.Count = 0 Then
             Exit Sub
         End If
         ' A row's settings go to every pending port with the same name. Ports with no matching row
         ' keep their current settings.
-        For Each src As DataRow In Astronomy.AngleConverter.Collection.Rows
+        For Each src As DataRow In Astronomy.AngleConverter.CommSettingsTable.Rows
             For Each com As SerialPort In Astronomy.AngleConverter.PendingPorts
                 If com.PortName = src(StringTable.Strings2.GetString(16384)) Then
                     com.BaudRate = CInt(src(StringTable.Strings2.GetString(16404)))
@@ -60,8 +60,8 @@ Partial Public Class BaseCommSettings
                 ' Grid rows, Collection rows and PendingPorts are matched by index, so they must
                 ' stay in the same order and length. A mismatch throws, and the message box below
                 ' reports it.
-                If Astronomy.AngleConverter.Collection.Rows(gridRow.Index)(StringTable.Strings2.GetString(16828)) IsNot System.DBNull.Value Then
-                    gridRow.Cells(StringTable.Strings2.GetString(16828)).Value = CStr(Astronomy.AngleConverter.Collection.Rows(gridRow.Index)(StringTable.Strings2.GetString(16828)))
+                If Astronomy.AngleConverter.CommSettingsTable.Rows(gridRow.Index)(StringTable.Strings2.GetString(16828)) IsNot System.DBNull.Value Then
+                    gridRow.Cells(StringTable.Strings2.GetString(16828)).Value = CStr(Astronomy.AngleConverter.CommSettingsTable.Rows(gridRow.Index)(StringTable.Strings2.GetString(16828)))
                 End If
                 ' When this property is true, the port's queried IDs are shown and the whole row
                 ' is locked read-only.
@@ -90,18 +90,18 @@ Partial Public Class BaseCommSettings
         Dim settingsRow As dsSettings.dtGenericCommSettingsRow
         UpdateComPortSettings()
         Application.DoEvents()
-        dgvCommSettings.DataSource = Astronomy.AngleConverter.Collection
+        dgvCommSettings.DataSource = Astronomy.AngleConverter.CommSettingsTable
         ApplySerialPortSettings()
         ' TempPath always ends up with exactly one row. HandShaking is stored as "True"/"False",
         ' which the load handler reads back with CBool.
-        Astronomy.AngleConverter.TempPath.Clear()
-        settingsRow = CType(Astronomy.AngleConverter.TempPath.NewRow(), dsSettings.dtGenericCommSettingsRow)
+        Astronomy.AngleConverter.GenericCommSettingsTable.Clear()
+        settingsRow = CType(Astronomy.AngleConverter.GenericCommSettingsTable.NewRow(), dsSettings.dtGenericCommSettingsRow)
         settingsRow.HandShaking = CStr(chkHandShaking.Checked)
-        Astronomy.AngleConverter.TempPath.Rows.Add(settingsRow)
+        Astronomy.AngleConverter.GenericCommSettingsTable.Rows.Add(settingsRow)
         Astronomy.AngleConverter.IsLogging = chkHandShaking.Checked
         ' These checks run after the port and handshaking settings are already applied and saved.
         ' An invalid UDP target only keeps the tab open and does not undo those changes.
-        For Each udp As dsSettings.dtUDPsettingsRow In Astronomy.AngleConverter.BackupPath.Rows
+        For Each udp As dsSettings.dtUDPsettingsRow In Astronomy.AngleConverter.UdpSettingsTable.Rows
             If IsNothing(udp.IP) Or udp.IP = "" Then Continue For
             If Not Astronomy.AngleConverter.MatchesPattern(udp.IP) Then
                 MessageBox.Show(StringTable.Strings2.GetString(18266) & udp.Name & StringTable.Strings2.GetString(18316), StringTable.Strings2.GetString(18352))

@@ -41,7 +41,7 @@ Partial Public Class BaseCustom
             End If
         End If
 
-        For Each row As dsInstruments.dtCustomRow In CType(Astronomy.AngleConverter.SchedulePath, DataTable).Rows
+        For Each row As dsInstruments.dtCustomRow In CType(Astronomy.AngleConverter.CustomTable, DataTable).Rows
             If row.ID = Me.TabText Then
                 folders = My.Forms.frmMain.tvInstruments.Nodes.Find(StringTable.Strings2.GetString(20886), True)
                 newNode = New TreeNode()

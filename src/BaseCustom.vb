@@ -14,8 +14,8 @@ Partial Public Class BaseCustom
     ''' saved selected index into this combo.
     ''' </summary>
     Private Sub ConnectSerialPort(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If GetRowCount(GetDataRows(Astronomy.AngleConverter.ExportPath)) > 0 Then
-            _generalSettings = GetRowAt(GetDataRows(Astronomy.AngleConverter.ExportPath), 0)
+        If GetRowCount(GetDataRows(Astronomy.AngleConverter.GeneralSettingsTable)) > 0 Then
+            _generalSettings = GetRowAt(GetDataRows(Astronomy.AngleConverter.GeneralSettingsTable), 0)
         End If
 
         For Each port As SerialPort In Astronomy.AngleConverter.PendingPorts
@@ -33,7 +33,7 @@ Partial Public Class BaseCustom
         found = False
         ' Rows are keyed by the dock tab text. A missing row is created first, so the update loop
         ' below always finds a row to fill.
-        For Each row In GetDataRows(Astronomy.AngleConverter.SchedulePath)
+        For Each row In GetDataRows(Astronomy.AngleConverter.CustomTable)
             If GetInstrumentId(row) = GetDockTabText(Me) Then
                 found = True
                 Exit For
@@ -41,15 +41,15 @@ Partial Public Class BaseCustom
         Next
 
         If Not found Then
-            row = CreateDataRow(Astronomy.AngleConverter.SchedulePath)
+            row = CreateDataRow(Astronomy.AngleConverter.CustomTable)
             SetInstrumentId(row, GetDockTabText(Me))
-            AddDataRow(GetDataRows(Astronomy.AngleConverter.SchedulePath), row)
+            AddDataRow(GetDataRows(Astronomy.AngleConverter.CustomTable), row)
         End If
 
         Try
             ' Exit For stops after the first matching row, so only one row per tab text is ever
             ' updated.
-            For Each row In GetDataRows(Astronomy.AngleConverter.SchedulePath)
+            For Each row In GetDataRows(Astronomy.AngleConverter.CustomTable)
                 If GetInstrumentId(row) = GetDockTabText(Me) Then
                     SetInstrumentId(row, GetDockTabText(Me))
                     SetTagText(row, GetTextBoxText(GetTbDesc(Me)))
@@ -85,7 +85,7 @@ Partial Public Class BaseCustom
 
     Private Sub LoadCustomInstruments()
         Try
-            For Each row As dsInstruments.dtCustomRow In GetDataRows(Astronomy.AngleConverter.SchedulePath)
+            For Each row As dsInstruments.dtCustomRow In GetDataRows(Astronomy.AngleConverter.CustomTable)
                 If GetInstrumentId(row) = GetDockTabText(Me) Then
                     SetTextBoxText(GetTbDesc(Me), GetTagText(row))
                     SetCheckBoxChecked(GetChkBurstMode(Me), GetBurstModeFlag(row))
@@ -161,7 +161,7 @@ Partial Public Class BaseCustom
             Else
                 udpIndex = 0
             End If
-            udpRow = GetRowAt(GetDataRows(Astronomy.AngleConverter.BackupPath), udpIndex)
+            udpRow = GetRowAt(GetDataRows(Astronomy.AngleConverter.UdpSettingsTable), udpIndex)
 
             udpText = New StringBuilder
             AppendText(udpText, GetRemoteAddress(udpRow))

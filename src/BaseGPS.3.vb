@@ -14,8 +14,8 @@ Partial Public Class BaseGPS
 
         ' The first settings row is read only when the table has rows. Otherwise
         ' generalSettingsRow keeps whatever value it already had.
-        If GetDataRowCount(GetTableRows(AngleConverter.ExportPath)) > 0 Then
-            generalSettingsRow = CType(GetDataRowAt(GetTableRows(AngleConverter.ExportPath), 0), dsSettings.dtGeneralSettingsRow)
+        If GetDataRowCount(GetTableRows(AngleConverter.GeneralSettingsTable)) > 0 Then
+            generalSettingsRow = CType(GetDataRowAt(GetTableRows(AngleConverter.GeneralSettingsTable), 0), dsSettings.dtGeneralSettingsRow)
         End If
 
         ' A missing altitude simulation flag is stored as the text for False, so the conversion
@@ -123,7 +123,7 @@ Partial Public Class BaseGPS
         Dim row As dsInstruments.dtGPSRow
 
         found = False
-        For Each row In GetTableRows(AngleConverter.LogFile)
+        For Each row In GetTableRows(AngleConverter.GpsTable)
             If CompareStringsWithOption(GetGpsRowId(row), GetDockControlTabText(Me), False) = 0 Then
                 found = True
                 Exit For
@@ -133,9 +133,9 @@ Partial Public Class BaseGPS
         ' A row keyed by the tab text is added when none exists, so the loop below always has a
         ' row to fill.
         If Not found Then
-            row = CType(CreateDataRow(AngleConverter.LogFile), dsInstruments.dtGPSRow)
+            row = CType(CreateDataRow(AngleConverter.GpsTable), dsInstruments.dtGPSRow)
             SetGpsId(row, GetDockControlTabText(Me))
-            AddDataRow(GetTableRows(AngleConverter.LogFile), row)
+            AddDataRow(GetTableRows(AngleConverter.GpsTable), row)
         End If
 
         ' Any exception while copying values is swallowed, and SaveInstruments below still runs,
@@ -143,7 +143,7 @@ Partial Public Class BaseGPS
         Try
             ' The matching row is looked up again by tab text. Only the first match is written,
             ' because Exit For ends the loop.
-            For Each row In GetTableRows(AngleConverter.LogFile)
+            For Each row In GetTableRows(AngleConverter.GpsTable)
                 If CompareStringsWithOption(GetGpsRowId(row), GetDockControlTabText(Me), False) = 0 Then
                     SetOptNative(row, BoolToText(IsRadioButtonChecked(GetOptNative(Me))))
                     SetOptP(row, BoolToText(IsRadioButtonChecked(GetOptP(Me))))

@@ -20,7 +20,7 @@ Partial Public Class BaseGPS
         ' values.
         Try
             ' Search for the GPS instrument shown by this document
-            For Each row As dsInstruments.dtGPSRow In GetTableRows(Astronomy.AngleConverter.LogFile)
+            For Each row As dsInstruments.dtGPSRow In GetTableRows(Astronomy.AngleConverter.GpsTable)
                 ' Every row whose id matches the tab text is applied, so with duplicates the last
                 ' match wins.
                 If GetGpsRowId(row) = GetDockControlTabText(Me) Then

@@ -71,7 +71,7 @@ Partial Public Class BaseGPS
             Else
                 portIndex = 0
             End If
-            drSettings = CType(GetDataRowAt(GetTableRows(AngleConverter.BackupPath), portIndex), dsSettings.dtUDPsettingsRow)
+            drSettings = CType(GetDataRowAt(GetTableRows(AngleConverter.UdpSettingsTable), portIndex), dsSettings.dtUDPsettingsRow)
             sReadyData = New StringBuilder
             sReadyData.Append(drSettings.Description)
             sReadyData.Append(StringTable.Strings2.GetString(7012))

@@ -32,7 +32,7 @@ Partial Public Class BaseGeneralSettings
         Try
             ' Every row of the table gets the same values. If the table has no rows, nothing is
             ' written.
-            For Each oRow As dsSettings.dtGeneralSettingsRow In GetGeneralSettingsTable(Astronomy.AngleConverter.ExportPath)
+            For Each oRow As dsSettings.dtGeneralSettingsRow In GetGeneralSettingsTable(Astronomy.AngleConverter.GeneralSettingsTable)
 
                 ' The start position is stored as the control's text.
                 SetInitLatPos(oRow, GetPositionText(GetInitLatPosControl(Me)))

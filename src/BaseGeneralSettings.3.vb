@@ -21,8 +21,8 @@ Partial Public Class BaseGeneralSettings
 
         Try
             ' With no rows, nothing below runs and the controls keep the values set above.
-            If Astronomy.AngleConverter.ExportPath.Rows.Count > 0 Then
-                generalSettings = CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+            If Astronomy.AngleConverter.GeneralSettingsTable.Rows.Count > 0 Then
+                generalSettings = CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
 
                 ' Units and sentence versions
                 Me.rbKilometers.Checked = CBool(generalSettings.Kilometers)

@@ -48,7 +48,7 @@ Partial Public Class BaseGeneralSettings
     ''' differential, datum, save policy, log file, maxima and start range.
     ''' </summary>
     Private Sub PrepareFields()
-        For Each oRow As dsSettings.dtGeneralSettingsRow In GetGeneralSettingsTable(Astronomy.AngleConverter.ExportPath)
+        For Each oRow As dsSettings.dtGeneralSettingsRow In GetGeneralSettingsTable(Astronomy.AngleConverter.GeneralSettingsTable)
             oRow.Kilometers = CStr(Me.rbKilometers.Checked)
             oRow.NauticalMiles = CStr(Me.rbNauticalMiles.Checked)
             oRow.MagVarEast = CStr(Me.rbMagVarEast.Checked)

@@ -57,7 +57,7 @@ Partial Public Class BaseHeading
 
         ' Only the first row whose id matches the tab text adds a node, because of the Return. If
         ' no row matches, the tree is left unchanged.
-        For Each row As dsInstruments.dtHeadingRow In GetTableRows(Astronomy.AngleConverter.InstrumentPath)
+        For Each row As dsInstruments.dtHeadingRow In GetTableRows(Astronomy.AngleConverter.HeadingTable)
             If CompareTextValues(GetHeadingId(row), GetDockTabText(Me), False) = 0 Then
                 ' foundNodes(0) needs the search to return at least one node, or the index throws.
                 foundNodes = CType(FindTreeNodes(GetTreeNodes(GetInstrumentsTree(GetMainForm(GetSessionCurrent()))), StringTable.Strings2.GetString(13288), True), TreeNode())
@@ -78,8 +78,8 @@ Partial Public Class BaseHeading
     Private Sub OnPortsRefresh(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Settings are replaced only when the table has a row; otherwise the earlier
         ' _generalSettings stays in use.
-        If GetRowCount(GetTableRows(Astronomy.AngleConverter.ExportPath)) > 0 Then
-            _generalSettings = CType(GetRowAt(GetTableRows(Astronomy.AngleConverter.ExportPath), 0), dsSettings.dtGeneralSettingsRow)
+        If GetRowCount(GetTableRows(Astronomy.AngleConverter.GeneralSettingsTable)) > 0 Then
+            _generalSettings = CType(GetRowAt(GetTableRows(Astronomy.AngleConverter.GeneralSettingsTable), 0), dsSettings.dtGeneralSettingsRow)
         End If
 
         For Each port As SerialPort In Astronomy.AngleConverter.PendingPorts

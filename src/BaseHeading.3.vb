@@ -10,7 +10,7 @@ Partial Public Class BaseHeading
         ' A row for this tab's id is added first if none exists, so the write loop below always
         ' finds a row to fill.
         found = False
-        For Each row In GetTableRows(Astronomy.AngleConverter.InstrumentPath)
+        For Each row In GetTableRows(Astronomy.AngleConverter.HeadingTable)
             If GetHeadingId(row) = GetDockTabText(Me) Then
                 found = True
                 Exit For
@@ -18,15 +18,15 @@ Partial Public Class BaseHeading
         Next
 
         If Not found Then
-            row = CreateNewRow(Astronomy.AngleConverter.InstrumentPath)
+            row = CreateNewRow(Astronomy.AngleConverter.HeadingTable)
             SetHeadingId(row, GetDockTabText(Me))
-            AddDataRow(GetTableRows(Astronomy.AngleConverter.InstrumentPath), row)
+            AddDataRow(GetTableRows(Astronomy.AngleConverter.HeadingTable), row)
         End If
 
         ' Any exception ends the copy at the failing field. Fields written before it stay in the
         ' row, and RunHelperAction still runs.
         Try
-            For Each row In GetTableRows(Astronomy.AngleConverter.InstrumentPath)
+            For Each row In GetTableRows(Astronomy.AngleConverter.HeadingTable)
                 If GetHeadingId(row) = GetDockTabText(Me) Then
                     SetHeadingId(row, GetDockTabText(Me))
                     SetHeadingTag(row, GetTextBoxText(GetTbDesc(Me)))
@@ -71,7 +71,7 @@ Partial Public Class BaseHeading
 
     Private Sub BuildHeadingTree()
         Try
-            For Each row As dsInstruments.dtHeadingRow In GetTableRows(Astronomy.AngleConverter.InstrumentPath)
+            For Each row As dsInstruments.dtHeadingRow In GetTableRows(Astronomy.AngleConverter.HeadingTable)
                 If GetHeadingId(row) = GetDockTabText(Me) Then
                     SetTextBoxText(GetTbDesc(Me), GetHeadingTag(row))
                     SetNumericValue(GetHeadingControl(Me), CDec(GetHeadingLabel(row)))
@@ -195,7 +195,7 @@ Partial Public Class BaseHeading
 
             ' portIndex is the row position in the BackupPath table, so it must be within that
             ' table's row count.
-            row = GetRowAt(GetTableRows(Astronomy.AngleConverter.BackupPath), portIndex)
+            row = GetRowAt(GetTableRows(Astronomy.AngleConverter.UdpSettingsTable), portIndex)
             portText = New StringBuilder()
             AppendText(portText, GetIpAddress(row))
             AppendText(portText, StringTable.Strings2.GetString(7012))

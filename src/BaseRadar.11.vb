@@ -50,7 +50,7 @@ Partial Public Class BaseRadar
             port = CType(Astronomy.AngleConverter.PendingPorts(_vesselRowIndex), SerialPort)
             lblPortParameters.Text = port.BaudRate & StringTable.Strings2.GetString(7012) & port.DataBits & StringTable.Strings2.GetString(7012) & port.Parity.ToString() & StringTable.Strings2.GetString(7012) & port.StopBits.ToString()
         Else
-            udpRow = CType(CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows(cmbSelectedPort.SelectedIndex - serialCount), dsSettings.dtUDPsettingsRow)
+            udpRow = CType(CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows(cmbSelectedPort.SelectedIndex - serialCount), dsSettings.dtUDPsettingsRow)
             _vesselRowIndex = 9900 + cmbSelectedPort.SelectedIndex - serialCount
             lblPortParameters.Text = GetUdpIpAddress(udpRow) & StringTable.Strings2.GetString(7012) & GetUdpLocalPort(udpRow) & StringTable.Strings2.GetString(7012) & GetUdpRemotePort(udpRow)
         End If
@@ -99,7 +99,7 @@ Partial Public Class BaseRadar
     Private Sub RestoreRadarRow()
         Dim row As dsInstruments.dtRadarRow
 
-        For Each row In Astronomy.AngleConverter.InstrumentCachePath.Rows
+        For Each row In Astronomy.AngleConverter.RadarTable.Rows
             If row.RadarId = Me.Text Then
                 Try
                     DegreesInputBox1.Value = row.DegreesInput1

@@ -25,8 +25,8 @@ Partial Public Class BaseRadar
 
         ' generalSettings is only replaced when the settings table has a row. Otherwise the value
         ' it already holds is used below.
-        If Astronomy.AngleConverter.ExportPath.Rows.Count > 0 Then
-            generalSettings = CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+        If Astronomy.AngleConverter.GeneralSettingsTable.Rows.Count > 0 Then
+            generalSettings = CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         End If
 
         For Each port In Astronomy.AngleConverter.PendingPorts
@@ -91,7 +91,7 @@ Partial Public Class BaseRadar
 
         ' Rows are keyed by the tab title, so a retitled tab gets a new row instead of updating
         ' its old one.
-        For Each row In Astronomy.AngleConverter.InstrumentCachePath.Rows
+        For Each row In Astronomy.AngleConverter.RadarTable.Rows
             If row.RadarId = Me.Text Then
                 found = True
                 Exit For
@@ -100,15 +100,15 @@ Partial Public Class BaseRadar
 
         ' Adding the missing row here guarantees the update loop below finds a row to fill.
         If Not found Then
-            row = CType(Astronomy.AngleConverter.InstrumentCachePath.NewRow(), dsInstruments.dtRadarRow)
+            row = CType(Astronomy.AngleConverter.RadarTable.NewRow(), dsInstruments.dtRadarRow)
             row.RadarId = Me.Text
-            Astronomy.AngleConverter.InstrumentCachePath.Rows.Add(row)
+            Astronomy.AngleConverter.RadarTable.Rows.Add(row)
         End If
 
         ' If any assignment throws, the rest are skipped, but fields already copied stay in the
         ' row.
         Try
-            For Each row In Astronomy.AngleConverter.InstrumentCachePath.Rows
+            For Each row In Astronomy.AngleConverter.RadarTable.Rows
                 If row.RadarId = Me.Text Then
                     row.RadarId = Me.Text
                     row.DegreesInput1 = DegreesInputBox1.Value

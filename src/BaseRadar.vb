@@ -65,7 +65,7 @@ Partial Public Class BaseRadar
         End If
 
         'Looks up the radar and puts it back in the instruments tree
-        For Each radar As dsInstruments.dtRadarRow In GetTableRows(Astronomy.AngleConverter.InstrumentCachePath)
+        For Each radar As dsInstruments.dtRadarRow In GetTableRows(Astronomy.AngleConverter.RadarTable)
             ' The radar is matched by the tab text, and only the first match is added back.
             If GetRadarId(radar) = GetDockTabText(Me) Then
                 Dim found As TreeNode() = CType(GetInstrumentsTree(GetMainForm(GetSharedProvider())).Nodes.Find(StringTable.Strings2.GetString(36856), True), TreeNode())

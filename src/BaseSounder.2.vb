@@ -13,7 +13,7 @@ Partial Public Class BaseSounder
     Private Sub LoadSounders()
         Dim FoundRow As Boolean = False
         Dim Row As dsInstruments.dtSounderRow
-        For Each Row In GetRows(Astronomy.AngleConverter.DeviceConfigPath)
+        For Each Row In GetRows(Astronomy.AngleConverter.SounderTable)
             If GetSounderId(Row) = GetTabText(Me) Then
                 FoundRow = True
                 Exit For
@@ -21,15 +21,15 @@ Partial Public Class BaseSounder
         Next
 
         If FoundRow = False Then
-            Row = CType(NewRow2(Astronomy.AngleConverter.DeviceConfigPath), dsInstruments.dtSounderRow)
+            Row = CType(NewRow2(Astronomy.AngleConverter.SounderTable), dsInstruments.dtSounderRow)
             SetSounderId(Row, GetTabText(Me))
-            AddRow(GetRows(Astronomy.AngleConverter.DeviceConfigPath), Row)
+            AddRow(GetRows(Astronomy.AngleConverter.SounderTable), Row)
         End If
 
         ' The lookup is repeated so that a row added just above is found the same way as an
         ' existing one.
         Try
-            For Each Row In GetRows(Astronomy.AngleConverter.DeviceConfigPath)
+            For Each Row In GetRows(Astronomy.AngleConverter.SounderTable)
                 If GetSounderId(Row) = GetTabText(Me) Then
                     SetSounderId(Row, GetTabText(Me))
                     SetTbTag(Row, GetTextBoxText(GetDescriptionTextBox(Me)))
@@ -69,7 +69,7 @@ Partial Public Class BaseSounder
 
     Private Sub PopulateTreeNodes()
         Try
-            For Each Row As dsInstruments.dtSounderRow In GetRows(Astronomy.AngleConverter.DeviceConfigPath)
+            For Each Row As dsInstruments.dtSounderRow In GetRows(Astronomy.AngleConverter.SounderTable)
                 If GetSounderId(Row) = GetTabText(Me) Then
                     SetTextBoxText(GetDescriptionTextBox(Me), GetRowTag(Row))
                     ' A stored value that CDec cannot convert ends the load here, leaving the
@@ -136,7 +136,7 @@ Partial Public Class BaseSounder
             Else
                 SwitchIndex = 0
             End If
-            dr = CType(GetRowAt(GetRows(Astronomy.AngleConverter.BackupPath), SwitchIndex), dsSettings.dtUDPsettingsRow)
+            dr = CType(GetRowAt(GetRows(Astronomy.AngleConverter.UdpSettingsTable), SwitchIndex), dsSettings.dtUDPsettingsRow)
             UdpText = New StringBuilder()
             UdpText.Append(GetUdpIpAddress(dr))
             UdpText.Append(StringTable.Strings2.GetString(7012))

@@ -66,7 +66,7 @@ Partial Public Class BaseSounder
         End If
 
         'add this sounder to the instruments tree
-        For Each sounderRow As dsInstruments.dtSounderRow In Global.Astronomy.AngleConverter.DeviceConfigPath.Rows
+        For Each sounderRow As dsInstruments.dtSounderRow In Global.Astronomy.AngleConverter.SounderTable.Rows
             ' Only the first row whose sntype matches the tab text adds a node. Exit Sub ends the
             ' loop there.
             If sounderRow.sntype = Me.TabText Then
@@ -88,8 +88,8 @@ Partial Public Class BaseSounder
 
     Private Sub RefreshPorts(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' If the settings table has no rows, the previous _generalSettings is kept.
-        If Global.Astronomy.AngleConverter.ExportPath.Rows.Count > 0 Then
-            _generalSettings = DirectCast(Global.Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+        If Global.Astronomy.AngleConverter.GeneralSettingsTable.Rows.Count > 0 Then
+            _generalSettings = DirectCast(Global.Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         End If
 
         ' Names are appended without clearing cmbSelectedPort, so each call adds them again.

@@ -20,7 +20,7 @@ Partial Public Class BaseTransducer
 
         If selected >= Astronomy.AngleConverter.PendingPorts.Count Then
             _channelIndex = 9900 + selected - Astronomy.AngleConverter.PendingPorts.Count
-            udpRow = CType(GetRowAt(GetTableRows(Astronomy.AngleConverter.BackupPath), _channelIndex - 9900), dsSettings.dtUDPsettingsRow)
+            udpRow = CType(GetRowAt(GetTableRows(Astronomy.AngleConverter.UdpSettingsTable), _channelIndex - 9900), dsSettings.dtUDPsettingsRow)
             lblPortParameters.Text = udpRow.IP & StringTable.Strings2.GetString(7012) & udpRow.LocalPort & StringTable.Strings2.GetString(7012) & udpRow.RemotePort
         Else
             _channelIndex = selected

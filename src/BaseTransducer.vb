@@ -60,7 +60,7 @@ Partial Public Class BaseTransducer
         End If
 
         'Update the instrument tree with this transducer's node.
-        For Each row As dsInstruments.dtTransducerRow In GetTableRows(Astronomy.AngleConverter.ProfilePath)
+        For Each row As dsInstruments.dtTransducerRow In GetTableRows(Astronomy.AngleConverter.TransducerTable)
 
             ' A node is re-added only if the table holds a row for this tab, so closing a
             ' never-saved transducer with No adds none.
@@ -86,10 +86,10 @@ Partial Public Class BaseTransducer
 
     Private Sub OnTransducerLoaded(ByVal e As Object, ByVal o As EventArgs) Handles Me.Load
 
-        If GetRowCount(GetTableRows(Astronomy.AngleConverter.ExportPath)) > 0 Then
+        If GetRowCount(GetTableRows(Astronomy.AngleConverter.GeneralSettingsTable)) > 0 Then
             ' Only the first settings row is used; an empty table leaves m_generalsettings_row as
             ' it was.
-            m_generalsettings_row = CType(GetRowAt(GetTableRows(Astronomy.AngleConverter.ExportPath), 0), dsSettings.dtGeneralSettingsRow)
+            m_generalsettings_row = CType(GetRowAt(GetTableRows(Astronomy.AngleConverter.GeneralSettingsTable), 0), dsSettings.dtGeneralSettingsRow)
         End If
 
         ' The port list is filled before LoadTransducerControls, because that restores the port by
@@ -112,7 +112,7 @@ Partial Public Class BaseTransducer
         ' The first pass only makes sure a row exists, so the second pass always finds one to
         ' fill.
         found = False
-        For Each row In GetTableRows(Astronomy.AngleConverter.ProfilePath)
+        For Each row In GetTableRows(Astronomy.AngleConverter.TransducerTable)
             If GetTransducerId(row) = GetDockTabText(Me) Then
                 found = True
                 Exit For
@@ -121,14 +121,14 @@ Partial Public Class BaseTransducer
 
         'transducer row
         If Not found Then
-            row = CType(CreateTableRow(Astronomy.AngleConverter.ProfilePath), dsInstruments.dtTransducerRow)
+            row = CType(CreateTableRow(Astronomy.AngleConverter.TransducerTable), dsInstruments.dtTransducerRow)
             SetTransducerName(row, GetDockTabText(Me))
-            AddTableRow(GetTableRows(Astronomy.AngleConverter.ProfilePath), row)
+            AddTableRow(GetTableRows(Astronomy.AngleConverter.TransducerTable), row)
         End If
 
         ' An exception here ends the write silently, leaving the fields already set in the row.
         Try
-            For Each row In GetTableRows(Astronomy.AngleConverter.ProfilePath)
+            For Each row In GetTableRows(Astronomy.AngleConverter.TransducerTable)
                 If GetTransducerId(row) = GetDockTabText(Me) Then
                     SetTransducerName(row, GetDockTabText(Me))
                     SetTransducerTag(row, GetTextBoxText(GetTbDesc(Me)))
@@ -181,7 +181,7 @@ Partial Public Class BaseTransducer
     Private Sub LoadTransducerControls()
 
         Try
-            For Each row As dsInstruments.dtTransducerRow In GetTableRows(Astronomy.AngleConverter.ProfilePath)
+            For Each row As dsInstruments.dtTransducerRow In GetTableRows(Astronomy.AngleConverter.TransducerTable)
                 ' The loop does not stop at a match, so if several rows share the id the last one
                 ' wins.
                 If GetTransducerId(row) = GetDockTabText(Me) Then

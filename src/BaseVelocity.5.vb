@@ -23,7 +23,7 @@ Partial Public Class BaseVelocity
     ''' restores the saved row of this tab into the controls and takes its node out of the tree
     ''' </summary>
     Private Sub UpdateVelocityView()
-        For Each drInstrument As dsInstruments.dtVelocityRow In Astronomy.AngleConverter.ReportPath.Rows
+        For Each drInstrument As dsInstruments.dtVelocityRow In Astronomy.AngleConverter.VelocityTable.Rows
             If GetVelocityRowId(drInstrument) = Me.TabText Then
                 Try
                     tbDesc.Text = drInstrument.tbTag
@@ -87,7 +87,7 @@ Partial Public Class BaseVelocity
             End With
         Else
             _selectedIndex = 9900 + cmbSelectedPort.SelectedIndex - Astronomy.AngleConverter.PendingPorts.Count
-            With CType(CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows(_selectedIndex - 9900), dsSettings.dtUDPsettingsRow)
+            With CType(CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows(_selectedIndex - 9900), dsSettings.dtUDPsettingsRow)
                 portText.Append(.IP)
                 portText.Append(StringTable.Strings2.GetString(7012))
                 portText.Append(.LocalPort)

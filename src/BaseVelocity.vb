@@ -44,7 +44,7 @@ Partial Public Class BaseVelocity
 		ApplyIndexedValue(_selectedIndex, Me.TabText)
 		' A tree node is added only if the table holds a row with this TabText, saved now or
 		' earlier.
-		For Each drInstrument As dsInstruments.dtVelocityRow In Astronomy.AngleConverter.ReportPath.Rows
+		For Each drInstrument As dsInstruments.dtVelocityRow In Astronomy.AngleConverter.VelocityTable.Rows
 			If GetVelocityRowId(drInstrument) = Me.TabText Then
 				r_tnNode = GetInstrumentsTree(GetMainForm(GetSharedInstance())).Nodes.Find(StringTable.Strings2.GetString(20578), True)
 				' The first node found becomes the parent of the new node.
@@ -63,8 +63,8 @@ Partial Public Class BaseVelocity
 	Private Sub HandleSerialPortsRefresh(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 		' The general settings are replaced only when a first row exists; otherwise the previous
 		' value stays.
-		If Astronomy.AngleConverter.ExportPath.Rows.Count > 0 Then
-			_generalSettings = Astronomy.AngleConverter.ExportPath.Rows(0)
+		If Astronomy.AngleConverter.GeneralSettingsTable.Rows.Count > 0 Then
+			_generalSettings = Astronomy.AngleConverter.GeneralSettingsTable.Rows(0)
 		End If
 		GetGroundSpeedValidComboBox(Me).Text = ""
 		GetSternSpeedGroundValidComboBox(Me).Text = ""
@@ -85,7 +85,7 @@ Partial Public Class BaseVelocity
 		Dim bFoundRow As Boolean
 		Dim drInstrument As dsInstruments.dtVelocityRow
 		bFoundRow = False
-		For Each drInstrument In Astronomy.AngleConverter.ReportPath.Rows
+		For Each drInstrument In Astronomy.AngleConverter.VelocityTable.Rows
 			If GetVelocityRowId(drInstrument) = Me.TabText Then
 				bFoundRow = True
 				Exit For
@@ -93,14 +93,14 @@ Partial Public Class BaseVelocity
 		Next
 		' A missing row is created with this id, so the loop below always finds one to fill.
 		If Not bFoundRow Then
-			drInstrument = Astronomy.AngleConverter.ReportPath.NewRow()
+			drInstrument = Astronomy.AngleConverter.VelocityTable.NewRow()
 			SetVelocityRowId(drInstrument, Me.TabText)
-			Astronomy.AngleConverter.ReportPath.Rows.Add(drInstrument)
+			Astronomy.AngleConverter.VelocityTable.Rows.Add(drInstrument)
 		End If
 		' A failing setter stops the copy there. Fields already set stay written, and the
 		' connection reset below still runs.
 		Try
-			For Each drInstrument In Astronomy.AngleConverter.ReportPath.Rows
+			For Each drInstrument In Astronomy.AngleConverter.VelocityTable.Rows
 				If GetVelocityRowId(drInstrument) = Me.TabText Then
 					SetVelocityRowId(drInstrument, Me.TabText)
 					SetVelocityRowTag(drInstrument, GetDescTextBox(Me).Text)

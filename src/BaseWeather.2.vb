@@ -41,7 +41,7 @@ Partial Public Class BaseWeather
 
         ' The tree node is added only if a row keyed by this tab's text exists. An unsaved new
         ' source therefore gets no node. Only the first matching row is used.
-        For Each row As dsInstruments.dtWeatherRow In GetTableRows(Astronomy.AngleConverter.ErrorLogFile)
+        For Each row As dsInstruments.dtWeatherRow In GetTableRows(Astronomy.AngleConverter.WeatherTable)
             If GetWeatherId(row) = GetDockTabText(Me) Then
                 ' This indexes the first match, so at least one node with this key must exist in
                 ' the instrument tree.
@@ -60,8 +60,8 @@ Partial Public Class BaseWeather
     Private Sub LoadSerialPorts(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Loads the first general-settings row, when there is one, into _generalSettings before
         ' anything reads it. The close handler reads its save options.
-        If GetRowCount(GetTableRows(Astronomy.AngleConverter.ExportPath)) > 0 Then
-            _generalSettings = CType(GetRowAt(GetTableRows(Astronomy.AngleConverter.ExportPath), 0), dsSettings.dtGeneralSettingsRow)
+        If GetRowCount(GetTableRows(Astronomy.AngleConverter.GeneralSettingsTable)) > 0 Then
+            _generalSettings = CType(GetRowAt(GetTableRows(Astronomy.AngleConverter.GeneralSettingsTable), 0), dsSettings.dtGeneralSettingsRow)
         End If
         ' The port list is filled before LoadFormFromRows, so the stored selected index points
         ' into a populated list.
@@ -80,20 +80,20 @@ Partial Public Class BaseWeather
     Private Sub SaveFormToRows()
         Dim found As Boolean = False
         Dim row As dsInstruments.dtWeatherRow
-        For Each row In GetTableRows(Astronomy.AngleConverter.ErrorLogFile)
+        For Each row In GetTableRows(Astronomy.AngleConverter.WeatherTable)
             If GetWeatherId(row) = GetDockTabText(Me) Then
                 found = True
                 Exit For
             End If
         Next
         If Not found Then
-            row = CType(CreateTableRow(Astronomy.AngleConverter.ErrorLogFile), dsInstruments.dtWeatherRow)
+            row = CType(CreateTableRow(Astronomy.AngleConverter.WeatherTable), dsInstruments.dtWeatherRow)
             SetWeatherId(row, GetDockTabText(Me))
-            AddTableRow(GetTableRows(Astronomy.AngleConverter.ErrorLogFile), row)
+            AddTableRow(GetTableRows(Astronomy.AngleConverter.WeatherTable), row)
         End If
 
         Try
-            For Each row In GetTableRows(Astronomy.AngleConverter.ErrorLogFile)
+            For Each row In GetTableRows(Astronomy.AngleConverter.WeatherTable)
                 If GetWeatherId(row) = GetDockTabText(Me) Then
                     SetWeatherId(row, GetDockTabText(Me))
                     SetWeatherTag(row, GetTextBoxText(GetDescriptionTextBox(Me)))
@@ -134,7 +134,7 @@ Partial Public Class BaseWeather
     ''' </summary>
     Private Sub LoadFormFromRows()
         Try
-            For Each row As dsInstruments.dtWeatherRow In GetTableRows(Astronomy.AngleConverter.ErrorLogFile)
+            For Each row As dsInstruments.dtWeatherRow In GetTableRows(Astronomy.AngleConverter.WeatherTable)
                 If GetWeatherId(row) = GetDockTabText(Me) Then
                     SetTextBoxText(GetDescriptionTextBox(Me), GetWeatherTag(row))
                     SetNumericValue(GetWindSpeedBox(Me), CDec(GetWindSpeed(row)))

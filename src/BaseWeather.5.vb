@@ -73,7 +73,7 @@ Partial Public Class BaseWeather
         Else
             Dim udpRow As Integer = cmbSelectedPort.SelectedIndex - Astronomy.AngleConverter.PendingPorts.Count
             _rowIndex = 9900 + udpRow
-            Dim row As dsSettings.dtUDPsettingsRow = CType(CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows(udpRow), dsSettings.dtUDPsettingsRow)
+            Dim row As dsSettings.dtUDPsettingsRow = CType(CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows(udpRow), dsSettings.dtUDPsettingsRow)
             parameters.Append(row.IP)
             parameters.Append(StringTable.Strings2.GetString(7012))
             parameters.Append(row.LocalPort)

@@ -17,8 +17,8 @@ Partial Public Class clsPlayFile
         isFileFinished = True
         stopTimer = True
         sbCtrlCommand = New StringBuilder
-        If Astronomy.AngleConverter.ExportPath.Rows.Count > 0 Then
-            generalSettingsRow = CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+        If Astronomy.AngleConverter.GeneralSettingsTable.Rows.Count > 0 Then
+            generalSettingsRow = CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         End If
         logTimer.Interval = 1000
     End Sub

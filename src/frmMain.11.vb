@@ -6,7 +6,7 @@ Partial Public Class frmMain
 
             ' Settings live in the first row. An empty table throws here and ends in the message
             ' box below.
-            Dim objGeneralSettingsRow As dsSettings.dtGeneralSettingsRow = CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+            Dim objGeneralSettingsRow As dsSettings.dtGeneralSettingsRow = CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
             ' The default is written back into the settings row, so CBool below always has a
             ' "False" or "True" string to convert.
             If objGeneralSettingsRow.IncludeBam Is Nothing Then objGeneralSettingsRow.IncludeBam = CStr(False)

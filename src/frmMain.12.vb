@@ -279,7 +279,7 @@ Partial Public Class frmMain
                     ' Every row is scanned with no early exit, so if several rows share this
                     ' TargetID, the last match decides the view. If no row matches, or the
                     ' TargetType matches no case below, target stays a plain Object.
-                    For Each row As dsInstruments.dtTargetRow In Astronomy.AngleConverter.ArchivePath.Rows
+                    For Each row As dsInstruments.dtTargetRow In Astronomy.AngleConverter.TargetTable.Rows
                         If row.TargetID = targetId Then
                             Dim targetType As String = row.TargetType
 

@@ -21,9 +21,9 @@ Partial Public Class frmMain
         ' identifier.
         Select Case prefix
             Case StringTable.Strings2.GetString(44110)
-                For Each row As dsInstruments.dtWeatherRow In AngleConverter.ErrorLogFile.Rows
+                For Each row As dsInstruments.dtWeatherRow In AngleConverter.WeatherTable.Rows
                     If row.ID = sentence Then
-                        AngleConverter.ErrorLogFile.Rows.Remove(row)
+                        AngleConverter.WeatherTable.Rows.Remove(row)
                         ' Leaving the loop right after Remove is required, because the row
                         ' collection cannot be enumerated further once it has changed. Only the
                         ' first row with a matching ID goes; duplicates stay.
@@ -31,72 +31,72 @@ Partial Public Class frmMain
                     End If
                 Next
             Case StringTable.Strings2.GetString(8330)
-                For Each row As dsInstruments.dtGPSRow In AngleConverter.LogFile.Rows
+                For Each row As dsInstruments.dtGPSRow In AngleConverter.GpsTable.Rows
                     If row.ID = sentence Then
-                        AngleConverter.LogFile.Rows.Remove(row)
+                        AngleConverter.GpsTable.Rows.Remove(row)
                         Exit For
                     End If
                 Next
             Case StringTable.Strings2.GetString(44080)
-                For Each row As dsInstruments.dtSounderRow In AngleConverter.DeviceConfigPath.Rows
+                For Each row As dsInstruments.dtSounderRow In AngleConverter.SounderTable.Rows
                     If row.ID = sentence Then
-                        AngleConverter.DeviceConfigPath.Rows.Remove(row)
+                        AngleConverter.SounderTable.Rows.Remove(row)
                         Exit For
                     End If
                 Next
             Case StringTable.Strings2.GetString(12956)
-                For Each row As dsInstruments.dtHeadingRow In AngleConverter.InstrumentPath.Rows
+                For Each row As dsInstruments.dtHeadingRow In AngleConverter.HeadingTable.Rows
                     If row.ID = sentence Then
-                        AngleConverter.InstrumentPath.Rows.Remove(row)
+                        AngleConverter.HeadingTable.Rows.Remove(row)
                         Exit For
                     End If
                 Next
             Case StringTable.Strings2.GetString(44100)
-                For Each row As dsInstruments.dtVelocityRow In AngleConverter.ReportPath.Rows
+                For Each row As dsInstruments.dtVelocityRow In AngleConverter.VelocityTable.Rows
                     If row.ID = sentence Then
-                        AngleConverter.ReportPath.Rows.Remove(row)
+                        AngleConverter.VelocityTable.Rows.Remove(row)
                         Exit For
                     End If
                 Next
             Case StringTable.Strings2.GetString(44090)
-                For Each row As dsInstruments.dtTransducerRow In AngleConverter.ProfilePath.Rows
+                For Each row As dsInstruments.dtTransducerRow In AngleConverter.TransducerTable.Rows
                     If row.ID = sentence Then
-                        AngleConverter.ProfilePath.Rows.Remove(row)
+                        AngleConverter.TransducerTable.Rows.Remove(row)
                         Exit For
                     End If
                 Next
             Case StringTable.Strings2.GetString(57636)
-                For Each row As dsInstruments.dtAttitudeRow In AngleConverter.StatePath.Rows
+                For Each row As dsInstruments.dtAttitudeRow In AngleConverter.AttitudeTable.Rows
                     If row.ID = sentence Then
-                        AngleConverter.StatePath.Rows.Remove(row)
+                        AngleConverter.AttitudeTable.Rows.Remove(row)
                         Exit For
                     End If
                 Next
             Case StringTable.Strings2.GetString(44070)
-                For Each row As dsInstruments.dtRadarRow In AngleConverter.InstrumentCachePath.Rows
+                For Each row As dsInstruments.dtRadarRow In AngleConverter.RadarTable.Rows
                     If row.ID = sentence Then
-                        AngleConverter.InstrumentCachePath.Rows.Remove(row)
+                        AngleConverter.RadarTable.Rows.Remove(row)
                         Exit For
                     End If
                 Next
             Case StringTable.Strings2.GetString(44060)
-                For Each row As dsInstruments.dtCustomRow In AngleConverter.SchedulePath.Rows
+                For Each row As dsInstruments.dtCustomRow In AngleConverter.CustomTable.Rows
                     If row.ID = sentence Then
-                        AngleConverter.SchedulePath.Rows.Remove(row)
+                        AngleConverter.CustomTable.Rows.Remove(row)
                         Exit For
                     End If
                 Next
             Case StringTable.Strings2.GetString(15662)
-                For Each row As dsInstruments.dtBAMRow In AngleConverter.TemplatePath.Rows
+                For Each row As dsInstruments.dtBAMRow In AngleConverter.BamTable.Rows
                     If row.ID = sentence Then
-                        AngleConverter.TemplatePath.Rows.Remove(row)
+                        AngleConverter.BamTable.Rows.Remove(row)
                         Exit For
                     End If
                 Next
             Case StringTable.Strings2.GetString(6740)
-                For Each row As dsInstruments.dtTargetRow In AngleConverter.ArchivePath.Rows
+                For Each row As dsInstruments.dtTargetRow In AngleConverter.TargetTable.Rows
                     If row.ID = sentence Then
-                        AngleConverter.ArchivePath.Rows.Remove(row)
+                        AngleConverter.TargetTable.Rows.Remove(row)
                         Exit For
                     End If
                 Next

@@ -26,7 +26,7 @@ Partial Public Class frmMain
         For Each port As SerialPort In Astronomy.AngleConverter.PendingPorts
             names.Add(port.PortName)
         Next
-        For Each udpRow As dsSettings.dtUDPsettingsRow In CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows
+        For Each udpRow As dsSettings.dtUDPsettingsRow In CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows
             names.Add(udpRow.Name)
         Next
         Return names

@@ -63,7 +63,7 @@ Partial Public Class frmMain
             ' Any other name is treated as a target id. If several rows share that id, the last
             ' matching row decides the editor type, and a type string outside the five listed
             ' leaves the editor unset.
-            For Each MyTargetRow As dsInstruments.dtTargetRow In GetDataTableRows(Astronomy.AngleConverter.ArchivePath)
+            For Each MyTargetRow As dsInstruments.dtTargetRow In GetDataTableRows(Astronomy.AngleConverter.TargetTable)
                 If GetTargetRowId(MyTargetRow) = DocumentTitle Then
                     TargetType = GetTargetRowType(MyTargetRow)
                     If TargetType = "Class A Vessel" Then

@@ -247,10 +247,10 @@ Partial Public Class frmMain
         Dim szApps As String = sbTabs.ToString()
 
         ' The table is cleared first so that it holds exactly one state row, the one added below.
-        Astronomy.AngleConverter.LogPath.Clear()
-        Dim TempStateSettingRow As dsSettings.dtStateSettingsRow = CType(Astronomy.AngleConverter.LogPath.NewRow(), dsSettings.dtStateSettingsRow)
+        Astronomy.AngleConverter.StateSettingsTable.Clear()
+        Dim TempStateSettingRow As dsSettings.dtStateSettingsRow = CType(Astronomy.AngleConverter.StateSettingsTable.NewRow(), dsSettings.dtStateSettingsRow)
         TempStateSettingRow.AppsToRestore = szApps
-        Astronomy.AngleConverter.LogPath.Rows.Add(TempStateSettingRow)
+        Astronomy.AngleConverter.StateSettingsTable.Rows.Add(TempStateSettingRow)
 
         StartDeviceSession()
     End Sub

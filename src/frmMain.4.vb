@@ -30,7 +30,7 @@ Partial Public Class frmMain
 
         ' Reads only the first row of this table, so at least one settings row must exist before
         ' startup gets here.
-        settingsRow = CType(GetDataRowAt(GetDataTableRows(Astronomy.AngleConverter.ExportPath), 0), dsSettings.dtGeneralSettingsRow)
+        settingsRow = CType(GetDataRowAt(GetDataTableRows(Astronomy.AngleConverter.GeneralSettingsTable), 0), dsSettings.dtGeneralSettingsRow)
 
         ' Altitude
         If IsMaxAltitudeNull(settingsRow) Then
@@ -93,10 +93,10 @@ Partial Public Class frmMain
 
         Try
             Dim apps(1024) As String
-            If GetRowCount(GetDataTableRows(Astronomy.AngleConverter.LogPath)) > 0 Then
+            If GetRowCount(GetDataTableRows(Astronomy.AngleConverter.StateSettingsTable)) > 0 Then
                 ' The saved list is separated by ";". Each name is matched against the first token
                 ' of an instrument node's text.
-                apps = CType(SplitString(GetAppsToRestore(CType(GetDataRowAt(GetDataTableRows(Astronomy.AngleConverter.LogPath), 0), dsSettings.dtStateSettingsRow)), New Char() {";"c}), String())
+                apps = CType(SplitString(GetAppsToRestore(CType(GetDataRowAt(GetDataTableRows(Astronomy.AngleConverter.StateSettingsTable), 0), dsSettings.dtStateSettingsRow)), New Char() {";"c}), String())
                 For Each appName As String In apps
                     If GetNodeCount(GetTreeNodes(GetInstrumentsTree(Me))) > 0 Then
                         ' Only the children of the first root node are searched for instruments.

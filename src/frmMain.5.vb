@@ -182,7 +182,7 @@ Partial Public Class frmMain
                     Dim intRudder As Integer = CInt(Val(Replace(dctrActive.Controls(StringTable.Strings2.GetString(56914)).Controls(StringTable.Strings2.GetString(202)).Controls(StringTable.Strings2.GetString(562)).Text, StringTable.Strings2.GetString(7012), StringTable.Strings2.GetString(7018))))
                     ' Rows(0) throws when the settings table is empty, which also ends in the
                     ' warning box.
-                    Dim intMaxRudder As Integer = CInt(GetMaxRudder(CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)))
+                    Dim intMaxRudder As Integer = CInt(GetMaxRudder(CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)))
                     ' Integer division with / yields a Double, and CInt rounds half to even. For
                     ' example, a max rudder of 30 gives 708 / 30 = 23.6, so the scale is 24, and a
                     ' rudder text of 240 shows as 10. A max rudder of 0 makes CInt overflow, and a

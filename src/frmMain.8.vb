@@ -129,7 +129,7 @@ Partial Public Class frmMain
         Dim myTmpStr As String
         Dim myFileName As String
         ' The settings come from the first row of the settings table.
-        MySettings = CType(GetDataRowAt(GetDataTableRows(Astronomy.AngleConverter.ExportPath), 0), dsSettings.dtGeneralSettingsRow)
+        MySettings = CType(GetDataRowAt(GetDataTableRows(Astronomy.AngleConverter.GeneralSettingsTable), 0), dsSettings.dtGeneralSettingsRow)
         myTmpStr = ""
         ' With no stored path, the dialog opens with an empty file name.
         If Not GetLastFilePath(MySettings) Is Nothing Then

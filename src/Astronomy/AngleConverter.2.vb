@@ -126,7 +126,7 @@ Namespace Global.Astronomy
             ' Saved values are collected by port name before the table is cleared. Hashtable.Add
             ' throws ArgumentException on a repeated name, so the first row wins. Rows that fail
             ' for other reasons are skipped.
-            For Each settingRow As DataRow In CType(Collection, DataTable).Rows
+            For Each settingRow As DataRow In CType(CommSettingsTable, DataTable).Rows
                 Try
                     If settingRow(StringTable.Strings2.GetString(16828)) IsNot DBNull.Value Then
                         savedSettings.Add(settingRow(StringTable.Strings2.GetString(16384)), settingRow(StringTable.Strings2.GetString(16828)))
@@ -136,7 +136,7 @@ Namespace Global.Astronomy
                 End Try
             Next
 
-            CType(Collection, DataTable).Rows.Clear()
+            CType(CommSettingsTable, DataTable).Rows.Clear()
 
             For Each comPort As SerialPort In PendingPorts
                 Dim portSetting As String = String.Empty
@@ -147,7 +147,7 @@ Namespace Global.Astronomy
 
                 ' Values must match the table's column order. A port with no saved value gets an
                 ' empty string.
-                CType(Collection, DataTable).Rows.Add(New Object() {comPort.PortName, comPort.BaudRate, comPort.Parity, _
+                CType(CommSettingsTable, DataTable).Rows.Add(New Object() {comPort.PortName, comPort.BaudRate, comPort.Parity, _
                     comPort.DataBits, comPort.StopBits, portSetting, StringTable.Strings2.GetString(19406)})
             Next
         End Sub

@@ -20,7 +20,7 @@ Partial Module AngleConverter
                         If a.Count = 0 Then
                             If PendingPorts(e).IsOpen Then
                                 PendingPorts(e).Close()
-                                Collection.Rows(e).Item(StringTable.Strings2.GetString(16990)) = StringTable.Strings2.GetString(19406)
+                                CommSettingsTable.Rows(e).Item(StringTable.Strings2.GetString(16990)) = StringTable.Strings2.GetString(19406)
                             End If
                         End If
                     Catch ex As Exception
@@ -43,37 +43,37 @@ Partial Module AngleConverter
             Instruments.ReadXml(Path.Combine(AppDataDirectory.FullName, "instruments.xml"), XmlReadMode.ReadSchema)
             ' A row that does not cast to the loop type ends the whole load, but names already
             ' added stay in EventLog.
-            For Each gpsRow As FenteNix.dsInstruments.dtGPSRow In LogFile
+            For Each gpsRow As FenteNix.dsInstruments.dtGPSRow In GpsTable
                 EventLog.Add(gpsRow.Name.Trim())
             Next
-            For Each headingRow As FenteNix.dsInstruments.dtHeadingRow In InstrumentPath
+            For Each headingRow As FenteNix.dsInstruments.dtHeadingRow In HeadingTable
                 EventLog.Add(headingRow.Name.Trim())
             Next
-            For Each radarRow As FenteNix.dsInstruments.dtRadarRow In InstrumentCachePath
+            For Each radarRow As FenteNix.dsInstruments.dtRadarRow In RadarTable
                 EventLog.Add(radarRow.Name.Trim())
             Next
-            For Each sounderRow As FenteNix.dsInstruments.dtSounderRow In DeviceConfigPath
+            For Each sounderRow As FenteNix.dsInstruments.dtSounderRow In SounderTable
                 EventLog.Add(sounderRow.Name.Trim())
             Next
-            For Each velocityRow As FenteNix.dsInstruments.dtVelocityRow In ReportPath
+            For Each velocityRow As FenteNix.dsInstruments.dtVelocityRow In VelocityTable
                 EventLog.Add(velocityRow.Name.Trim())
             Next
-            For Each transducerRow As FenteNix.dsInstruments.dtTransducerRow In ProfilePath
+            For Each transducerRow As FenteNix.dsInstruments.dtTransducerRow In TransducerTable
                 EventLog.Add(transducerRow.Name.Trim())
             Next
-            For Each weatherRow As FenteNix.dsInstruments.dtWeatherRow In ErrorLogFile
+            For Each weatherRow As FenteNix.dsInstruments.dtWeatherRow In WeatherTable
                 EventLog.Add(weatherRow.Name.Trim())
             Next
-            For Each targetRow As FenteNix.dsInstruments.dtTargetRow In ArchivePath
+            For Each targetRow As FenteNix.dsInstruments.dtTargetRow In TargetTable
                 EventLog.Add(targetRow.Name.Trim())
             Next
-            For Each customRow As FenteNix.dsInstruments.dtCustomRow In SchedulePath
+            For Each customRow As FenteNix.dsInstruments.dtCustomRow In CustomTable
                 EventLog.Add(customRow.Name.Trim())
             Next
-            For Each attitudeRow As FenteNix.dsInstruments.dtAttitudeRow In StatePath
+            For Each attitudeRow As FenteNix.dsInstruments.dtAttitudeRow In AttitudeTable
                 EventLog.Add(attitudeRow.Name.Trim())
             Next
-            For Each bamRow As FenteNix.dsInstruments.dtBAMRow In TemplatePath
+            For Each bamRow As FenteNix.dsInstruments.dtBAMRow In BamTable
                 EventLog.Add(bamRow.Name.Trim())
             Next
         Catch ex As Exception

@@ -86,7 +86,7 @@ Partial Friend Module AngleConverter
             payload = payload & ComputeChecksum(payload)
         End If
 
-        settingsRow = CType(ExportPath.Rows(0), FenteNix.dsSettings.dtGeneralSettingsRow)
+        settingsRow = CType(GeneralSettingsTable.Rows(0), FenteNix.dsSettings.dtGeneralSettingsRow)
 
         Try
             If settingsRow.LimitLength Then

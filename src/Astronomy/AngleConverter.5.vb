@@ -232,7 +232,7 @@ Partial Module AngleConverter
         Dim key As String = CStr(CallByName(PendingPorts(index), StringTable.Strings2.GetString(16384), CallType.Get))
         ' HandlePendingPort runs once for every matching row, so duplicate rows call it more than
         ' once.
-        For Each row In Collection
+        For Each row In CommSettingsTable
             If row(StringTable.Strings2.GetString(16384)) = key Then
                 If row(StringTable.Strings2.GetString(16828)) = StringTable.Strings2.GetString(16880) Then
                     HandlePendingPort(index)

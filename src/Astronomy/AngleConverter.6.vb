@@ -87,15 +87,15 @@ Partial Module AngleConverter
         If port >= 9900 Then
             queuedText = ""
             e.Result = True
-            generalRow = CType(ExportPath.Rows(0), FenteNix.dsSettings.dtGeneralSettingsRow)
+            generalRow = CType(GeneralSettingsTable.Rows(0), FenteNix.dsSettings.dtGeneralSettingsRow)
             Do While UdpQueue.Count > 0
                 queuedText = CType(UdpQueue(0), PortState).Label
                 ' Each item carries its own UDP row number as its port name.
                 port = CInt(CType(UdpQueue(0), PortState).Connection.PortName)
                 payload = queuedText
                 Try
-                    If BackupPath.Rows.Count > 0 Then
-                        Dim udpRow As FenteNix.dsSettings.dtUDPsettingsRow = CType(BackupPath.Rows(port - 9900), FenteNix.dsSettings.dtUDPsettingsRow)
+                    If UdpSettingsTable.Rows.Count > 0 Then
+                        Dim udpRow As FenteNix.dsSettings.dtUDPsettingsRow = CType(UdpSettingsTable.Rows(port - 9900), FenteNix.dsSettings.dtUDPsettingsRow)
                         Dim udpSocket As New Socket(AddressFamily.InterNetwork, SocketType.Dgram, ProtocolType.Udp)
                         Try
                             remotePort = CInt(Val(udpRow.Port))

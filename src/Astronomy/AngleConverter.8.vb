@@ -55,7 +55,7 @@ Partial Module AngleConverter
     Public Sub ApplyPortSettings(ByVal portIndex As Integer)
         Dim port As SerialPort = CType(PendingPorts(portIndex), SerialPort)
 
-        For Each row As DataRow In CType(Collection, DataTable).Rows
+        For Each row As DataRow In CType(CommSettingsTable, DataTable).Rows
             If CStr(row(StringTable.Strings2.GetString(16384))) = port.PortName Then
                 port.BaudRate = CInt(row(StringTable.Strings2.GetString(16404)))
                 port.DataBits = CInt(row(StringTable.Strings2.GetString(16640)))
@@ -125,7 +125,7 @@ Partial Module AngleConverter
     ''' (c), source (s: the sending instrument's description) and line count (n), as ticked.
     ''' </summary>
     Private Function GetCommandPrefix(ByVal host As String) As String
-        Dim settingsRow As FenteNix.dsSettings.dtGeneralSettingsRow = CType(ExportPath.Rows(0), FenteNix.dsSettings.dtGeneralSettingsRow)
+        Dim settingsRow As FenteNix.dsSettings.dtGeneralSettingsRow = CType(GeneralSettingsTable.Rows(0), FenteNix.dsSettings.dtGeneralSettingsRow)
         Dim fields As New List(Of String)
 
         If Not settingsRow.IsCheckCNull AndAlso CBool(settingsRow.CheckC) Then fields.Add("c:" & ToUnixTime(Date.UtcNow))
@@ -156,14 +156,14 @@ Partial Module AngleConverter
                 Settings.Clear()
             End Try
         End If
-        If ExportPath.Rows.Count = 0 Then
-            ExportPath.Rows.Add(NewGeneralSettingsRow())
+        If GeneralSettingsTable.Rows.Count = 0 Then
+            GeneralSettingsTable.Rows.Add(NewGeneralSettingsRow())
             AddDefaultUdpRows()
-            LogPath.Rows.Add(LogPath.NewRow())
-            LogPath.Rows(0)("AppsToRestore") = ""
+            StateSettingsTable.Rows.Add(StateSettingsTable.NewRow())
+            StateSettingsTable.Rows(0)("AppsToRestore") = ""
         End If
-        If TempPath.Rows.Count > 0 Then
-            IsLogging = CBool(TempPath.Rows(0)(StringTable.Strings2.GetString(15928)))
+        If GenericCommSettingsTable.Rows.Count > 0 Then
+            IsLogging = CBool(GenericCommSettingsTable.Rows(0)(StringTable.Strings2.GetString(15928)))
         End If
         ' The saved rows configure the ports first; the rows are then made anew from the ports.
         ApplyLoadedPortSettings()
@@ -176,12 +176,12 @@ Partial Module AngleConverter
     ''' </summary>
     Private Sub AddDefaultUdpRows()
         For index As Integer = 0 To 15
-            Dim udpRow As FenteNix.dsSettings.dtUDPsettingsRow = CType(BackupPath.NewRow(), FenteNix.dsSettings.dtUDPsettingsRow)
+            Dim udpRow As FenteNix.dsSettings.dtUDPsettingsRow = CType(UdpSettingsTable.NewRow(), FenteNix.dsSettings.dtUDPsettingsRow)
             udpRow.Name = StringTable.Strings2.GetString(7024) & index.ToString()
             udpRow.IP = ""
             udpRow.LocalPort = ""
             udpRow.RemotePort = ""
-            BackupPath.Rows.Add(udpRow)
+            UdpSettingsTable.Rows.Add(udpRow)
         Next
     End Sub
 
@@ -191,7 +191,7 @@ Partial Module AngleConverter
     ''' control panel's ranges.
     ''' </summary>
     Private Function NewGeneralSettingsRow() As FenteNix.dsSettings.dtGeneralSettingsRow
-        Dim generalRow As FenteNix.dsSettings.dtGeneralSettingsRow = CType(ExportPath.NewRow(), FenteNix.dsSettings.dtGeneralSettingsRow)
+        Dim generalRow As FenteNix.dsSettings.dtGeneralSettingsRow = CType(GeneralSettingsTable.NewRow(), FenteNix.dsSettings.dtGeneralSettingsRow)
         generalRow.MagVarEast = CStr(False)
         generalRow.MagVarWest = CStr(True)
         generalRow.NauticalMiles = CStr(True)
@@ -284,7 +284,7 @@ Partial Module AngleConverter
     ''' </summary>
     Public Function ConvertValue(ByVal target As Object) As Object
         Dim combo As ComboBox = CType(target, ComboBox)
-        For Each udpRow As FenteNix.dsSettings.dtUDPsettingsRow In CType(BackupPath, DataTable).Rows
+        For Each udpRow As FenteNix.dsSettings.dtUDPsettingsRow In CType(UdpSettingsTable, DataTable).Rows
             combo.Items.Add(udpRow.Name)
         Next
         Return combo

@@ -43,11 +43,11 @@ Partial Module AngleConverter
     ''' Module fields initialize in declaration order, so Settings must stay declared above these
     ''' table lookups.
     ''' </summary>
-    Friend LogPath As Object = Settings.Tables("dtStateSettings")
-    Friend Collection As Object = Settings.Tables("dtCommSettings")
-    Friend BackupPath As Object = Settings.Tables(StringTable.Strings2.GetString(17746))
-    Friend ExportPath As Object = Settings.Tables("dtGeneralSettings")
-    Friend TempPath As Object = Settings.Tables("dtGenericCommSettings")
+    Friend StateSettingsTable As Object = Settings.Tables("dtStateSettings")
+    Friend CommSettingsTable As Object = Settings.Tables("dtCommSettings")
+    Friend UdpSettingsTable As Object = Settings.Tables(StringTable.Strings2.GetString(17746))
+    Friend GeneralSettingsTable As Object = Settings.Tables("dtGeneralSettings")
+    Friend GenericCommSettingsTable As Object = Settings.Tables("dtGenericCommSettings")
     Private _defaultLabel As Object = "Not Get Error Code..."
 
     Friend Instruments As Object = New dsInstruments()
@@ -55,17 +55,17 @@ Partial Module AngleConverter
     ''' The same ordering rule applies here: Instruments must be created before any of its tables
     ''' are read.
     ''' </summary>
-    Friend LogFile As Object = Instruments.Tables(StringTable.Strings2.GetString(45070))
-    Friend ErrorLogFile As Object = Instruments.Tables(StringTable.Strings2.GetString(45084))
-    Friend InstrumentPath As Object = Instruments.Tables(StringTable.Strings2.GetString(45106))
-    Friend InstrumentCachePath As Object = Instruments.Tables(StringTable.Strings2.GetString(45128))
-    Friend DeviceConfigPath As Object = Instruments.Tables(StringTable.Strings2.GetString(45146))
-    Friend ReportPath As Object = Instruments.Tables(StringTable.Strings2.GetString(45168))
-    Friend SchedulePath As Object = Instruments.Tables(StringTable.Strings2.GetString(45192))
-    Friend ProfilePath As Object = Instruments.Tables(StringTable.Strings2.GetString(45212))
-    Friend StatePath As Object = Instruments.Tables(StringTable.Strings2.GetString(45240))
-    Friend TemplatePath As Object = Instruments.Tables(StringTable.Strings2.GetString(45264))
-    Friend ArchivePath As Object = Instruments.Tables(StringTable.Strings2.GetString(45278))
+    Friend GpsTable As Object = Instruments.Tables(StringTable.Strings2.GetString(45070))
+    Friend WeatherTable As Object = Instruments.Tables(StringTable.Strings2.GetString(45084))
+    Friend HeadingTable As Object = Instruments.Tables(StringTable.Strings2.GetString(45106))
+    Friend RadarTable As Object = Instruments.Tables(StringTable.Strings2.GetString(45128))
+    Friend SounderTable As Object = Instruments.Tables(StringTable.Strings2.GetString(45146))
+    Friend VelocityTable As Object = Instruments.Tables(StringTable.Strings2.GetString(45168))
+    Friend CustomTable As Object = Instruments.Tables(StringTable.Strings2.GetString(45192))
+    Friend TransducerTable As Object = Instruments.Tables(StringTable.Strings2.GetString(45212))
+    Friend AttitudeTable As Object = Instruments.Tables(StringTable.Strings2.GetString(45240))
+    Friend BamTable As Object = Instruments.Tables(StringTable.Strings2.GetString(45264))
+    Friend TargetTable As Object = Instruments.Tables(StringTable.Strings2.GetString(45278))
     Private _retryAttempts As Integer = 0
     Private _initialized As Boolean = False
     Friend MonitorFont As Object = New Font("Microsoft Sans Serif", 9.0!, FontStyle.Regular)

@@ -13,7 +13,7 @@ Public Class AIS_ClassA_VesselTests
 
     Private Shared ReadOnly Property Targets As dsInstruments.dtTargetDataTable
         Get
-            Return CType(Astronomy.AngleConverter.ArchivePath, dsInstruments.dtTargetDataTable)
+            Return CType(Astronomy.AngleConverter.TargetTable, dsInstruments.dtTargetDataTable)
         End Get
     End Property
 
@@ -33,7 +33,7 @@ Public Class AIS_ClassA_VesselTests
 
     Private Shared Sub SetPolicy(always As Boolean, never As Boolean, ask As Boolean)
         MainWindow()
-        Dim settings As dsSettings.dtGeneralSettingsRow = CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+        Dim settings As dsSettings.dtGeneralSettingsRow = CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         settings.SaveAlways = CStr(always)
         settings.SaveNever = CStr(never)
         settings.SaveAsk = CStr(ask)
@@ -143,7 +143,7 @@ Public Class AIS_ClassA_VesselTests
             For Each port As IO.Ports.SerialPort In Astronomy.AngleConverter.PendingPorts
                 expected.Add(port.PortName)
             Next
-            For Each row As dsSettings.dtUDPsettingsRow In CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows
+            For Each row As dsSettings.dtUDPsettingsRow In CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows
                 expected.Add(row.Name)
             Next
             Assert.Equal(expected, tab.cmbSelectedPort.Items.Cast(Of String)().ToList())

@@ -31,7 +31,7 @@ Public Class AIS_SAR_AircraftTests
         Next
         DrainUdpSends()
         For Each row As DataRow In _udpRows
-            CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.Remove(row)
+            CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows.Remove(row)
         Next
         _settings.SaveAlways = _saved(0)
         _settings.SaveNever = _saved(1)
@@ -55,7 +55,7 @@ Public Class AIS_SAR_AircraftTests
 
     Private Function NewUdpRow(remotePort As Integer) As Integer
         Dim n As Integer = AddUdpRow(remotePort)
-        _udpRows.Add(CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows(n))
+        _udpRows.Add(CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows(n))
         Return n
     End Function
 
@@ -248,7 +248,7 @@ Friend Module AisTargetSupport
 
     <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.NoInlining)>
     Friend Function GeneralSettings() As dsSettings.dtGeneralSettingsRow
-        Return CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+        Return CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
     End Function
 
     Friend Sub SetPolicy(always As Boolean, never As Boolean, ask As Boolean)
@@ -259,7 +259,7 @@ Friend Module AisTargetSupport
     End Sub
 
     Friend Function TargetRow(name As String) As dsInstruments.dtTargetRow
-        For Each row As dsInstruments.dtTargetRow In CType(Astronomy.AngleConverter.ArchivePath, DataTable).Rows
+        For Each row As dsInstruments.dtTargetRow In CType(Astronomy.AngleConverter.TargetTable, DataTable).Rows
             If row.TargetID = name Then Return row
         Next
         Return Nothing
@@ -287,7 +287,7 @@ Friend Module AisTargetSupport
     Friend Sub Forget(window As frmMain, name As String)
         Dim row As dsInstruments.dtTargetRow = TargetRow(name)
         Do While row IsNot Nothing
-            CType(Astronomy.AngleConverter.ArchivePath, DataTable).Rows.Remove(row)
+            CType(Astronomy.AngleConverter.TargetTable, DataTable).Rows.Remove(row)
             row = TargetRow(name)
         Loop
         For Each node As TreeNode In Folder(window).Nodes.Cast(Of TreeNode)().Where(Function(n) n.Text.StartsWith(name)).ToArray()

@@ -12,7 +12,7 @@ Public Class BaseAttitudeTests
 
     Private Shared ReadOnly Property Rows As dsInstruments.dtAttitudeDataTable
         Get
-            Return CType(Astronomy.AngleConverter.StatePath, dsInstruments.dtAttitudeDataTable)
+            Return CType(Astronomy.AngleConverter.AttitudeTable, dsInstruments.dtAttitudeDataTable)
         End Get
     End Property
 
@@ -32,7 +32,7 @@ Public Class BaseAttitudeTests
 
     Private Shared Sub SetPolicy(always As Boolean, never As Boolean, ask As Boolean)
         MainWindow()
-        Dim settings As dsSettings.dtGeneralSettingsRow = CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+        Dim settings As dsSettings.dtGeneralSettingsRow = CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         settings.SaveAlways = CStr(always)
         settings.SaveNever = CStr(never)
         settings.SaveAsk = CStr(ask)

@@ -22,9 +22,9 @@ Public Class BaseBAMTests
     End Sub
 
     Private Sub Remember()
-        _settings = CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+        _settings = CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         _policy = {_settings.SaveAlways, _settings.SaveNever, _settings.SaveAsk}
-        _udpRows = CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.Count
+        _udpRows = CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows.Count
         Queue().Clear()
     End Sub
 
@@ -40,11 +40,11 @@ Public Class BaseBAMTests
         _settings.SaveAlways = _policy(0)
         _settings.SaveNever = _policy(1)
         _settings.SaveAsk = _policy(2)
-        Dim udp As DataTable = CType(Astronomy.AngleConverter.BackupPath, DataTable)
+        Dim udp As DataTable = CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable)
         Do While udp.Rows.Count > _udpRows
             udp.Rows.RemoveAt(udp.Rows.Count - 1)
         Loop
-        Dim table As DataTable = CType(Astronomy.AngleConverter.TemplatePath, DataTable)
+        Dim table As DataTable = CType(Astronomy.AngleConverter.BamTable, DataTable)
         For Each row As dsInstruments.dtBAMRow In table.Select()
             If CStr(row.ID) Like "Test BAM*" Then
                 table.Rows.Remove(row)
@@ -95,7 +95,7 @@ Public Class BaseBAMTests
     End Sub
 
     Private Shared Function SavedRow(name As String) As dsInstruments.dtBAMRow
-        For Each row As dsInstruments.dtBAMRow In CType(Astronomy.AngleConverter.TemplatePath, DataTable).Rows
+        For Each row As dsInstruments.dtBAMRow In CType(Astronomy.AngleConverter.BamTable, DataTable).Rows
             If row.ID = name Then Return row
         Next
         Return Nothing
@@ -107,7 +107,7 @@ Public Class BaseBAMTests
         Dim folder As TreeNode = BamFolder()
         SetSavePolicy(True, False, False)
         Dim window As BaseBAM = OpenBam("Test BAM 1")
-        Assert.Equal(Astronomy.AngleConverter.PendingPorts.Count + CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.Count, window.cmbSelectedPort.Items.Count)
+        Assert.Equal(Astronomy.AngleConverter.PendingPorts.Count + CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows.Count, window.cmbSelectedPort.Items.Count)
         Assert.True(window.timerBAM.Enabled)
         Assert.Equal(StringTable.Strings2.GetString(15662), window.Tag)
 
@@ -152,7 +152,7 @@ Public Class BaseBAMTests
     Public Sub StopTogglesListening()
         ' A tab saved with the first serial port chosen: Load restores it and listens (the port
         ' itself cannot be opened under the stand-in, and the box that says so is closed).
-        Dim table As DataTable = CType(Astronomy.AngleConverter.TemplatePath, DataTable)
+        Dim table As DataTable = CType(Astronomy.AngleConverter.BamTable, DataTable)
         Dim row As dsInstruments.dtBAMRow = CType(table.NewRow(), dsInstruments.dtBAMRow)
         row.ID = "Test BAM 3"
         row.Description = ""

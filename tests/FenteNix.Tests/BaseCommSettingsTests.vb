@@ -9,7 +9,7 @@ Public Class BaseCommSettingsTests
     End Sub
 
     Private Shared Function UdpTable() As dsSettings.dtUDPsettingsDataTable
-        Return CType(Astronomy.AngleConverter.BackupPath, dsSettings.dtUDPsettingsDataTable)
+        Return CType(Astronomy.AngleConverter.UdpSettingsTable, dsSettings.dtUDPsettingsDataTable)
     End Function
 
     ''' <summary>Opens the tab from the main window's menu, as a user does.</summary>
@@ -99,7 +99,7 @@ Public Class BaseCommSettingsTests
         Finally
             If Opened(window) Then tab.Close()
             UdpTable().Rows.RemoveAt(udpIndex)
-            Astronomy.AngleConverter.TempPath.Clear()
+            Astronomy.AngleConverter.GenericCommSettingsTable.Clear()
             Astronomy.AngleConverter.IsLogging = False
             Astronomy.AngleConverter.RebuildSchema()
         End Try
@@ -109,7 +109,7 @@ Public Class BaseCommSettingsTests
     Public Sub ClosingATabGivesThePortsTheParityAndStopBitsOfTheirRows()
         Dim window As frmMain = MainWindow()
         Dim port As SerialPort = CType(Astronomy.AngleConverter.PendingPorts(0), SerialPort)
-        Dim row As DataRow = CType(Astronomy.AngleConverter.Collection, DataTable).Rows(0)
+        Dim row As DataRow = CType(Astronomy.AngleConverter.CommSettingsTable, DataTable).Rows(0)
         ' The serial stand-in (a pty) refuses a parity while it is open.
         Dim wasOpen As Boolean = port.IsOpen
         If wasOpen Then port.Close()

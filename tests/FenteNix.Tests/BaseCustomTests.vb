@@ -28,12 +28,12 @@ Public Class BaseCustomTests
 
     <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.NoInlining)>
     Private Shared Function GeneralSettings() As dsSettings.dtGeneralSettingsRow
-        Return CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+        Return CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
     End Function
 
     Private Shared ReadOnly Property CustomTable As dsInstruments.dtCustomDataTable
         Get
-            Return CType(Astronomy.AngleConverter.SchedulePath, dsInstruments.dtCustomDataTable)
+            Return CType(Astronomy.AngleConverter.CustomTable, dsInstruments.dtCustomDataTable)
         End Get
     End Property
 
@@ -79,7 +79,7 @@ Public Class BaseCustomTests
         Try
             Dim tab As BaseCustom = OpenCustom("CustomKeep", "GPS A")
             Assert.Equal(StringTable.Strings2.GetString(20886), tab.Tag)
-            Assert.Equal(Astronomy.AngleConverter.PendingPorts.Count + CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.Count, tab.cmbSelectedPort.Items.Count)
+            Assert.Equal(Astronomy.AngleConverter.PendingPorts.Count + CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows.Count, tab.cmbSelectedPort.Items.Count)
 
             Dim sentences As String = "$GPZDA,120000.00,01,01,2024,00,00" & vbCrLf & "$IIXDR,C,21.5,C,AIR"
             tab.tbCustomSentences.Text = sentences

@@ -25,7 +25,7 @@ Public Class BaseGPSTests
     End Sub
 
     Private Shared Function GeneralSettings() As dsSettings.dtGeneralSettingsRow
-        Return CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+        Return CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
     End Function
 
     Private Sub SetSavePolicy(always As Boolean, never As Boolean, ask As Boolean)
@@ -117,8 +117,8 @@ Public Class BaseGPSTests
             Assert.Same(gps.DegreesInputBox1, position.Controls(StringTable.Strings2.GetString(1674)))
             Assert.Same(gps.tbRudder, gps.Controls(StringTable.Strings2.GetString(6392)))
             Assert.Same(gps.lblHiddenWPLFilePath, gps.Controls(StringTable.Strings2.GetString(33024)))
-            Assert.Equal(Astronomy.AngleConverter.PendingPorts.Count + CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.Count, gps.cmbSelectedPort.Items.Count)
-            Assert.Equal(CType(CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows(udp), dsSettings.dtUDPsettingsRow).Name, gps.cmbSelectedPort.Items(Astronomy.AngleConverter.PendingPorts.Count + udp))
+            Assert.Equal(Astronomy.AngleConverter.PendingPorts.Count + CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows.Count, gps.cmbSelectedPort.Items.Count)
+            Assert.Equal(CType(CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows(udp), dsSettings.dtUDPsettingsRow).Name, gps.cmbSelectedPort.Items(Astronomy.AngleConverter.PendingPorts.Count + udp))
         Finally
             CloseAndForget(gps, udp)
         End Try
@@ -245,7 +245,7 @@ Public Class BaseGPSTests
 
     <Fact>
     Public Sub SaveAlwaysWritesTheRowAndTheNodeAndReopeningRestoresIt()
-        Dim table As dsInstruments.dtGPSDataTable = CType(Astronomy.AngleConverter.LogFile, dsInstruments.dtGPSDataTable)
+        Dim table As dsInstruments.dtGPSDataTable = CType(Astronomy.AngleConverter.GpsTable, dsInstruments.dtGPSDataTable)
         Dim folder As TreeNode = _main.tvInstruments.Nodes.Find(StringTable.Strings2.GetString(8330), True)(0)
         Dim gps As BaseGPS = OpenGps("~8330~keep")
         Dim reopened As BaseGPS = Nothing

@@ -13,7 +13,7 @@ Public Class BaseHeadingTests
 
     Private Shared ReadOnly Property GeneralSettings As dsSettings.dtGeneralSettingsRow
         Get
-            Return CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+            Return CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         End Get
     End Property
 
@@ -57,7 +57,7 @@ Public Class BaseHeadingTests
 
     <Fact>
     Public Sub CloseSavesTheRowAndTheNodeAndReopeningRestoresTheValues()
-        Dim heading As dsInstruments.dtHeadingDataTable = CType(Astronomy.AngleConverter.InstrumentPath, dsInstruments.dtHeadingDataTable)
+        Dim heading As dsInstruments.dtHeadingDataTable = CType(Astronomy.AngleConverter.HeadingTable, dsInstruments.dtHeadingDataTable)
         Dim tree As TreeView = MainWindow().tvInstruments
         Dim tab As BaseHeading = OpenHeading("GyroSave")
         Try
@@ -200,7 +200,7 @@ Public Class BaseHeadingTests
             Assert.True(tab.Close())
             Assert.DoesNotContain(tab, MainWindow().SandDockManager1.GetDockControls())
             Assert.False(tab.timerHeading.Enabled)
-            Assert.DoesNotContain("GyroAsk", CType(Astronomy.AngleConverter.InstrumentPath, dsInstruments.dtHeadingDataTable).Select(Function(r) r.ID))
+            Assert.DoesNotContain("GyroAsk", CType(Astronomy.AngleConverter.HeadingTable, dsInstruments.dtHeadingDataTable).Select(Function(r) r.ID))
         Finally
             If tab.DockSituation <> TD.SandDock.DockSituation.None Then CloseWithoutSaving(tab)
             RemoveUdpRow(udpRow)

@@ -26,7 +26,7 @@ Public Class BaseRadarTests
     <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.NoInlining)>
     Private Sub Prepare()
         _window = MainWindow()
-        _settings = CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+        _settings = CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         _saved = _settings.ItemArray
         _settings.NauticalMiles = "True"
         SavePolicy(False, True, False)
@@ -41,7 +41,7 @@ Public Class BaseRadarTests
             radar.Dispose()
         Next
         DrainUdpSends()
-        Dim radars As DataTable = CType(Astronomy.AngleConverter.InstrumentCachePath, DataTable)
+        Dim radars As DataTable = CType(Astronomy.AngleConverter.RadarTable, DataTable)
         For Each row As dsInstruments.dtRadarRow In radars.Rows.Cast(Of dsInstruments.dtRadarRow)().ToArray()
             If row.RadarId.StartsWith("Radar test") Then radars.Rows.Remove(row)
         Next
@@ -138,7 +138,7 @@ Public Class BaseRadarTests
         radar.tbInterval.Value = 1D
         ChooseUdpPort(radar)
         _window.rtbTrace.Clear()
-        Dim udpName As String = CType(CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows(_udpRow), dsSettings.dtUDPsettingsRow).Name
+        Dim udpName As String = CType(CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows(_udpRow), dsSettings.dtUDPsettingsRow).Name
         Dim sent As String = Regex.Escape("Radar test send" & StringTable.Strings2.GetString(46992) & udpName & StringTable.Strings2.GetString(45468)) & "(\\[^\\]*\\)?QQ"
         Dim expected As String() = {sent & Regex.Escape(StringTable.Strings2.GetString(39164)), sent & Regex.Escape(StringTable.Strings2.GetString(39176)), sent & Regex.Escape(StringTable.Strings2.GetString(39244))}
 
@@ -210,7 +210,7 @@ Public Class BaseRadarTests
 
         Assert.Equal(TD.SandDock.DockSituation.Document, radar.DockSituation)
         Assert.True(radar.PositionUpdateTimer.Enabled)
-        Assert.Equal(0, CType(Astronomy.AngleConverter.InstrumentCachePath, DataTable).Select().Count(Function(r) CType(r, dsInstruments.dtRadarRow).RadarId = "Radar test ask"))
+        Assert.Equal(0, CType(Astronomy.AngleConverter.RadarTable, DataTable).Select().Count(Function(r) CType(r, dsInstruments.dtRadarRow).RadarId = "Radar test ask"))
     End Sub
 
     <Fact>

@@ -32,7 +32,7 @@ Public Class BaseSounderTests
         Next
         DrainUdpSends()
         For Each row As DataRow In _udpRows
-            CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.Remove(row)
+            CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows.Remove(row)
         Next
         _settings.SaveAlways = _savedPolicy(0)
         _settings.SaveNever = _savedPolicy(1)
@@ -47,7 +47,7 @@ Public Class BaseSounderTests
     ''' </summary>
     <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.NoInlining)>
     Private Shared Function GeneralSettings() As dsSettings.dtGeneralSettingsRow
-        Return CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+        Return CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
     End Function
 
     ''' <summary>Opens the tab as frmMain.OpenSounderInstrument does after its dialog.</summary>
@@ -64,7 +64,7 @@ Public Class BaseSounderTests
 
     Private Function NewUdpRow() As Integer
         Dim index As Integer = AddUdpRow(10110)
-        _udpRows.Add(CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows(index))
+        _udpRows.Add(CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows(index))
         Return index
     End Function
 
@@ -87,7 +87,7 @@ Public Class BaseSounderTests
     End Sub
 
     Private Shared Function FindRow(name As String) As dsInstruments.dtSounderRow
-        For Each row As dsInstruments.dtSounderRow In CType(Astronomy.AngleConverter.DeviceConfigPath, DataTable).Rows
+        For Each row As dsInstruments.dtSounderRow In CType(Astronomy.AngleConverter.SounderTable, DataTable).Rows
             If row.ID = name Then Return row
         Next
         Return Nothing
@@ -96,7 +96,7 @@ Public Class BaseSounderTests
     Private Sub Forget(name As String)
         Dim row As dsInstruments.dtSounderRow = FindRow(name)
         Do While row IsNot Nothing
-            CType(Astronomy.AngleConverter.DeviceConfigPath, DataTable).Rows.Remove(row)
+            CType(Astronomy.AngleConverter.SounderTable, DataTable).Rows.Remove(row)
             row = FindRow(name)
         Loop
         For Each node As TreeNode In _window.tvInstruments.Nodes.Find(name, True)

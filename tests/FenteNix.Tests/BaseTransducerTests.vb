@@ -21,9 +21,9 @@ Public Class BaseTransducerTests
     End Sub
 
     Private Sub Remember()
-        _settings = CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+        _settings = CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         _policy = {_settings.SaveAlways, _settings.SaveNever, _settings.SaveAsk}
-        _udpRows = CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.Count
+        _udpRows = CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows.Count
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -36,11 +36,11 @@ Public Class BaseTransducerTests
         _settings.SaveAlways = _policy(0)
         _settings.SaveNever = _policy(1)
         _settings.SaveAsk = _policy(2)
-        Dim udp As DataTable = CType(Astronomy.AngleConverter.BackupPath, DataTable)
+        Dim udp As DataTable = CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable)
         Do While udp.Rows.Count > _udpRows
             udp.Rows.RemoveAt(udp.Rows.Count - 1)
         Loop
-        Dim table As DataTable = CType(Astronomy.AngleConverter.ProfilePath, DataTable)
+        Dim table As DataTable = CType(Astronomy.AngleConverter.TransducerTable, DataTable)
         For Each row As dsInstruments.dtTransducerRow In table.Select()
             If CStr(row.ID) Like "Test transducer*" Then
                 table.Rows.Remove(row)
@@ -73,7 +73,7 @@ Public Class BaseTransducerTests
     End Sub
 
     Private Shared Function SavedRow(name As String) As dsInstruments.dtTransducerRow
-        For Each row As dsInstruments.dtTransducerRow In CType(Astronomy.AngleConverter.ProfilePath, DataTable).Rows
+        For Each row As dsInstruments.dtTransducerRow In CType(Astronomy.AngleConverter.TransducerTable, DataTable).Rows
             If row.ID = name Then Return row
         Next
         Return Nothing

@@ -15,7 +15,7 @@ Public Class BaseVelocityTests
     End Function
 
     Private Shared Function Settings() As dsSettings.dtGeneralSettingsRow
-        Return CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+        Return CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
     End Function
 
     Private Shared Sub SavePolicy(always As Boolean, never As Boolean, ask As Boolean)
@@ -58,7 +58,7 @@ Public Class BaseVelocityTests
     End Sub
 
     Private Shared Function VelocityRows(name As String) As List(Of dsInstruments.dtVelocityRow)
-        Return CType(Astronomy.AngleConverter.ReportPath, DataTable).Rows.Cast(Of dsInstruments.dtVelocityRow)().Where(Function(r) r.ID = name).ToList()
+        Return CType(Astronomy.AngleConverter.VelocityTable, DataTable).Rows.Cast(Of dsInstruments.dtVelocityRow)().Where(Function(r) r.ID = name).ToList()
     End Function
 
     Private Shared Function VelocityFolder() As TreeNode
@@ -84,7 +84,7 @@ Public Class BaseVelocityTests
         Dim row As Integer = AddUdpRow(10119)
         Dim velocity As BaseVelocity = OpenVelocity(Id(44100) & "91")
         Try
-            Assert.Equal(Astronomy.AngleConverter.PendingPorts.Count + CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.Count, velocity.cmbSelectedPort.Items.Count)
+            Assert.Equal(Astronomy.AngleConverter.PendingPorts.Count + CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows.Count, velocity.cmbSelectedPort.Items.Count)
             ChooseUdpRow(velocity, row)
             Assert.Contains("127.0.0.1", velocity.lblPortParameters.Text)
             velocity.chkVLW.Checked = True
@@ -222,7 +222,7 @@ Public Class BaseVelocityTests
         Dim name As String = Id(44100) & "94"
         Dim row As Integer = AddUdpRow(10122)
         Dim velocity As BaseVelocity = OpenVelocity(name)
-        Dim table As dsInstruments.dtVelocityDataTable = CType(Astronomy.AngleConverter.ReportPath, dsInstruments.dtVelocityDataTable)
+        Dim table As dsInstruments.dtVelocityDataTable = CType(Astronomy.AngleConverter.VelocityTable, dsInstruments.dtVelocityDataTable)
         Try
             velocity.tbDesc.Text = "aft log"
             velocity.udOffset.Value = 1.5D

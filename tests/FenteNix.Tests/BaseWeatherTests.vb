@@ -13,13 +13,13 @@ Public Class BaseWeatherTests
 
     Private Shared ReadOnly Property GeneralSettings As dsSettings.dtGeneralSettingsRow
         Get
-            Return CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+            Return CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         End Get
     End Property
 
     Private Shared ReadOnly Property WeatherTable As dsInstruments.dtWeatherDataTable
         Get
-            Return CType(Astronomy.AngleConverter.ErrorLogFile, dsInstruments.dtWeatherDataTable)
+            Return CType(Astronomy.AngleConverter.WeatherTable, dsInstruments.dtWeatherDataTable)
         End Get
     End Property
 
@@ -60,7 +60,7 @@ Public Class BaseWeatherTests
         Dim portEntry As Integer = Astronomy.AngleConverter.PendingPorts.Count + udpRow
         Dim tab As BaseWeather = OpenWeather("WindSave")
         Try
-            Assert.Equal(Astronomy.AngleConverter.PendingPorts.Count + CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.Count, tab.cmbSelectedPort.Items.Count)
+            Assert.Equal(Astronomy.AngleConverter.PendingPorts.Count + CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows.Count, tab.cmbSelectedPort.Items.Count)
             tab.cmbSelectedPort.SelectedIndex = portEntry
             Dim parameters As String = "127.0.0.1" & StringTable.Strings2.GetString(7012) & "0" & StringTable.Strings2.GetString(7012) & "10120"
             Assert.Equal(parameters, tab.lblPortParameters.Text)

@@ -17,7 +17,7 @@ Public Class MainWindowJobsTests
 
     Private Shared ReadOnly Property GeneralSettings As dsSettings.dtGeneralSettingsRow
         Get
-            Return CType(Astronomy.AngleConverter.ExportPath.Rows(0), dsSettings.dtGeneralSettingsRow)
+            Return CType(Astronomy.AngleConverter.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         End Get
     End Property
 
@@ -118,12 +118,12 @@ Public Class MainWindowJobsTests
             MainWindow().btnStopAll.PerformClick()
 
             Assert.Empty(Documents())
-            Assert.Contains(CType(Astronomy.AngleConverter.ErrorLogFile, DataTable).Select(), Function(r) CStr(r(StringTable.Strings2.GetString(57930))) = "Gauge mast")
-            Assert.Contains(CType(Astronomy.AngleConverter.DeviceConfigPath, DataTable).Select(), Function(r) CStr(r(StringTable.Strings2.GetString(57930))) = "Echo keel")
+            Assert.Contains(CType(Astronomy.AngleConverter.WeatherTable, DataTable).Select(), Function(r) CStr(r(StringTable.Strings2.GetString(57930))) = "Gauge mast")
+            Assert.Contains(CType(Astronomy.AngleConverter.SounderTable, DataTable).Select(), Function(r) CStr(r(StringTable.Strings2.GetString(57930))) = "Echo keel")
         Finally
             CloseAll()
-            Forget(Astronomy.AngleConverter.ErrorLogFile, "Gauge mast")
-            Forget(Astronomy.AngleConverter.DeviceConfigPath, "Echo keel")
+            Forget(Astronomy.AngleConverter.WeatherTable, "Gauge mast")
+            Forget(Astronomy.AngleConverter.SounderTable, "Echo keel")
         End Try
     End Sub
 
@@ -142,7 +142,7 @@ Public Class MainWindowJobsTests
             Assert.StartsWith("WHR deck", reopened.TabText)
         Finally
             CloseAll()
-            Forget(Astronomy.AngleConverter.ErrorLogFile, "WHR deck")
+            Forget(Astronomy.AngleConverter.WeatherTable, "WHR deck")
         End Try
     End Sub
 
@@ -294,7 +294,7 @@ Public Class MainWindowJobsTests
             For Each port As SerialPort In Astronomy.AngleConverter.PendingPorts
                 expected.Add(port.PortName)
             Next
-            For Each row As dsSettings.dtUDPsettingsRow In CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows
+            For Each row As dsSettings.dtUDPsettingsRow In CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows
                 expected.Add(row.Name)
             Next
             expected.Add(StringTable.Strings2.GetString(47528))

@@ -9,8 +9,8 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub LoadShowsTheSavedInstrumentsInTheTree()
-        Dim gps As dsInstruments.dtGPSDataTable = CType(Astronomy.AngleConverter.LogFile, dsInstruments.dtGPSDataTable)
-        Dim heading As dsInstruments.dtHeadingDataTable = CType(Astronomy.AngleConverter.InstrumentPath, dsInstruments.dtHeadingDataTable)
+        Dim gps As dsInstruments.dtGPSDataTable = CType(Astronomy.AngleConverter.GpsTable, dsInstruments.dtGPSDataTable)
+        Dim heading As dsInstruments.dtHeadingDataTable = CType(Astronomy.AngleConverter.HeadingTable, dsInstruments.dtHeadingDataTable)
         Dim gpsRow As dsInstruments.dtGPSRow = gps.NewdtGPSRow()
         gpsRow.ID = "Bridge GPS"
         gpsRow.Description = "main"
@@ -50,13 +50,13 @@ Public Class MainWindowTests
 
         Astronomy.AngleConverter.LoadSettings()
 
-        Assert.Equal(1, Astronomy.AngleConverter.ExportPath.Rows.Count)
-        Assert.Equal(Astronomy.AngleConverter.PendingPorts.Count, Astronomy.AngleConverter.Collection.Rows.Count)
+        Assert.Equal(1, Astronomy.AngleConverter.GeneralSettingsTable.Rows.Count)
+        Assert.Equal(Astronomy.AngleConverter.PendingPorts.Count, Astronomy.AngleConverter.CommSettingsTable.Rows.Count)
         Dim names As New List(Of String)
         For Each port As IO.Ports.SerialPort In Astronomy.AngleConverter.PendingPorts
             names.Add(port.PortName)
         Next
-        For Each row As DataRow In CType(Astronomy.AngleConverter.Collection, DataTable).Rows
+        For Each row As DataRow In CType(Astronomy.AngleConverter.CommSettingsTable, DataTable).Rows
             Assert.Contains(CStr(row(StringTable.Strings2.GetString(16384))), names)
         Next
     End Sub

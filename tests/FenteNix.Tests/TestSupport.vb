@@ -103,12 +103,12 @@ Friend Module TestSupport
     ''' <summary>Takes a UDP settings row away once the sends queued for it have gone.</summary>
     Friend Sub RemoveUdpRow(row As Integer)
         DrainUdpSends()
-        CType(Astronomy.AngleConverter.BackupPath, DataTable).Rows.RemoveAt(row)
+        CType(Astronomy.AngleConverter.UdpSettingsTable, DataTable).Rows.RemoveAt(row)
     End Sub
 
     ''' <summary>Adds a UDP settings row for 127.0.0.1 and returns its row number.</summary>
     Friend Function AddUdpRow(remotePort As Integer) As Integer
-        Dim table As dsSettings.dtUDPsettingsDataTable = CType(Astronomy.AngleConverter.BackupPath, dsSettings.dtUDPsettingsDataTable)
+        Dim table As dsSettings.dtUDPsettingsDataTable = CType(Astronomy.AngleConverter.UdpSettingsTable, dsSettings.dtUDPsettingsDataTable)
         Dim row As dsSettings.dtUDPsettingsRow = CType(table.NewRow(), dsSettings.dtUDPsettingsRow)
         row.Name = StringTable.Strings2.GetString(7024) & table.Rows.Count
         row.IP = "127.0.0.1"
