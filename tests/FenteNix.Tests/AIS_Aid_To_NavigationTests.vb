@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Issue #15: the aid to navigation tab (AIS message 21), opened as frmMain's btnAIS opens it.</summary>
+''' <summary>The aid to navigation tab (AIS message 21), opened as frmMain's btnAIS opens it.</summary>
 Public Class AIS_Aid_To_NavigationTests
     Implements IDisposable
 

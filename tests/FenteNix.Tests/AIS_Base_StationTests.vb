@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Issue #15: the base station tab (AIS message 4), opened as frmMain's btnAIS opens it.</summary>
+''' <summary>The base station tab (AIS message 4), opened as frmMain's btnAIS opens it.</summary>
 Public Class AIS_Base_StationTests
     Implements IDisposable
 

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' Issue #15: the Class A vessel window, opened as frmMain's btnAIS opens it, keeps its target row
+''' The Class A vessel window, opened as frmMain's btnAIS opens it, keeps its target row
 ''' in instruments.xml, closes by the save policy and joins the main window's lookups.
 ''' </summary>
 Public Class AIS_ClassA_VesselTests

@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Issue #15: the Class B vessel window, opened as frmMain's btnAIS opens it, keeps its target row
+''' The Class B vessel window, opened as frmMain's btnAIS opens it, keeps its target row
 ''' in instruments.xml, closes by the save policy and joins the main window's lookups.
 ''' </summary>
 Public Class AIS_ClassB_VesselTests

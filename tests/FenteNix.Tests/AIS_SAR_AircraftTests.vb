@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Text.RegularExpressions
 
 ''' <summary>
-''' Issue #15: the SAR aircraft tab (AIS message 9). Opened as frmMain's btnAIS opens it; sends go
+''' The SAR aircraft tab (AIS message 9). Opened as frmMain's btnAIS opens it; sends go
 ''' through a UDP settings row and are read from the main window's trace.
 ''' </summary>
 Public Class AIS_SAR_AircraftTests

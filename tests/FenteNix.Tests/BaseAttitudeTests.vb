@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Issue #13: the attitude window, opened as frmMain's btnAttitude opens it, saves and restores its
+''' The attitude window, opened as frmMain's btnAttitude opens it, saves and restores its
 ''' row, simulates roll, pitch and heave, and closes by the save policy.
 ''' </summary>
 Public Class BaseAttitudeTests

@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Issue #16: the alert management window, opened as frmMain opens it, lists the ports, steps
+''' The alert management window, opened as frmMain opens it, lists the ports, steps
 ''' through the module's queue of received alert sentences, toggles listening, and saves and
 ''' restores its row on close as the general settings say. (Under the string-table stand-in no
 ''' port can be listened on, so the tests fill the queue as the receive path would.)

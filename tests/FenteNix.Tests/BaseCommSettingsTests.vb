@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.IO.Ports
 
-''' <summary>Issue #6: the communications settings tab shows the port and UDP rows and keeps what OK is given.</summary>
+''' <summary>The communications settings tab shows the port and UDP rows and keeps what OK is given.</summary>
 Public Class BaseCommSettingsTests
 
     Public Sub New()

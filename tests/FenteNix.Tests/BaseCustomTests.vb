@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Issue #17: the custom sentences window BaseCustom, opened as the main window's palette button
+''' The custom sentences window BaseCustom, opened as the main window's palette button
 ''' opens it. It keeps its sentences in a file named from the tab text and its settings in a
 ''' dtCustom row; it sends nothing.
 ''' </summary>

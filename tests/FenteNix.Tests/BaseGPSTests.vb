@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Issue #7: the GPS window (BaseGPS) opened as frmMain.OpenGpsInstrument opens it, sending on a
+''' The GPS window (BaseGPS) opened as frmMain.OpenGpsInstrument opens it, sending on a
 ''' UDP settings row (what a tick sends shows in the trace window), moving its position, saving and
 ''' restoring its row.
 ''' </summary>

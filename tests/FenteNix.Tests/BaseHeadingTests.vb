@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Issue #8: the heading window BaseHeading, opened as the main window's palette button opens it,
+''' The heading window BaseHeading, opened as the main window's palette button opens it,
 ''' sends HDG, HDM, HDT, THS, ROT and RSA on its port, turns its heading by the rate of turn and
 ''' keeps its values in instruments.xml.
 ''' </summary>

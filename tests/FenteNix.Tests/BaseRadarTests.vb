@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Text.RegularExpressions
 
 ''' <summary>
-''' Issue #14: the radar target window BaseRadar, opened as frmMain opens it, sending TTM, TLL, TLB
+''' The radar target window BaseRadar, opened as frmMain opens it, sending TTM, TLL, TLB
 ''' and OSD through a UDP settings row (what a tick sends shows in the trace window).
 ''' </summary>
 Public Class BaseRadarTests

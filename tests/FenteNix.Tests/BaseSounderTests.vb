@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Issue #11: the depth sounder tab. Sends go through a UDP settings row; what a tick sent is read
+''' The depth sounder tab. Sends go through a UDP settings row; what a tick sent is read
 ''' from the main window's trace (the hidden address check keeps the datagram itself from leaving).
 ''' </summary>
 Public Class BaseSounderTests

@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Issue #12: the transducer window, opened as frmMain opens it, sends one sentence per tick with
+''' The transducer window, opened as frmMain opens it, sends one sentence per tick with
 ''' the ticked sensors on the chosen port, and saves and restores its row on close as the general
 ''' settings say. Sends are read in the trace window (a UDP row's datagram is not delivered under
 ''' the string-table stand-in).

@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Issue #9: the velocity (log) window BaseVelocity, opened as frmMain opens it (manager, tab
+''' The velocity (log) window BaseVelocity, opened as frmMain opens it (manager, tab
 ''' name, Open). What a tick sends is read in the trace window, through a UDP settings row.
 ''' </summary>
 Public Class BaseVelocityTests

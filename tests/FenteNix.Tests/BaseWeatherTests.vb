@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Issue #10: the weather window BaseWeather, opened as the main window's palette button opens it,
+''' The weather window BaseWeather, opened as the main window's palette button opens it,
 ''' keeps its values and port in instruments.xml and enables its fields from its check boxes. It
 ''' builds no sentence, so nothing of it is sent.
 ''' </summary>

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.IO.Ports
 
 ''' <summary>
-''' Issues #18 and #19: the main window's jobs over all open instruments (stop all, the tree, the
+''' The main window's jobs over all open instruments (stop all, the tree, the
 ''' control panel following the active tab) and its own tools (trace, text documents, the Play
 ''' drop-down, the send log, replay log, dock menu, update check), driven through its menus and buttons.
 ''' </summary>

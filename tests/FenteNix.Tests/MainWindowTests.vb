@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Issue #4: the program starts, makes its settings and shows its saved instruments.</summary>
+''' <summary>The program starts, makes its settings and shows its saved instruments.</summary>
 Public Class MainWindowTests
 
     Public Sub New()

@@ -1,7 +1,7 @@
 Imports System.IO.Ports
 
 ''' <summary>
-''' Issue #5: what an instrument hands to AngleConverter.ApplyPortSettings leaves on the port,
+''' What an instrument hands to AngleConverter.ApplyPortSettings leaves on the port,
 ''' ended by the checksum when asked, and shows in the trace window. The serial port is the
 ''' stand-in of stubs/serial (socat pty /dev/ttyUSB90, read at /tmp/nmea-peer), which .ci/run starts.
 ''' </summary>
