@@ -16,31 +16,31 @@ Partial Public Class frmMain
             Dim Docs() As SandDock.DockControl = Me.DockSite1.GetDockControls()
             For Each doc As SandDock.DockControl In Docs
                 Try
-                If (doc.DockSituation = SandDock.DockSituation.Document) Then
-                    ' The key is characters two to four of the tab title, so "Xabc1" gives "abc".
-                    Dim extension As String = Mid(doc.Text, 2, 3)
-                    Select Case extension
-                        Case StringTable.Strings2.GetString(6740), _
-                             StringTable.Strings2.GetString(8330), _
-                             StringTable.Strings2.GetString(12956), _
-                             StringTable.Strings2.GetString(15662), _
-                             StringTable.Strings2.GetString(44060), _
-                             StringTable.Strings2.GetString(44070), _
-                             StringTable.Strings2.GetString(44080), _
-                             StringTable.Strings2.GetString(44090), _
-                             StringTable.Strings2.GetString(44100), _
-                             StringTable.Strings2.GetString(44110), _
-                             StringTable.Strings2.GetString(57636)
-                            Astronomy.AngleConverter.ErrorState = True
-                            ' These kinds are closed by calling a method by name through late
-                            ' binding, so the document's own routine runs instead of Close.
-                            CallByName(doc, StringTable.Strings2.GetString(57678), CallType.Method, Nothing, Nothing)
-                        Case Else
-                            Astronomy.AngleConverter.ErrorState = True
-                            Astronomy.AngleConverter.ReadingActive = True
-                            doc.Close()
-                    End Select
-                End If
+                    If (doc.DockSituation = SandDock.DockSituation.Document) Then
+                        ' The key is characters two to four of the tab title, so "Xabc1" gives "abc".
+                        Dim extension As String = Mid(doc.Text, 2, 3)
+                        Select Case extension
+                            Case StringTable.Strings2.GetString(6740), _
+                                 StringTable.Strings2.GetString(8330), _
+                                 StringTable.Strings2.GetString(12956), _
+                                 StringTable.Strings2.GetString(15662), _
+                                 StringTable.Strings2.GetString(44060), _
+                                 StringTable.Strings2.GetString(44070), _
+                                 StringTable.Strings2.GetString(44080), _
+                                 StringTable.Strings2.GetString(44090), _
+                                 StringTable.Strings2.GetString(44100), _
+                                 StringTable.Strings2.GetString(44110), _
+                                 StringTable.Strings2.GetString(57636)
+                                Astronomy.AngleConverter.ErrorState = True
+                                ' These kinds are closed by calling a method by name through late
+                                ' binding, so the document's own routine runs instead of Close.
+                                CallByName(doc, StringTable.Strings2.GetString(57678), CallType.Method, Nothing, Nothing)
+                            Case Else
+                                Astronomy.AngleConverter.ErrorState = True
+                                Astronomy.AngleConverter.ReadingActive = True
+                                doc.Close()
+                        End Select
+                    End If
                 Catch exDoc As Exception
                     MessageBox.Show(exDoc.Message)
                 End Try
