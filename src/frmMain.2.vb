@@ -106,24 +106,24 @@ Partial Public Class frmMain
             AddToArrayList(AllTextEditors, GetDockControlTabText(MyTextEditor))
         Next
         Using fo As New frmOpenInstrument("*.pdi", AllTextEditors)
-        ' Unlike OpenInstrumentAndRun, exceptions from the dialog are not caught here.
-        If ShowFormDialog(fo) = Windows.Forms.DialogResult.OK Then
-            FileName = ToStringValue(InvokeOpenInstrumentMethod(fo))
-            Dim DocumentTitle As String = "*.pdi"
+            ' Unlike OpenInstrumentAndRun, exceptions from the dialog are not caught here.
+            If ShowFormDialog(fo) = Windows.Forms.DialogResult.OK Then
+                FileName = ToStringValue(InvokeOpenInstrumentMethod(fo))
+                Dim DocumentTitle As String = "*.pdi"
 
-            Dim MyNewTextEditor As BaseCustom = New BaseCustom
-            SetDockControlManager(MyNewTextEditor, InvokeFrmMainOperation(Me))
-            ' When the dialog hands back the filter pattern itself, a generated title is used. Any
-            ' other name becomes the title as it is.
-            If FileName = "*.pdi" Then
-                DocumentTitle = GetNewDocumentTitle(FileName)
-            Else
-                DocumentTitle = FileName
+                Dim MyNewTextEditor As BaseCustom = New BaseCustom
+                SetDockControlManager(MyNewTextEditor, InvokeFrmMainOperation(Me))
+                ' When the dialog hands back the filter pattern itself, a generated title is used. Any
+                ' other name becomes the title as it is.
+                If FileName = "*.pdi" Then
+                    DocumentTitle = GetNewDocumentTitle(FileName)
+                Else
+                    DocumentTitle = FileName
+                End If
+                SetDockControlTabText(MyNewTextEditor, DocumentTitle)
+                SetDockControlText(MyNewTextEditor, GetDockControlTabText(MyNewTextEditor))
+                OpenTabbedDocument(MyNewTextEditor)
             End If
-            SetDockControlTabText(MyNewTextEditor, DocumentTitle)
-            SetDockControlText(MyNewTextEditor, GetDockControlTabText(MyNewTextEditor))
-            OpenTabbedDocument(MyNewTextEditor)
-        End If
         End Using
     End Sub
 
@@ -140,21 +140,21 @@ Partial Public Class frmMain
             AddToArrayList(AllTextEditors, GetDockControlTabText(MyTextEditor))
         Next
         Using fo As New frmOpenInstrument("*.pdi", AllTextEditors)
-        If ShowFormDialog(fo) = Windows.Forms.DialogResult.OK Then
-            FileName = ToStringValue(InvokeOpenInstrumentMethod(fo))
-            Dim DocumentTitle As String = "*.pdi"
+            If ShowFormDialog(fo) = Windows.Forms.DialogResult.OK Then
+                FileName = ToStringValue(InvokeOpenInstrumentMethod(fo))
+                Dim DocumentTitle As String = "*.pdi"
 
-            Dim MyNewTextEditor As BaseBAM = New BaseBAM
-            SetDockControlManager(MyNewTextEditor, InvokeFrmMainOperation(Me))
-            If FileName = "*.pdi" Then
-                DocumentTitle = GetNewDocumentTitle(FileName)
-            Else
-                DocumentTitle = FileName
+                Dim MyNewTextEditor As BaseBAM = New BaseBAM
+                SetDockControlManager(MyNewTextEditor, InvokeFrmMainOperation(Me))
+                If FileName = "*.pdi" Then
+                    DocumentTitle = GetNewDocumentTitle(FileName)
+                Else
+                    DocumentTitle = FileName
+                End If
+                SetDockControlTabText(MyNewTextEditor, DocumentTitle)
+                SetDockControlText(MyNewTextEditor, GetDockControlTabText(MyNewTextEditor))
+                OpenTabbedDocument(MyNewTextEditor)
             End If
-            SetDockControlTabText(MyNewTextEditor, DocumentTitle)
-            SetDockControlText(MyNewTextEditor, GetDockControlTabText(MyNewTextEditor))
-            OpenTabbedDocument(MyNewTextEditor)
-        End If
         End Using
     End Sub
 
