@@ -1,4 +1,0 @@
-Partial Class AIS_SAR_Aircraft
-    Inherits TD.SandDock.UserTabbedDocument
-
-End Class
