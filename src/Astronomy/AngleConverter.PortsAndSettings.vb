@@ -5,7 +5,7 @@ Imports System.IO.Ports
 Namespace Global.Astronomy
 Partial Module AngleConverter
 
-#Region "Missing members"
+#Region " Ports, settings and coordinates "
 
     ''' <summary>
     ''' Set once the saved instruments have been reopened at start-up (frmMain.LoadSettings).
