@@ -142,7 +142,7 @@ Partial Public Class BaseGPS
     Private Function ComputeAngularDistance(ByVal first As CourseAndDistance.DecPos, ByVal origin As CourseAndDistance.DecPos, ByVal target As CourseAndDistance.DecPos) As Double
         Dim firstLeg As New CourseAndDistance(first, origin)
         Dim targetLeg As New CourseAndDistance(target, origin)
-        Return ComputeSine(ToDoubleValue(SubtractValues(ReadCourse(targetLeg), ReadCourse(firstLeg))) * 3.141592653589793 / 180.0) * ToDoubleValue(ReadDistance(targetLeg))
+        Return ComputeSine(ToDoubleValue(SubtractValues(ReadCourse(targetLeg), ReadCourse(firstLeg))) * Math.PI / 180.0) * ToDoubleValue(ReadDistance(targetLeg))
     End Function
 
     ''' <summary>
