@@ -92,13 +92,13 @@ Partial Module InstrumentLoader
 
         If appendChecksum Then
             message = message & StringLookup.YJfvhDNjWf(43826)
-            message = message & zjH23JCkSq7lNZghb7Oy(message)
+            message = message & GetChecksum(message)
         End If
 
-        settingsRow = CType(eg50xnCsPaI1jR6lyaU2(cdH23mCqMP1EKXgQ4JfU(GeneralSettings), 0), dsSettings.dtGeneralSettingsRow)
+        settingsRow = CType(GetRowAt(GetRows(GeneralSettings), 0), dsSettings.dtGeneralSettingsRow)
 
         Try
-            If VhZZQiCkLKJ3w7rU02XV(yId9GjCk7LIG4XGCIdjh(settingsRow)) Then
+            If IsChecked(GetLimitLengthValue(settingsRow)) Then
                 ' The length is measured after the checksum but before the header and terminator
                 ' are added.
                 If Len(message) > 80 Then
@@ -108,13 +108,13 @@ Partial Module InstrumentLoader
         Catch ex As Exception
             ' If the setting cannot be read, it is written back as False, so later calls skip this
             ' step.
-            wNaM2uCkTTjluSqVIucp(settingsRow, RBRm78CsEF0Ay6ZF5Tn1(False))
+            SetLimitLengthValue(settingsRow, BoolValue(False))
         End Try
 
         If header <> StringLookup.YJfvhDNjWf(41774) Then
             Try
-                If VhZZQiCkLKJ3w7rU02XV(lXFaj1Ck6qFLxaOBN5hR(settingsRow)) Then
-                    message = jhOWrcCq587TsCVaWqWt(hWgeMDCkcJ7uX9p8Ym1m(header)) & message
+                If IsChecked(GetAddPrefixValue(settingsRow)) Then
+                    message = jhOWrcCq587TsCVaWqWt(GetCommandPrefix(header)) & message
                 End If
             Catch ex As Exception
             End Try
@@ -129,7 +129,7 @@ Partial Module InstrumentLoader
         If Not LockAcquired Then
             RetryCount += 1
             If RetryCount > MaxRetries Then
-                qtSNWmCkhqOFRFyQ6YFp()
+                OnRetryLimitReached()
                 Exit Sub
             End If
         End If
@@ -139,13 +139,13 @@ Partial Module InstrumentLoader
         ' Indexes below 9900 select an open serial port. From 9900 on, portIndex minus 9900
         ' selects a row in the UDP settings table.
         If portIndex < 9900 Then
-            If EHNWVZCqJ50YiFHnFm9U(zL0HJSCq1ydiEImZBexX(PFdYfQCsfa4gL6XsGNQe(CFGkVZCstnBJSv01E1D9(OpenPorts, portIndex), Nothing, StringLookup.YJfvhDNjWf(16250), New Object() {}, Nothing, Nothing, Nothing))) Then
-                If K1NeCbC2KNWgW3x0MYnK(portIndex, target) = False Then
+            If ToBoolean(NegateObject(GetLateBoundMember(GetListItem(OpenPorts, portIndex), Nothing, StringLookup.YJfvhDNjWf(16250), New Object() {}, Nothing, Nothing, Nothing))) Then
+                If TryOpenPort(portIndex, target) = False Then
                     Exit Sub
                 End If
             End If
 
-            serialPort = CType(CFGkVZCstnBJSv01E1D9(OpenPorts, portIndex), SerialPort)
+            serialPort = CType(GetListItem(OpenPorts, portIndex), SerialPort)
             ReleaseResource(serialPort)
 
             context = New ConnectionContext
@@ -154,52 +154,52 @@ Partial Module InstrumentLoader
             ' PortList must read them in that order.
             context.PortName = CStr(message)
             context.Payload = CStr(target)
-            S2QBIRCqP5PlnyJnDgIQ(PortList, context)
+            AddToList(PortList, context)
 
             ' This counts characters, including the header and terminator. Serial messages that
             ' exit early are not counted, and UDP traffic is never counted.
             BytesSent += Len(message)
 
-            If Not ovIRMmC2qIK1wJ81irhE(CbProqC2X5H9yLLXYtjb()) Then
+            If Not IsWorkerBusy(GetWorker()) Then
                 Try
-                    X2Tt0LC2stLoMTjBfuY4(CbProqC2X5H9yLLXYtjb(), True)
-                    OjSxZQC22AFLi9uV5HRJ(M1jURWC2k4DcwnJb2s1k(u3KkeXCqSjEuDjIDUKd8(FbBkJCCqQGBy44pHvOZC())), StringLookup.YJfvhDNjWf(43922))
-                    OjSxZQC22AFLi9uV5HRJ(EddfL2C2RfQeXl33QXEc(u3KkeXCqSjEuDjIDUKd8(FbBkJCCqQGBy44pHvOZC())), StringLookup.YJfvhDNjWf(43998))
-                    ffqS4AC2IBmq6SKq5SfW(CbProqC2X5H9yLLXYtjb())
+                    SetReportsProgress(GetWorker(), True)
+                    SetText(GetStatusLabel(GetMainForm(GetMyForms())), StringLookup.YJfvhDNjWf(43922))
+                    SetText(GetInfoLabel(GetMainForm(GetMyForms())), StringLookup.YJfvhDNjWf(43998))
+                    StartWorker(GetWorker())
                 Catch ex As Exception
                 End Try
             End If
         Else
             Try
-                If pSEngTCkOMqFqvLM8QvF(cdH23mCqMP1EKXgQ4JfU(InfoText)) > 0 Then
+                If GetRowCount(GetRows(InfoText)) > 0 Then
                     ' With no UDP settings rows, nothing is sent, but the log line is still
                     ' written.
-                    Dim udpSettingsRow As dsSettings.dtUDPsettingsRow = CType(eg50xnCsPaI1jR6lyaU2(cdH23mCqMP1EKXgQ4JfU(InfoText), portIndex - 9900), dsSettings.dtUDPsettingsRow)
+                    Dim udpSettingsRow As dsSettings.dtUDPsettingsRow = CType(GetRowAt(GetRows(InfoText), portIndex - 9900), dsSettings.dtUDPsettingsRow)
 
                     Dim udpSocket As New Socket(AddressFamily.InterNetwork, SocketType.Dgram, ProtocolType.Udp)
                     Try
 
-                        targetPort = CInt(jgcfJTC2FMmDoYncOqRs(swTsTCCkzUngb1QFesGq(udpSettingsRow)))
+                        targetPort = CInt(ParseNumber(GetUdpPortValue(udpSettingsRow)))
 
-                        If dFGvlcC2oh86Bbjgq6br(Q9x2fRC2WAqAsYG5cBOI(udpSettingsRow)) Then
-                            targetIP = CType(VdSEcsC2tXbnDY9lhXTg(Q9x2fRC2WAqAsYG5cBOI(udpSettingsRow)), IPAddress)
+                        If IsValidFormat(GetUdpIpValue(udpSettingsRow)) Then
+                            targetIP = CType(ParseIpAddress(GetUdpIpValue(udpSettingsRow)), IPAddress)
                         Else
                             ' Without a usable address, the fixed fallback is used and the label
                             ' is forced to row 0, so the log names row 0 and port 1100.
-                            targetIP = CType(VdSEcsC2tXbnDY9lhXTg(StringLookup.YJfvhDNjWf(43884)), IPAddress)
+                            targetIP = CType(ParseIpAddress(StringLookup.YJfvhDNjWf(43884)), IPAddress)
                             targetPort = 1100
                             portIndex = 9900
                         End If
 
                         ' The first octet is parsed from the address text before its first
                         ' separator, so this depends on a dotted IPv4 text form.
-                        firstOctet = xbjCBaC2d47cNpAKNr7n(JqklCkC2GQ5M66IRSmGI(KoFag9CknymdPybiilq7(oObjVRC2fv28l4AiXEwN(targetIP), 1, HKZVSKC2ZLwFaGdfgxPv(oObjVRC2fv28l4AiXEwN(targetIP), StringLookup.YJfvhDNjWf(7018), CompareMethod.Binary) - 1)))
+                        firstOctet = TextToShort(TrimText(MidText(IpAddressToText(targetIP), 1, FindTextPosition(IpAddressToText(targetIP), StringLookup.YJfvhDNjWf(7018), CompareMethod.Binary) - 1)))
 
                         ' Addresses with a first octet of 224 to 239 are IPv4 multicast; a zero
                         ' TTL setting sends a plain unicast datagram instead. "And" does not
                         ' short-circuit, so every operand is evaluated.
-                        If firstOctet > 223 And firstOctet < 240 And QA5QvQC24s6fatSh1JLE(rJyomhC2T7lcSgFSKBWf(udpSettingsRow)) > 0 Then
-                            If VhZZQiCkLKJ3w7rU02XV(DvSrqjC2vupZNU5g3pKk(settingsRow)) Then
+                        If firstOctet > 223 And firstOctet < 240 And ToDoubleValue(GetUdpTtlValue(udpSettingsRow)) > 0 Then
+                            If IsChecked(GetUseHeaderValue(settingsRow)) Then
                                 If header <> StringLookup.YJfvhDNjWf(41774) Then
                                     ' The prefix goes only on multicast packets that carry a
                                     ' header.
@@ -207,40 +207,40 @@ Partial Module InstrumentLoader
                                 End If
                             End If
 
-                            Dim ttlValue As Object = rJyomhC2T7lcSgFSKBWf(udpSettingsRow)
-                            awyMchC2wWqPcWefRZvf(udpSocket, SocketOptionLevel.IP, SocketOptionName.AddMembership, New MulticastOption(targetIP))
-                            mcastTtl = CInt(jgcfJTC2FMmDoYncOqRs(ttlValue))
-                            G7UR0tC2pysxccaSbVfe(udpSocket, SocketOptionLevel.IP, SocketOptionName.MulticastTimeToLive, mcastTtl)
+                            Dim ttlValue As Object = GetUdpTtlValue(udpSettingsRow)
+                            SetSocketOptionObject(udpSocket, SocketOptionLevel.IP, SocketOptionName.AddMembership, New MulticastOption(targetIP))
+                            mcastTtl = CInt(ParseNumber(ttlValue))
+                            SetSocketOptionInteger(udpSocket, SocketOptionLevel.IP, SocketOptionName.MulticastTimeToLive, mcastTtl)
 
                             multicastEndPoint = New IPEndPoint(targetIP, targetPort)
-                            rM52jqC2PKjXP40fs7RJ(udpSocket, multicastEndPoint)
+                            ConnectSocket(udpSocket, multicastEndPoint)
 
-                            multicastBuffer = CType(kH77DNC2lPygKHirE7gu(qg71tIC2iajt5dJnfmxs(), packetText), Byte())
-                            If VhZZQiCkLKJ3w7rU02XV(DvSrqjC2vupZNU5g3pKk(settingsRow)) Then
+                            multicastBuffer = CType(GetEncodedBytes(GetTextEncoding(), packetText), Byte())
+                            If IsChecked(GetUseHeaderValue(settingsRow)) Then
                                 ' This overwrites the sixth byte, so a packet shorter than six
                                 ' bytes throws here and the error is reported by the catch below.
                                 multicastBuffer(5) = 0
                             End If
                             Dim packetLength As Integer = multicastBuffer.Length
 
-                            rX1ldkC2VXJQyqEsOcmJ(udpSocket, multicastBuffer, multicastEndPoint)
-                            Hfc0AmC2B84fv8tFqSRq(udpSocket)
+                            SendDatagram(udpSocket, multicastBuffer, multicastEndPoint)
+                            CloseSocket(udpSocket)
                         Else
-                            buffer = CType(kH77DNC2lPygKHirE7gu(qg71tIC2iajt5dJnfmxs(), packetText), Byte())
+                            buffer = CType(GetEncodedBytes(GetTextEncoding(), packetText), Byte())
                             remoteEPreal = New IPEndPoint(targetIP, targetPort)
-                            rX1ldkC2VXJQyqEsOcmJ(udpSocket, buffer, remoteEPreal)
-                            Hfc0AmC2B84fv8tFqSRq(udpSocket)
+                            SendDatagram(udpSocket, buffer, remoteEPreal)
+                            CloseSocket(udpSocket)
                         End If
 
                     Catch sendError As Exception
-                        HiiHPBCqho1QPFUmwcsg(HoeO9FCqm4uX5oMbIhIE(sendError))
+                        ShowMessageBox(GetExceptionMessage(sendError))
                     Finally
                         udpSocket.Close()
                     End Try
                 End If
 
             Catch socketError As SocketException
-                message = PyGSevC2uHDL1AMivI1W(socketError) & StringLookup.YJfvhDNjWf(18580)
+                message = GetSocketErrorMessage(socketError) & StringLookup.YJfvhDNjWf(18580)
             End Try
         End If
 
@@ -250,8 +250,8 @@ Partial Module InstrumentLoader
             udpLabel = StringLookup.YJfvhDNjWf(7024) & (portIndex - 9900).ToString()
             logLine = CStr(target) & StringLookup.YJfvhDNjWf(44016) & udpLabel & StringLookup.YJfvhDNjWf(42920) & packetText
 
-            Dim mainForm As frmMain = CType(fbTYYCCqU4NJUbVrhP5l(DJcHymCqH0EbqcNvWLgR(vemJDFCqIf3w9vX5Zj2d()), StringLookup.YJfvhDNjWf(42928)), frmMain)
-            aMXVevCqOJC9aYNVgLL3(mainForm, New LogMessageHandler(AddressOf mainForm.WriteToTrace), New Object() {logLine, u3tQovC2UHIfrwyCkM6P()})
+            Dim mainForm As frmMain = CType(GetFormByName(GetOpenForms(GetMyApplication()), StringLookup.YJfvhDNjWf(42928)), frmMain)
+            InvokeOnForm(mainForm, New LogMessageHandler(AddressOf mainForm.WriteToTrace), New Object() {logLine, GetTraceColor()})
         End If
     End Sub
 
@@ -262,7 +262,7 @@ Partial Module InstrumentLoader
     End Function
 
     Function ToUnixSeconds(value As DateTime) As Int64
-        Return CLng(aIILZtC2e7IlJLSv2sGA(value.Subtract(New DateTime(1970, 1, 1, 0, 0, 0)).TotalSeconds))
+        Return CLng(TruncateTowardZero(value.Subtract(New DateTime(1970, 1, 1, 0, 0, 0)).TotalSeconds))
     End Function
 
     ''' <summary>
