@@ -1,5 +1,5 @@
 ''' <summary>
-''' The new-version document tab (frmMain.14 CheckForNewVersion), opened only for a licensed user.
+''' The new-version document tab (frmMain.PrintingAndLogging.vb CheckForNewVersion), opened only for a licensed user.
 ''' The sources hold nothing of its content: only the tab.
 ''' </summary>
 Public Class BaseNewVersionCheck

@@ -226,7 +226,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private ReadOnly g_LanguageLibrary As New StringTable.Strings2()
 
-    ' Tab names: a default name gets the first free number (GetNextAnonymousDocTitle, frmMain.10).
+    ' Tab names: a default name gets the first free number (GetNextAnonymousDocTitle, frmMain.CloseAllDocuments.vb).
     Private Function GetNewInstrumentName(ByVal defaultName As String) As String
         Return GetNextAnonymousDocTitle(defaultName)
     End Function
@@ -1070,7 +1070,7 @@ Partial Public Class frmMain
         Return DirectCast(version, Version).ToString()
     End Function
 
-    ' The registry read of the title (frmMain.4), made only when the licence check passes.
+    ' The registry read of the title (frmMain.FormLoad.vb), made only when the licence check passes.
     <MethodImpl(MethodImplOptions.NoInlining)>
     Friend Shared Function GetSharedConstant() As Object
         Return My.Computer

@@ -437,7 +437,7 @@ Partial Class frmMain
         Me.cmnuClose.Text = "Close"
         Me.cmnuBar1.Name = "cmnuBar1"
         Me.cmnuBar1.Visible = False
-        'The freeze captions are compared with id 56582 (frmMain.10), so they start as it.
+        'The freeze captions are compared with id 56582 (frmMain.CloseAllDocuments.vb), so they start as it.
         Me.ctxFreeze.CheckOnClick = True
         Me.ctxFreeze.Name = "ctxFreeze"
         Me.ctxFreeze.Text = StringTable.Strings2.GetString(56582)
@@ -560,7 +560,7 @@ Partial Class frmMain
         Me.pnlControl.Dock = System.Windows.Forms.DockStyle.Fill
         Me.pnlControl.Name = "pnlControl"
         '
-        'grpCourseControl: the course box wraps from 360 to 0 and from -1 to 359 (frmMain.6)
+        'grpCourseControl: the course box wraps from 360 to 0 and from -1 to 359 (frmMain.CourseEvents.vb)
         '
         Me.grpCourseControl.Controls.Add(Me.nudCourse)
         Me.grpCourseControl.Controls.Add(Me.trbCourse)
@@ -646,7 +646,7 @@ Partial Class frmMain
         Me.wndTraceIO.Controls.Add(Me.Panel1)
         Me.wndTraceIO.Dock = System.Windows.Forms.DockStyle.Fill
         Me.wndTraceIO.Manager = Me.SandDockManager3
-        'OnDockControlActivated (frmMain.4) shows the freeze items for the window of this name.
+        'OnDockControlActivated (frmMain.FormLoad.vb) shows the freeze items for the window of this name.
         Me.wndTraceIO.Name = StringTable.Strings2.GetString(56764)
         Me.wndTraceIO.TabText = "Trace"
         Me.wndTraceIO.Text = "Trace"

@@ -210,7 +210,7 @@ Partial Module AngleConverter
         generalRow.IncludeBam = CStr(False)
         generalRow.RealUtc = CStr(True)
         generalRow.TweakedUtc = CStr(False)
-        ' The main window's own fallbacks when these are empty (frmMain.4.vb LoadSettings).
+        ' The main window's own fallbacks when these are empty (frmMain.FormLoad.vb LoadSettings).
         generalRow.MaxAltitude = "10000"
         generalRow.MaxVelocity = "30"
         generalRow.MaxRudder = "30"

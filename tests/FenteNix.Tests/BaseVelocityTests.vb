@@ -36,7 +36,7 @@ Public Class BaseVelocityTests
     End Function
 
     ''' <summary>
-    ''' Sets the course of the main window's control panel. Its ValueChanged handler (frmMain.6.vb:13)
+    ''' Sets the course of the main window's control panel. Its ValueChanged handler (frmMain.CourseEvents.vb:13)
     ''' reads the value through a hidden property name and throws after the value is set.
     ''' </summary>
     Private Shared Sub SetCourse(value As Decimal)
