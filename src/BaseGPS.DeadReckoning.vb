@@ -105,7 +105,7 @@ Partial Public Class BaseGPS
     '------------------------------------------------------------------------------------------------
     Private Sub WalkTreeNodes(ByVal parentNode As TreeNode)
 
-        For Each node As TreeNode In New System.Collections.ArrayList(CType(GetTreeNodeChildren(parentNode), System.Collections.ICollection))
+        For Each node As TreeNode In New ArrayList(DirectCast(GetTreeNodeChildren(parentNode), ICollection))
             ' Only the first space-separated word is compared, so "GPS1 (COM3)" matches a tab
             ' named "GPS1".
             If SplitText(GetNodeText(node), New Char() {" "c})(0) = GetDockControlTabText(Me) Then

@@ -236,7 +236,7 @@ Partial Public Class BaseTransducer
 
     Private Sub ProcessTreeNodes(ByVal e As TreeNode)
 
-        For Each node As TreeNode In New System.Collections.ArrayList(CType(GetTreeNodeChildren(e), System.Collections.ICollection))
+        For Each node As TreeNode In New ArrayList(DirectCast(GetTreeNodeChildren(e), ICollection))
             ' Matches on the node text up to the first space.
             If SplitText(GetTreeNodeText(node), New Char() {" "c})(0) = GetDockTabText(Me) Then
                 RemoveTreeNode(node)

@@ -101,7 +101,7 @@ Partial Public Class frmMain
                     If GetNodeCount(GetTreeNodes(GetInstrumentsTree(Me))) > 0 Then
                         ' Only the children of the first root node are searched for instruments.
                         For Each groupNode As TreeNode In GetChildNodes(GetNodeAt(GetTreeNodes(GetInstrumentsTree(Me)), 0))
-                            For Each childNode As TreeNode In New System.Collections.ArrayList(CType(GetChildNodes(groupNode), System.Collections.ICollection))
+                            For Each childNode As TreeNode In New ArrayList(DirectCast(GetChildNodes(groupNode), ICollection))
                                 If childNode Is Nothing Then Exit For
                                 If CType(SplitString(GetNodeText(childNode), New Char() {}), String())(0) = appName Then
                                     SetSelectedNode(GetInstrumentsTree(Me), childNode)

@@ -70,7 +70,7 @@ Partial Public Class frmMain
                 ' Only the grandchildren of the first root node are visited, and each is selected
                 ' first because ProcessSelectedTarget works on the current selection.
                 For Each tn As TreeNode In trvInstruments.Nodes(0).Nodes
-                    For Each child As TreeNode In New System.Collections.ArrayList(tn.Nodes)
+                    For Each child As TreeNode In New ArrayList(tn.Nodes)
                         child.Text.Split()
                         trvInstruments.SelectedNode = child
                         ProcessSelectedTarget()
