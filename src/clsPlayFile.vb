@@ -48,8 +48,6 @@ Partial Public Class clsPlayFile
                     Application.DoEvents()
                 Loop
 
-            Catch ex As Exception
-                Throw
             Finally
                 ' Runs even when a send throws, so ConnectionLost always returns to False.
                 sr.Close()
