@@ -14,8 +14,8 @@ Namespace Global.Astronomy
 #End Region
 
         ''' <summary>
-        ''' Runs on the port's event thread, so trace output reaches the form through Invoke. Every
-        ''' open port in PendingPorts is drained, not only the sender.
+        ''' Runs on the port's event thread, so trace output reaches the form through Invoke. Only
+        ''' the sender is drained, so events of two ports do not read each other's text.
         ''' </summary>
         Public Sub OnDataReceived(ByVal sender As Object, ByVal e As Object)
             Dim receivingPort As SerialPort
@@ -35,7 +35,7 @@ Namespace Global.Astronomy
                 Dim receivingPortName As String = receivingPort.PortName
 
                 For Each comPort As SerialPort In PendingPorts
-                    If comPort.IsOpen Then
+                    If comPort.PortName = receivingPortName AndAlso comPort.IsOpen Then
                         ' ReadExisting may return only part of what is pending, so reading repeats
                         ' until BytesToRead is 0.
                         Do While comPort.BytesToRead > 0

@@ -104,11 +104,11 @@ Partial Module InstrumentLoader
 
 
     ''' <summary>
-    ''' SerialPort raises this on a secondary thread, and one event from any port drains every open
-    ''' port in OpenPorts.
+    ''' SerialPort raises this on a secondary thread, and an event drains only the port that raised
+    ''' it. InitializePorts adds it to each port once.
     ''' </summary>
     Public Sub OnDataReceived(ByVal sender As Object,
-                              ByVal e As Object) Handles CurrentPort.DataReceived
+                              ByVal e As Object)
 
         Dim sport As SerialPort
 
@@ -122,7 +122,7 @@ Partial Module InstrumentLoader
 
             For Each myPort As SerialPort In OpenPorts
 
-                If myPort.IsOpen Then
+                If myPort Is sport AndAlso myPort.IsOpen Then
                     ' ReadExisting returns only what is buffered now, so loop until the buffer is
                     ' empty.
                     Do While myPort.BytesToRead > 0

@@ -18,8 +18,8 @@ Public Class SendingTests
         Return value.ToString("X2")
     End Function
 
-    ''' <summary>Opens the program's scanned port for the stand-in (as a registered owner would), sends, and reads the peer.</summary>
-    Private Shared Function SendAndRead(sentence As String, withChecksum As Boolean) As String
+    ''' <summary>Opens the program's scanned port for the stand-in (as a registered owner would) and gives its index.</summary>
+    Private Shared Function OpenProgramPort() As Integer
         Dim window As frmMain = MainWindow()
         Dim index As Integer = -1
         For i As Integer = 0 To Astronomy.AngleConverter.PendingPorts.Count - 1
@@ -28,6 +28,12 @@ Public Class SendingTests
         Assert.True(index >= 0, "the serial stand-in is not running: start stubs/serial/serial.sh")
         Dim port As SerialPort = CType(Astronomy.AngleConverter.PendingPorts(index), SerialPort)
         If Not port.IsOpen Then port.Open()
+        Return index
+    End Function
+
+    ''' <summary>Sends through the program's port and reads the peer.</summary>
+    Private Shared Function SendAndRead(sentence As String, withChecksum As Boolean) As String
+        Dim index As Integer = OpenProgramPort()
 
         Using peer As New SerialPort(PeerPort)
             peer.Open()
@@ -58,6 +64,28 @@ Public Class SendingTests
     <Fact>
     Public Sub WithoutTheFlagNoChecksumIsAdded()
         Assert.Equal("!AIVDM,1,1,,A,13u?etPv2;0n:dDPwUM1U1Cb069D,0" & vbCrLf, SendAndRead("!AIVDM,1,1,,A,13u?etPv2;0n:dDPwUM1U1Cb069D,0", False))
+    End Sub
+
+    <Fact>
+    Public Sub ReceivedTextIsReadFromThePortWhoseEventItIs()
+        Dim port As SerialPort = CType(Astronomy.AngleConverter.PendingPorts(OpenProgramPort()), SerialPort)
+        Using peer As New SerialPort(PeerPort)
+            peer.Open()
+            peer.Write("$IIHDT,91.5,T" & vbCrLf)
+            Dim until As Date = Date.Now.AddSeconds(30)
+            Do Until port.BytesToRead >= 15 OrElse Date.Now > until
+                Pump(50)
+            Loop
+            ' Another port's event leaves this port's text unread.
+            Using other As New SerialPort("/dev/ttyUSB91")
+                Astronomy.AngleConverter.OnDataReceived(other, EventArgs.Empty)
+            End Using
+            Assert.Equal(15, port.BytesToRead)
+
+            Astronomy.AngleConverter.OnDataReceived(port, EventArgs.Empty)
+            Assert.Equal(0, port.BytesToRead)
+            Assert.Contains(ProgramPort & StringTable.Strings2.GetString(45468) & "$IIHDT,91.5,T", MainWindow().rtbTrace.Text)
+        End Using
     End Sub
 
     <Fact>
