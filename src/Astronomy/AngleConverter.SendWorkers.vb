@@ -114,16 +114,18 @@ Partial Module AngleConverter
                                 If CBool(generalRow.UseHeader) AndAlso host <> StringTable.Strings2.GetString(44308) Then
                                     payload = StringTable.Strings2.GetString(47026) & queuedText
                                 End If
-                                ' Group membership and TTL are set before Connect and SendTo.
+                                ' Group membership and TTL are set before Connect and SendTo; a
+                                ' group is joined only on a bound socket.
+                                udpSocket.Bind(New IPEndPoint(IPAddress.Any, 0))
                                 udpSocket.SetSocketOption(SocketOptionLevel.IP, SocketOptionName.AddMembership, New MulticastOption(targetAddress))
                                 ttl = CInt(Val(udpRow.TTL))
                                 udpSocket.SetSocketOption(SocketOptionLevel.IP, SocketOptionName.MulticastTimeToLive, ttl)
                                 multicastEndPoint = New IPEndPoint(targetAddress, remotePort)
                                 udpSocket.Connect(multicastEndPoint)
                                 multicastBytes = Encoding.ASCII.GetBytes(payload)
-                                ' Byte 5 is cleared whenever UseHeader is on, whether or not the
-                                ' header was added above.
-                                If CBool(generalRow.UseHeader) Then
+                                ' Byte 5, the header's last, is cleared only when the header was
+                                ' added above.
+                                If CBool(generalRow.UseHeader) AndAlso host <> StringTable.Strings2.GetString(44308) Then
                                     multicastBytes(5) = 0
                                 End If
                                 udpSocket.SendTo(multicastBytes, multicastEndPoint)

@@ -208,6 +208,8 @@ Partial Module InstrumentLoader
                             End If
 
                             Dim ttlValue As Object = GetUdpTtlValue(udpSettingsRow)
+                            ' A group is joined only on a bound socket.
+                            udpSocket.Bind(New IPEndPoint(IPAddress.Any, 0))
                             SetSocketOptionObject(udpSocket, SocketOptionLevel.IP, SocketOptionName.AddMembership, New MulticastOption(targetIP))
                             mcastTtl = CInt(ParseNumber(ttlValue))
                             SetSocketOptionInteger(udpSocket, SocketOptionLevel.IP, SocketOptionName.MulticastTimeToLive, mcastTtl)
@@ -216,9 +218,9 @@ Partial Module InstrumentLoader
                             ConnectSocket(udpSocket, multicastEndPoint)
 
                             multicastBuffer = CType(GetEncodedBytes(GetTextEncoding(), packetText), Byte())
-                            If IsChecked(GetUseHeaderValue(settingsRow)) Then
-                                ' This overwrites the sixth byte, so a packet shorter than six
-                                ' bytes throws here and the error is reported by the catch below.
+                            If IsChecked(GetUseHeaderValue(settingsRow)) AndAlso header <> StringLookup.YJfvhDNjWf(41774) Then
+                                ' This overwrites the sixth byte, the prefix's last, only when the
+                                ' prefix was added above.
                                 multicastBuffer(5) = 0
                             End If
                             Dim packetLength As Integer = multicastBuffer.Length
