@@ -207,6 +207,10 @@ Partial Public Class frmMain
                 Try
                     SaveRichTextFile(myRichText, myPath, RichTextBoxStreamType.PlainText)
                     myEditor.IsModified = False
+                    ' Later saves go to the chosen file, under its name.
+                    SetControlText(GetControlByName(GetControls(myEditor), StringTable.Strings2.GetString(57362)), myPath)
+                    Me.SetDockControlTabText(myEditor, ExtractFileName(myPath))
+                    Me.SetDockControlText(myEditor, Me.GetDockControlTabText(myEditor))
                 Catch ex As System.IO.IOException
                     ShowMessageBox(GetExceptionMessage(ex))
                 End Try
