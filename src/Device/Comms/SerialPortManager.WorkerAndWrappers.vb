@@ -119,13 +119,15 @@ Partial Module SerialPortManager
                 ReportWorkerProgress(GetWorker(), GetListCount(ListenerTarget))
             Catch ex As Exception
                 ' Clearing the queue on any send failure ends the loop after this item and drops
-                ' every command not yet sent.
+                ' every command not yet sent; the error is shown in the trace.
                 ClearList(ListenerTarget)
                 Try
                     DiscardPortOutput(port)
                 Catch ex1 As Exception
                 End Try
                 command = DirectCast(ConcatTwoStrings(GetExceptionMessage(ex), StringLookup.Literals.GetString(80608)), String)
+                Dim mainForm As FenteNix.frmMain = GetFormByName(GetOpenForms(GetDefaultResource()), StringLookup.Literals.GetString(77172))
+                InvokeOnControl(mainForm, New TraceWriteCallback(AddressOf mainForm.WriteToTrace), New Object() {command, GetBlueColor()})
             End Try
             ' The queue may have been cleared by the failure path above, so removing index 0
             ' without this check could throw.
