@@ -114,8 +114,8 @@ Partial Public Class AIS_SAR_Aircraft
         Try
             For Each row As dsInstruments.dtTargetRow In Astronomy.AngleConverter.TargetTable.Rows
                 If row.TargetID = Me.Text Then
-                    ' An exception on any field here, such as a stored index outside the port
-                    ' list, leaves the fields after it unloaded.
+                    ' An exception on any field here, such as stored text that does not convert,
+                    ' leaves the fields after it unloaded.
                     If CInt(row.SelectedPort) < cboSelectedPort.Items.Count Then
                         cboSelectedPort.SelectedIndex = CInt(row.SelectedPort)
                     End If
