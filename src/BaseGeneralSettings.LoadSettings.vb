@@ -2,7 +2,7 @@ Partial Public Class BaseGeneralSettings
     Inherits TD.SandDock.UserTabbedDocument
 
     ''' <summary>
-    ''' Fills the page from the first settings row only. Any exception is swallowed, so a failure
+    ''' Fills the page from the first settings row only. An exception is shown, and a failure
     ''' partway leaves later controls with their reset or designer values.
     ''' </summary>
     Private Sub LoadGeneralSettings(sender As Object, e As EventArgs) Handles Me.Load
@@ -206,6 +206,7 @@ Partial Public Class BaseGeneralSettings
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
