@@ -66,7 +66,7 @@ Namespace Global.Astronomy
                     ' ShutdownPorts must not run between these two assignments.
                     ErrorState = True
 
-                    Dim errorText As String = CurrentPort.PortName & StringTable.Strings2.GetString(45476) & exIOException.Message
+                    Dim errorText As String = receivingPort.PortName & StringTable.Strings2.GetString(45476) & exIOException.Message
                     Dim errorForm As FenteNix.frmMain = CType(FenteNix.My.Application.OpenForms(StringTable.Strings2.GetString(15722)), FenteNix.frmMain)
                     errorForm.Invoke(New LogMessageHandler(AddressOf errorForm.WriteToTrace), _
                         New Object() {errorText, Color.Red})
@@ -77,7 +77,7 @@ Namespace Global.Astronomy
             Catch exMain As Exception
 
                 If Not ErrorState = True Then
-                    Dim errorText As String = CurrentPort.PortName & StringTable.Strings2.GetString(45514) & _
+                    Dim errorText As String = receivingPort.PortName & StringTable.Strings2.GetString(45514) & _
                         exMain.Message & StringTable.Strings2.GetString(15740)
                     Dim errorForm As FenteNix.frmMain = CType(FenteNix.My.Application.OpenForms(StringTable.Strings2.GetString(15722)), FenteNix.frmMain)
                     errorForm.Invoke(New LogMessageHandler(AddressOf errorForm.WriteToTrace), _

@@ -148,7 +148,7 @@ Partial Module InstrumentLoader
                 ' Raising BusyState keeps a burst of read errors from being logged over each
                 ' other.
                 BusyState = True
-                Dim myTrace As String = CurrentPort.PortName & "" & ex.Message
+                Dim myTrace As String = sport.PortName & "" & ex.Message
                 Dim mainForm As frmMain = CType(My.Application.OpenForms(""), frmMain)
                 mainForm.Invoke(New LogMessageHandler(AddressOf mainForm.WriteToTrace), New Object() {myTrace, Color.Red})
                 BusyState = False
@@ -156,7 +156,7 @@ Partial Module InstrumentLoader
         Catch ex As Exception
             ' Unlike the IOException path, BusyState is not raised here.
             If Not BusyState = True Then
-                Dim myTrace As String = CurrentPort.PortName & "" & ex.Message & ""
+                Dim myTrace As String = sport.PortName & "" & ex.Message & ""
                 Dim mainForm As frmMain = CType(My.Application.OpenForms(""), frmMain)
                 mainForm.Invoke(New LogMessageHandler(AddressOf mainForm.WriteToTrace), New Object() {myTrace, Color.Red})
             End If
