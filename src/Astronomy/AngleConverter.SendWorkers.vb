@@ -86,7 +86,7 @@ Partial Module AngleConverter
         ' Ports from 9900 up select a UDP settings row by offset: 9902 uses row 2.
         If port >= 9900 Then
             queuedText = ""
-            e.Result = True
+            e.Result = e.Argument
             generalRow = CType(GeneralSettingsTable.Rows(0), FenteNix.dsSettings.dtGeneralSettingsRow)
             Do While UdpQueue.Count > 0
                 queuedText = CType(UdpQueue(0), PortState).Label
@@ -180,10 +180,17 @@ Partial Module AngleConverter
         FenteNix.My.Forms.frmMain.StatusBytes.Text = CStr(BytesReceived)
     End Sub
 
-    Private Sub DoNothingHandler(ByVal sender As Object, ByVal e As Object)
+    ''' <summary>
+    ''' A message queued while a run was ending found the worker still busy and was left in the
+    ''' queue; a new run sends it.
+    ''' </summary>
+    Private Sub SendLeftSerialMessages(ByVal sender As Object, ByVal e As Object)
+        If e.Error Is Nothing AndAlso ConfigTarget.Count > 0 Then SerialWorker.RunWorkerAsync()
     End Sub
 
-    Private Sub IgnoreEvent(ByVal sender As Object, ByVal e As Object)
+    ''' <summary>The same for UDP: the new run gets the ended run's record, its result.</summary>
+    Private Sub SendLeftUdpPackets(ByVal sender As Object, ByVal e As Object)
+        If e.Error Is Nothing AndAlso UdpQueue.Count > 0 Then UdpWorker.RunWorkerAsync(e.Result)
     End Sub
 
     Public Sub CloseConnections()

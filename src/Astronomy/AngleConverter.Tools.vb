@@ -253,14 +253,14 @@ Partial Module AngleConverter
         SerialWorker.WorkerReportsProgress = True
         AddHandler SerialWorker.DoWork, AddressOf SendSerialMessage
         AddHandler SerialWorker.ProgressChanged, AddressOf TraceRemainingBytes
-        AddHandler SerialWorker.RunWorkerCompleted, AddressOf DoNothingHandler
+        AddHandler SerialWorker.RunWorkerCompleted, AddressOf SendLeftSerialMessages
         ' CancelAsync throws InvalidOperationException unless this is True.
         SerialWorker.WorkerSupportsCancellation = True
         UdpWorker = New System.ComponentModel.BackgroundWorker
         UdpWorker.WorkerReportsProgress = True
         AddHandler UdpWorker.DoWork, AddressOf SendUdpPackets
         AddHandler UdpWorker.ProgressChanged, AddressOf TraceStatusCode
-        AddHandler UdpWorker.RunWorkerCompleted, AddressOf IgnoreEvent
+        AddHandler UdpWorker.RunWorkerCompleted, AddressOf SendLeftUdpPackets
         UdpWorker.WorkerSupportsCancellation = True
     End Sub
 

@@ -89,6 +89,21 @@ Public Class SendingTests
     End Sub
 
     <Fact>
+    Public Sub AUdpSendQueuedAsTheWorkerEndsItsRunStillGoes()
+        Dim window As frmMain = MainWindow()
+        Dim row As Integer = AddUdpRow(10190)
+        Astronomy.AngleConverter.ApplyPortSettings("Ender", "desc", 9900 + row, "$GPTXT,first", False)
+        CType(Astronomy.AngleConverter.UdpQueue, UdpSendGate).SendAsTheRunEnds(
+            Sub() Astronomy.AngleConverter.ApplyPortSettings("Ender", "desc", 9900 + row, "$GPTXT,second", False))
+        Dim until As Date = Date.Now.AddSeconds(30)
+        Do Until window.rtbTrace.Text.Contains("$GPTXT,second") OrElse Date.Now > until
+            Pump(20)
+        Loop
+        Assert.Contains("$GPTXT,second", window.rtbTrace.Text)
+        RemoveUdpRow(row)
+    End Sub
+
+    <Fact>
     Public Sub LatitudeAndLongitudeTextReadBack()
         Assert.Equal(2730.5D, Astronomy.AngleConverter.ParseLatitude(Astronomy.AngleConverter.FormatLatitude(2730.5D)))
         Assert.False(Astronomy.AngleConverter.IsCompleted)

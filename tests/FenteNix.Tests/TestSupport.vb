@@ -169,10 +169,47 @@ Friend Class UdpSendGate
     Public Overrides ReadOnly Property Count As Integer
         Get
             SyncLock _lock
+                If _holdEmptyLook AndAlso MyBase.Count = 0 AndAlso Threading.Thread.CurrentThread IsNot _ui Then
+                    _holdEmptyLook = False
+                    _heldAtEmptyLook = True
+                    Do While _heldAtEmptyLook
+                        Threading.Monitor.Wait(_lock)
+                    Loop
+                    Return 0
+                End If
                 Return MyBase.Count
             End SyncLock
         End Get
     End Property
+
+    Private _holdEmptyLook As Boolean
+    Private _heldAtEmptyLook As Boolean
+
+    ''' <summary>
+    ''' Runs the send on the UI thread at the moment the worker has found the queue empty and is
+    ''' about to end its run, and then lets the worker end it.
+    ''' </summary>
+    Friend Sub SendAsTheRunEnds(send As Action)
+        SyncLock _lock
+            _holdEmptyLook = True
+        End SyncLock
+        Dim until As Date = Date.Now.AddSeconds(30)
+        Do Until Held()
+            If Date.Now > until Then Throw New TimeoutException("the UDP send worker did not find its queue empty")
+            Pump(20)
+        Loop
+        send()
+        SyncLock _lock
+            _heldAtEmptyLook = False
+            Threading.Monitor.PulseAll(_lock)
+        End SyncLock
+    End Sub
+
+    Private Function Held() As Boolean
+        SyncLock _lock
+            Return _heldAtEmptyLook
+        End SyncLock
+    End Function
 
     Public Overrides Function Add(value As Object) As Integer
         SyncLock _lock
